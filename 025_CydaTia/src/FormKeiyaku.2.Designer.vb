@@ -1,0 +1,66 @@
+Partial Class FormKeiyaku
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenu As System.Windows.Forms.ToolStrip
+    Friend WithEvents TButtonFrom As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TButtonCorrect As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TButtonDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TButtonSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TButtonCancel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TButtonEnd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TButtonTo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelJidouName As System.Windows.Forms.Label
+    Friend WithEvents LabelJukyuName As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents LabelCityName As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents LabelCityCD As System.Windows.Forms.Label
+    Friend WithEvents LabelJukyuNo As System.Windows.Forms.Label
+    Friend WithEvents TButtonAdd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ComboService As System.Windows.Forms.ComboBox
+    Friend WithEvents GcDateTo As GrapeCity.Win.Editors.GcDate
+    Friend WithEvents DropDownButton2 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents GcDateFrom As GrapeCity.Win.Editors.GcDate
+    Friend WithEvents DropDownButton1 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents LabelServiceFrom As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LabelServiceTo As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents LabelJigyoTo As System.Windows.Forms.Label
+    Friend WithEvents LabelJigyoFrom As System.Windows.Forms.Label
+    Friend WithEvents ComboJigyo As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents PanelInOut As System.Windows.Forms.Panel
+    Friend WithEvents LabelIOMessage As System.Windows.Forms.Label
+    Friend WithEvents LabelOut As System.Windows.Forms.Label
+    Friend WithEvents GcDateOut As GrapeCity.Win.Editors.GcDate
+    Friend WithEvents DropDownButton3 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents GcDateIn As GrapeCity.Win.Editors.GcDate
+    Friend WithEvents DropDownButton4 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents LabelIn As System.Windows.Forms.Label
+    Friend WithEvents GroupHosoku As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonHosokuDelete As System.Windows.Forms.Button
+    Friend WithEvents ButtonHosokuAdd As System.Windows.Forms.Button
+    Friend WithEvents FGridHosoku As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents GcDateHosokuTo As GrapeCity.Win.Editors.GcDate
+    Friend WithEvents DropDownButton5 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents GcDateHosokuFrom As GrapeCity.Win.Editors.GcDate
+    Friend WithEvents DropDownButton6 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents GroupLight As System.Windows.Forms.GroupBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+
+End Class

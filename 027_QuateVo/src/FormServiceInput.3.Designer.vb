@@ -1,0 +1,4 @@
+Partial Class FormServiceInput
+    Inherits System.Windows.Forms.Form
+
+End Class

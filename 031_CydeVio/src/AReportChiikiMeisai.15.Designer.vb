@@ -1,0 +1,80 @@
+Imports DataDynamics.ActiveReports
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class AReportChiikiMeisai
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+    Private WithEvents Label116 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label117 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label118 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label119 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label120 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label121 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label122 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldSvcNxMei01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD01_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD01_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns03_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns03_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns04_01 As DataDynamics.ActiveReports.TextBox
+End Class

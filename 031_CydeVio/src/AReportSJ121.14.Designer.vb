@@ -1,0 +1,81 @@
+Partial Public Class AReportSJ121
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+#Region "ActiveReport Designer generated code"
+    Private WithEvents fldSvcNis02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label128 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldSvcNis03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNis03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label129 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldSvcNis04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNis04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label130 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label125 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label131 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldKyfTns01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTnsSum_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTnsSum_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTnsSum_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTnsSum_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTnsSum_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTnsSum_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label132 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTanTnk01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label133 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTanTnk02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label134 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTanTnk03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk03_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk03_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label135 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTanTnk04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk04_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk04_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label136 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label137 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line6 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label138 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line7 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label139 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line8 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label140 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line9 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label141 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line10 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label142 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line11 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label143 As DataDynamics.ActiveReports.Label
+#End Region
+
+End Class

@@ -1,0 +1,5 @@
+<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class AReportSJ121
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+End Class

@@ -1,0 +1,711 @@
+Partial Public Class AReportSJ121_02
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+#Region "ActiveReports デザイナで生成されたコード"
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart20()
+        Me.fldJgkRyoFtn01_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn01_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn01_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn01_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn01_04.CanGrow = False
+        Me.fldJgkRyoFtn01_04.Height = 0.1875!
+        Me.fldJgkRyoFtn01_04.Left = 1.978708!
+        Me.fldJgkRyoFtn01_04.MultiLine = False
+        Me.fldJgkRyoFtn01_04.Name = "fldJgkRyoFtn01_04"
+        Me.fldJgkRyoFtn01_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn01_04.Text = Nothing
+        Me.fldJgkRyoFtn01_04.Top = 5.490407!
+        Me.fldJgkRyoFtn01_04.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn01_05
+        '
+        Me.fldJgkRyoFtn01_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn01_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn01_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn01_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn01_05.CanGrow = False
+        Me.fldJgkRyoFtn01_05.Height = 0.1875!
+        Me.fldJgkRyoFtn01_05.Left = 2.155791!
+        Me.fldJgkRyoFtn01_05.MultiLine = False
+        Me.fldJgkRyoFtn01_05.Name = "fldJgkRyoFtn01_05"
+        Me.fldJgkRyoFtn01_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn01_05.Text = Nothing
+        Me.fldJgkRyoFtn01_05.Top = 5.490407!
+        Me.fldJgkRyoFtn01_05.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn01_06
+        '
+        Me.fldJgkRyoFtn01_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn01_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn01_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn01_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn01_06.CanGrow = False
+        Me.fldJgkRyoFtn01_06.Height = 0.1875!
+        Me.fldJgkRyoFtn01_06.Left = 2.332874!
+        Me.fldJgkRyoFtn01_06.MultiLine = False
+        Me.fldJgkRyoFtn01_06.Name = "fldJgkRyoFtn01_06"
+        Me.fldJgkRyoFtn01_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn01_06.Text = Nothing
+        Me.fldJgkRyoFtn01_06.Top = 5.490407!
+        Me.fldJgkRyoFtn01_06.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn02_01
+        '
+        Me.fldJgkRyoFtn02_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn02_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn02_01.CanGrow = False
+        Me.fldJgkRyoFtn02_01.Height = 0.1875!
+        Me.fldJgkRyoFtn02_01.Left = 2.509958!
+        Me.fldJgkRyoFtn02_01.MultiLine = False
+        Me.fldJgkRyoFtn02_01.Name = "fldJgkRyoFtn02_01"
+        Me.fldJgkRyoFtn02_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn02_01.Text = Nothing
+        Me.fldJgkRyoFtn02_01.Top = 5.490407!
+        Me.fldJgkRyoFtn02_01.Width = 0.1876801!
+        '
+        'fldJgkRyoFtn02_02
+        '
+        Me.fldJgkRyoFtn02_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn02_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn02_02.CanGrow = False
+        Me.fldJgkRyoFtn02_02.Height = 0.1875!
+        Me.fldJgkRyoFtn02_02.Left = 2.687041!
+        Me.fldJgkRyoFtn02_02.MultiLine = False
+        Me.fldJgkRyoFtn02_02.Name = "fldJgkRyoFtn02_02"
+        Me.fldJgkRyoFtn02_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn02_02.Text = Nothing
+        Me.fldJgkRyoFtn02_02.Top = 5.490407!
+        Me.fldJgkRyoFtn02_02.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn02_03
+        '
+        Me.fldJgkRyoFtn02_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn02_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn02_03.CanGrow = False
+        Me.fldJgkRyoFtn02_03.Height = 0.1875!
+        Me.fldJgkRyoFtn02_03.Left = 2.864124!
+        Me.fldJgkRyoFtn02_03.MultiLine = False
+        Me.fldJgkRyoFtn02_03.Name = "fldJgkRyoFtn02_03"
+        Me.fldJgkRyoFtn02_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & _
+            ""
+        Me.fldJgkRyoFtn02_03.Text = Nothing
+        Me.fldJgkRyoFtn02_03.Top = 5.490407!
+        Me.fldJgkRyoFtn02_03.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn02_04
+        '
+        Me.fldJgkRyoFtn02_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn02_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn02_04.CanGrow = False
+        Me.fldJgkRyoFtn02_04.Height = 0.1875!
+        Me.fldJgkRyoFtn02_04.Left = 3.041208!
+        Me.fldJgkRyoFtn02_04.MultiLine = False
+        Me.fldJgkRyoFtn02_04.Name = "fldJgkRyoFtn02_04"
+        Me.fldJgkRyoFtn02_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn02_04.Text = Nothing
+        Me.fldJgkRyoFtn02_04.Top = 5.490407!
+        Me.fldJgkRyoFtn02_04.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn02_05
+        '
+        Me.fldJgkRyoFtn02_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn02_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn02_05.CanGrow = False
+        Me.fldJgkRyoFtn02_05.Height = 0.1875!
+        Me.fldJgkRyoFtn02_05.Left = 3.218291!
+        Me.fldJgkRyoFtn02_05.MultiLine = False
+        Me.fldJgkRyoFtn02_05.Name = "fldJgkRyoFtn02_05"
+        Me.fldJgkRyoFtn02_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn02_05.Text = Nothing
+        Me.fldJgkRyoFtn02_05.Top = 5.490407!
+        Me.fldJgkRyoFtn02_05.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn02_06
+        '
+        Me.fldJgkRyoFtn02_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn02_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn02_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn02_06.CanGrow = False
+        Me.fldJgkRyoFtn02_06.Height = 0.1875!
+        Me.fldJgkRyoFtn02_06.Left = 3.395374!
+        Me.fldJgkRyoFtn02_06.MultiLine = False
+        Me.fldJgkRyoFtn02_06.Name = "fldJgkRyoFtn02_06"
+        Me.fldJgkRyoFtn02_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn02_06.Text = Nothing
+        Me.fldJgkRyoFtn02_06.Top = 5.490407!
+        Me.fldJgkRyoFtn02_06.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn03_01
+        '
+        Me.fldJgkRyoFtn03_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn03_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn03_01.CanGrow = False
+        Me.fldJgkRyoFtn03_01.Height = 0.1875!
+        Me.fldJgkRyoFtn03_01.Left = 3.572458!
+        Me.fldJgkRyoFtn03_01.MultiLine = False
+        Me.fldJgkRyoFtn03_01.Name = "fldJgkRyoFtn03_01"
+        Me.fldJgkRyoFtn03_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn03_01.Text = Nothing
+        Me.fldJgkRyoFtn03_01.Top = 5.490407!
+        Me.fldJgkRyoFtn03_01.Width = 0.1873849!
+        '
+        'fldJgkRyoFtn03_02
+        '
+        Me.fldJgkRyoFtn03_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn03_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn03_02.CanGrow = False
+        Me.fldJgkRyoFtn03_02.Height = 0.1875!
+        Me.fldJgkRyoFtn03_02.Left = 3.749541!
+        Me.fldJgkRyoFtn03_02.MultiLine = False
+        Me.fldJgkRyoFtn03_02.Name = "fldJgkRyoFtn03_02"
+        Me.fldJgkRyoFtn03_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn03_02.Text = Nothing
+        Me.fldJgkRyoFtn03_02.Top = 5.490407!
+        Me.fldJgkRyoFtn03_02.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn03_03
+        '
+        Me.fldJgkRyoFtn03_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn03_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn03_03.CanGrow = False
+        Me.fldJgkRyoFtn03_03.Height = 0.1875!
+        Me.fldJgkRyoFtn03_03.Left = 3.926624!
+        Me.fldJgkRyoFtn03_03.MultiLine = False
+        Me.fldJgkRyoFtn03_03.Name = "fldJgkRyoFtn03_03"
+        Me.fldJgkRyoFtn03_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn03_03.Text = Nothing
+        Me.fldJgkRyoFtn03_03.Top = 5.490407!
+        Me.fldJgkRyoFtn03_03.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn03_04
+        '
+        Me.fldJgkRyoFtn03_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn03_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn03_04.CanGrow = False
+        Me.fldJgkRyoFtn03_04.Height = 0.1875!
+        Me.fldJgkRyoFtn03_04.Left = 4.103708!
+        Me.fldJgkRyoFtn03_04.MultiLine = False
+        Me.fldJgkRyoFtn03_04.Name = "fldJgkRyoFtn03_04"
+        Me.fldJgkRyoFtn03_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn03_04.Text = Nothing
+        Me.fldJgkRyoFtn03_04.Top = 5.490407!
+        Me.fldJgkRyoFtn03_04.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn03_05
+        '
+        Me.fldJgkRyoFtn03_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn03_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn03_05.CanGrow = False
+        Me.fldJgkRyoFtn03_05.Height = 0.1875!
+        Me.fldJgkRyoFtn03_05.Left = 4.280791!
+        Me.fldJgkRyoFtn03_05.MultiLine = False
+        Me.fldJgkRyoFtn03_05.Name = "fldJgkRyoFtn03_05"
+        Me.fldJgkRyoFtn03_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & _
+            ""
+        Me.fldJgkRyoFtn03_05.Text = Nothing
+        Me.fldJgkRyoFtn03_05.Top = 5.490407!
+        Me.fldJgkRyoFtn03_05.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn03_06
+        '
+        Me.fldJgkRyoFtn03_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn03_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn03_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn03_06.CanGrow = False
+        Me.fldJgkRyoFtn03_06.Height = 0.1875!
+        Me.fldJgkRyoFtn03_06.Left = 4.457874!
+        Me.fldJgkRyoFtn03_06.MultiLine = False
+        Me.fldJgkRyoFtn03_06.Name = "fldJgkRyoFtn03_06"
+        Me.fldJgkRyoFtn03_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn03_06.Text = Nothing
+        Me.fldJgkRyoFtn03_06.Top = 5.490407!
+        Me.fldJgkRyoFtn03_06.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn04_01
+        '
+        Me.fldJgkRyoFtn04_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn04_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn04_01.CanGrow = False
+        Me.fldJgkRyoFtn04_01.Height = 0.1875!
+        Me.fldJgkRyoFtn04_01.Left = 4.634958!
+        Me.fldJgkRyoFtn04_01.MultiLine = False
+        Me.fldJgkRyoFtn04_01.Name = "fldJgkRyoFtn04_01"
+        Me.fldJgkRyoFtn04_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn04_01.Text = Nothing
+        Me.fldJgkRyoFtn04_01.Top = 5.490407!
+        Me.fldJgkRyoFtn04_01.Width = 0.1874831!
+        '
+        'fldJgkRyoFtn04_02
+        '
+        Me.fldJgkRyoFtn04_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn04_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn04_02.CanGrow = False
+        Me.fldJgkRyoFtn04_02.Height = 0.1875!
+        Me.fldJgkRyoFtn04_02.Left = 4.812041!
+        Me.fldJgkRyoFtn04_02.MultiLine = False
+        Me.fldJgkRyoFtn04_02.Name = "fldJgkRyoFtn04_02"
+        Me.fldJgkRyoFtn04_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn04_02.Text = Nothing
+        Me.fldJgkRyoFtn04_02.Top = 5.490407!
+        Me.fldJgkRyoFtn04_02.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn04_03
+        '
+        Me.fldJgkRyoFtn04_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn04_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn04_03.CanGrow = False
+        Me.fldJgkRyoFtn04_03.Height = 0.1875!
+        Me.fldJgkRyoFtn04_03.Left = 4.989124!
+        Me.fldJgkRyoFtn04_03.MultiLine = False
+        Me.fldJgkRyoFtn04_03.Name = "fldJgkRyoFtn04_03"
+        Me.fldJgkRyoFtn04_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn04_03.Text = Nothing
+        Me.fldJgkRyoFtn04_03.Top = 5.490407!
+        Me.fldJgkRyoFtn04_03.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn04_04
+        '
+        Me.fldJgkRyoFtn04_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn04_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn04_04.CanGrow = False
+        Me.fldJgkRyoFtn04_04.Height = 0.1875!
+        Me.fldJgkRyoFtn04_04.Left = 5.166208!
+        Me.fldJgkRyoFtn04_04.MultiLine = False
+        Me.fldJgkRyoFtn04_04.Name = "fldJgkRyoFtn04_04"
+        Me.fldJgkRyoFtn04_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn04_04.Text = Nothing
+        Me.fldJgkRyoFtn04_04.Top = 5.490407!
+        Me.fldJgkRyoFtn04_04.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn04_05
+        '
+        Me.fldJgkRyoFtn04_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn04_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn04_05.CanGrow = False
+        Me.fldJgkRyoFtn04_05.Height = 0.1875!
+        Me.fldJgkRyoFtn04_05.Left = 5.343291!
+        Me.fldJgkRyoFtn04_05.MultiLine = False
+        Me.fldJgkRyoFtn04_05.Name = "fldJgkRyoFtn04_05"
+        Me.fldJgkRyoFtn04_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn04_05.Text = Nothing
+        Me.fldJgkRyoFtn04_05.Top = 5.490407!
+        Me.fldJgkRyoFtn04_05.Width = 0.1770833!
+        '
+        'fldJgkRyoFtn04_06
+        '
+        Me.fldJgkRyoFtn04_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtn04_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtn04_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtn04_06.CanGrow = False
+        Me.fldJgkRyoFtn04_06.Height = 0.1875!
+        Me.fldJgkRyoFtn04_06.Left = 5.520374!
+        Me.fldJgkRyoFtn04_06.MultiLine = False
+        Me.fldJgkRyoFtn04_06.Name = "fldJgkRyoFtn04_06"
+        Me.fldJgkRyoFtn04_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtn04_06.Text = Nothing
+        Me.fldJgkRyoFtn04_06.Top = 5.490407!
+        Me.fldJgkRyoFtn04_06.Width = 0.1770833!
+        '
+        'fldJgkRyoFtnSum_01
+        '
+        Me.fldJgkRyoFtnSum_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtnSum_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtnSum_01.CanGrow = False
+        Me.fldJgkRyoFtnSum_01.Height = 0.1875!
+        Me.fldJgkRyoFtnSum_01.Left = 5.697458!
+        Me.fldJgkRyoFtnSum_01.MultiLine = False
+        Me.fldJgkRyoFtnSum_01.Name = "fldJgkRyoFtnSum_01"
+        Me.fldJgkRyoFtnSum_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtnSum_01.Text = Nothing
+        Me.fldJgkRyoFtnSum_01.Top = 5.490407!
+        Me.fldJgkRyoFtnSum_01.Width = 0.1875818!
+        '
+        'fldJgkRyoFtnSum_02
+        '
+        Me.fldJgkRyoFtnSum_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtnSum_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtnSum_02.CanGrow = False
+        Me.fldJgkRyoFtnSum_02.Height = 0.1875!
+        Me.fldJgkRyoFtnSum_02.Left = 5.874541!
+        Me.fldJgkRyoFtnSum_02.MultiLine = False
+        Me.fldJgkRyoFtnSum_02.Name = "fldJgkRyoFtnSum_02"
+        Me.fldJgkRyoFtnSum_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtnSum_02.Text = Nothing
+        Me.fldJgkRyoFtnSum_02.Top = 5.490407!
+        Me.fldJgkRyoFtnSum_02.Width = 0.1770833!
+        '
+        'fldJgkRyoFtnSum_03
+        '
+        Me.fldJgkRyoFtnSum_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtnSum_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtnSum_03.CanGrow = False
+        Me.fldJgkRyoFtnSum_03.Height = 0.1875!
+        Me.fldJgkRyoFtnSum_03.Left = 6.051624!
+        Me.fldJgkRyoFtnSum_03.MultiLine = False
+        Me.fldJgkRyoFtnSum_03.Name = "fldJgkRyoFtnSum_03"
+        Me.fldJgkRyoFtnSum_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtnSum_03.Text = Nothing
+        Me.fldJgkRyoFtnSum_03.Top = 5.490407!
+        Me.fldJgkRyoFtnSum_03.Width = 0.1770833!
+        '
+        'fldJgkRyoFtnSum_04
+        '
+        Me.fldJgkRyoFtnSum_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtnSum_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtnSum_04.CanGrow = False
+        Me.fldJgkRyoFtnSum_04.Height = 0.1875!
+        Me.fldJgkRyoFtnSum_04.Left = 6.228708!
+        Me.fldJgkRyoFtnSum_04.MultiLine = False
+        Me.fldJgkRyoFtnSum_04.Name = "fldJgkRyoFtnSum_04"
+        Me.fldJgkRyoFtnSum_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtnSum_04.Text = Nothing
+        Me.fldJgkRyoFtnSum_04.Top = 5.490407!
+        Me.fldJgkRyoFtnSum_04.Width = 0.1770833!
+        '
+        'fldJgkRyoFtnSum_05
+        '
+        Me.fldJgkRyoFtnSum_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtnSum_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtnSum_05.CanGrow = False
+        Me.fldJgkRyoFtnSum_05.Height = 0.1875!
+        Me.fldJgkRyoFtnSum_05.Left = 6.405791!
+        Me.fldJgkRyoFtnSum_05.MultiLine = False
+        Me.fldJgkRyoFtnSum_05.Name = "fldJgkRyoFtnSum_05"
+        Me.fldJgkRyoFtnSum_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtnSum_05.Text = Nothing
+        Me.fldJgkRyoFtnSum_05.Top = 5.490407!
+        Me.fldJgkRyoFtnSum_05.Width = 0.1770833!
+        '
+        'fldJgkRyoFtnSum_06
+        '
+        Me.fldJgkRyoFtnSum_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgkRyoFtnSum_06.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_06.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtnSum_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgkRyoFtnSum_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgkRyoFtnSum_06.CanGrow = False
+        Me.fldJgkRyoFtnSum_06.Height = 0.1875!
+        Me.fldJgkRyoFtnSum_06.Left = 6.582874!
+        Me.fldJgkRyoFtnSum_06.MultiLine = False
+        Me.fldJgkRyoFtnSum_06.Name = "fldJgkRyoFtnSum_06"
+        Me.fldJgkRyoFtnSum_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJgkRyoFtnSum_06.Text = Nothing
+        Me.fldJgkRyoFtnSum_06.Top = 5.490407!
+        Me.fldJgkRyoFtnSum_06.Width = 0.1770833!
+        '
+        'fldDecRyoFtn01_01
+        '
+        Me.fldDecRyoFtn01_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn01_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn01_01.CanGrow = False
+        Me.fldDecRyoFtn01_01.Height = 0.1875!
+        Me.fldDecRyoFtn01_01.Left = 1.447458!
+        Me.fldDecRyoFtn01_01.MultiLine = False
+        Me.fldDecRyoFtn01_01.Name = "fldDecRyoFtn01_01"
+        Me.fldDecRyoFtn01_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn01_01.Text = Nothing
+        Me.fldDecRyoFtn01_01.Top = 5.677907!
+        Me.fldDecRyoFtn01_01.Width = 0.1875815!
+        '
+        'fldDecRyoFtn01_02
+        '
+        Me.fldDecRyoFtn01_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn01_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn01_02.CanGrow = False
+        Me.fldDecRyoFtn01_02.Height = 0.1875!
+        Me.fldDecRyoFtn01_02.Left = 1.624541!
+        Me.fldDecRyoFtn01_02.MultiLine = False
+        Me.fldDecRyoFtn01_02.Name = "fldDecRyoFtn01_02"
+        Me.fldDecRyoFtn01_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn01_02.Text = Nothing
+        Me.fldDecRyoFtn01_02.Top = 5.677907!
+        Me.fldDecRyoFtn01_02.Width = 0.1770833!
+        '
+        'fldDecRyoFtn01_03
+        '
+        Me.fldDecRyoFtn01_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn01_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn01_03.CanGrow = False
+        Me.fldDecRyoFtn01_03.Height = 0.1875!
+        Me.fldDecRyoFtn01_03.Left = 1.801624!
+        Me.fldDecRyoFtn01_03.MultiLine = False
+        Me.fldDecRyoFtn01_03.Name = "fldDecRyoFtn01_03"
+        Me.fldDecRyoFtn01_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn01_03.Text = Nothing
+        Me.fldDecRyoFtn01_03.Top = 5.677907!
+        Me.fldDecRyoFtn01_03.Width = 0.1770833!
+        '
+        'fldDecRyoFtn01_04
+        '
+        Me.fldDecRyoFtn01_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn01_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn01_04.CanGrow = False
+        Me.fldDecRyoFtn01_04.Height = 0.1875!
+        Me.fldDecRyoFtn01_04.Left = 1.978708!
+        Me.fldDecRyoFtn01_04.MultiLine = False
+        Me.fldDecRyoFtn01_04.Name = "fldDecRyoFtn01_04"
+        Me.fldDecRyoFtn01_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn01_04.Text = Nothing
+        Me.fldDecRyoFtn01_04.Top = 5.677907!
+        Me.fldDecRyoFtn01_04.Width = 0.1770833!
+        '
+        'fldDecRyoFtn01_05
+        '
+        Me.fldDecRyoFtn01_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn01_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn01_05.CanGrow = False
+        Me.fldDecRyoFtn01_05.Height = 0.1875!
+        Me.fldDecRyoFtn01_05.Left = 2.155791!
+        Me.fldDecRyoFtn01_05.MultiLine = False
+        Me.fldDecRyoFtn01_05.Name = "fldDecRyoFtn01_05"
+        Me.fldDecRyoFtn01_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn01_05.Text = Nothing
+        Me.fldDecRyoFtn01_05.Top = 5.677907!
+        Me.fldDecRyoFtn01_05.Width = 0.1770833!
+        '
+        'fldDecRyoFtn01_06
+        '
+        Me.fldDecRyoFtn01_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn01_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn01_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn01_06.CanGrow = False
+        Me.fldDecRyoFtn01_06.Height = 0.1875!
+        Me.fldDecRyoFtn01_06.Left = 2.332874!
+        Me.fldDecRyoFtn01_06.MultiLine = False
+        Me.fldDecRyoFtn01_06.Name = "fldDecRyoFtn01_06"
+        Me.fldDecRyoFtn01_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn01_06.Text = Nothing
+        Me.fldDecRyoFtn01_06.Top = 5.677907!
+        Me.fldDecRyoFtn01_06.Width = 0.1770833!
+        '
+        'fldDecRyoFtn02_01
+        '
+        Me.fldDecRyoFtn02_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn02_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn02_01.CanGrow = False
+        Me.fldDecRyoFtn02_01.Height = 0.1875!
+        Me.fldDecRyoFtn02_01.Left = 2.509958!
+        Me.fldDecRyoFtn02_01.MultiLine = False
+        Me.fldDecRyoFtn02_01.Name = "fldDecRyoFtn02_01"
+        Me.fldDecRyoFtn02_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn02_01.Text = Nothing
+        Me.fldDecRyoFtn02_01.Top = 5.677907!
+        Me.fldDecRyoFtn02_01.Width = 0.1876801!
+        '
+        'fldDecRyoFtn02_02
+        '
+        Me.fldDecRyoFtn02_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn02_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn02_02.CanGrow = False
+        Me.fldDecRyoFtn02_02.Height = 0.1875!
+        Me.fldDecRyoFtn02_02.Left = 2.687041!
+        Me.fldDecRyoFtn02_02.MultiLine = False
+        Me.fldDecRyoFtn02_02.Name = "fldDecRyoFtn02_02"
+        Me.fldDecRyoFtn02_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn02_02.Text = Nothing
+        Me.fldDecRyoFtn02_02.Top = 5.677907!
+        Me.fldDecRyoFtn02_02.Width = 0.1770833!
+        '
+        'fldDecRyoFtn02_03
+        '
+        Me.fldDecRyoFtn02_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn02_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn02_03.CanGrow = False
+        Me.fldDecRyoFtn02_03.Height = 0.1875!
+        Me.fldDecRyoFtn02_03.Left = 2.864124!
+        Me.fldDecRyoFtn02_03.MultiLine = False
+        Me.fldDecRyoFtn02_03.Name = "fldDecRyoFtn02_03"
+        Me.fldDecRyoFtn02_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn02_03.Text = Nothing
+        Me.fldDecRyoFtn02_03.Top = 5.677907!
+        Me.fldDecRyoFtn02_03.Width = 0.1770833!
+        '
+        'fldDecRyoFtn02_04
+        '
+        Me.fldDecRyoFtn02_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn02_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn02_04.CanGrow = False
+        Me.fldDecRyoFtn02_04.Height = 0.1875!
+        Me.fldDecRyoFtn02_04.Left = 3.041208!
+        Me.fldDecRyoFtn02_04.MultiLine = False
+        Me.fldDecRyoFtn02_04.Name = "fldDecRyoFtn02_04"
+        Me.fldDecRyoFtn02_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn02_04.Text = Nothing
+        Me.fldDecRyoFtn02_04.Top = 5.677907!
+        Me.fldDecRyoFtn02_04.Width = 0.1770833!
+        '
+        'fldDecRyoFtn02_05
+        '
+        Me.fldDecRyoFtn02_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn02_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn02_05.CanGrow = False
+        Me.fldDecRyoFtn02_05.Height = 0.1875!
+        Me.fldDecRyoFtn02_05.Left = 3.218291!
+        Me.fldDecRyoFtn02_05.MultiLine = False
+        Me.fldDecRyoFtn02_05.Name = "fldDecRyoFtn02_05"
+        Me.fldDecRyoFtn02_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn02_05.Text = Nothing
+        Me.fldDecRyoFtn02_05.Top = 5.677907!
+        Me.fldDecRyoFtn02_05.Width = 0.1770833!
+        '
+        'fldDecRyoFtn02_06
+        '
+        Me.fldDecRyoFtn02_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn02_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn02_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn02_06.CanGrow = False
+        Me.fldDecRyoFtn02_06.Height = 0.1875!
+        Me.fldDecRyoFtn02_06.Left = 3.395374!
+        Me.fldDecRyoFtn02_06.MultiLine = False
+        Me.fldDecRyoFtn02_06.Name = "fldDecRyoFtn02_06"
+        Me.fldDecRyoFtn02_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn02_06.Text = Nothing
+        Me.fldDecRyoFtn02_06.Top = 5.677907!
+        Me.fldDecRyoFtn02_06.Width = 0.1770833!
+        '
+        'fldDecRyoFtn03_01
+        '
+        Me.fldDecRyoFtn03_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn03_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn03_01.CanGrow = False
+        Me.fldDecRyoFtn03_01.Height = 0.1875!
+        Me.fldDecRyoFtn03_01.Left = 3.572458!
+        Me.fldDecRyoFtn03_01.MultiLine = False
+        Me.fldDecRyoFtn03_01.Name = "fldDecRyoFtn03_01"
+        Me.fldDecRyoFtn03_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn03_01.Text = Nothing
+        Me.fldDecRyoFtn03_01.Top = 5.677907!
+        Me.fldDecRyoFtn03_01.Width = 0.1873849!
+        '
+        'fldDecRyoFtn03_02
+        '
+        Me.fldDecRyoFtn03_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn03_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn03_02.CanGrow = False
+        Me.fldDecRyoFtn03_02.Height = 0.1875!
+        Me.fldDecRyoFtn03_02.Left = 3.749541!
+        Me.fldDecRyoFtn03_02.MultiLine = False
+        Me.fldDecRyoFtn03_02.Name = "fldDecRyoFtn03_02"
+        Me.fldDecRyoFtn03_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn03_02.Text = Nothing
+        Me.fldDecRyoFtn03_02.Top = 5.677907!
+        Me.fldDecRyoFtn03_02.Width = 0.1770833!
+        '
+        'fldDecRyoFtn03_03
+        '
+        Me.fldDecRyoFtn03_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn03_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn03_03.CanGrow = False
+        Me.fldDecRyoFtn03_03.Height = 0.1875!
+        Me.fldDecRyoFtn03_03.Left = 3.926624!
+        Me.fldDecRyoFtn03_03.MultiLine = False
+        Me.fldDecRyoFtn03_03.Name = "fldDecRyoFtn03_03"
+        Me.fldDecRyoFtn03_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn03_03.Text = Nothing
+        Me.fldDecRyoFtn03_03.Top = 5.677907!
+        Me.fldDecRyoFtn03_03.Width = 0.1770833!
+        '
+        'fldDecRyoFtn03_04
+        '
+        Me.fldDecRyoFtn03_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn03_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn03_04.CanGrow = False
+        Me.fldDecRyoFtn03_04.Height = 0.1875!
+        Me.fldDecRyoFtn03_04.Left = 4.103708!
+        Me.fldDecRyoFtn03_04.MultiLine = False
+        Me.fldDecRyoFtn03_04.Name = "fldDecRyoFtn03_04"
+        Me.fldDecRyoFtn03_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldDecRyoFtn03_04.Text = Nothing
+        Me.fldDecRyoFtn03_04.Top = 5.677907!
+        Me.fldDecRyoFtn03_04.Width = 0.1770833!
+        '
+        'fldDecRyoFtn03_05
+        '
+        Me.fldDecRyoFtn03_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDecRyoFtn03_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDecRyoFtn03_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDecRyoFtn03_05.CanGrow = False
+        Me.fldDecRyoFtn03_05.Height = 0.1875!
+        Me.fldDecRyoFtn03_05.Left = 4.280791!
+        Me.fldDecRyoFtn03_05.MultiLine = False
+    End Sub
+
+#End Region
+End Class

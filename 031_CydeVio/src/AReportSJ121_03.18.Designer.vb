@@ -1,0 +1,79 @@
+Imports DataDynamics.ActiveReports
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class AReportSJ121_03
+	Inherits DataDynamics.ActiveReports.ActiveReport
+
+	Private WithEvents fldHyoTtl01_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl01_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl01_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl01_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl01_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl01_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl02_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl02_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl02_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl02_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl02_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl02_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl03_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl03_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl03_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl03_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl03_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl03_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl04_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl04_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl04_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl04_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl04_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtl04_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtlSum_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtlSum_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtlSum_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtlSum_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtlSum_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHyoTtlSum_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky01_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky01_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky01_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky01_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky01_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky01_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky02_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky02_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky02_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky02_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky02_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky02_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky03_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky03_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky03_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky03_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky03_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky03_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky04_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky04_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky04_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky04_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky04_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfSky04_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Line18 As DataDynamics.ActiveReports.Line
+	Private WithEvents Line19 As DataDynamics.ActiveReports.Line
+	Private WithEvents Line20 As DataDynamics.ActiveReports.Line
+	Private WithEvents Line21 As DataDynamics.ActiveReports.Line
+	Private WithEvents Line22 As DataDynamics.ActiveReports.Line
+	Private WithEvents Line23 As DataDynamics.ActiveReports.Line
+	Private WithEvents Label157 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label158 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label159 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label160 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label161 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label162 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldKyfRyoFtn01_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfRyoFtn01_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfRyoFtn01_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfRyoFtn01_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfRyoFtn01_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKyfRyoFtn01_06 As DataDynamics.ActiveReports.TextBox
+End Class

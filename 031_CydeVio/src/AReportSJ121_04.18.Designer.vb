@@ -1,0 +1,79 @@
+Partial Class AReportSJ121_04
+	Inherits DataDynamics.ActiveReports.ActiveReport
+
+#Region "Designer で作成したコントロール"
+	Private WithEvents fldSvcCD11_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD11_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD11_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns11_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns11_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns11_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns11_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldCnt11_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldCnt11_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns11_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns11_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns11_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns11_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns11_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTekiyou11 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcNxMei12 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD12_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD12_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD12_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD12_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD12_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD12_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns12_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns12_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns12_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns12_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldCnt12_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldCnt12_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns12_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns12_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns12_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns12_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns12_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTekiyou12 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcNxMei13 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD13_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD13_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD13_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD13_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD13_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcCD13_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns13_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns13_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns13_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTns13_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldCnt13_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldCnt13_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns13_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns13_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns13_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns13_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcTns13_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTekiyou13 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label123 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label124 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldSvcSyrCD01_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrCD01_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrMei01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrCD02_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrCD02_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrMei02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrCD03_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrCD03_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrMei03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrCD04_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrCD04_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcSyrMei04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label126 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldSvcNis01_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSvcNis01_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label127 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldSvcNis02_01 As DataDynamics.ActiveReports.TextBox
+#End Region
+
+End Class

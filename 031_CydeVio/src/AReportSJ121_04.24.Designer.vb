@@ -1,0 +1,80 @@
+Imports System.Drawing.Printing
+
+
+Partial Public Class AReportSJ121_04
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    Private WithEvents fldJctJosRcpSum_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctJosRcpSum_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctJosRcpSum_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctJosRcpSum_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctJosRcpSum_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctJosRcpSum_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
+    Private WithEvents PageFooter As DataDynamics.ActiveReports.PageFooter
+    Private WithEvents Label20 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label21 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label24 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label26 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label60 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label61 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldScyCD_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldScyCD_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldScyCD_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldScyCD_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldScyCD_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldScyCD_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctNo_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctNo_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctNo_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctNo_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctNo_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJctNo_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label63 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldYear_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldYear_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label64 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldMonth_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldMonth_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label65 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label66 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label67 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJkyNo_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_07 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_08 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_09 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_10 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label68 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJkyMei As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label69 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJidouMei As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_07 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_08 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_09 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNoS_10 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyMeiS As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label70 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldChiikiKbn As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label71 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldATypGenJ As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label72 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldRyoFtnJgn_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldRyoFtnJgn_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldRyoFtnJgn_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldRyoFtnJgn_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldRyoFtnJgn_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label73 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldATypGenR As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label74 As DataDynamics.ActiveReports.Label
+End Class

@@ -1,0 +1,82 @@
+Partial Public Class AReportSJ131_02
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+#Region "ActiveReports デザイナで生成されたコード "
+
+    Private WithEvents fldKyfTnsSum_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTnsSum_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTnsSum_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label132 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTanTnk01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label133 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTanTnk02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTanTnk02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label134 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label137 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line6 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label138 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line7 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label139 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line8 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label140 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line9 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label141 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line10 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label142 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line11 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label143 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldKyfRtu01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfRtu01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfRtu01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Line12 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line13 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line14 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line15 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line16 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line17 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label150 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldKyfRtu02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfRtu02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfRtu02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label151 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label154 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldHyoTtl01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl01_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl01_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl02_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldHyoTtl02_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label155 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label156 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldKyfSky01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky01_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky01_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky02_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfSky02_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Line18 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line19 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line20 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line21 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line22 As DataDynamics.ActiveReports.Line
+    Private WithEvents Line23 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label163 As DataDynamics.ActiveReports.Label
+#End Region
+End Class

@@ -1,0 +1,719 @@
+Partial Public Class AReportSJ131_04
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    ' 注意: 以下のプロシージャは、ActiveReports デザイナで必要です。
+    ' ActiveReports デザイナを使用して修正できます。
+    ' コード エディタを使って修正しないでください。
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart15()
+        '
+        'fldJctJosRcpSum_01
+        '
+        Me.fldJctJosRcpSum_01.CanGrow = False
+        Me.fldJctJosRcpSum_01.Height = 0.1875!
+        Me.fldJctJosRcpSum_01.Left = 3.572!
+        Me.fldJctJosRcpSum_01.MultiLine = False
+        Me.fldJctJosRcpSum_01.Name = "fldJctJosRcpSum_01"
+        Me.fldJctJosRcpSum_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJctJosRcpSum_01.Text = Nothing
+        Me.fldJctJosRcpSum_01.Top = 5.853!
+        Me.fldJctJosRcpSum_01.Width = 0.1873851!
+        '
+        'fldJctJosRcpSum_02
+        '
+        Me.fldJctJosRcpSum_02.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctJosRcpSum_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctJosRcpSum_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Double
+        Me.fldJctJosRcpSum_02.CanGrow = False
+        Me.fldJctJosRcpSum_02.Height = 0.1875!
+        Me.fldJctJosRcpSum_02.Left = 3.75!
+        Me.fldJctJosRcpSum_02.MultiLine = False
+        Me.fldJctJosRcpSum_02.Name = "fldJctJosRcpSum_02"
+        Me.fldJctJosRcpSum_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJctJosRcpSum_02.Text = Nothing
+        Me.fldJctJosRcpSum_02.Top = 5.853!
+        Me.fldJctJosRcpSum_02.Width = 0.1770833!
+        '
+        'fldJctJosRcpSum_03
+        '
+        Me.fldJctJosRcpSum_03.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctJosRcpSum_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctJosRcpSum_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Double
+        Me.fldJctJosRcpSum_03.CanGrow = False
+        Me.fldJctJosRcpSum_03.Height = 0.1875!
+        Me.fldJctJosRcpSum_03.Left = 3.927!
+        Me.fldJctJosRcpSum_03.MultiLine = False
+        Me.fldJctJosRcpSum_03.Name = "fldJctJosRcpSum_03"
+        Me.fldJctJosRcpSum_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJctJosRcpSum_03.Text = Nothing
+        Me.fldJctJosRcpSum_03.Top = 5.853!
+        Me.fldJctJosRcpSum_03.Width = 0.1770833!
+        '
+        'fldJctJosRcpSum_04
+        '
+        Me.fldJctJosRcpSum_04.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctJosRcpSum_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctJosRcpSum_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Double
+        Me.fldJctJosRcpSum_04.CanGrow = False
+        Me.fldJctJosRcpSum_04.Height = 0.1875!
+        Me.fldJctJosRcpSum_04.Left = 4.104!
+        Me.fldJctJosRcpSum_04.MultiLine = False
+        Me.fldJctJosRcpSum_04.Name = "fldJctJosRcpSum_04"
+        Me.fldJctJosRcpSum_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1"
+        Me.fldJctJosRcpSum_04.Text = Nothing
+        Me.fldJctJosRcpSum_04.Top = 5.853!
+        Me.fldJctJosRcpSum_04.Width = 0.1770833!
+        '
+        'fldJctJosRcpSum_05
+        '
+        Me.fldJctJosRcpSum_05.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_05.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctJosRcpSum_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctJosRcpSum_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Double
+        Me.fldJctJosRcpSum_05.CanGrow = False
+        Me.fldJctJosRcpSum_05.Height = 0.1875!
+        Me.fldJctJosRcpSum_05.Left = 4.281!
+        Me.fldJctJosRcpSum_05.MultiLine = False
+        Me.fldJctJosRcpSum_05.Name = "fldJctJosRcpSum_05"
+        Me.fldJctJosRcpSum_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" &
+    " 1"
+        Me.fldJctJosRcpSum_05.Text = Nothing
+        Me.fldJctJosRcpSum_05.Top = 5.853!
+        Me.fldJctJosRcpSum_05.Width = 0.1770833!
+        '
+        'fldJctJosRcpSum_06
+        '
+        Me.fldJctJosRcpSum_06.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_06.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctJosRcpSum_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctJosRcpSum_06.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_06.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctJosRcpSum_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctJosRcpSum_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Double
+        Me.fldJctJosRcpSum_06.CanGrow = False
+        Me.fldJctJosRcpSum_06.Height = 0.1875!
+        Me.fldJctJosRcpSum_06.Left = 4.458!
+        Me.fldJctJosRcpSum_06.MultiLine = False
+        Me.fldJctJosRcpSum_06.Name = "fldJctJosRcpSum_06"
+        Me.fldJctJosRcpSum_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" &
+    " 1"
+        Me.fldJctJosRcpSum_06.Text = Nothing
+        Me.fldJctJosRcpSum_06.Top = 5.853!
+        Me.fldJctJosRcpSum_06.Width = 0.1770833!
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Label20, Me.Label21, Me.Label24, Me.Label26, Me.Label60, Me.Label61, Me.fldScyCD_01, Me.fldScyCD_02, Me.fldScyCD_03, Me.fldScyCD_04, Me.fldScyCD_05, Me.fldScyCD_06, Me.fldJctNo_01, Me.fldJctNo_02, Me.fldJctNo_03, Me.fldJctNo_04, Me.fldJctNo_05, Me.fldJctNo_06, Me.Label63, Me.fldYear_01, Me.fldYear_02, Me.Label64, Me.fldMonth_01, Me.fldMonth_02, Me.Label65, Me.Label66, Me.Label67, Me.fldJkyNo_01, Me.fldJkyNo_02, Me.fldJkyNo_03, Me.fldJkyNo_04, Me.fldJkyNo_05, Me.fldJkyNo_06, Me.fldJkyNo_07, Me.fldJkyNo_08, Me.fldJkyNo_09, Me.fldJkyNo_10, Me.Label68, Me.fldJkyMei, Me.Label69, Me.fldJidouMei, Me.fldJgyNoS_01, Me.fldJgyNoS_02, Me.fldJgyNoS_03, Me.fldJgyNoS_04, Me.fldJgyNoS_05, Me.fldJgyNoS_06, Me.fldJgyNoS_07, Me.fldJgyNoS_08, Me.fldJgyNoS_09, Me.fldJgyNoS_10, Me.fldJgyMeiS, Me.Label70, Me.fldChiikiKbn, Me.Label72, Me.fldRyoFtnJgn_01, Me.fldRyoFtnJgn_02, Me.fldRyoFtnJgn_03, Me.fldRyoFtnJgn_04, Me.fldRyoFtnJgn_05, Me.Label73, Me.fldSyougaiKbn, Me.Label74, Me.Label75, Me.fldJgyNoK_01, Me.fldJgyNoK_02, Me.fldJgyNoK_03, Me.fldJgyNoK_04, Me.fldJgyNoK_05, Me.fldJgyNoK_06, Me.fldJgyNoK_07, Me.fldJgyNoK_08, Me.fldJgyNoK_09, Me.fldJgyNoK_10, Me.Label76, Me.fldKekka, Me.Label77, Me.fldKekkaGaku_01, Me.fldKekkaGaku_02, Me.fldKekkaGaku_03, Me.fldKekkaGaku_04, Me.fldKekkaGaku_05, Me.Label78, Me.fldJgyMeiK, Me.Label192, Me.CrossSectionBox1})
+        Me.PageHeader.Height = 3.840278!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Label20
+        '
+        Me.Label20.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label20.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label20.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label20.Height = 1.416667!
+        Me.Label20.HyperLink = Nothing
+        Me.Label20.Left = 3.176362!
+        Me.Label20.Name = "Label20"
+        Me.Label20.Style = "font-family: 'ＭＳ Ｐ明朝'; text-align: center; vertical-align: middle"
+        Me.Label20.Text = "請" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "求" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "事" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "業" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "者"
+        Me.Label20.Top = 1.28125!
+        Me.Label20.Width = 0.1666667!
+        '
+        'Label21
+        '
+        Me.Label21.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label21.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label21.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label21.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label21.Height = 0.2916667!
+        Me.Label21.HyperLink = Nothing
+        Me.Label21.Left = 3.343028!
+        Me.Label21.Name = "Label21"
+        Me.Label21.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 8pt; text-align: center; vertical-align: middle"
+        Me.Label21.Text = "指定事業所番号"
+        Me.Label21.Top = 1.28125!
+        Me.Label21.Width = 0.8125!
+        '
+        'Label24
+        '
+        Me.Label24.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label24.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label24.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label24.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label24.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label24.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label24.Height = 1.125!
+        Me.Label24.HyperLink = Nothing
+        Me.Label24.Left = 3.343028!
+        Me.Label24.Name = "Label24"
+        Me.Label24.Style = "font-family: 'ＭＳ Ｐ明朝'; text-align: center; vertical-align: middle"
+        Me.Label24.Text = "事業者及び" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "その事業所" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "の名称"
+        Me.Label24.Top = 1.572917!
+        Me.Label24.Width = 0.8125!
+        '
+        'Label26
+        '
+        Me.Label26.Height = 0.2291667!
+        Me.Label26.HyperLink = Nothing
+        Me.Label26.Left = 2.103445!
+        Me.Label26.Name = "Label26"
+        Me.Label26.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 11pt; text-align: center; vertical-align: middle;" &
+    " ddo-char-set: 1"
+        Me.Label26.Text = "訓練等給付費等明細書"
+        Me.Label26.Top = 0.25!
+        Me.Label26.Width = 2.541667!
+        '
+        'Label60
+        '
+        Me.Label60.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label60.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label60.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label60.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label60.Height = 0.2083333!
+        Me.Label60.HyperLink = Nothing
+        Me.Label60.Left = 0.2076115!
+        Me.Label60.Name = "Label60"
+        Me.Label60.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 8pt; text-align: center; vertical-align: middle"
+        Me.Label60.Text = "市町村番号"
+        Me.Label60.Top = 0.8645833!
+        Me.Label60.Width = 0.9583333!
+        '
+        'Label61
+        '
+        Me.Label61.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label61.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label61.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label61.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label61.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label61.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label61.Height = 0.2083333!
+        Me.Label61.HyperLink = Nothing
+        Me.Label61.Left = 0.2076115!
+        Me.Label61.Name = "Label61"
+        Me.Label61.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 8pt; text-align: center; vertical-align: middle"
+        Me.Label61.Text = "助成自治体番号"
+        Me.Label61.Top = 1.072917!
+        Me.Label61.Width = 0.9583333!
+        '
+        'fldScyCD_01
+        '
+        Me.fldScyCD_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldScyCD_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldScyCD_01.CanGrow = False
+        Me.fldScyCD_01.Height = 0.2083333!
+        Me.fldScyCD_01.Left = 1.165945!
+        Me.fldScyCD_01.MultiLine = False
+        Me.fldScyCD_01.Name = "fldScyCD_01"
+        Me.fldScyCD_01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldScyCD_01.Text = "9"
+        Me.fldScyCD_01.Top = 0.8645833!
+        Me.fldScyCD_01.Width = 0.2604167!
+        '
+        'fldScyCD_02
+        '
+        Me.fldScyCD_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldScyCD_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldScyCD_02.CanGrow = False
+        Me.fldScyCD_02.Height = 0.2083333!
+        Me.fldScyCD_02.Left = 1.426362!
+        Me.fldScyCD_02.MultiLine = False
+        Me.fldScyCD_02.Name = "fldScyCD_02"
+        Me.fldScyCD_02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldScyCD_02.Text = Nothing
+        Me.fldScyCD_02.Top = 0.8645833!
+        Me.fldScyCD_02.Width = 0.2604167!
+        '
+        'fldScyCD_03
+        '
+        Me.fldScyCD_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldScyCD_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldScyCD_03.CanGrow = False
+        Me.fldScyCD_03.Height = 0.2083333!
+        Me.fldScyCD_03.Left = 1.686778!
+        Me.fldScyCD_03.MultiLine = False
+        Me.fldScyCD_03.Name = "fldScyCD_03"
+        Me.fldScyCD_03.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldScyCD_03.Text = Nothing
+        Me.fldScyCD_03.Top = 0.8645833!
+        Me.fldScyCD_03.Width = 0.2604167!
+        '
+        'fldScyCD_04
+        '
+        Me.fldScyCD_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldScyCD_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldScyCD_04.CanGrow = False
+        Me.fldScyCD_04.Height = 0.2083333!
+        Me.fldScyCD_04.Left = 1.947195!
+        Me.fldScyCD_04.MultiLine = False
+        Me.fldScyCD_04.Name = "fldScyCD_04"
+        Me.fldScyCD_04.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldScyCD_04.Text = Nothing
+        Me.fldScyCD_04.Top = 0.8645833!
+        Me.fldScyCD_04.Width = 0.2604167!
+        '
+        'fldScyCD_05
+        '
+        Me.fldScyCD_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldScyCD_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldScyCD_05.CanGrow = False
+        Me.fldScyCD_05.Height = 0.2083333!
+        Me.fldScyCD_05.Left = 2.207612!
+        Me.fldScyCD_05.MultiLine = False
+        Me.fldScyCD_05.Name = "fldScyCD_05"
+        Me.fldScyCD_05.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldScyCD_05.Text = Nothing
+        Me.fldScyCD_05.Top = 0.8645833!
+        Me.fldScyCD_05.Width = 0.2604167!
+        '
+        'fldScyCD_06
+        '
+        Me.fldScyCD_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldScyCD_06.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_06.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldScyCD_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldScyCD_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldScyCD_06.CanGrow = False
+        Me.fldScyCD_06.Height = 0.2083333!
+        Me.fldScyCD_06.Left = 2.468028!
+        Me.fldScyCD_06.MultiLine = False
+        Me.fldScyCD_06.Name = "fldScyCD_06"
+        Me.fldScyCD_06.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldScyCD_06.Text = Nothing
+        Me.fldScyCD_06.Top = 0.8645833!
+        Me.fldScyCD_06.Width = 0.2604167!
+        '
+        'fldJctNo_01
+        '
+        Me.fldJctNo_01.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctNo_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_01.CanGrow = False
+        Me.fldJctNo_01.Height = 0.2083333!
+        Me.fldJctNo_01.Left = 1.165945!
+        Me.fldJctNo_01.MultiLine = False
+        Me.fldJctNo_01.Name = "fldJctNo_01"
+        Me.fldJctNo_01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJctNo_01.Text = "9"
+        Me.fldJctNo_01.Top = 1.072917!
+        Me.fldJctNo_01.Width = 0.2604167!
+        '
+        'fldJctNo_02
+        '
+        Me.fldJctNo_02.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctNo_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_02.CanGrow = False
+        Me.fldJctNo_02.Height = 0.2083333!
+        Me.fldJctNo_02.Left = 1.426362!
+        Me.fldJctNo_02.MultiLine = False
+        Me.fldJctNo_02.Name = "fldJctNo_02"
+        Me.fldJctNo_02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJctNo_02.Text = Nothing
+        Me.fldJctNo_02.Top = 1.072917!
+        Me.fldJctNo_02.Width = 0.2604167!
+        '
+        'fldJctNo_03
+        '
+        Me.fldJctNo_03.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctNo_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_03.CanGrow = False
+        Me.fldJctNo_03.Height = 0.2083333!
+        Me.fldJctNo_03.Left = 1.686778!
+        Me.fldJctNo_03.MultiLine = False
+        Me.fldJctNo_03.Name = "fldJctNo_03"
+        Me.fldJctNo_03.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJctNo_03.Text = Nothing
+        Me.fldJctNo_03.Top = 1.072917!
+        Me.fldJctNo_03.Width = 0.2604167!
+        '
+        'fldJctNo_04
+        '
+        Me.fldJctNo_04.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctNo_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_04.CanGrow = False
+        Me.fldJctNo_04.Height = 0.2083333!
+        Me.fldJctNo_04.Left = 1.947195!
+        Me.fldJctNo_04.MultiLine = False
+        Me.fldJctNo_04.Name = "fldJctNo_04"
+        Me.fldJctNo_04.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJctNo_04.Text = Nothing
+        Me.fldJctNo_04.Top = 1.072917!
+        Me.fldJctNo_04.Width = 0.2604167!
+        '
+        'fldJctNo_05
+        '
+        Me.fldJctNo_05.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_05.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctNo_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_05.CanGrow = False
+        Me.fldJctNo_05.Height = 0.2083333!
+        Me.fldJctNo_05.Left = 2.207612!
+        Me.fldJctNo_05.MultiLine = False
+        Me.fldJctNo_05.Name = "fldJctNo_05"
+        Me.fldJctNo_05.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJctNo_05.Text = Nothing
+        Me.fldJctNo_05.Top = 1.072917!
+        Me.fldJctNo_05.Width = 0.2604167!
+        '
+        'fldJctNo_06
+        '
+        Me.fldJctNo_06.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_06.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJctNo_06.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_06.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJctNo_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJctNo_06.CanGrow = False
+        Me.fldJctNo_06.Height = 0.2083333!
+        Me.fldJctNo_06.Left = 2.468028!
+        Me.fldJctNo_06.MultiLine = False
+        Me.fldJctNo_06.Name = "fldJctNo_06"
+        Me.fldJctNo_06.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJctNo_06.Text = Nothing
+        Me.fldJctNo_06.Top = 1.072917!
+        Me.fldJctNo_06.Width = 0.2604167!
+        '
+        'Label63
+        '
+        Me.Label63.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label63.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label63.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label63.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label63.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label63.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label63.Height = 0.2083333!
+        Me.Label63.HyperLink = Nothing
+        Me.Label63.Left = 4.665945!
+        Me.Label63.Name = "Label63"
+        Me.Label63.Style = "font-family: 'ＭＳ Ｐ明朝'; text-align: center; vertical-align: middle"
+        Me.Label63.Text = "平成"
+        Me.Label63.Top = 0.8645833!
+        Me.Label63.Width = 0.4479167!
+        '
+        'fldYear_01
+        '
+        Me.fldYear_01.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldYear_01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldYear_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldYear_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldYear_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldYear_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldYear_01.CanGrow = False
+        Me.fldYear_01.Height = 0.2083333!
+        Me.fldYear_01.Left = 5.113862!
+        Me.fldYear_01.MultiLine = False
+        Me.fldYear_01.Name = "fldYear_01"
+        Me.fldYear_01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: top; " &
+    "ddo-char-set: 1"
+        Me.fldYear_01.Text = "8"
+        Me.fldYear_01.Top = 0.8645833!
+        Me.fldYear_01.Width = 0.2604167!
+        '
+        'fldYear_02
+        '
+        Me.fldYear_02.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldYear_02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldYear_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldYear_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldYear_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldYear_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldYear_02.CanGrow = False
+        Me.fldYear_02.Height = 0.2083333!
+        Me.fldYear_02.Left = 5.374279!
+        Me.fldYear_02.MultiLine = False
+        Me.fldYear_02.Name = "fldYear_02"
+        Me.fldYear_02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: top; " &
+    "ddo-char-set: 1"
+        Me.fldYear_02.Text = "8"
+        Me.fldYear_02.Top = 0.8645833!
+        Me.fldYear_02.Width = 0.2604167!
+        '
+        'Label64
+        '
+        Me.Label64.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label64.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label64.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label64.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label64.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label64.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label64.Height = 0.2083333!
+        Me.Label64.HyperLink = Nothing
+        Me.Label64.Left = 5.634695!
+        Me.Label64.Name = "Label64"
+        Me.Label64.Style = "font-family: 'ＭＳ Ｐ明朝'; text-align: center; vertical-align: middle"
+        Me.Label64.Text = "年"
+        Me.Label64.Top = 0.8645833!
+        Me.Label64.Width = 0.2604167!
+        '
+        'fldMonth_01
+        '
+        Me.fldMonth_01.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonth_01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldMonth_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonth_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldMonth_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonth_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldMonth_01.CanGrow = False
+        Me.fldMonth_01.Height = 0.2083333!
+        Me.fldMonth_01.Left = 5.895112!
+        Me.fldMonth_01.MultiLine = False
+        Me.fldMonth_01.Name = "fldMonth_01"
+        Me.fldMonth_01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: top; " &
+    "ddo-char-set: 1"
+        Me.fldMonth_01.Text = "8"
+        Me.fldMonth_01.Top = 0.8645833!
+        Me.fldMonth_01.Width = 0.2604167!
+        '
+        'fldMonth_02
+        '
+        Me.fldMonth_02.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonth_02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldMonth_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonth_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldMonth_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonth_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldMonth_02.CanGrow = False
+        Me.fldMonth_02.Height = 0.2083333!
+        Me.fldMonth_02.Left = 6.155529!
+        Me.fldMonth_02.MultiLine = False
+        Me.fldMonth_02.Name = "fldMonth_02"
+        Me.fldMonth_02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: top; " &
+    "ddo-char-set: 1"
+        Me.fldMonth_02.Text = "8"
+        Me.fldMonth_02.Top = 0.8645833!
+        Me.fldMonth_02.Width = 0.2604167!
+        '
+        'Label65
+        '
+        Me.Label65.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label65.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label65.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label65.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label65.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label65.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label65.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label65.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label65.Height = 0.2083333!
+        Me.Label65.HyperLink = Nothing
+        Me.Label65.Left = 6.415945!
+        Me.Label65.Name = "Label65"
+        Me.Label65.Style = "font-family: 'ＭＳ Ｐ明朝'; text-align: center; vertical-align: middle"
+        Me.Label65.Text = "月分"
+        Me.Label65.Top = 0.8645833!
+        Me.Label65.Width = 0.34375!
+        '
+        'Label66
+        '
+        Me.Label66.Height = 0.2916667!
+        Me.Label66.HyperLink = Nothing
+        Me.Label66.Left = 0.8326114!
+        Me.Label66.Name = "Label66"
+        Me.Label66.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middle;" &
+    " ddo-char-set: 1"
+        Me.Label66.Text = "（共同生活援助）"
+        Me.Label66.Top = 0.46875!
+        Me.Label66.Width = 5.083333!
+        '
+        'Label67
+        '
+        Me.Label67.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label67.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label67.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label67.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label67.Height = 0.375!
+        Me.Label67.HyperLink = Nothing
+        Me.Label67.Left = 0.2076115!
+        Me.Label67.Name = "Label67"
+        Me.Label67.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middle"
+        Me.Label67.Text = "受 給 者 証 番 号"
+        Me.Label67.Top = 1.572917!
+        Me.Label67.Width = 1.104167!
+        '
+        'fldJkyNo_01
+        '
+        Me.fldJkyNo_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJkyNo_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJkyNo_01.CanGrow = False
+        Me.fldJkyNo_01.Height = 0.375!
+        Me.fldJkyNo_01.Left = 1.311778!
+        Me.fldJkyNo_01.MultiLine = False
+        Me.fldJkyNo_01.Name = "fldJkyNo_01"
+        Me.fldJkyNo_01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 14pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJkyNo_01.Text = Nothing
+        Me.fldJkyNo_01.Top = 1.572917!
+        Me.fldJkyNo_01.Width = 0.1770833!
+        '
+        'fldJkyNo_02
+        '
+        Me.fldJkyNo_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJkyNo_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJkyNo_02.CanGrow = False
+        Me.fldJkyNo_02.Height = 0.375!
+        Me.fldJkyNo_02.Left = 1.488862!
+        Me.fldJkyNo_02.MultiLine = False
+        Me.fldJkyNo_02.Name = "fldJkyNo_02"
+        Me.fldJkyNo_02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 14pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJkyNo_02.Text = Nothing
+        Me.fldJkyNo_02.Top = 1.572917!
+        Me.fldJkyNo_02.Width = 0.1770833!
+        '
+        'fldJkyNo_03
+        '
+        Me.fldJkyNo_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJkyNo_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJkyNo_03.CanGrow = False
+        Me.fldJkyNo_03.Height = 0.375!
+        Me.fldJkyNo_03.Left = 1.665945!
+        Me.fldJkyNo_03.MultiLine = False
+        Me.fldJkyNo_03.Name = "fldJkyNo_03"
+        Me.fldJkyNo_03.Style = "font-family: 'ＭＳ ゴシック'; font-size: 14pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJkyNo_03.Text = Nothing
+        Me.fldJkyNo_03.Top = 1.572917!
+        Me.fldJkyNo_03.Width = 0.1770833!
+        '
+        'fldJkyNo_04
+        '
+        Me.fldJkyNo_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJkyNo_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJkyNo_04.CanGrow = False
+        Me.fldJkyNo_04.Height = 0.375!
+        Me.fldJkyNo_04.Left = 1.843028!
+        Me.fldJkyNo_04.MultiLine = False
+        Me.fldJkyNo_04.Name = "fldJkyNo_04"
+        Me.fldJkyNo_04.Style = "font-family: 'ＭＳ ゴシック'; font-size: 14pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJkyNo_04.Text = Nothing
+        Me.fldJkyNo_04.Top = 1.572917!
+        Me.fldJkyNo_04.Width = 0.1770833!
+        '
+        'fldJkyNo_05
+        '
+        Me.fldJkyNo_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJkyNo_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJkyNo_05.CanGrow = False
+        Me.fldJkyNo_05.Height = 0.375!
+        Me.fldJkyNo_05.Left = 2.020112!
+        Me.fldJkyNo_05.MultiLine = False
+        Me.fldJkyNo_05.Name = "fldJkyNo_05"
+        Me.fldJkyNo_05.Style = "font-family: 'ＭＳ ゴシック'; font-size: 14pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJkyNo_05.Text = Nothing
+        Me.fldJkyNo_05.Top = 1.572917!
+        Me.fldJkyNo_05.Width = 0.1770833!
+        '
+        'fldJkyNo_06
+        '
+        Me.fldJkyNo_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJkyNo_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJkyNo_06.CanGrow = False
+        Me.fldJkyNo_06.Height = 0.375!
+        Me.fldJkyNo_06.Left = 2.197195!
+        Me.fldJkyNo_06.MultiLine = False
+        Me.fldJkyNo_06.Name = "fldJkyNo_06"
+        Me.fldJkyNo_06.Style = "font-family: 'ＭＳ ゴシック'; font-size: 14pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJkyNo_06.Text = Nothing
+        Me.fldJkyNo_06.Top = 1.572917!
+        Me.fldJkyNo_06.Width = 0.1770833!
+        '
+        'fldJkyNo_07
+        '
+        Me.fldJkyNo_07.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_07.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJkyNo_07.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_07.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJkyNo_07.CanGrow = False
+        Me.fldJkyNo_07.Height = 0.375!
+        Me.fldJkyNo_07.Left = 2.374278!
+        Me.fldJkyNo_07.MultiLine = False
+        Me.fldJkyNo_07.Name = "fldJkyNo_07"
+        Me.fldJkyNo_07.Style = "font-family: 'ＭＳ ゴシック'; font-size: 14pt; text-align: center; vertical-align: middl" &
+    "e; ddo-char-set: 1"
+        Me.fldJkyNo_07.Text = Nothing
+        Me.fldJkyNo_07.Top = 1.572917!
+        Me.fldJkyNo_07.Width = 0.1770833!
+        '
+        'fldJkyNo_08
+        '
+        Me.fldJkyNo_08.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_08.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJkyNo_08.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJkyNo_08.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJkyNo_08.CanGrow = False
+        Me.fldJkyNo_08.Height = 0.375!
+    End Sub
+End Class

@@ -1,0 +1,83 @@
+Partial Public Class AReportSJ211_02
+    Inherits DataDynamics.ActiveReports.ActiveReport
+	
+	'ActiveReport デザイナで必要です。
+	'デザイナを使用して変更できます。
+	'コード エディターを使用して変更しないでください。
+	Private WithEvents Label20 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label21 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldJgyNo_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyNo_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyNo_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyNo_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyNo_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyNo_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyNo_07 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyNo_08 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyNo_09 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyNo_10 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label22 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label23 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label24 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldJgyPostCD As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label26 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label27 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label28 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldYear1 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label29 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldMonth1 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label30 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldDay1 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label31 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label32 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label33 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldSyucyouMei As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label50 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldJgyAddress As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyTelephone As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldJgyMei As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label66 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label25 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldJgyKanrisyaMei As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label17 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldYear2_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldYear2_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label18 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldMonth2_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldMonth2_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents Label19 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label4 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label58 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label59 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label5 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label6 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label7 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label8 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label9 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label10 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label11 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldSeikyuSumH1_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSeikyuSumH1_02 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSeikyuSumH1_03 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSeikyuSumH1_04 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSeikyuSumH1_05 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSeikyuSumH1_06 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSeikyuSumH1_07 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSeikyuSumH1_08 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldSeikyuSumH1_09 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents CrossSectionBox1 As DataDynamics.ActiveReports.CrossSectionBox
+	Private WithEvents Label1 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label51 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label52 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label53 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label54 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label55 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label56 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label57 As DataDynamics.ActiveReports.Label
+	Private WithEvents Label60 As DataDynamics.ActiveReports.Label
+	Private WithEvents fldSvcMeiKg_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldCntKg_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldTanisuKg_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldHiyouKg_01 As DataDynamics.ActiveReports.TextBox
+	Private WithEvents fldKigKyfRec_01 As DataDynamics.ActiveReports.TextBox
+End Class

@@ -1,0 +1,79 @@
+Partial Public Class AReportSJ221
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+#Region "静的変数領域"
+
+    Private WithEvents fldSvcTns08_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns08_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns08_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou08 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei09 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD09_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD09_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD09_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD09_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD09_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD09_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns09_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns09_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns09_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns09_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt09_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt09_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns09_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns09_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns09_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns09_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns09_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou09 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei10 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD10_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD10_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD10_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD10_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD10_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD10_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns10_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns10_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns10_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns10_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt10_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt10_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns10_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns10_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns10_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns10_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns10_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou10 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei11 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD11_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD11_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD11_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD11_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD11_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD11_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns11_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns11_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns11_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns11_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt11_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt11_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns11_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns11_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns11_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns11_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns11_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou11 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei12 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD12_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD12_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD12_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD12_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD12_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD12_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns12_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns12_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns12_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns12_04 As DataDynamics.ActiveReports.TextBox
+#End Region
+End Class

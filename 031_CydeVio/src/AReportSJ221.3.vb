@@ -1,0 +1,771 @@
+Partial Public Class AReportSJ221
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart7()
+        Me.Label99.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label99.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label99.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label99.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label99.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label99.Height = 0.1875!
+        Me.Label99.HyperLink = Nothing
+        Me.Label99.Left = 4.145374!
+        Me.Label99.Name = "Label99"
+        Me.Label99.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 8pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label99.Text = "年"
+        Me.Label99.Top = 0.2504922!
+        Me.Label99.Width = 0.1770833!
+        '
+        'fldMonthE2_01
+        '
+        Me.fldMonthE2_01.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonthE2_01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldMonthE2_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonthE2_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldMonthE2_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonthE2_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldMonthE2_01.CanGrow = False
+        Me.fldMonthE2_01.Height = 0.1875!
+        Me.fldMonthE2_01.Left = 4.322458!
+        Me.fldMonthE2_01.MultiLine = False
+        Me.fldMonthE2_01.Name = "fldMonthE2_01"
+        Me.fldMonthE2_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldMonthE2_01.Text = Nothing
+        Me.fldMonthE2_01.Top = 0.2504922!
+        Me.fldMonthE2_01.Width = 0.1770833!
+        '
+        'fldMonthE2_02
+        '
+        Me.fldMonthE2_02.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonthE2_02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldMonthE2_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonthE2_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldMonthE2_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldMonthE2_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldMonthE2_02.CanGrow = False
+        Me.fldMonthE2_02.Height = 0.1875!
+        Me.fldMonthE2_02.Left = 4.499541!
+        Me.fldMonthE2_02.MultiLine = False
+        Me.fldMonthE2_02.Name = "fldMonthE2_02"
+        Me.fldMonthE2_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldMonthE2_02.Text = Nothing
+        Me.fldMonthE2_02.Top = 0.2504922!
+        Me.fldMonthE2_02.Width = 0.1770833!
+        '
+        'Label100
+        '
+        Me.Label100.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label100.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label100.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label100.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label100.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label100.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label100.Height = 0.1875!
+        Me.Label100.HyperLink = Nothing
+        Me.Label100.Left = 4.676624!
+        Me.Label100.Name = "Label100"
+        Me.Label100.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 8pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label100.Text = "月"
+        Me.Label100.Top = 0.2504922!
+        Me.Label100.Width = 0.1770833!
+        '
+        'fldDayE2_01
+        '
+        Me.fldDayE2_01.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDayE2_01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDayE2_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDayE2_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDayE2_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDayE2_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDayE2_01.CanGrow = False
+        Me.fldDayE2_01.Height = 0.1875!
+        Me.fldDayE2_01.Left = 4.853708!
+        Me.fldDayE2_01.MultiLine = False
+        Me.fldDayE2_01.Name = "fldDayE2_01"
+        Me.fldDayE2_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldDayE2_01.Text = Nothing
+        Me.fldDayE2_01.Top = 0.2504922!
+        Me.fldDayE2_01.Width = 0.1770833!
+        '
+        'fldDayE2_02
+        '
+        Me.fldDayE2_02.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDayE2_02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDayE2_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDayE2_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldDayE2_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldDayE2_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldDayE2_02.CanGrow = False
+        Me.fldDayE2_02.Height = 0.1875!
+        Me.fldDayE2_02.Left = 5.030791!
+        Me.fldDayE2_02.MultiLine = False
+        Me.fldDayE2_02.Name = "fldDayE2_02"
+        Me.fldDayE2_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldDayE2_02.Text = Nothing
+        Me.fldDayE2_02.Top = 0.2504922!
+        Me.fldDayE2_02.Width = 0.1770833!
+        '
+        'Label101
+        '
+        Me.Label101.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label101.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label101.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label101.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label101.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label101.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label101.Height = 0.1875!
+        Me.Label101.HyperLink = Nothing
+        Me.Label101.Left = 5.207874!
+        Me.Label101.Name = "Label101"
+        Me.Label101.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 8pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label101.Text = "日"
+        Me.Label101.Top = 0.2504922!
+        Me.Label101.Width = 0.1770833!
+        '
+        'Label102
+        '
+        Me.Label102.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label102.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label102.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label102.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label102.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label102.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label102.Height = 0.1875!
+        Me.Label102.HyperLink = Nothing
+        Me.Label102.Left = 5.384958!
+        Me.Label102.Name = "Label102"
+        Me.Label102.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 5pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label102.Text = "利用日数"
+        Me.Label102.Top = 0.2504922!
+        Me.Label102.Width = 0.3333333!
+        '
+        'fldRyoCnt2_01
+        '
+        Me.fldRyoCnt2_01.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoCnt2_01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoCnt2_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoCnt2_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldRyoCnt2_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoCnt2_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoCnt2_01.CanGrow = False
+        Me.fldRyoCnt2_01.Height = 0.1875!
+        Me.fldRyoCnt2_01.Left = 5.718291!
+        Me.fldRyoCnt2_01.MultiLine = False
+        Me.fldRyoCnt2_01.Name = "fldRyoCnt2_01"
+        Me.fldRyoCnt2_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldRyoCnt2_01.Text = Nothing
+        Me.fldRyoCnt2_01.Top = 0.2504922!
+        Me.fldRyoCnt2_01.Width = 0.1770833!
+        '
+        'fldRyoCnt2_02
+        '
+        Me.fldRyoCnt2_02.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoCnt2_02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoCnt2_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoCnt2_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldRyoCnt2_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoCnt2_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoCnt2_02.CanGrow = False
+        Me.fldRyoCnt2_02.Height = 0.1875!
+        Me.fldRyoCnt2_02.Left = 5.895374!
+        Me.fldRyoCnt2_02.MultiLine = False
+        Me.fldRyoCnt2_02.Name = "fldRyoCnt2_02"
+        Me.fldRyoCnt2_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldRyoCnt2_02.Text = Nothing
+        Me.fldRyoCnt2_02.Top = 0.2504922!
+        Me.fldRyoCnt2_02.Width = 0.1770833!
+        '
+        'Label103
+        '
+        Me.Label103.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label103.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label103.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label103.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label103.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label103.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label103.Height = 0.1875!
+        Me.Label103.HyperLink = Nothing
+        Me.Label103.Left = 6.072458!
+        Me.Label103.Name = "Label103"
+        Me.Label103.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 5pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label103.Text = Nothing
+        Me.Label103.Top = 0.2504922!
+        Me.Label103.Width = 0.3333333!
+        '
+        'Label116
+        '
+        Me.Label116.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label116.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label116.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label116.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label116.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label116.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label116.Height = 2.625!
+        Me.Label116.HyperLink = Nothing
+        Me.Label116.Left = 0.207874!
+        Me.Label116.Name = "Label116"
+        Me.Label116.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label116.Text = "給 付 費 明 細 欄"
+        Me.Label116.Top = 0.5317423!
+        Me.Label116.Width = 0.1875!
+        '
+        'Label117
+        '
+        Me.Label117.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label117.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label117.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label117.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label117.Height = 0.1875!
+        Me.Label117.HyperLink = Nothing
+        Me.Label117.Left = 0.395374!
+        Me.Label117.Name = "Label117"
+        Me.Label117.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label117.Text = "サービス内容"
+        Me.Label117.Top = 0.5317423!
+        Me.Label117.Width = 1.40625!
+        '
+        'Label118
+        '
+        Me.Label118.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label118.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label118.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label118.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label118.Height = 0.1875!
+        Me.Label118.HyperLink = Nothing
+        Me.Label118.Left = 1.801624!
+        Me.Label118.Name = "Label118"
+        Me.Label118.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label118.Text = "サービスコード"
+        Me.Label118.Top = 0.5317423!
+        Me.Label118.Width = 1.0625!
+        '
+        'Label119
+        '
+        Me.Label119.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label119.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label119.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label119.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label119.Height = 0.1875!
+        Me.Label119.HyperLink = Nothing
+        Me.Label119.Left = 2.864124!
+        Me.Label119.Name = "Label119"
+        Me.Label119.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label119.Text = "単位数"
+        Me.Label119.Top = 0.5317423!
+        Me.Label119.Width = 0.7083333!
+        '
+        'Label120
+        '
+        Me.Label120.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label120.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label120.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label120.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label120.Height = 0.1875!
+        Me.Label120.HyperLink = Nothing
+        Me.Label120.Left = 3.572458!
+        Me.Label120.Name = "Label120"
+        Me.Label120.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label120.Text = "回数"
+        Me.Label120.Top = 0.5317423!
+        Me.Label120.Width = 0.3541667!
+        '
+        'Label121
+        '
+        Me.Label121.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label121.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label121.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label121.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label121.Height = 0.1875!
+        Me.Label121.HyperLink = Nothing
+        Me.Label121.Left = 3.926624!
+        Me.Label121.Name = "Label121"
+        Me.Label121.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label121.Text = "サービス単位数"
+        Me.Label121.Top = 0.5317423!
+        Me.Label121.Width = 0.8854167!
+        '
+        'Label122
+        '
+        Me.Label122.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label122.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label122.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label122.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label122.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label122.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label122.Height = 0.1875!
+        Me.Label122.HyperLink = Nothing
+        Me.Label122.Left = 4.812041!
+        Me.Label122.Name = "Label122"
+        Me.Label122.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+            "e"
+        Me.Label122.Text = "摘要"
+        Me.Label122.Top = 0.5317423!
+        Me.Label122.Width = 1.947917!
+        '
+        'fldSvcNxMei01
+        '
+        Me.fldSvcNxMei01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcNxMei01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcNxMei01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcNxMei01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcNxMei01.CanGrow = False
+        Me.fldSvcNxMei01.Height = 0.1875!
+        Me.fldSvcNxMei01.Left = 0.395374!
+        Me.fldSvcNxMei01.Name = "fldSvcNxMei01"
+        Me.fldSvcNxMei01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 7pt; vertical-align: middle; ddo-char-set: 1"
+        Me.fldSvcNxMei01.Text = "１２３４５６７８９●１２３４５６７８９●１２３４５６７８"
+        Me.fldSvcNxMei01.Top = 0.7192423!
+        Me.fldSvcNxMei01.Width = 1.40625!
+        '
+        'fldSvcCD01_01
+        '
+        Me.fldSvcCD01_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD01_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD01_01.CanGrow = False
+        Me.fldSvcCD01_01.Height = 0.1875!
+        Me.fldSvcCD01_01.Left = 1.801624!
+        Me.fldSvcCD01_01.MultiLine = False
+        Me.fldSvcCD01_01.Name = "fldSvcCD01_01"
+        Me.fldSvcCD01_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD01_01.Text = Nothing
+        Me.fldSvcCD01_01.Top = 0.7192423!
+        Me.fldSvcCD01_01.Width = 0.1770833!
+        '
+        'fldSvcCD01_02
+        '
+        Me.fldSvcCD01_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD01_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD01_02.CanGrow = False
+        Me.fldSvcCD01_02.Height = 0.1875!
+        Me.fldSvcCD01_02.Left = 1.978708!
+        Me.fldSvcCD01_02.MultiLine = False
+        Me.fldSvcCD01_02.Name = "fldSvcCD01_02"
+        Me.fldSvcCD01_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD01_02.Text = Nothing
+        Me.fldSvcCD01_02.Top = 0.7192423!
+        Me.fldSvcCD01_02.Width = 0.1770833!
+        '
+        'fldSvcCD01_03
+        '
+        Me.fldSvcCD01_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD01_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD01_03.CanGrow = False
+        Me.fldSvcCD01_03.Height = 0.1875!
+        Me.fldSvcCD01_03.Left = 2.155791!
+        Me.fldSvcCD01_03.MultiLine = False
+        Me.fldSvcCD01_03.Name = "fldSvcCD01_03"
+        Me.fldSvcCD01_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD01_03.Text = Nothing
+        Me.fldSvcCD01_03.Top = 0.7192423!
+        Me.fldSvcCD01_03.Width = 0.1770833!
+        '
+        'fldSvcCD01_04
+        '
+        Me.fldSvcCD01_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD01_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD01_04.CanGrow = False
+        Me.fldSvcCD01_04.Height = 0.1875!
+        Me.fldSvcCD01_04.Left = 2.332874!
+        Me.fldSvcCD01_04.MultiLine = False
+        Me.fldSvcCD01_04.Name = "fldSvcCD01_04"
+        Me.fldSvcCD01_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD01_04.Text = Nothing
+        Me.fldSvcCD01_04.Top = 0.7192423!
+        Me.fldSvcCD01_04.Width = 0.1770833!
+        '
+        'fldSvcCD01_05
+        '
+        Me.fldSvcCD01_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD01_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD01_05.CanGrow = False
+        Me.fldSvcCD01_05.Height = 0.1875!
+        Me.fldSvcCD01_05.Left = 2.509958!
+        Me.fldSvcCD01_05.MultiLine = False
+        Me.fldSvcCD01_05.Name = "fldSvcCD01_05"
+        Me.fldSvcCD01_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD01_05.Text = Nothing
+        Me.fldSvcCD01_05.Top = 0.7192423!
+        Me.fldSvcCD01_05.Width = 0.1770833!
+        '
+        'fldSvcCD01_06
+        '
+        Me.fldSvcCD01_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD01_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD01_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD01_06.CanGrow = False
+        Me.fldSvcCD01_06.Height = 0.1875!
+        Me.fldSvcCD01_06.Left = 2.687041!
+        Me.fldSvcCD01_06.MultiLine = False
+        Me.fldSvcCD01_06.Name = "fldSvcCD01_06"
+        Me.fldSvcCD01_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD01_06.Text = Nothing
+        Me.fldSvcCD01_06.Top = 0.7192423!
+        Me.fldSvcCD01_06.Width = 0.1770833!
+        '
+        'fldTns01_01
+        '
+        Me.fldTns01_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns01_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTns01_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns01_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTns01_01.CanGrow = False
+        Me.fldTns01_01.Height = 0.1875!
+        Me.fldTns01_01.Left = 2.864124!
+        Me.fldTns01_01.MultiLine = False
+        Me.fldTns01_01.Name = "fldTns01_01"
+        Me.fldTns01_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldTns01_01.Text = "99"
+        Me.fldTns01_01.Top = 0.7192423!
+        Me.fldTns01_01.Width = 0.1874514!
+        '
+        'fldTns01_02
+        '
+        Me.fldTns01_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns01_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns01_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns01_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTns01_02.CanGrow = False
+        Me.fldTns01_02.Height = 0.1875!
+        Me.fldTns01_02.Left = 3.041208!
+        Me.fldTns01_02.MultiLine = False
+        Me.fldTns01_02.Name = "fldTns01_02"
+        Me.fldTns01_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldTns01_02.Text = Nothing
+        Me.fldTns01_02.Top = 0.7192423!
+        Me.fldTns01_02.Width = 0.1770833!
+        '
+        'fldTns01_03
+        '
+        Me.fldTns01_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns01_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns01_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns01_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTns01_03.CanGrow = False
+        Me.fldTns01_03.Height = 0.1875!
+        Me.fldTns01_03.Left = 3.218291!
+        Me.fldTns01_03.MultiLine = False
+        Me.fldTns01_03.Name = "fldTns01_03"
+        Me.fldTns01_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldTns01_03.Text = Nothing
+        Me.fldTns01_03.Top = 0.7192423!
+        Me.fldTns01_03.Width = 0.1770833!
+        '
+        'fldTns01_04
+        '
+        Me.fldTns01_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns01_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns01_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns01_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTns01_04.CanGrow = False
+        Me.fldTns01_04.Height = 0.1875!
+        Me.fldTns01_04.Left = 3.395374!
+        Me.fldTns01_04.MultiLine = False
+        Me.fldTns01_04.Name = "fldTns01_04"
+        Me.fldTns01_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldTns01_04.Text = Nothing
+        Me.fldTns01_04.Top = 0.7192423!
+        Me.fldTns01_04.Width = 0.1770833!
+        '
+        'fldCnt01_01
+        '
+        Me.fldCnt01_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt01_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldCnt01_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt01_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldCnt01_01.CanGrow = False
+        Me.fldCnt01_01.Height = 0.1875!
+        Me.fldCnt01_01.Left = 3.572458!
+        Me.fldCnt01_01.MultiLine = False
+        Me.fldCnt01_01.Name = "fldCnt01_01"
+        Me.fldCnt01_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldCnt01_01.Text = "99"
+        Me.fldCnt01_01.Top = 0.7192423!
+        Me.fldCnt01_01.Width = 0.1873851!
+        '
+        'fldCnt01_02
+        '
+        Me.fldCnt01_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt01_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldCnt01_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt01_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldCnt01_02.CanGrow = False
+        Me.fldCnt01_02.Height = 0.1875!
+        Me.fldCnt01_02.Left = 3.749541!
+        Me.fldCnt01_02.MultiLine = False
+        Me.fldCnt01_02.Name = "fldCnt01_02"
+        Me.fldCnt01_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldCnt01_02.Text = Nothing
+        Me.fldCnt01_02.Top = 0.7192423!
+        Me.fldCnt01_02.Width = 0.1770833!
+        '
+        'fldSvcTns01_01
+        '
+        Me.fldSvcTns01_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_01.CanGrow = False
+        Me.fldSvcTns01_01.Height = 0.1875!
+        Me.fldSvcTns01_01.Left = 3.926624!
+        Me.fldSvcTns01_01.MultiLine = False
+        Me.fldSvcTns01_01.Name = "fldSvcTns01_01"
+        Me.fldSvcTns01_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcTns01_01.Text = "99"
+        Me.fldSvcTns01_01.Top = 0.7192423!
+        Me.fldSvcTns01_01.Width = 0.1875499!
+        '
+        'fldSvcTns01_02
+        '
+        Me.fldSvcTns01_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns01_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_02.CanGrow = False
+        Me.fldSvcTns01_02.Height = 0.1875!
+        Me.fldSvcTns01_02.Left = 4.103708!
+        Me.fldSvcTns01_02.MultiLine = False
+        Me.fldSvcTns01_02.Name = "fldSvcTns01_02"
+        Me.fldSvcTns01_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcTns01_02.Text = Nothing
+        Me.fldSvcTns01_02.Top = 0.7192423!
+        Me.fldSvcTns01_02.Width = 0.1770833!
+        '
+        'fldSvcTns01_03
+        '
+        Me.fldSvcTns01_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns01_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_03.CanGrow = False
+        Me.fldSvcTns01_03.Height = 0.1875!
+        Me.fldSvcTns01_03.Left = 4.280791!
+        Me.fldSvcTns01_03.MultiLine = False
+        Me.fldSvcTns01_03.Name = "fldSvcTns01_03"
+        Me.fldSvcTns01_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcTns01_03.Text = Nothing
+        Me.fldSvcTns01_03.Top = 0.7192423!
+        Me.fldSvcTns01_03.Width = 0.1770833!
+        '
+        'fldSvcTns01_04
+        '
+        Me.fldSvcTns01_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns01_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_04.CanGrow = False
+        Me.fldSvcTns01_04.Height = 0.1875!
+        Me.fldSvcTns01_04.Left = 4.457874!
+        Me.fldSvcTns01_04.MultiLine = False
+        Me.fldSvcTns01_04.Name = "fldSvcTns01_04"
+        Me.fldSvcTns01_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcTns01_04.Text = Nothing
+        Me.fldSvcTns01_04.Top = 0.7192423!
+        Me.fldSvcTns01_04.Width = 0.1770833!
+        '
+        'fldSvcTns01_05
+        '
+        Me.fldSvcTns01_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns01_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_05.CanGrow = False
+        Me.fldSvcTns01_05.Height = 0.1875!
+        Me.fldSvcTns01_05.Left = 4.634958!
+        Me.fldSvcTns01_05.MultiLine = False
+        Me.fldSvcTns01_05.Name = "fldSvcTns01_05"
+        Me.fldSvcTns01_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcTns01_05.Text = Nothing
+        Me.fldSvcTns01_05.Top = 0.7192423!
+        Me.fldSvcTns01_05.Width = 0.1770833!
+        '
+        'fldTekiyou01
+        '
+        Me.fldTekiyou01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTekiyou01.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTekiyou01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTekiyou01.CanGrow = False
+        Me.fldTekiyou01.Height = 0.1875!
+        Me.fldTekiyou01.Left = 4.812041!
+        Me.fldTekiyou01.MultiLine = False
+        Me.fldTekiyou01.Name = "fldTekiyou01"
+        Me.fldTekiyou01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 8pt; vertical-align: middle; ddo-char-set: 1" & _
+            ""
+        Me.fldTekiyou01.Text = "１２３４５６７８９●１２３４５６７"
+        Me.fldTekiyou01.Top = 0.7192423!
+        Me.fldTekiyou01.Width = 1.947917!
+        '
+        'fldSvcNxMei02
+        '
+        Me.fldSvcNxMei02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcNxMei02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcNxMei02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcNxMei02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcNxMei02.CanGrow = False
+        Me.fldSvcNxMei02.Height = 0.1875!
+        Me.fldSvcNxMei02.Left = 0.395374!
+        Me.fldSvcNxMei02.Name = "fldSvcNxMei02"
+        Me.fldSvcNxMei02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 7pt; vertical-align: middle; ddo-char-set: 1" & _
+            ""
+        Me.fldSvcNxMei02.Text = "１２３４５６７８９●１２３４５６７８９●１２３４５６７８"
+        Me.fldSvcNxMei02.Top = 0.9067423!
+        Me.fldSvcNxMei02.Width = 1.40625!
+        '
+        'fldSvcCD02_01
+        '
+        Me.fldSvcCD02_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD02_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_01.CanGrow = False
+        Me.fldSvcCD02_01.Height = 0.1875!
+        Me.fldSvcCD02_01.Left = 1.801624!
+        Me.fldSvcCD02_01.MultiLine = False
+        Me.fldSvcCD02_01.Name = "fldSvcCD02_01"
+        Me.fldSvcCD02_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD02_01.Text = Nothing
+        Me.fldSvcCD02_01.Top = 0.9067423!
+        Me.fldSvcCD02_01.Width = 0.1770833!
+        '
+        'fldSvcCD02_02
+        '
+        Me.fldSvcCD02_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_02.CanGrow = False
+        Me.fldSvcCD02_02.Height = 0.1875!
+        Me.fldSvcCD02_02.Left = 1.978708!
+        Me.fldSvcCD02_02.MultiLine = False
+        Me.fldSvcCD02_02.Name = "fldSvcCD02_02"
+        Me.fldSvcCD02_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD02_02.Text = Nothing
+        Me.fldSvcCD02_02.Top = 0.9067423!
+        Me.fldSvcCD02_02.Width = 0.1770833!
+        '
+        'fldSvcCD02_03
+        '
+        Me.fldSvcCD02_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_03.CanGrow = False
+        Me.fldSvcCD02_03.Height = 0.1875!
+        Me.fldSvcCD02_03.Left = 2.155791!
+        Me.fldSvcCD02_03.MultiLine = False
+        Me.fldSvcCD02_03.Name = "fldSvcCD02_03"
+        Me.fldSvcCD02_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD02_03.Text = Nothing
+        Me.fldSvcCD02_03.Top = 0.9067423!
+        Me.fldSvcCD02_03.Width = 0.1770833!
+        '
+        'fldSvcCD02_04
+        '
+        Me.fldSvcCD02_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_04.CanGrow = False
+        Me.fldSvcCD02_04.Height = 0.1875!
+        Me.fldSvcCD02_04.Left = 2.332874!
+        Me.fldSvcCD02_04.MultiLine = False
+        Me.fldSvcCD02_04.Name = "fldSvcCD02_04"
+        Me.fldSvcCD02_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD02_04.Text = Nothing
+        Me.fldSvcCD02_04.Top = 0.9067423!
+        Me.fldSvcCD02_04.Width = 0.1770833!
+        '
+        'fldSvcCD02_05
+        '
+        Me.fldSvcCD02_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_05.CanGrow = False
+        Me.fldSvcCD02_05.Height = 0.1875!
+        Me.fldSvcCD02_05.Left = 2.509958!
+        Me.fldSvcCD02_05.MultiLine = False
+        Me.fldSvcCD02_05.Name = "fldSvcCD02_05"
+        Me.fldSvcCD02_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD02_05.Text = Nothing
+        Me.fldSvcCD02_05.Top = 0.9067423!
+        Me.fldSvcCD02_05.Width = 0.1770833!
+        '
+        'fldSvcCD02_06
+        '
+        Me.fldSvcCD02_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_06.CanGrow = False
+        Me.fldSvcCD02_06.Height = 0.1875!
+        Me.fldSvcCD02_06.Left = 2.687041!
+        Me.fldSvcCD02_06.MultiLine = False
+        Me.fldSvcCD02_06.Name = "fldSvcCD02_06"
+        Me.fldSvcCD02_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set:" & _
+            " 1"
+        Me.fldSvcCD02_06.Text = Nothing
+        Me.fldSvcCD02_06.Top = 0.9067423!
+        Me.fldSvcCD02_06.Width = 0.1770833!
+        '
+        'fldTns02_01
+        '
+        Me.fldTns02_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns02_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTns02_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+    End Sub
+
+End Class

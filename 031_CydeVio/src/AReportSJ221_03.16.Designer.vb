@@ -1,0 +1,83 @@
+Imports DataDynamics.ActiveReports 
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class AReportSJ221_03
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+#Region "ActiveReport Designer generated code"
+    Private WithEvents fldTns01_04 As DataDynamics.ActiveReports.TextBox
+
+#End Region
+
+    Private WithEvents fldCnt01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns01_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD02_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns02_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD03_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns03_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns03_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns03_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD04_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns04_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns04_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns04_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns04_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns04_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD05_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD05_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD05_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD05_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD05_05 As DataDynamics.ActiveReports.TextBox
+End Class

@@ -1,0 +1,635 @@
+Imports DataDynamics.ActiveReports
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class AReportSJ221_03
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+#Region "Windows フォーム デザイナで生成されたコード "
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart22()
+        Me.fldJgyNoS_05.Style = "font-family: 'ＭＳ ゴシック'; font-size: 16pt; text-align: center; vertical-align: mi" & _
+    "ddle; ddo-char-set: 1"
+        Me.fldJgyNoS_05.Text = Nothing
+        Me.fldJgyNoS_05.Top = 1.28125!
+        Me.fldJgyNoS_05.Width = 0.2604167!
+        Me.fldJgyNoS_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoS_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoS_06.CanGrow = False
+        Me.fldJgyNoS_06.Height = 0.2916667!
+        Me.fldJgyNoS_06.Left = 5.457875!
+        Me.fldJgyNoS_06.MultiLine = False
+        Me.fldJgyNoS_06.Name = "fldJgyNoS_06"
+        Me.fldJgyNoS_06.Style = "font-family: 'ＭＳ ゴシック'; font-size: 16pt; text-align: center; vertical-align: mi" & _
+    "ddle; ddo-char-set: 1"
+        Me.fldJgyNoS_06.Text = Nothing
+        Me.fldJgyNoS_06.Top = 1.28125!
+        Me.fldJgyNoS_06.Width = 0.2604167!
+        Me.fldJgyNoS_07.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_07.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoS_07.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_07.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoS_07.CanGrow = False
+        Me.fldJgyNoS_07.Height = 0.2916667!
+        Me.fldJgyNoS_07.Left = 5.718291!
+        Me.fldJgyNoS_07.MultiLine = False
+        Me.fldJgyNoS_07.Name = "fldJgyNoS_07"
+        Me.fldJgyNoS_07.Style = "font-family: 'ＭＳ ゴシック'; font-size: 16pt; text-align: center; vertical-align: mi" & _
+    "ddle; ddo-char-set: 1"
+        Me.fldJgyNoS_07.Text = Nothing
+        Me.fldJgyNoS_07.Top = 1.28125!
+        Me.fldJgyNoS_07.Width = 0.2604167!
+        Me.fldJgyNoS_08.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_08.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoS_08.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_08.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoS_08.CanGrow = False
+        Me.fldJgyNoS_08.Height = 0.2916667!
+        Me.fldJgyNoS_08.Left = 5.978708!
+        Me.fldJgyNoS_08.MultiLine = False
+        Me.fldJgyNoS_08.Name = "fldJgyNoS_08"
+        Me.fldJgyNoS_08.Style = "font-family: 'ＭＳ ゴシック'; font-size: 16pt; text-align: center; vertical-align: mi" & _
+    "ddle; ddo-char-set: 1"
+        Me.fldJgyNoS_08.Text = Nothing
+        Me.fldJgyNoS_08.Top = 1.28125!
+        Me.fldJgyNoS_08.Width = 0.2604167!
+        Me.fldJgyNoS_09.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_09.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoS_09.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_09.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoS_09.CanGrow = False
+        Me.fldJgyNoS_09.Height = 0.2916667!
+        Me.fldJgyNoS_09.Left = 6.239125!
+        Me.fldJgyNoS_09.MultiLine = False
+        Me.fldJgyNoS_09.Name = "fldJgyNoS_09"
+        Me.fldJgyNoS_09.Style = "font-family: 'ＭＳ ゴシック'; font-size: 16pt; text-align: center; vertical-align: mi" & _
+    "ddle; ddo-char-set: 1"
+        Me.fldJgyNoS_09.Text = Nothing
+        Me.fldJgyNoS_09.Top = 1.28125!
+        Me.fldJgyNoS_09.Width = 0.2604167!
+        Me.fldJgyNoS_10.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_10.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoS_10.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_10.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoS_10.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoS_10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoS_10.CanGrow = False
+        Me.fldJgyNoS_10.Height = 0.2916667!
+        Me.fldJgyNoS_10.Left = 6.499541!
+        Me.fldJgyNoS_10.MultiLine = False
+        Me.fldJgyNoS_10.Name = "fldJgyNoS_10"
+        Me.fldJgyNoS_10.Style = "font-family: 'ＭＳ ゴシック'; font-size: 16pt; text-align: center; vertical-align: mi" & _
+    "ddle; ddo-char-set: 1"
+        Me.fldJgyNoS_10.Text = Nothing
+        Me.fldJgyNoS_10.Top = 1.28125!
+        Me.fldJgyNoS_10.Width = 0.2604167!
+        Me.fldJgyMeiS.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyMeiS.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyMeiS.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyMeiS.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyMeiS.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyMeiS.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyMeiS.CanGrow = False
+        Me.fldJgyMeiS.Height = 0.9375!
+        Me.fldJgyMeiS.Left = 4.155791!
+        Me.fldJgyMeiS.Name = "fldJgyMeiS"
+        Me.fldJgyMeiS.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; vertical-align: middle; ddo-char-set:" & _
+    " 1"
+        Me.fldJgyMeiS.Text = "１２３４５６７８９●１２３４５６７８９●１２３４５６７８９●１２３４５６７８９●１２" & _
+    "３４５６７８９●１２３４５６７８９●"
+        Me.fldJgyMeiS.Top = 1.572917!
+        Me.fldJgyMeiS.Width = 2.604167!
+        Me.Label70.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label70.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label70.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label70.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label70.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label70.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label70.Height = 0.1875!
+        Me.Label70.HyperLink = Nothing
+        Me.Label70.Left = 4.155791!
+        Me.Label70.Name = "Label70"
+        Me.Label70.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+    "e"
+        Me.Label70.Text = "地域区分"
+        Me.Label70.Top = 2.510417!
+        Me.Label70.Width = 0.78125!
+        Me.fldChiikiKbn.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldChiikiKbn.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldChiikiKbn.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldChiikiKbn.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldChiikiKbn.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldChiikiKbn.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldChiikiKbn.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldChiikiKbn.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldChiikiKbn.CanGrow = False
+        Me.fldChiikiKbn.Height = 0.1875!
+        Me.fldChiikiKbn.Left = 4.937041!
+        Me.fldChiikiKbn.MultiLine = False
+        Me.fldChiikiKbn.Name = "fldChiikiKbn"
+        Me.fldChiikiKbn.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-s" & _
+    "et: 1"
+        Me.fldChiikiKbn.Text = "１２３４５６７８９●１２"
+        Me.fldChiikiKbn.Top = 2.510417!
+        Me.fldChiikiKbn.Width = 1.822917!
+        Me.Label72.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label72.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label72.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label72.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label72.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label72.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label72.Height = 0.2083333!
+        Me.Label72.HyperLink = Nothing
+        Me.Label72.Left = 0.207874!
+        Me.Label72.Name = "Label72"
+        Me.Label72.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+    "e"
+        Me.Label72.Text = "利用者負担上限月額 ①"
+        Me.Label72.Top = 2.802083!
+        Me.Label72.Width = 1.458333!
+        Me.fldRyoFtnJgn_01.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldRyoFtnJgn_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_01.CanGrow = False
+        Me.fldRyoFtnJgn_01.Height = 0.2083333!
+        Me.fldRyoFtnJgn_01.Left = 1.666208!
+        Me.fldRyoFtnJgn_01.MultiLine = False
+        Me.fldRyoFtnJgn_01.Name = "fldRyoFtnJgn_01"
+        Me.fldRyoFtnJgn_01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: t" & _
+    "op; ddo-char-set: 1"
+        Me.fldRyoFtnJgn_01.Text = "9"
+        Me.fldRyoFtnJgn_01.Top = 2.802083!
+        Me.fldRyoFtnJgn_01.Width = 0.1770833!
+        Me.fldRyoFtnJgn_02.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldRyoFtnJgn_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_02.CanGrow = False
+        Me.fldRyoFtnJgn_02.Height = 0.2083333!
+        Me.fldRyoFtnJgn_02.Left = 1.843291!
+        Me.fldRyoFtnJgn_02.MultiLine = False
+        Me.fldRyoFtnJgn_02.Name = "fldRyoFtnJgn_02"
+        Me.fldRyoFtnJgn_02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: t" & _
+    "op; ddo-char-set: 1"
+        Me.fldRyoFtnJgn_02.Text = Nothing
+        Me.fldRyoFtnJgn_02.Top = 2.802083!
+        Me.fldRyoFtnJgn_02.Width = 0.1770833!
+        Me.fldRyoFtnJgn_03.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldRyoFtnJgn_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_03.CanGrow = False
+        Me.fldRyoFtnJgn_03.Height = 0.2083333!
+        Me.fldRyoFtnJgn_03.Left = 2.020374!
+        Me.fldRyoFtnJgn_03.MultiLine = False
+        Me.fldRyoFtnJgn_03.Name = "fldRyoFtnJgn_03"
+        Me.fldRyoFtnJgn_03.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: t" & _
+    "op; ddo-char-set: 1"
+        Me.fldRyoFtnJgn_03.Text = Nothing
+        Me.fldRyoFtnJgn_03.Top = 2.802083!
+        Me.fldRyoFtnJgn_03.Width = 0.1770833!
+        Me.fldRyoFtnJgn_04.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldRyoFtnJgn_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_04.CanGrow = False
+        Me.fldRyoFtnJgn_04.Height = 0.2083333!
+        Me.fldRyoFtnJgn_04.Left = 2.197458!
+        Me.fldRyoFtnJgn_04.MultiLine = False
+        Me.fldRyoFtnJgn_04.Name = "fldRyoFtnJgn_04"
+        Me.fldRyoFtnJgn_04.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: t" & _
+    "op; ddo-char-set: 1"
+        Me.fldRyoFtnJgn_04.Text = Nothing
+        Me.fldRyoFtnJgn_04.Top = 2.802083!
+        Me.fldRyoFtnJgn_04.Width = 0.1770833!
+        Me.fldRyoFtnJgn_05.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_05.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldRyoFtnJgn_05.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_05.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldRyoFtnJgn_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldRyoFtnJgn_05.CanGrow = False
+        Me.fldRyoFtnJgn_05.Height = 0.2083333!
+        Me.fldRyoFtnJgn_05.Left = 2.374541!
+        Me.fldRyoFtnJgn_05.MultiLine = False
+        Me.fldRyoFtnJgn_05.Name = "fldRyoFtnJgn_05"
+        Me.fldRyoFtnJgn_05.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: t" & _
+    "op; ddo-char-set: 1"
+        Me.fldRyoFtnJgn_05.Text = Nothing
+        Me.fldRyoFtnJgn_05.Top = 2.802083!
+        Me.fldRyoFtnJgn_05.Width = 0.1770833!
+        Me.Label74.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label74.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label74.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label74.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label74.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label74.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label74.Height = 0.4166667!
+        Me.Label74.HyperLink = Nothing
+        Me.Label74.Left = 0.207874!
+        Me.Label74.Name = "Label74"
+        Me.Label74.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+    "e"
+        Me.Label74.Text = "利用者負担上限額" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "管理事業所"
+        Me.Label74.Top = 3.104167!
+        Me.Label74.Width = 1.21875!
+        Me.Label75.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label75.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label75.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label75.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label75.Height = 0.2083333!
+        Me.Label75.HyperLink = Nothing
+        Me.Label75.Left = 1.426624!
+        Me.Label75.Name = "Label75"
+        Me.Label75.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+    "e"
+        Me.Label75.Text = "指定事業所番号"
+        Me.Label75.Top = 3.104167!
+        Me.Label75.Width = 1.052083!
+        Me.fldJgyNoK_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_01.CanGrow = False
+        Me.fldJgyNoK_01.Height = 0.2083333!
+        Me.fldJgyNoK_01.Left = 2.478708!
+        Me.fldJgyNoK_01.MultiLine = False
+        Me.fldJgyNoK_01.Name = "fldJgyNoK_01"
+        Me.fldJgyNoK_01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_01.Text = Nothing
+        Me.fldJgyNoK_01.Top = 3.104167!
+        Me.fldJgyNoK_01.Width = 0.1770833!
+        Me.fldJgyNoK_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_02.CanGrow = False
+        Me.fldJgyNoK_02.Height = 0.2083333!
+        Me.fldJgyNoK_02.Left = 2.655791!
+        Me.fldJgyNoK_02.MultiLine = False
+        Me.fldJgyNoK_02.Name = "fldJgyNoK_02"
+        Me.fldJgyNoK_02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_02.Text = Nothing
+        Me.fldJgyNoK_02.Top = 3.104167!
+        Me.fldJgyNoK_02.Width = 0.1770833!
+        Me.fldJgyNoK_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_03.CanGrow = False
+        Me.fldJgyNoK_03.Height = 0.2083333!
+        Me.fldJgyNoK_03.Left = 2.832874!
+        Me.fldJgyNoK_03.MultiLine = False
+        Me.fldJgyNoK_03.Name = "fldJgyNoK_03"
+        Me.fldJgyNoK_03.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_03.Text = Nothing
+        Me.fldJgyNoK_03.Top = 3.104167!
+        Me.fldJgyNoK_03.Width = 0.1770833!
+        Me.fldJgyNoK_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_04.CanGrow = False
+        Me.fldJgyNoK_04.Height = 0.2083333!
+        Me.fldJgyNoK_04.Left = 3.009958!
+        Me.fldJgyNoK_04.MultiLine = False
+        Me.fldJgyNoK_04.Name = "fldJgyNoK_04"
+        Me.fldJgyNoK_04.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_04.Text = Nothing
+        Me.fldJgyNoK_04.Top = 3.104167!
+        Me.fldJgyNoK_04.Width = 0.1770833!
+        Me.fldJgyNoK_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_05.CanGrow = False
+        Me.fldJgyNoK_05.Height = 0.2083333!
+        Me.fldJgyNoK_05.Left = 3.187041!
+        Me.fldJgyNoK_05.MultiLine = False
+        Me.fldJgyNoK_05.Name = "fldJgyNoK_05"
+        Me.fldJgyNoK_05.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_05.Text = Nothing
+        Me.fldJgyNoK_05.Top = 3.104167!
+        Me.fldJgyNoK_05.Width = 0.1770833!
+        Me.fldJgyNoK_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_06.CanGrow = False
+        Me.fldJgyNoK_06.Height = 0.2083333!
+        Me.fldJgyNoK_06.Left = 3.364124!
+        Me.fldJgyNoK_06.MultiLine = False
+        Me.fldJgyNoK_06.Name = "fldJgyNoK_06"
+        Me.fldJgyNoK_06.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_06.Text = Nothing
+        Me.fldJgyNoK_06.Top = 3.104167!
+        Me.fldJgyNoK_06.Width = 0.1770833!
+        Me.fldJgyNoK_07.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_07.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_07.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_07.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_07.CanGrow = False
+        Me.fldJgyNoK_07.Height = 0.2083333!
+        Me.fldJgyNoK_07.Left = 3.541208!
+        Me.fldJgyNoK_07.MultiLine = False
+        Me.fldJgyNoK_07.Name = "fldJgyNoK_07"
+        Me.fldJgyNoK_07.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_07.Text = Nothing
+        Me.fldJgyNoK_07.Top = 3.104167!
+        Me.fldJgyNoK_07.Width = 0.1770833!
+        Me.fldJgyNoK_08.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_08.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_08.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_08.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_08.CanGrow = False
+        Me.fldJgyNoK_08.Height = 0.2083333!
+        Me.fldJgyNoK_08.Left = 3.718291!
+        Me.fldJgyNoK_08.MultiLine = False
+        Me.fldJgyNoK_08.Name = "fldJgyNoK_08"
+        Me.fldJgyNoK_08.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_08.Text = Nothing
+        Me.fldJgyNoK_08.Top = 3.104167!
+        Me.fldJgyNoK_08.Width = 0.1770833!
+        Me.fldJgyNoK_09.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_09.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_09.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_09.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_09.CanGrow = False
+        Me.fldJgyNoK_09.Height = 0.2083333!
+        Me.fldJgyNoK_09.Left = 3.895374!
+        Me.fldJgyNoK_09.MultiLine = False
+        Me.fldJgyNoK_09.Name = "fldJgyNoK_09"
+        Me.fldJgyNoK_09.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_09.Text = Nothing
+        Me.fldJgyNoK_09.Top = 3.104167!
+        Me.fldJgyNoK_09.Width = 0.1770833!
+        Me.fldJgyNoK_10.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_10.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyNoK_10.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyNoK_10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyNoK_10.CanGrow = False
+        Me.fldJgyNoK_10.Height = 0.2083333!
+        Me.fldJgyNoK_10.Left = 4.072458!
+        Me.fldJgyNoK_10.MultiLine = False
+        Me.fldJgyNoK_10.Name = "fldJgyNoK_10"
+        Me.fldJgyNoK_10.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldJgyNoK_10.Text = Nothing
+        Me.fldJgyNoK_10.Top = 3.104167!
+        Me.fldJgyNoK_10.Width = 0.1770833!
+        Me.Label76.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label76.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label76.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label76.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label76.Height = 0.2083333!
+        Me.Label76.HyperLink = Nothing
+        Me.Label76.Left = 4.249541!
+        Me.Label76.Name = "Label76"
+        Me.Label76.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+    "e"
+        Me.Label76.Text = "管理結果"
+        Me.Label76.Top = 3.104167!
+        Me.Label76.Width = 0.65625!
+        Me.fldKekka.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekka.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldKekka.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekka.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldKekka.CanGrow = False
+        Me.fldKekka.Height = 0.2083333!
+        Me.fldKekka.Left = 4.905791!
+        Me.fldKekka.MultiLine = False
+        Me.fldKekka.Name = "fldKekka"
+        Me.fldKekka.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldKekka.Text = Nothing
+        Me.fldKekka.Top = 3.104167!
+        Me.fldKekka.Width = 0.1770833!
+        Me.Label77.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label77.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label77.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label77.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label77.Height = 0.2083333!
+        Me.Label77.HyperLink = Nothing
+        Me.Label77.Left = 5.082875!
+        Me.Label77.Name = "Label77"
+        Me.Label77.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+    "e"
+        Me.Label77.Text = "管理結果額"
+        Me.Label77.Top = 3.104167!
+        Me.Label77.Width = 0.7916667!
+        Me.fldKekkaGaku_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldKekkaGaku_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldKekkaGaku_01.CanGrow = False
+        Me.fldKekkaGaku_01.Height = 0.2083333!
+        Me.fldKekkaGaku_01.Left = 5.874541!
+        Me.fldKekkaGaku_01.MultiLine = False
+        Me.fldKekkaGaku_01.Name = "fldKekkaGaku_01"
+        Me.fldKekkaGaku_01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldKekkaGaku_01.Text = Nothing
+        Me.fldKekkaGaku_01.Top = 3.104167!
+        Me.fldKekkaGaku_01.Width = 0.1770833!
+        Me.fldKekkaGaku_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldKekkaGaku_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldKekkaGaku_02.CanGrow = False
+        Me.fldKekkaGaku_02.Height = 0.2083333!
+        Me.fldKekkaGaku_02.Left = 6.051625!
+        Me.fldKekkaGaku_02.MultiLine = False
+        Me.fldKekkaGaku_02.Name = "fldKekkaGaku_02"
+        Me.fldKekkaGaku_02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldKekkaGaku_02.Text = Nothing
+        Me.fldKekkaGaku_02.Top = 3.104167!
+        Me.fldKekkaGaku_02.Width = 0.1770833!
+        Me.fldKekkaGaku_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldKekkaGaku_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldKekkaGaku_03.CanGrow = False
+        Me.fldKekkaGaku_03.Height = 0.2083333!
+        Me.fldKekkaGaku_03.Left = 6.228708!
+        Me.fldKekkaGaku_03.MultiLine = False
+        Me.fldKekkaGaku_03.Name = "fldKekkaGaku_03"
+        Me.fldKekkaGaku_03.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldKekkaGaku_03.Text = Nothing
+        Me.fldKekkaGaku_03.Top = 3.104167!
+        Me.fldKekkaGaku_03.Width = 0.1770833!
+        Me.fldKekkaGaku_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldKekkaGaku_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldKekkaGaku_04.CanGrow = False
+        Me.fldKekkaGaku_04.Height = 0.2083333!
+        Me.fldKekkaGaku_04.Left = 6.405791!
+        Me.fldKekkaGaku_04.MultiLine = False
+        Me.fldKekkaGaku_04.Name = "fldKekkaGaku_04"
+        Me.fldKekkaGaku_04.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldKekkaGaku_04.Text = Nothing
+        Me.fldKekkaGaku_04.Top = 3.104167!
+        Me.fldKekkaGaku_04.Width = 0.1770833!
+        Me.fldKekkaGaku_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldKekkaGaku_05.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_05.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldKekkaGaku_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldKekkaGaku_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldKekkaGaku_05.CanGrow = False
+        Me.fldKekkaGaku_05.Height = 0.2083333!
+        Me.fldKekkaGaku_05.Left = 6.582875!
+        Me.fldKekkaGaku_05.MultiLine = False
+        Me.fldKekkaGaku_05.Name = "fldKekkaGaku_05"
+        Me.fldKekkaGaku_05.Style = "font-family: 'ＭＳ ゴシック'; font-size: 12pt; text-align: center; vertical-align: m" & _
+    "iddle; ddo-char-set: 1"
+        Me.fldKekkaGaku_05.Text = Nothing
+        Me.fldKekkaGaku_05.Top = 3.104167!
+        Me.fldKekkaGaku_05.Width = 0.1770833!
+        Me.Label78.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label78.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label78.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label78.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label78.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label78.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label78.Height = 0.2083333!
+        Me.Label78.HyperLink = Nothing
+        Me.Label78.Left = 1.426624!
+        Me.Label78.Name = "Label78"
+        Me.Label78.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+    "e"
+        Me.Label78.Text = "事業所名称"
+        Me.Label78.Top = 3.3125!
+        Me.Label78.Width = 0.7708333!
+        Me.fldJgyMeiK.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyMeiK.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyMeiK.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyMeiK.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldJgyMeiK.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyMeiK.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyMeiK.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldJgyMeiK.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldJgyMeiK.CanGrow = False
+        Me.fldJgyMeiK.Height = 0.2083333!
+        Me.fldJgyMeiK.Left = 2.197458!
+        Me.fldJgyMeiK.MultiLine = False
+        Me.fldJgyMeiK.Name = "fldJgyMeiK"
+        Me.fldJgyMeiK.Style = "font-family: 'ＭＳ ゴシック'; font-size: 11pt; vertical-align: middle; ddo-char-set:" & _
+    " 1"
+        Me.fldJgyMeiK.Text = "１２３４５６７８９●１２３４５６７８９●１２３４５６７８９"
+        Me.fldJgyMeiK.Top = 3.3125!
+        Me.fldJgyMeiK.Width = 4.5625!
+        Me.LabelYoshiki.Height = 0.1979167!
+        Me.LabelYoshiki.HyperLink = Nothing
+        Me.LabelYoshiki.Left = 0.1141241!
+        Me.LabelYoshiki.Name = "LabelYoshiki"
+        Me.LabelYoshiki.Style = "font-family: 'ＭＳ Ｐ明朝'; text-align: center; vertical-align: middle; ddo-char-set" & _
+    ": 1"
+        Me.LabelYoshiki.Text = "(様式第六)"
+        Me.LabelYoshiki.Top = 0!
+        Me.LabelYoshiki.Width = 0.7916667!
+        Me.CrossSectionBox1.Bottom = 0.33!
+        Me.CrossSectionBox1.Left = 0.04!
+        Me.CrossSectionBox1.LineWeight = 1.0!
+        Me.CrossSectionBox1.Name = "CrossSectionBox1"
+        Me.CrossSectionBox1.Right = 6.97!
+        Me.CrossSectionBox1.Top = 0.21!
+        Me.PageFooter.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.fldPageCnt_01, Me.fldPageCnt_02, Me.Label184, Me.fldPageNo_01, Me.fldPageNo_02, Me.Label185})
+        Me.PageFooter.Height = 0.3819444!
+        Me.PageFooter.Name = "PageFooter"
+        'fldPageCnt_01
+        Me.fldPageCnt_01.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldPageCnt_01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldPageCnt_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldPageCnt_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldPageCnt_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldPageCnt_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldPageCnt_01.CanGrow = False
+        Me.fldPageCnt_01.Height = 0.1875!
+        Me.fldPageCnt_01.Left = 5.342914!
+        Me.fldPageCnt_01.MultiLine = False
+        Me.fldPageCnt_01.Name = "fldPageCnt_01"
+        Me.fldPageCnt_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-" & _
+    "set: 1"
+        Me.fldPageCnt_01.Text = Nothing
+        Me.fldPageCnt_01.Top = 0.05157481!
+        Me.fldPageCnt_01.Width = 0.1770833!
+        'fldPageCnt_02
+        Me.fldPageCnt_02.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldPageCnt_02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldPageCnt_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldPageCnt_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldPageCnt_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldPageCnt_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldPageCnt_02.CanGrow = False
+        Me.fldPageCnt_02.Height = 0.1875!
+        Me.fldPageCnt_02.Left = 5.519997!
+        Me.fldPageCnt_02.MultiLine = False
+        Me.fldPageCnt_02.Name = "fldPageCnt_02"
+        Me.fldPageCnt_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-" & _
+    "set: 1"
+        Me.fldPageCnt_02.Text = Nothing
+        Me.fldPageCnt_02.Top = 0.05157481!
+        Me.fldPageCnt_02.Width = 0.1770833!
+        'Label184
+        Me.Label184.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label184.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label184.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label184.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label184.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label184.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.Label184.Height = 0.1875!
+        Me.Label184.HyperLink = Nothing
+        Me.Label184.Left = 5.69708!
+        Me.Label184.Name = "Label184"
+        Me.Label184.Style = "font-family: 'ＭＳ Ｐ明朝'; font-size: 9pt; text-align: center; vertical-align: middl" & _
+    "e"
+        Me.Label184.Text = "枚中"
+        Me.Label184.Top = 0.05157481!
+        Me.Label184.Width = 0.3541667!
+        'fldPageNo_01
+        Me.fldPageNo_01.Border.BottomColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldPageNo_01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldPageNo_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldPageNo_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldPageNo_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldPageNo_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldPageNo_01.CanGrow = False
+        Me.fldPageNo_01.Height = 0.1875!
+        Me.fldPageNo_01.Left = 6.051247!
+        Me.fldPageNo_01.MultiLine = False
+        Me.fldPageNo_01.Name = "fldPageNo_01"
+        Me.fldPageNo_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-" & _
+    "set: 1"
+        Me.fldPageNo_01.Text = Nothing
+        Me.fldPageNo_01.Top = 0.05157481!
+        Me.fldPageNo_01.Width = 0.1770833!
+    End Sub
+
+#End Region
+
+End Class

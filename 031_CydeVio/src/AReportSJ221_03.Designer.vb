@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class AReportSJ221_03
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+End Class

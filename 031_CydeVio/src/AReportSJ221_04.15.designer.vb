@@ -1,0 +1,79 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class AReportSJ221_04
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    Private WithEvents fldSvcTns12_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou12 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNxMei13 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD13_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD13_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD13_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD13_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD13_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcCD13_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns13_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns13_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns13_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTns13_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt13_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldCnt13_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns13_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns13_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns13_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns13_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcTns13_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTekiyou13 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label123 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label124 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldSvcSyrCD01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrCD01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrMei01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrCD02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrCD02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrMei02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrCD03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrCD03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrMei03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrCD04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrCD04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcSyrMei04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label126 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldSvcNis01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNis01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label127 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldSvcNis02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNis02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label128 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldSvcNis03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNis03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label129 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldSvcNis04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSvcNis04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label130 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label125 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label131 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldKyfTns01_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns01_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns02_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns03_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKyfTns04_04 As DataDynamics.ActiveReports.TextBox
+End Class

@@ -1,0 +1,83 @@
+Imports DataDynamics.ActiveReports
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class AReportJ0501_02
+    Inherits ActiveReport
+
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+    Private WithEvents fldDay As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldWDay As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKFrom As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKTo As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKSogeiO As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label30 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldBikou As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKSogeiH As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKHomeRk As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKHomonSien As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJFrom As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJSogeiO As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJSogeiH As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJHomonSien As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJHomeRk As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJTo As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSrvJyokyo As DataDynamics.ActiveReports.TextBox
+    Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
+    Private WithEvents Label8 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label6 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label2 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJkyNo_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_07 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_08 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_09 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_10 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label3 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJkyMei As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label4 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJgyNo_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_07 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_08 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_09 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_10 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label1 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldKeiyakuRyou As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label5 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJgyMei As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label7 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTopMonth As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTopYear As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label9 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label10 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label13 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label14 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label15 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label19 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label66 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label68 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label64 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label65 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label16 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label69 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label74 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label75 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label76 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label27 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label28 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label67 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label20 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label21 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label70 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label71 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label72 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label73 As DataDynamics.ActiveReports.Label
+End Class

@@ -1,0 +1,82 @@
+Partial Public Class AReportJ1801_04
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+#Region "Windows フォーム デザイナで生成されたコードのみを使用します "
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+    Private WithEvents fldDay As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldWDay As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldSrvJyokyo As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldNyuinSien As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldKitakuSien As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label29 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldBikou As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldBousai As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldNtKaigo As DataDynamics.ActiveReports.TextBox
+    Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
+    Private WithEvents Label8 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label6 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label2 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJkyNo_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_07 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_08 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_09 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJkyNo_10 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label3 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJkyMei As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label4 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJgyNo_01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_07 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_08 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_09 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldJgyNo_10 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label1 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label7 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTopMonth As DataDynamics.ActiveReports.TextBox
+    Private WithEvents fldTopYear As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label9 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label10 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label13 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label19 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label20 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label21 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label27 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label28 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label96 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label5 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldJgyMei As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label98 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label99 As DataDynamics.ActiveReports.Label
+    Private WithEvents PageFooter As DataDynamics.ActiveReports.PageFooter
+    Private WithEvents Label32 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldNyuinSienSum As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label92 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldKitakuSienSum As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label93 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label70 As DataDynamics.ActiveReports.Label
+    Private WithEvents Line13 As DataDynamics.ActiveReports.Line
+    Private WithEvents Label97 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldBousaiSum As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label100 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldNtKaigoSum As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label101 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label149 As DataDynamics.ActiveReports.Label
+    Private WithEvents Label150 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTINyuSanY As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label151 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTINyuSanM As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label152 As DataDynamics.ActiveReports.Label
+    Private WithEvents fldTINyuSanD As DataDynamics.ActiveReports.TextBox
+    Private WithEvents Label153 As DataDynamics.ActiveReports.Label
+#End Region
+
+End Class

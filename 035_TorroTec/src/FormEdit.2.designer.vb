@@ -1,0 +1,56 @@
+Partial Class FormEdit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents GcNumberJogenGaku As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents ComboKanriKekka As System.Windows.Forms.ComboBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents LabelJidoMei As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents LabelJyukyusyaMei As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents LabelJyukyusyaNo As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents LabelCityMei As System.Windows.Forms.Label
+    Friend WithEvents LabelCityCD As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LabelSvcMonth As System.Windows.Forms.Label
+    Friend WithEvents LabelJigyoMei As System.Windows.Forms.Label
+    Friend WithEvents LabelJigyoCD As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LabelChiikiKubun As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents GcTextJoseiCD As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents NumUpDownJoseiRitu As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents GcTextJogenJigyoCD As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents ComboJogenJigyoMei As System.Windows.Forms.ComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents GcNumberKekkaGaku As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents FGridMeisai As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents FGridNissu As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents LabelPage As System.Windows.Forms.Label
+    Friend WithEvents ButtonPrevPage As System.Windows.Forms.Button
+    Friend WithEvents ButtonNextPage As System.Windows.Forms.Button
+    Friend WithEvents ButtonPageAdd As System.Windows.Forms.Button
+    Friend WithEvents ButtonPageDelete As System.Windows.Forms.Button
+    Friend WithEvents ButtonGetSvcData As System.Windows.Forms.Button
+    Friend WithEvents ButtonGetJogenKekka As System.Windows.Forms.Button
+    Friend WithEvents ButtonTotal As System.Windows.Forms.Button
+    Friend WithEvents ButtonSum As System.Windows.Forms.Button
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents ButtonDelete As System.Windows.Forms.Button
+    Friend WithEvents ButtonEnd As System.Windows.Forms.Button
+    Friend WithEvents GcDateEdit As GrapeCity.Win.Editors.GcDate
+    Friend WithEvents DropDownButton1 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+End Class
