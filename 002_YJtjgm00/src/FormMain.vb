@@ -40,7 +40,7 @@ Public Class FormMain
         Dim ComProc As DordaVo.ClassComProc       'コンポーネント用処理クラス
 
         'DBNAme、サーバー名、ログインID、パスワード、サービスId を設定する。
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.MSDB, "", "", "")
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
 
         'コントロール用イベントクラスをバインド
         For i As Integer = 0 To ComEvent.Length - 1

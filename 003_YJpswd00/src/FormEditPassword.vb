@@ -110,7 +110,7 @@ Public Class FormEditPassword
 
         '
         ComDB = New IxtaTix.ClassComDB
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.TALRALIA, "", "", "")
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbUser, "", "", "")
         '
         Dim SQL As String
 

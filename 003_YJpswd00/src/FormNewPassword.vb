@@ -88,7 +88,7 @@ Public Class FormNewPassword
     Private Function SaveNewUser(ByVal NewUserName As String, ByVal NewPassword As String) As Boolean
 
         Dim DB As New IxtaTix.ClassComDB
-        DB.DBInitSet(IxtaTix.ClassComDB.YJDBName.Yoshien, "", "", "")
+        DB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbUser, "", "", "")
 
         If DB.OpenConnection() = False Then
             Return False

@@ -23,7 +23,7 @@ Module ModuleYJpswd00
     Public Function UserCheck(ByVal UserName As String, ByVal Password As String) As Boolean
 
         Dim DB As New IxtaTix.ClassComDB
-        DB.DBInitSet(IxtaTix.ClassComDB.YJDBName.Yoshien, "", "", "")
+        DB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbUser, "", "", "")
 
         Dim sql As String = "SELECT * FROM T_User"
 
@@ -33,7 +33,7 @@ Module ModuleYJpswd00
         End If
 
         Dim RTN As Boolean = False
-        Dim WithData As System.Data.OleDb.OleDbDataReader = Nothing
+        Dim WithData As OleDb.OleDbDataReader = Nothing
 
         're設定
         If DB.OpenReader(WithData, sql) = True Then

@@ -24,7 +24,7 @@ Public Class FormMain
     '-----------------------------------------------------------------------------
     LabelMode.Text = ""   '登録モードを初期化
     '-----------------------------------------------------------------------------
-    ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.SHIFUHI, "", "", "")
+    ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
     '-----------------------------------------------------------------------------
     For i As Integer = 0 To ComEvent.Length - 1
       ComEvent(i) = New JaldeTro.ClassComEvent
@@ -724,9 +724,9 @@ Public Class FormMain
         ' Item code, units and amount are blank in the type-level list.
         FGridMain(RowNo, 1) = IIf(RadioSvcSyurui.Checked, "", Reader("SvcNxCD").ToString)
         FGridMain(RowNo, 2) = Reader("SvcMei").ToString
-        FGridMain(RowNo, 3) = cp.LongDateToString(Reader("FromDay"), DordaVo.ClassComProc.DateFormat.YYYY_MM_DD, True, False)
+        FGridMain(RowNo, 3) = cp.LongDateToString(Reader("FromDay"), DordaVo.ClassComProc.DateFormat.Slash, True, False)
         FGridMain.SetUserData(RowNo, 3, Reader("FromDay"))
-        FGridMain(RowNo, 4) = cp.LongDateToString(Reader("ToDay"), DordaVo.ClassComProc.DateFormat.YYYY_MM_DD, True, False)
+        FGridMain(RowNo, 4) = cp.LongDateToString(Reader("ToDay"), DordaVo.ClassComProc.DateFormat.Slash, True, False)
         FGridMain.SetUserData(RowNo, 4, Reader("ToDay"))
         FGridMain(RowNo, 5) = IIf(RadioSvcSyurui.Checked, "", Reader("Tanisuu"))
         FGridMain(RowNo, 6) = FutanKbnName

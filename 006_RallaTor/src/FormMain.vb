@@ -47,7 +47,7 @@ Public Class FormMain
         LabelMode.Text = ""
 
         'データベース接続
-        ComDB.DBInitSet(ClassComDB.YJDBName.DAIGO, "", "", "")
+        ComDB.DBInitSet(ClassComDB.YJDBName.dbMain, "", "", "")
 
         '漢字カナイベント制御クラスインスタンス作成
         For i As Integer = 0 To ComKanaEvent.Length - 1

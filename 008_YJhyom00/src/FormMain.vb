@@ -35,7 +35,7 @@ Public Class FormMain
         Me.Text = "ゆう！ケア／支援費・請求　特定費用マスタ"
 
         'DBオープン
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YJ, "", "", "")
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
 
         'テーブル読込(読込条件なし)
         ObjADP = New IxtaTix.ClassComData

@@ -139,12 +139,12 @@ Public Class FormMainMenu
 
         ElseIf sender Is ButtonNiccyuu Then
             With New QuaroVia.ClassSvcInput
-                .ServiceInput(QuaroVia.ClassSvcInput.ServiceType.日中活動系サービス)
+                .ServiceInput(QuaroVia.ClassSvcInput.ServiceType.Niccyu)
             End With
 
         ElseIf sender Is ButtonKyojuu Then
             With New QuaroVia.ClassSvcInput
-                .ServiceInput(QuaroVia.ClassSvcInput.ServiceType.居住系サービス)
+                .ServiceInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu)
             End With
 
         Else
@@ -381,7 +381,7 @@ Public Class FormMainMenu
         End With
 
         YJDB = New IxtaTix.ClassComDB
-        YJDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YJMain, "", "", "")
+        YJDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
 
         ' Whether compaction fails or succeeds, the message is shown and the form goes on closing.
         If YJDB.DBCompact(BackupPath, "YJMain.ysd", True) = False Then

@@ -191,7 +191,7 @@ Public Class ClassComPostCDEvent
             sql = sql & " WHERE PostCode = '" & tempPostCD.Replace("'", "''") & "'"
 
             ComDB = New IxtaTix.ClassComDB
-            ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YJDB, "", "", "")
+            ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbPostCD, "", "", "")
 
             ds = New DataSet
             rc = ComDB.DataFill(ds, sql, "PostCode", False)

@@ -240,17 +240,17 @@ Public Class FormBackUp
                 Case "YJMain.ysd"
                     ' These three databases are compacted into the save folder instead of being
                     ' copied; every other file is copied unchanged.
-                    DBCls.DBInitSet(ClassComDB.YJDBName.DBYJMain, "", "", "")
+                    DBCls.DBInitSet(ClassComDB.YJDBName.dbMain, "", "", "")
                     If DBCls.DBCompact(StrSaveDir, SelDBName, False) = False Then
                         Exit Sub
                     End If
                 Case "YJUser.ysd"
-                    DBCls.DBInitSet(ClassComDB.YJDBName.DBYJUser, "", "", "")
+                    DBCls.DBInitSet(ClassComDB.YJDBName.dbUser, "", "", "")
                     If DBCls.DBCompact(StrSaveDir, SelDBName, False) = False Then
                         Exit Sub
                     End If
                 Case "YJSvcCD.ysd"
-                    DBCls.DBInitSet(ClassComDB.YJDBName.DBYZaitaku, "", "", "")
+                    DBCls.DBInitSet(ClassComDB.YJDBName.dbSvcCD, "", "", "")
                     If DBCls.DBCompact(StrSaveDir, SelDBName, False) = False Then
                         Exit Sub
                     End If
@@ -372,7 +372,7 @@ Public Class FormBackUp
         DBCls = New ClassComDB
 
         '旧バックアップDBを指定
-        DBCls.DBInitSet(ClassComDB.YJDBName.DBYJMain, BkUpDirDB, "", "")
+        DBCls.DBInitSet(ClassComDB.YJDBName.dbMain, BkUpDirDB, "", "")
         'バックアップDBのバージョンを取得
         SQL = "SELECT Version FROM T000_Version"
         ' Because of the DBInitSet call above, this reads the version table from the backup copy,

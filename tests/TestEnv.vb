@@ -1,0 +1,46 @@
+Imports System.IO
+
+' Registry values and data folders are machine-wide, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' A data folder of its own for one test: DataPath, TempPath and CsvPath under a fresh folder,
+''' written into the registry as the installer once did, and the old values put back on Dispose.
+''' </summary>
+Public Class TestEnv
+    Implements IDisposable
+
+    Public ReadOnly Root As String
+    Private ReadOnly Saved As New Dictionary(Of String, String)
+    Private Shared ReadOnly Names() As String = {"DataPath", "TempPath", "CsvPath", "ExePath", "Version"}
+
+    Public Sub New()
+        Root = Path.Combine(Path.GetTempPath(), "yjtest_" & Guid.NewGuid().ToString("N"))
+        Dim reg As New DordaVo.ClassComReg
+        For Each n As String In Names
+            Saved(n) = reg.ReadRegValue("COMMON", n)
+        Next
+        For Each d As String In {"Data", "Temp", "Csv"}
+            Directory.CreateDirectory(Path.Combine(Root, d))
+        Next
+        reg.WriteRegValue("COMMON", "DataPath", Path.Combine(Root, "Data") & "\")
+        reg.WriteRegValue("COMMON", "TempPath", Path.Combine(Root, "Temp") & "\")
+        reg.WriteRegValue("COMMON", "CsvPath", Path.Combine(Root, "Csv") & "\")
+        reg.WriteRegValue("COMMON", "ExePath", AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/")
+    End Sub
+
+    Public Function Folder(ByVal name As String) As String
+        Return Path.Combine(Root, name) & "/"
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim reg As New DordaVo.ClassComReg
+        For Each kv In Saved
+            reg.WriteRegValue("COMMON", kv.Key, kv.Value)
+        Next
+        Try
+            Directory.Delete(Root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+End Class
