@@ -4,15 +4,16 @@ Imports System.IO
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' A data folder of its own for one test: DataPath, TempPath and CsvPath under a fresh folder,
-''' written into the registry as the installer once did, and the old values put back on Dispose.
+''' A data folder of its own for one test: DataPath (with empty databases), TempPath and CsvPath
+''' under a fresh folder, written into the registry as the installer once did (Version as the
+''' seeded T000_Version), and the old values put back on Dispose.
 ''' </summary>
 Public Class TestEnv
     Implements IDisposable
 
     Public ReadOnly Root As String
     Private ReadOnly Saved As New Dictionary(Of String, String)
-    Private Shared ReadOnly Names() As String = {"DataPath", "TempPath", "CsvPath", "ExePath", "Version"}
+    Private Shared ReadOnly Names() As String = {"DataPath", "TempPath", "CsvPath", "CSVPath", "ExePath", "Version"}
 
     Public Sub New()
         Root = Path.Combine(Path.GetTempPath(), "yjtest_" & Guid.NewGuid().ToString("N"))
@@ -20,12 +21,17 @@ Public Class TestEnv
         For Each n As String In Names
             Saved(n) = reg.ReadRegValue("COMMON", n)
         Next
-        For Each d As String In {"Data", "Temp", "Csv"}
-            Directory.CreateDirectory(Path.Combine(Root, d))
-        Next
+        ' setup.sh makes Data (with the .ysd files from db/), Temp and CSV; the values are ours.
+        Dim repo As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ".."))
+        Using p As Process = Process.Start(New ProcessStartInfo("bash", "setup.sh --no-registry " & Root) With {
+                .WorkingDirectory = repo, .UseShellExecute = False})
+            p.WaitForExit()
+        End Using
         reg.WriteRegValue("COMMON", "DataPath", Path.Combine(Root, "Data") & "\")
         reg.WriteRegValue("COMMON", "TempPath", Path.Combine(Root, "Temp") & "\")
-        reg.WriteRegValue("COMMON", "CsvPath", Path.Combine(Root, "Csv") & "\")
+        reg.WriteRegValue("COMMON", "CsvPath", Path.Combine(Root, "CSV") & "\")
+        reg.WriteRegValue("COMMON", "CSVPath", Path.Combine(Root, "CSV") & "\")
+        reg.WriteRegValue("COMMON", "Version", "1.0.0")
         reg.WriteRegValue("COMMON", "ExePath", AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/")
     End Sub
 

@@ -47,7 +47,7 @@ Module ModuleYJpswd00
             End If
         End If
 
-        WithData.Close()
+        If WithData IsNot Nothing Then WithData.Close()
         WithData = Nothing
 
         '後処理

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 ''' <summary>
 ''' Each instance holds one connection and at most one transaction. DBInitSet must be called before

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On 
 Imports System
-Imports System.Data.OleDb
+Imports OleDb
 Imports DordaVo
 
 ''' <summary>
@@ -10,7 +10,7 @@ Imports DordaVo
 ''' </summary>
 Public Class ClassComReport
 
-    Private ComDB As DordaVo.ClassComDB
+    Private ComDB As ClassComDB
 
     '選択情報ファイル名
     Public Const SELECT_INFO_FILE As String = "YJJkySel.txt"
@@ -112,7 +112,7 @@ Public Class ClassComReport
             Exit Sub
         End If
 
-        Dim Drd As System.Data.OleDb.OleDbDataReader
+        Dim Drd As OleDb.OleDbDataReader
         Dim strSQL As String
 
         strSQL = "SELECT JgyMei ,PostCD ,Address ,Telephone ,KanriMei ,KanriPost"
@@ -155,7 +155,7 @@ Public Class ClassComReport
     Public Function JyukyusyaMei(ByVal CityCD As String, ByVal JyukyuNo As String, ByVal strMonth As String, _
                                  Optional ByRef JidoMei As String = "") As String
 
-        Dim Drd As System.Data.OleDb.OleDbDataReader
+        Dim Drd As OleDb.OleDbDataReader
         Dim strSQL As String
         Dim ret As String = ""
         ' Cleared first so that a rejected month or a missing row never leaves the caller's old

@@ -893,7 +893,7 @@ Public Class FormMain
 
         Dim Sql As String
 
-        Dim dtr As System.Data.OleDb.OleDbDataReader
+        Dim dtr As OleDb.OleDbDataReader
         Dim ret As Boolean = False
 
         ' Dropping back to the two header rows clears every data row.

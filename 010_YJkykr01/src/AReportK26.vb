@@ -5,7 +5,7 @@ Imports System
 Imports System.Windows.Forms
 Imports DataDynamics.ActiveReports
 Imports DataDynamics.ActiveReports.Document
-Imports System.Data.OleDb
+Imports OleDb
 
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>

@@ -417,13 +417,13 @@ EndSub:
 
         If ComDB.OpenConnection() = False Then Return False
 
-        Dim MainReader As System.Data.OleDb.OleDbDataReader = Nothing
+        Dim MainReader As OleDb.OleDbDataReader = Nothing
         If ComDB.OpenReader(MainReader, wOrderstring) = False Then
             Call ComDB.CloseConnection()
             Return False
         End If
 
-        Dim subreader As System.Data.OleDb.OleDbDataReader = Nothing
+        Dim subreader As OleDb.OleDbDataReader = Nothing
 
         Dim clsProc As New DordaVo.ClassComProc
         Dim RowCount As Integer = 0

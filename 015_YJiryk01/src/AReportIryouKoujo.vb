@@ -14,8 +14,8 @@ Public Class AReportIryouKoujo
         Dim cmCheck As New DordaVo.ClassComProc
         Dim wkPrtDate As String
         Dim cmSQL As IxtaTix.ClassComSQL
-        Dim wkReader As System.Data.OleDb.OleDbDataReader
-        Dim wkReader2 As System.Data.OleDb.OleDbDataReader
+        Dim wkReader As OleDb.OleDbDataReader
+        Dim wkReader2 As OleDb.OleDbDataReader
         Dim wkSQL As String
         Dim wkSQLNew As String
         Dim wkSQL2 As String

@@ -175,7 +175,7 @@ Public Class FormSelect
         Dim strCurMonth As String               ' 対象月
         Dim strCurJigyoCD As String            ' 対象事業所番号
         Dim strSQL As New System.Text.StringBuilder(128) ' SQL文格納文字列
-        Dim myReader As System.Data.OleDb.OleDbDataReader = Nothing       ' データリーダー
+        Dim myReader As OleDb.OleDbDataReader = Nothing       ' データリーダー
         Dim lngBirthday As Integer
         Dim strSex As String                    ' 性別判断変数
 

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Imports System.Data.OleDb
+Imports OleDb
 Imports DordaVo.ClassComProc
 Imports YJComWait
 Imports YJcsvn00.ModuleYJcsvn00

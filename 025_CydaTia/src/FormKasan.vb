@@ -689,7 +689,7 @@ Public Class FormKasan
 	Private Function KasanItiranShow(ByVal NenGetu As String) As Boolean
 		Dim Ans As Boolean
 		Dim Sql As String
-		Dim Rs As System.Data.OleDb.OleDbDataReader
+		Dim Rs As OleDb.OleDbDataReader
 		Dim Row As Integer
 		Dim cellStyle As C1.Win.C1FlexGrid.CellStyle
 		Dim cellRange As C1.Win.C1FlexGrid.CellRange

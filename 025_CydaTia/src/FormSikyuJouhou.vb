@@ -1,5 +1,5 @@
 Imports System.Math
-Imports System.Data.OleDb
+Imports OleDb
 Imports IxtaTix
 Imports JaldeTro
 Imports DordaVo

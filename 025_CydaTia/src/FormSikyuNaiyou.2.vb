@@ -172,7 +172,7 @@ Partial Public Class FormSikyuNaiyou
 
    Private Sub SvcNaiyouComboSet(ByVal SvcCD As String, ByVal NenGetu As String)
 
-      Dim OleDbReader As System.Data.OleDb.OleDbDataReader
+      Dim OleDbReader As OleDb.OleDbDataReader
 
       Dim strSQL As String
 

@@ -26,7 +26,7 @@ Partial Public Class FormSikyuNaiyou
         Dim WK_ShikyuCD As String           '支給コード
         Dim MaxID As Integer                '最大ID
         Dim OwnSQL As String
-        Dim OwnReader As System.Data.OleDb.OleDbDataReader
+        Dim OwnReader As OleDb.OleDbDataReader
         Dim ComProc As DordaVo.ClassComProc
 
         Dim WK_Dbl As Double

@@ -252,7 +252,7 @@ CallPrintExit:
             Return False
         End If
 
-        Dim OyaReader As System.Data.OleDb.OleDbDataReader = Nothing
+        Dim OyaReader As OleDb.OleDbDataReader = Nothing
         If ComDB.OpenReader(OyaReader, sqlOya) = False Then
             ComDB.CloseConnection()
             Return False

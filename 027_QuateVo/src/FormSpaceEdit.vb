@@ -45,7 +45,7 @@ Public Class FormSpaceEdit
 
         Dim sqlstr1 As String
 
-        Dim dtReader As System.Data.OleDb.OleDbDataReader
+        Dim dtReader As OleDb.OleDbDataReader
         Dim clsProc As DordaVo.ClassComProc
 
         Dim gRet As Boolean = False

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports DordaVo.ClassComProc
-Imports System.Data.OleDb
+Imports OleDb
 Imports IxtaTix.ClassServiceDB
 Imports DordaVo.ClassComIni
 Imports IxtaTix.ClassRiyoLib

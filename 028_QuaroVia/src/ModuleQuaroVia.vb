@@ -2,7 +2,7 @@ Imports IxtaTix
 Imports DordaVo.ClassComProc
 Imports JaldeTro.ClassComEvent
 Imports YJComWait.ClassComWait
-Imports System.Data.OleDb
+Imports OleDb
 Module ModuleQuaroVia
 
     ''' <summary>

@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 Imports DordaVo
 Imports YJComWait
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class AReportSJ211_02
     Inherits DataDynamics.ActiveReports.ActiveReport

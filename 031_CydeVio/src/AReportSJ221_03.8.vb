@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class AReportSJ221_03
     Inherits DataDynamics.ActiveReports.ActiveReport

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports System.Data.SqlClient
-Imports System.Data.OleDb
+Imports OleDb
 Imports DordaVo
 Imports YJComPreview
 Imports DataDynamics.ActiveReports

@@ -7,7 +7,7 @@ Imports YJComWait
 Imports PP
 Imports System
 Imports System.Data.SqlClient
-Imports System.Data.OleDb
+Imports OleDb
 Imports DataDynamics.ActiveReports
 Imports DataDynamics.ActiveReports.Document
 

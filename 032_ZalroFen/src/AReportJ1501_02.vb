@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Runtime.InteropServices
 Imports DataDynamics.ActiveReports
 Imports DataDynamics.ActiveReports.Document

@@ -4,7 +4,7 @@ Option Explicit On
 Imports DataDynamics.ActiveReports
 Imports System.Runtime.InteropServices
 Imports System.Drawing.Printing
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Text
 Imports System.Globalization
 Imports DordaVo

@@ -1,5 +1,5 @@
 Imports DordaVo
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Public Class FormEdit
     Inherits System.Windows.Forms.Form

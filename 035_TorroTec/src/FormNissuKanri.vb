@@ -1,7 +1,7 @@
 Imports C1.Win.C1FlexGrid
 Imports DordaVo.ClassComProc
 Imports JaldeTro.ClassComEvent
-Imports System.Data.OleDb
+Imports OleDb
 
 Public Class FormNissuKanri
 

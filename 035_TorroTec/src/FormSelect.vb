@@ -254,7 +254,7 @@ Public Class FormSelect
             Exit Sub
         End If
 
-        Dim readerMeisai As Data.OleDb.OleDbDataReader = Nothing
+        Dim readerMeisai As OleDb.OleDbDataReader = Nothing
 
         If ComDB.OpenReader(readerMeisai, SQL) = False Then
             ComDB.CloseConnection()

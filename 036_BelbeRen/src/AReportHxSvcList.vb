@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class AReportHxSvcList

@@ -17,7 +17,7 @@ Partial Class MyApplication
     ''' IsSingleInstance makes a second launch exit and raise this event in the running copy.
     ''' </summary>
     Private Sub MyApplication_StartupNextInstance(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupNextInstanceEventArgs) Handles Me.StartupNextInstance
-        MsgBox("すでに起動されています。", MsgBoxStyle.Asterisk Or MsgBoxStyle.OkOnly, "ゆう！ケア")
+        MsgBox("すでに起動されています。", MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "ゆう！ケア")
     End Sub
 
     Private Function YJProcessCheck() As Boolean
@@ -30,7 +30,7 @@ Partial Class MyApplication
         ' only one message shows.
         For Each YJWntPs As Process In YJVntPs
             MsgBox("「ゆう！ケア／支援費・請求Ⅱ」が起動中です。" & vbCrLf & _
-            "終了してからバックアップを行ってください。", MsgBoxStyle.Asterisk Or MsgBoxStyle.OkOnly, "ゆう！ケア")
+            "終了してからバックアップを行ってください。", MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "ゆう！ケア")
             Return False 'アプリケーションを終了
         Next
 

@@ -1,0 +1,98 @@
+#!/bin/bash
+# Prepares what the installer once made for the YJ suite (shared/PLAN.md section 4) and, with
+# --start, starts the menu program.
+#
+# usage: bash setup.sh [--start] [--no-registry] [DATA_ROOT]
+#   DATA_ROOT     folder that gets Data/ (the .ysd files), Temp/ and CSV/;
+#                 else $YJ_DATA_ROOT, else $HOME/YJData
+#   --no-registry makes the folders and databases only (a test that writes its own values)
+#   --start       then runs: LANG=ja_JP.UTF-8 MONO_IOMAP=all mono bin/YJmenu00.exe
+#
+# Each missing .ysd file is made from db/<name>.sql with sqlite3; existing ones are kept.
+# The registry key HKEY_LOCAL_MACHINE\SoftWare\ELVEMEX\YShien2\COMMON is written the way Mono
+# keeps it: $MONO_REGISTRY_PATH/LocalMachine/software/elvemex/yshien2/common/values.xml
+# (MONO_REGISTRY_PATH defaults to /etc/mono/registry; Mono lowercases the key folders and
+# compares value names case-sensitively, so CsvPath and CSVPath are both written).
+set -e
+
+ROOT=$(cd "$(dirname "$0")" && pwd)
+START=0
+REGISTRY=1
+DATA_ROOT=""
+while [ $# -gt 0 ]; do
+    case "$1" in
+        --start) START=1 ;;
+        --no-registry) REGISTRY=0 ;;
+        -h|--help) sed -n '2,17p' "$0"; exit 0 ;;
+        -*) echo "setup.sh: unknown option $1" >&2; exit 2 ;;
+        *) DATA_ROOT=$1 ;;
+    esac
+    shift
+done
+DATA_ROOT=${DATA_ROOT:-${YJ_DATA_ROOT:-$HOME/YJData}}
+mkdir -p "$DATA_ROOT"
+DATA_ROOT=$(cd "$DATA_ROOT" && pwd)
+
+DATA_DIR=$DATA_ROOT/Data
+TEMP_DIR=$DATA_ROOT/Temp
+CSV_DIR=$DATA_ROOT/CSV
+mkdir -p "$DATA_DIR" "$TEMP_DIR" "$CSV_DIR"
+
+# データベースファイル（無いものだけ作る）
+for DB in YJUser YJMain YJPostCD YJSvcCD; do
+    if [ ! -f "$DATA_DIR/$DB.ysd" ]; then
+        rm -f "$DATA_DIR/$DB.ysd.new"
+        sqlite3 -batch -bail "$DATA_DIR/$DB.ysd.new" < "$ROOT/db/$DB.sql"
+        mv "$DATA_DIR/$DB.ysd.new" "$DATA_DIR/$DB.ysd"
+        echo "created $DATA_DIR/$DB.ysd"
+    fi
+done
+
+# The registry Version must equal T000_Version (the restore compares them).
+VERSION=$(sqlite3 -batch "$DATA_DIR/YJMain.ysd" "SELECT Version FROM T000_Version LIMIT 1")
+
+if [ $REGISTRY = 1 ]; then
+    REG_DIR=${MONO_REGISTRY_PATH:-/etc/mono/registry}/LocalMachine/software/elvemex/yshien2/common
+    if ! mkdir -p "$REG_DIR" 2>/dev/null || [ ! -w "$REG_DIR" ]; then
+        echo "setup.sh: cannot write $REG_DIR; run as root or set MONO_REGISTRY_PATH (mono then needs the same setting)" >&2
+        exit 1
+    fi
+    VALUES=$REG_DIR/values.xml
+
+    xml_escape() {
+        local s=$1
+        s=${s//&/&amp;}
+        s=${s//</&lt;}
+        s=${s//>/&gt;}
+        printf '%s' "$s"
+    }
+
+    # Folder values end with a backslash: the code appends file names with "\".
+    NAMES=(DataPath TempPath CsvPath CSVPath ExePath Version)
+    VALS=("$DATA_DIR\\" "$TEMP_DIR\\" "$CSV_DIR\\" "$CSV_DIR\\" "$ROOT/bin\\" "$VERSION")
+
+    {
+        echo "<values>"
+        # Values of other names already under the key stay as they are.
+        if [ -f "$VALUES" ]; then
+            tr '\n' ' ' < "$VALUES" | grep -o '<value [^>]*/>\|<value [^>]*>[^<]*</value>' | while read -r ELEM; do
+                KEEP=1
+                for N in "${NAMES[@]}"; do
+                    case "$ELEM" in "<value name=\"$N\" "*) KEEP=0 ;; esac
+                done
+                if [ $KEEP = 1 ]; then echo "$ELEM"; fi
+            done
+        fi
+        for I in "${!NAMES[@]}"; do
+            echo "<value name=\"${NAMES[$I]}\" type=\"string\">$(xml_escape "${VALS[$I]}")</value>"
+        done
+        echo "</values>"
+    } > "$VALUES.new"
+    mv "$VALUES.new" "$VALUES"
+    echo "registry COMMON written to $VALUES"
+fi
+
+if [ $START = 1 ]; then
+    cd "$ROOT"
+    exec env LANG=ja_JP.UTF-8 MONO_IOMAP=all mono bin/YJmenu00.exe
+fi
