@@ -71,7 +71,6 @@ Public Class JaldeTroTest
     <Fact>
     Public Sub PostcodeFillsTheAddressFromTPostCode()
         Using env As New TestEnv
-            YJKit.MakeDb(env, "YJPostCD")
             YJKit.Sql(env, "YJPostCD", "INSERT INTO T_PostCode (PostCode, Address) VALUES ('100-0001', '東京都千代田区千代田');")
             YJKit.RunUi(
                 Sub()
@@ -113,29 +112,10 @@ End Class
 
 ''' <summary>
 ''' What the form tests of the menu, password, backup and JaldeTro parts share: a UI thread of
-''' their own, a driver that answers the message boxes and dialogs the code shows, the .ysd files
-''' made from db/*.sql, and registry values.
+''' their own, a driver that answers the message boxes and dialogs the code shows, SQL on the
+''' test's .ysd files (sqlite3), and registry values.
 ''' </summary>
 Friend Module YJKit
-
-    Public ReadOnly Property RepoRoot As String
-        Get
-            Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ".."))
-        End Get
-    End Property
-
-    ''' <summary>Makes DataPath\Name.ysd from db/Name.sql (sqlite3).</summary>
-    Public Sub MakeDb(ByVal env As TestEnv, ByVal name As String)
-        Dim target As String = Path.Combine(env.Root, "Data", name & ".ysd")
-        If File.Exists(target) Then File.Delete(target)
-        RunSqlite(target, File.ReadAllText(Path.Combine(RepoRoot, "db", name & ".sql")))
-    End Sub
-
-    Public Sub MakeAllDbs(ByVal env As TestEnv)
-        For Each n As String In {"YJUser", "YJMain", "YJPostCD", "YJSvcCD"}
-            MakeDb(env, n)
-        Next
-    End Sub
 
     ''' <summary>Runs SQL on DataPath\Name.ysd and gives the output, trimmed.</summary>
     Public Function Sql(ByVal env As TestEnv, ByVal name As String, ByVal text As String) As String
@@ -223,6 +203,8 @@ Friend Module YJKit
         Public ReadOnly Messages As New List(Of String)
         ''' <summary>Message boxes no step expected.</summary>
         Public ReadOnly Unexpected As New List(Of String)
+        ''' <summary>Full type names of the other forms seen open, in order.</summary>
+        Public ReadOnly FormsSeen As New List(Of String)
 
         Public Sub New()
             Tick.Start()
@@ -267,7 +249,9 @@ Friend Module YJKit
                 open.Add(f)
             Next
             For Each f As Form In open
-                If IsMessageBox(f) AndAlso Seen.Add(f) Then Messages.Add(MessageText(f))
+                If Seen.Add(f) Then
+                    If IsMessageBox(f) Then Messages.Add(MessageText(f)) Else FormsSeen.Add(f.GetType().FullName)
+                End If
             Next
             If Running Then Return
             ' The form on top first.

@@ -15,7 +15,6 @@ Public Class PasswordTest
     <Fact>
     Public Sub LoginWithNoUserRegistersTheFirstUser()
         Using env As New TestEnv
-            YJKit.MakeDb(env, "YJUser")
             Dim ok As Boolean
             YJKit.RunUi(
                 Sub()
@@ -41,7 +40,6 @@ Public Class PasswordTest
     <Fact>
     Public Sub LoginWithTheRightPassword()
         Using env As New TestEnv
-            YJKit.MakeDb(env, "YJUser")
             AddUser(env, "yamada", "pass1")
             Dim ok As Boolean
             YJKit.RunUi(
@@ -65,7 +63,6 @@ Public Class PasswordTest
     <Fact>
     Public Sub LoginWithAWrongPasswordStaysOpenAndCancelGivesFalse()
         Using env As New TestEnv
-            YJKit.MakeDb(env, "YJUser")
             AddUser(env, "yamada", "pass1")
             Dim ok As Boolean = True
             Dim stillOpen As Boolean
@@ -99,7 +96,6 @@ Public Class PasswordTest
     <Fact>
     Public Sub LoginCancelledAtRegistrationGivesFalseAndSavesNothing()
         Using env As New TestEnv
-            YJKit.MakeDb(env, "YJUser")
             Dim ok As Boolean = True
             YJKit.RunUi(
                 Sub()
@@ -121,7 +117,6 @@ Public Class PasswordTest
     <Fact>
     Public Sub PasswordChangeRefusesAWrongOldPassword()
         Using env As New TestEnv
-            YJKit.MakeDb(env, "YJUser")
             AddUser(env, "yamada", "pass1")
             YJKit.RunUi(
                 Sub()
@@ -147,7 +142,6 @@ Public Class PasswordTest
     <Fact>
     Public Sub PasswordChangeWithTheRightOldPasswordSavesTheNewOnes()
         Using env As New TestEnv
-            YJKit.MakeDb(env, "YJUser")
             AddUser(env, "yamada", "pass1")
             YJKit.RunUi(
                 Sub()

@@ -268,7 +268,7 @@ Partial Class FormEditPassword
         '
         'ButtonSave
         '
-        Me.ButtonSave.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.ButtonSave.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonSave.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ButtonSave.Location = New System.Drawing.Point(217, 303)
         Me.ButtonSave.Name = "ButtonSave"

@@ -17,7 +17,7 @@ Public Class FormEditPassword
 
     Private Sub FormEditPassword_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         '
-        If Me.CloseCancel = True Then
+        If Me.CloseCancel = True And Me.DialogResult = Windows.Forms.DialogResult.OK Then
             e.Cancel = True
             Me.CloseCancel = False
         End If
@@ -92,6 +92,9 @@ Public Class FormEditPassword
             Exit Sub
         End If
         '
+        ' 保存できた時だけ閉じる
+        Me.CloseCancel = False
+        Me.DialogResult = Windows.Forms.DialogResult.OK
 
     End Sub
 

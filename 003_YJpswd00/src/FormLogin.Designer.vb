@@ -118,7 +118,6 @@ Partial Class FormLogin
         '
         'ButtonLogin
         '
-        Me.ButtonLogin.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.ButtonLogin.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ButtonLogin.Location = New System.Drawing.Point(207, 138)
         Me.ButtonLogin.Name = "ButtonLogin"

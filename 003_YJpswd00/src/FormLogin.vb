@@ -2,20 +2,10 @@ Public Class FormLogin
 
     Private ComEvent(1) As JaldeTro.ClassComEvent
 
-    Private CloseCancel As Boolean = False
-
     Private Sub FormLogin_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         'イベントクラス解放
         ComEvent(0) = Nothing
         ComEvent(1) = Nothing
-    End Sub
-
-    Private Sub FormLogin_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If CloseCancel = True Then
-            e.Cancel = True
-            CloseCancel = False
-        End If
-
     End Sub
 
     Private Sub FormLogin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -43,7 +33,6 @@ Public Class FormLogin
         ControlItem(0) = TextUserName
         ControlItem(1) = GcTextPassword
         If InputCheck(ControlItem) = False Then
-            CloseCancel = True
             Exit Sub
         End If
 
@@ -51,11 +40,13 @@ Public Class FormLogin
         If UserCheck(TextUserName.Text, GcTextPassword.Text) = False Then
             GcTextPassword.Text = ""
             TextUserName.Focus()
-            CloseCancel = True
             Exit Sub
         End If
 
         LoginUserName = TextUserName.Text
+
+        'ログインできた時だけ閉じる
+        Me.DialogResult = Windows.Forms.DialogResult.OK
 
     End Sub
 

@@ -182,7 +182,7 @@ Partial Class FormNewPassword
         '
         'ButtonSave
         '
-        Me.ButtonSave.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.ButtonSave.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonSave.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ButtonSave.Location = New System.Drawing.Point(207, 178)
         Me.ButtonSave.Name = "ButtonSave"

@@ -12,7 +12,7 @@ Public Class FormNewPassword
     End Sub
 
     Private Sub FormNewPassword_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If CloseCancel = True Then
+        If CloseCancel = True And Me.DialogResult = Windows.Forms.DialogResult.OK Then
             e.Cancel = True
             CloseCancel = False
         End If
@@ -73,6 +73,10 @@ Public Class FormNewPassword
         End If
 
         LoginUserName = TextUserName.Text
+
+        '登録できた時だけ閉じる
+        CloseCancel = False
+        Me.DialogResult = Windows.Forms.DialogResult.OK
 
     End Sub
 

@@ -38,7 +38,7 @@ Public Class FormSelect
             ' ComDBインスタンス設定
             '-----------------------------------------------------
             ComDB = New IxtaTix.ClassComDB
-            ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YACHIN, "", "", "")
+            ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
 
             ' 事業所マスタ読込
             ComData = New IxtaTix.ClassComData

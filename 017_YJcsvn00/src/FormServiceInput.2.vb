@@ -78,9 +78,9 @@ Partial Public Class FormServiceInput
 
         ' The month runs from day 01 of strCurMonth to its last day. These two dates bound the
         ' calendar in edit mode.
-        dteMonth1st = CDate(objServiceInput.LongDateToString(CInt(strCurMonth & "01"), ClassComProc.DateFormat.yyyy_M_d, True, False))
+        dteMonth1st = CDate(objServiceInput.LongDateToString(CInt(strCurMonth & "01"), ClassComProc.DateFormat.Slash, True, False))
         Dim strMonthEnd As String = strCurMonth & Format(objServiceInput.MonthLastDay(strCurMonth), "00")
-        dteMonthEnd = CDate(objServiceInput.LongDateToString(CInt(strMonthEnd), ClassComProc.DateFormat.yyyy_M_d, True, False))
+        dteMonthEnd = CDate(objServiceInput.LongDateToString(CInt(strMonthEnd), ClassComProc.DateFormat.Slash, True, False))
 
         '----- SQL文ワーク作成
         strSQLWhere = " WHERE JgyNo = '" & SelJigyoCD & "'"
@@ -184,13 +184,13 @@ LOADERR:
         LabelFutanTani.Tag = dr("FutanKbn")
 
         Dim strSTime, strETime As String
-        strSTime = objComProc.LongDateToString(CInt(dr("FromDay")), ClassComProc.DateFormat.yyyy_M_d, True, False)
+        strSTime = objComProc.LongDateToString(CInt(dr("FromDay")), ClassComProc.DateFormat.Slash, True, False)
         ' A ToDay of 99999999 marks a service with no end. It is mapped to the latest date CDate
         ' accepts so the comparison below still works.
         If dr("ToDay") = 99999999 Then
             strETime = "9999/12/31"
         Else
-            strETime = objComProc.LongDateToString(CInt(dr("ToDay")), ClassComProc.DateFormat.yyyy_M_d, True, False)
+            strETime = objComProc.LongDateToString(CInt(dr("ToDay")), ClassComProc.DateFormat.Slash, True, False)
         End If
         dr = Nothing
         objComProc = Nothing

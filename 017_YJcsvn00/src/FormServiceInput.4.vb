@@ -406,7 +406,7 @@ Partial Public Class FormServiceInput
 				intLongDay = CInt(ppobjReader.Item("SvcDay"))
 				' SvcDay is yyyymmdd, so the text from character 7 onward is the day.
 				intDay = CInt(Mid(CStr(intLongDay), 7))
-				strYMD = objCom.LongDateToString(intLongDay, DordaVo.ClassComProc.DateFormat.MonthDayFormatForGrid, True, True)
+				strYMD = objCom.LongDateToString(intLongDay, DordaVo.ClassComProc.DateFormat.Slash, True, True)
 				.Item(intRow, 0) = strYMD
 				.SetUserData(intRow, 0, intLongDay)
 
@@ -516,7 +516,7 @@ Partial Public Class FormServiceInput
 				intRow = .Rows.Count - 1
 				.Rows(intRow).UserData = ppobjReader.Item("CksOyaSvcID")
 				intLongDay = CInt(ppobjReader.Item("SvcDay"))
-				strYMD = ppobjCom.LongDateToString(intLongDay, DordaVo.ClassComProc.DateFormat.SeirekiDDD, True, True)
+				strYMD = ppobjCom.LongDateToString(intLongDay, DordaVo.ClassComProc.DateFormat.SeiReki, True, True)
 				.Item(intRow, 0) = strYMD
 				.SetUserData(intRow, 0, intLongDay)
 

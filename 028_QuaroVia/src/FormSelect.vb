@@ -62,10 +62,10 @@ Public Class FormSelect
 
         'データベースオープン処理
         ComDB = New ClassComDB
-        ComDB.DBInitSet(ClassComDB.YJDBName.CSVINSDB, "", "", "")
+        ComDB.DBInitSet(ClassComDB.YJDBName.dbMain, "", "", "")
 
         ComSvcDB = New ClassComDB
-        ComSvcDB.DBInitSet(ClassComDB.YJDBName.SVCSYUDB, "", "", "")
+        ComSvcDB.DBInitSet(ClassComDB.YJDBName.dbSvcCD, "", "", "")
 
         Dim ComSQL As New ClassComSQL
 

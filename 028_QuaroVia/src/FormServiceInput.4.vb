@@ -197,10 +197,10 @@ Partial Public Class FormServiceInput
 
         Dim str As String
         Do Until dsRiyoKeiyaku.Read = False
-            str = ComProc.LongDateToString(CInt(dsRiyoKeiyaku("FromDay")), DordaVo.ClassComProc.DateFormat.Kanji, True, False) & " ～ "
+            str = ComProc.LongDateToString(CInt(dsRiyoKeiyaku("FromDay")), DordaVo.ClassComProc.DateFormat.Slash, True, False) & " ～ "
             ' 99999999 marks an open-ended contract, shown as "start ～" with no end date.
             If dsRiyoKeiyaku("ToDay") <> 99999999 Then
-                str = str & ComProc.LongDateToString(CInt(dsRiyoKeiyaku("ToDay")), DordaVo.ClassComProc.DateFormat.Kanji, True, False)
+                str = str & ComProc.LongDateToString(CInt(dsRiyoKeiyaku("ToDay")), DordaVo.ClassComProc.DateFormat.Slash, True, False)
             End If
             Me.ComboKeiyaku.Items.Add(str)
         Loop

@@ -144,7 +144,7 @@ Partial Public Class AReportHxSvcList
 
         ' Only real days of the month get a weekday.
         If RowNo <= LastDay Then
-            Me.Fields("WDay").Value = Format(CDate(clsComp.LongDateToString(CInt(strSvcMonth & Format(RowNo, "00")), DordaVo.ClassComProc.DateFormat.LongSlashFmt, True, False)), "ddd")
+            Me.Fields("WDay").Value = Format(CDate(clsComp.LongDateToString(CInt(strSvcMonth & Format(RowNo, "00")), DordaVo.ClassComProc.DateFormat.Slash, True, False)), "ddd")
 
         End If
 
@@ -281,7 +281,7 @@ Partial Public Class AReportHxSvcList
         Dim clsComp As New DordaVo.ClassComProc
 
 
-        strCurWrkMonth = clsComp.LongDateToString(CInt(strSvcMonth), DordaVo.ClassComProc.DateFormat.LongKanjiFmt, True, False)
+        strCurWrkMonth = clsComp.LongDateToString(CInt(strSvcMonth), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
         clsComp = Nothing
 
         '対象年(和暦)

@@ -23,9 +23,6 @@ Namespace DataDynamics.ActiveReports
         Public Event ReportEnd As EventHandler
         Public Event DataInitialize As EventHandler
         Public Event FetchData As FetchEventHandler
-        Public Event NoData As EventHandler
-        Public Event PageStart As EventHandler
-        Public Event PageEnd As EventHandler
 
         Private _document As Global.DataDynamics.ActiveReports.Document.Document
         Private ReadOnly _sections As New SectionCollection
@@ -36,11 +33,6 @@ Namespace DataDynamics.ActiveReports
         Public Property MasterReport As Boolean = True
         Public Property PrintWidth As Single = 6.5F
         Public Property ScriptLanguage As String = "VB.NET"
-        Public Property DataSource As Object
-        Public Property DataMember As String = ""
-        Public Property Name As String = ""
-        Public Property ShowParameterUI As Boolean
-        Public Property UserData As Object
 
         ' 実行中の状態
         Private _page As Global.DataDynamics.ActiveReports.Document.Page
@@ -53,8 +45,6 @@ Namespace DataDynamics.ActiveReports
         Private _newPagePending As Boolean
         Private _pageHeader As PageHeader
         Private _pageFooter As PageFooter
-        Private _reportHeader As ReportHeader
-        Private _reportFooter As ReportFooter
         Private _detail As Detail
         Private _groupHeaders As List(Of GroupHeader)
         Private _groupFooters As List(Of GroupFooter)
@@ -103,25 +93,14 @@ Namespace DataDynamics.ActiveReports
             End Get
         End Property
 
-        ''' <summary>いま置いているページの番号 (1 から)</summary>
-        Public ReadOnly Property PageNumber As Integer
-            Get
-                Return _pageNumber
-            End Get
-        End Property
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        Public Sub Run()
-            Run(False)
-        End Sub
-
         ''' <summary>レポートを実行して Document.Pages を作る</summary>
-        Public Sub Run(ByVal syncDocument As Boolean)
+        Public Sub Run()
             If _running Then Exit Sub
             _running = True
             Try
@@ -153,7 +132,7 @@ Namespace DataDynamics.ActiveReports
                 Dim e As New FetchEventArgs
                 RaiseEvent FetchData(Me, e)
                 If e.EOF Then
-                    If first AndAlso FetchDataEvent Is Nothing AndAlso DataSource Is Nothing Then
+                    If first AndAlso FetchDataEvent Is Nothing Then
                         ' データもFetchDataも無いレポートは明細を一度だけ印刷する
                         PrintRecord(True)
                         first = False
@@ -165,12 +144,10 @@ Namespace DataDynamics.ActiveReports
             Loop
 
             If first Then
-                RaiseEvent NoData(Me, EventArgs.Empty)
                 EnsurePage()
                 OpenGroups(0)
             End If
             CloseGroups(0)
-            If _reportFooter IsNot Nothing Then PrintSection(_reportFooter, False)
             If _page IsNot Nothing Then EndPage()
 
             ' 総ページ数を入れる
@@ -182,7 +159,7 @@ Namespace DataDynamics.ActiveReports
         End Sub
 
         Private Sub CollectSections()
-            _pageHeader = Nothing : _pageFooter = Nothing : _reportHeader = Nothing : _reportFooter = Nothing : _detail = Nothing
+            _pageHeader = Nothing : _pageFooter = Nothing : _detail = Nothing
             _groupHeaders = New List(Of GroupHeader)
             _groupFooters = New List(Of GroupFooter)
             _groupValues = New List(Of Object)
@@ -192,10 +169,6 @@ Namespace DataDynamics.ActiveReports
                     _pageHeader = DirectCast(s, PageHeader)
                 ElseIf TypeOf s Is PageFooter Then
                     _pageFooter = DirectCast(s, PageFooter)
-                ElseIf TypeOf s Is ReportHeader Then
-                    _reportHeader = DirectCast(s, ReportHeader)
-                ElseIf TypeOf s Is ReportFooter Then
-                    _reportFooter = DirectCast(s, ReportFooter)
                 ElseIf TypeOf s Is Detail Then
                     _detail = DirectCast(s, Detail)
                 ElseIf TypeOf s Is GroupHeader Then
@@ -204,6 +177,14 @@ Namespace DataDynamics.ActiveReports
                 ElseIf TypeOf s Is GroupFooter Then
                     footers.Add(DirectCast(s, GroupFooter))
                 End If
+            Next
+            ' スタイルシートの "Normal" を各コントロールの書式の下地にする
+            Dim normal As Global.DDCssLib.StyleSheetRule = _styleSheet("Normal")
+            For Each s As Section In _sections
+                For Each c As ARControl In s.Controls
+                    Dim t As TextControlBase = TryCast(c, TextControlBase)
+                    If t IsNot Nothing Then t.BaseStyle = If(normal IsNot Nothing, normal.Style, "")
+                Next
             Next
             ' フッターは内側から並ぶので、見出しと同じ順 (外側から) にそろえる
             footers.Reverse()
@@ -319,8 +300,6 @@ Namespace DataDynamics.ActiveReports
                 ElseIf t IsNot Nothing AndAlso t.SummaryType <> SummaryType.None AndAlso sec IsNot _detail Then
                     If t.SummaryFunc = SummaryFunc.Count Then
                         t.Value = t.SummaryCount
-                    ElseIf t.SummaryFunc = SummaryFunc.Avg Then
-                        t.Value = If(t.SummaryCount = 0, 0, t.SummaryTotal / t.SummaryCount)
                     Else
                         t.Value = t.SummaryTotal
                     End If
@@ -413,22 +392,11 @@ Namespace DataDynamics.ActiveReports
             Document.Pages.Add(_page)
             _pageNumber += 1
             _column = 0
-            RaiseEvent PageStart(Me, EventArgs.Empty)
             ResetSummaries(SummaryType.PageTotal)
             _curY = _pageSettings.Margins.Top
             ' 前のページから続くグループの線・四角は本文の先頭から続ける
             Dim carried As List(Of OpenCross) = _openCross.Where(Function(o) Not TypeOf o.StartSection Is PageHeader).ToList()
             _openCross.RemoveAll(Function(o) TypeOf o.StartSection Is PageHeader)
-            If _pageNumber = 1 AndAlso _reportHeader IsNot Nothing Then
-                BindSection(_reportHeader)
-                _reportHeader.RaiseFormat()
-                If _reportHeader.Visible Then
-                    _reportHeader.RaiseBeforePrint()
-                    PlaceSection(_reportHeader, _pageSettings.Margins.Left, _curY)
-                    _curY += _reportHeader.Height
-                    _reportHeader.RaiseAfterPrint()
-                End If
-            End If
             If _pageHeader IsNot Nothing Then
                 BindSection(_pageHeader)
                 _pageHeader.RaiseFormat()
@@ -467,7 +435,6 @@ Namespace DataDynamics.ActiveReports
                 End If
             End If
             If _pageHeader IsNot Nothing Then CloseCross(_pageHeader, If(_pageFooter IsNot Nothing AndAlso _pageFooter.Visible, _pageFooter, Nothing))
-            RaiseEvent PageEnd(Me, EventArgs.Empty)
         End Sub
 
     End Class

@@ -13,8 +13,6 @@ Namespace DataDynamics.ActiveReports
         Public Property TopColor As Color = Color.Black
         Public Property RightColor As Color = Color.Black
         Public Property BottomColor As Color = Color.Black
-        Public Property ShadowColor As Color = Color.Black
-        Public Property ShadowStyle As Integer
     End Class
 
     ''' <summary>文字の内側余白 (ポイント)</summary>
@@ -41,11 +39,9 @@ Namespace DataDynamics.ActiveReports
         Public Overridable Property Width As Single
         Public Overridable Property Height As Single
         Public Property Visible As Boolean = True
-        Public Property Tag As Object
         Public Property DataField As String = ""
         Public Property BackColor As Color = Color.Transparent
-        Public Property ForeColor As Color = Color.Black
-        Public Property Parent As Section
+        Friend Property Parent As Section
 
         Public Property Border As Border
             Get
@@ -53,24 +49,6 @@ Namespace DataDynamics.ActiveReports
             End Get
             Set(ByVal value As Border)
                 _border = If(value, New Border)
-            End Set
-        End Property
-
-        Public Property Location As PointF
-            Get
-                Return New PointF(Left, Top)
-            End Get
-            Set(ByVal value As PointF)
-                Left = value.X : Top = value.Y
-            End Set
-        End Property
-
-        Public Property Size As SizeF
-            Get
-                Return New SizeF(Width, Height)
-            End Get
-            Set(ByVal value As SizeF)
-                Width = value.Width : Height = value.Height
             End Set
         End Property
 
@@ -107,13 +85,22 @@ Namespace DataDynamics.ActiveReports
         Public Property Style As String = ""
         Public Property HyperLink As String
         Public Property MultiLine As Boolean = True
-        Public Property WordWrap As Boolean = True
         Public Property CanGrow As Boolean = True
-        Public Property CanShrink As Boolean
         Public Property Padding As PaddingEx
-        Public Property VerticalAlignment As VerticalTextAlignment = VerticalTextAlignment.Top
-        Public Property Alignment As TextAlignment = TextAlignment.Left
-        Public Property ClassName As String = "Normal"
+        Private _vAlign As VerticalTextAlignment = VerticalTextAlignment.Top
+        Private _vAlignSet As Boolean
+
+        ''' <summary>縦の位置 (入れると Style の vertical-align より優先する)</summary>
+        Public Property VerticalAlignment As VerticalTextAlignment
+            Get
+                If _vAlignSet Then Return _vAlign
+                Return TextStyle.Parse(Style).VAlign
+            End Get
+            Set(ByVal value As VerticalTextAlignment)
+                _vAlign = value
+                _vAlignSet = True
+            End Set
+        End Property
 
         ''' <summary>書体 (入れると Style の書体・大きさ・太字より優先する)</summary>
         Public Property Font As Font
@@ -135,18 +122,20 @@ Namespace DataDynamics.ActiveReports
             End Set
         End Property
 
+        ''' <summary>レポートのスタイルシートの "Normal" (Run のときに入る、コントロールの Style の下地)</summary>
+        Friend BaseStyle As String = ""
+
         Friend Function TextStyle() As TextStyle
-            Dim st As TextStyle = TextStyle.Parse(Style)
+            Dim st As TextStyle = TextStyle.Parse(BaseStyle & ";" & Style)
             If _font IsNot Nothing Then
                 st.FontFamily = _font.FontFamily.Name
                 st.FontSize = _font.SizeInPoints
                 st.Bold = _font.Bold : st.Italic = _font.Italic : st.Underline = _font.Underline
             End If
-            If Not st.HasVAlign Then st.VAlign = VerticalAlignment
-            If Not st.HasHAlign Then st.HAlign = Alignment
+            If _vAlignSet Then st.VAlign = _vAlign
             st.PadLeft = Padding.Left / 72.0F : st.PadRight = Padding.Right / 72.0F
             st.PadTop = Padding.Top / 72.0F : st.PadBottom = Padding.Bottom / 72.0F
-            st.Wrap = MultiLine OrElse WordWrap
+            st.Wrap = MultiLine
             Return st
         End Function
 
@@ -171,8 +160,6 @@ Namespace DataDynamics.ActiveReports
         Public Property SummaryType As SummaryType = SummaryType.None
         Public Property SummaryRunning As SummaryRunning = SummaryRunning.None
         Public Property SummaryFunc As SummaryFunc = SummaryFunc.Sum
-        Public Property SummaryGroup As String = ""
-        Public Property DistinctField As String = ""
 
         ''' <summary>集計の途中経過 (ランナーが使う)</summary>
         Friend SummaryTotal As Double
@@ -226,7 +213,6 @@ Namespace DataDynamics.ActiveReports
         Inherits TextControlBase
 
         Public Property Checked As Boolean
-        Public Property CheckAlignment As ContentAlignment = ContentAlignment.MiddleLeft
 
         Friend Overrides Sub SetBoundValue(ByVal v As Object)
             Try
@@ -261,8 +247,7 @@ Namespace DataDynamics.ActiveReports
         Public Property Y2 As Single
         Public Property LineWeight As Single = 1
         Public Property LineStyle As LineStyle = LineStyle.Solid
-        Public Property LineColor As Color = Color.Black
-        Public Property AnchorBottom As Boolean
+        Friend Property LineColor As Color = Color.Black
 
         Public Overrides Property Left As Single
             Get
@@ -315,7 +300,7 @@ Namespace DataDynamics.ActiveReports
         Public Property Style As ShapeType = ShapeType.Rectangle
         Public Property LineWeight As Single = 1
         Public Property LineStyle As LineStyle = LineStyle.Solid
-        Public Property LineColor As Color = Color.Black
+        Friend Property LineColor As Color = Color.Black
         Public Property RoundingRadius As Single = 10
 
         Friend Overrides Sub Place(ByVal page As Document.Page, ByVal sx As Single, ByVal sy As Single)
@@ -337,11 +322,9 @@ Namespace DataDynamics.ActiveReports
         Private _image As Image
 
         Public Property SizeMode As SizeModes = SizeModes.Clip
-        Public Property PictureAlignment As PictureAlignment = PictureAlignment.Center
-        Public Property LineWeight As Single = 1
-        Public Property LineStyle As LineStyle = LineStyle.Transparent
-        Public Property LineColor As Color = Color.Black
         Public Property HyperLink As String
+        ''' <summary>枠線の太さ (枠線は Border で描く)</summary>
+        Public Property LineWeight As Single = 1
 
         Public Property Image As Image
             Get
@@ -371,7 +354,6 @@ Namespace DataDynamics.ActiveReports
 
         Friend Overrides Sub Place(ByVal page As Document.Page, ByVal sx As Single, ByVal sy As Single)
             If _image IsNot Nothing Then page.AddImage(sx + Left, sy + Top, Width, Height, _image, SizeMode, Name)
-            If LineStyle <> LineStyle.Transparent Then page.AddBox(sx + Left, sy + Top, Width, Height, LineColor, Color.Empty, LineWeight, Name)
             PlaceBorder(page, sx + Left, sy + Top)
         End Sub
     End Class
@@ -385,7 +367,7 @@ Namespace DataDynamics.ActiveReports
 
         Public Property LineWeight As Single = 1
         Public Property LineStyle As LineStyle = LineStyle.Solid
-        Public Property LineColor As Color = Color.Black
+        Friend Property LineColor As Color = Color.Black
 
         ''' <summary>右端 (インチ)</summary>
         Public Property Right As Single
@@ -426,37 +408,8 @@ Namespace DataDynamics.ActiveReports
     Public Class CrossSectionBox
         Inherits CrossSectionControl
 
-        Public Property Radius As Single
-
         Friend Overrides Sub PlaceSpan(ByVal page As Document.Page, ByVal sx As Single, ByVal yTop As Single, ByVal yBottom As Single)
             page.AddBox(sx + Left, yTop, Right - Left, yBottom - yTop, LineColor, If(BackColor.A > 0, BackColor, Color.Empty), LineWeight, Name)
-        End Sub
-    End Class
-
-    Public Class CrossSectionLine
-        Inherits CrossSectionControl
-
-        Friend Overrides Sub PlaceSpan(ByVal page As Document.Page, ByVal sx As Single, ByVal yTop As Single, ByVal yBottom As Single)
-            page.AddLineItem(sx + Left, yTop, sx + Left, yBottom, LineWeight, LineStyle, LineColor, Name)
-        End Sub
-    End Class
-
-    ''' <summary>サブレポート (子レポートを実行してその部分に置く)</summary>
-    Public Class SubReport
-        Inherits ARControl
-
-        Public Property Report As ActiveReport
-        Public Property ReportName As String = ""
-        Public Property CanGrow As Boolean = True
-        Public Property CanShrink As Boolean
-
-        Friend Overrides Sub Place(ByVal page As Document.Page, ByVal sx As Single, ByVal sy As Single)
-            If Report Is Nothing Then Exit Sub
-            Report.Run()
-            For Each p As Document.Page In Report.Document.Pages
-                page.AddPageItems(p, sx + Left - Report.PageSettings.Margins.Left, sy + Top - Report.PageSettings.Margins.Top)
-                Exit For
-            Next
         End Sub
     End Class
 
@@ -487,13 +440,6 @@ Namespace DataDynamics.ActiveReports
                 Add(c)
             Next
         End Sub
-
-        Public Function IndexOf(ByVal name As String) As Integer
-            For i As Integer = 0 To Count - 1
-                If String.Equals(Me(i).Name, name, StringComparison.OrdinalIgnoreCase) Then Return i
-            Next
-            Return -1
-        End Function
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As ARControl)
             If item IsNot Nothing Then item.Parent = _owner

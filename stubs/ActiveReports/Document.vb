@@ -10,7 +10,7 @@ Namespace DataDynamics.ActiveReports.Document
     End Enum
 
     ''' <summary>ページに置かれたものの種類</summary>
-    Public Enum PageItemKind
+    Friend Enum PageItemKind
         Text
         Line
         Box
@@ -19,7 +19,7 @@ Namespace DataDynamics.ActiveReports.Document
     End Enum
 
     ''' <summary>ページに置かれた一つのもの (位置と大きさはインチ、ページの左上から)</summary>
-    Public Class PageItem
+    Friend Class PageItem
         Public Kind As PageItemKind
         Public Name As String = ""
         Public X As Single
@@ -57,14 +57,11 @@ Namespace DataDynamics.ActiveReports.Document
         Public Property Width As Single
         Public Property Height As Single
         Public Property BackColor As Color = Color.Transparent
-        Public Property ForeColor As Color = Color.Black
-        Public Property PenWidth As Single = 1
-        Public Property PenStyle As DashStyle = DashStyle.Solid
 
         ''' <summary>本文のセクションが置かれたか (改ページの判断に使う)</summary>
         Friend Property HasBody As Boolean
 
-        Public ReadOnly Property Items As List(Of PageItem)
+        Friend ReadOnly Property Items As List(Of PageItem)
             Get
                 Return _items
             End Get
@@ -79,7 +76,7 @@ Namespace DataDynamics.ActiveReports.Document
 
         ''' <summary>楕円を描く (インチ)</summary>
         Public Sub DrawEllipse(ByVal x As Single, ByVal y As Single, ByVal width As Single, ByVal height As Single)
-            AddEllipse(x, y, width, height, ForeColor, If(BackColor.A > 0, BackColor, Color.Empty), PenWidth, "")
+            AddEllipse(x, y, width, height, Color.Black, If(BackColor.A > 0, BackColor, Color.Empty), 1, "")
         End Sub
 
         Friend Sub AddText(ByVal x As Single, ByVal y As Single, ByVal w As Single, ByVal h As Single, ByVal text As String, ByVal st As TextStyle, ByVal name As String)
@@ -105,8 +102,6 @@ Namespace DataDynamics.ActiveReports.Document
             Select Case style
                 Case LineStyle.Dash : it.Dash = DashStyle.Dash
                 Case LineStyle.Dot : it.Dash = DashStyle.Dot
-                Case LineStyle.DashDot : it.Dash = DashStyle.DashDot
-                Case LineStyle.DashDotDot : it.Dash = DashStyle.DashDotDot
             End Select
             _items.Add(it)
         End Sub
@@ -139,7 +134,7 @@ Namespace DataDynamics.ActiveReports.Document
         End Sub
 
         ''' <summary>このページを描く (dpi: 1 インチあたりの画素数)</summary>
-        Public Sub Render(ByVal g As Graphics, ByVal dpi As Single)
+        Friend Sub Render(ByVal g As Graphics, ByVal dpi As Single)
             g.PageUnit = GraphicsUnit.Pixel
             g.SmoothingMode = SmoothingMode.AntiAlias
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
@@ -208,6 +203,7 @@ Namespace DataDynamics.ActiveReports.Document
                     Case VerticalTextAlignment.Bottom : sf.LineAlignment = StringAlignment.Far
                     Case Else : sf.LineAlignment = StringAlignment.Near
                 End Select
+                sf.FormatFlags = StringFormatFlags.NoClip
                 If Not st.Wrap Then sf.FormatFlags = sf.FormatFlags Or StringFormatFlags.NoWrap
                 sf.Trimming = StringTrimming.None
                 g.DrawString(it.Text, f2, b, r, sf)
@@ -215,7 +211,7 @@ Namespace DataDynamics.ActiveReports.Document
         End Sub
 
         ''' <summary>このページの画像 (dpi 指定)</summary>
-        Public Function ToBitmap(ByVal dpi As Single) As Bitmap
+        Friend Function ToBitmap(ByVal dpi As Single) As Bitmap
             Dim bmp As New Bitmap(Math.Max(1, CInt(Math.Ceiling(Width * dpi))), Math.Max(1, CInt(Math.Ceiling(Height * dpi))))
             bmp.SetResolution(dpi, dpi)
             Using g As Graphics = Graphics.FromImage(bmp)
@@ -234,18 +230,12 @@ Namespace DataDynamics.ActiveReports.Document
                 Add(p)
             Next
         End Sub
-
-        Public Sub AddRange(ByVal pages() As Page)
-            AddRange(CType(pages, IEnumerable(Of Page)))
-        End Sub
     End Class
 
     ''' <summary>印刷範囲など</summary>
     Public Class PrinterSettings
         Public Property FromPage As Integer
         Public Property ToPage As Integer
-        Public Property Copies As Short = 1
-        Public Property PrinterName As String = ""
     End Class
 
     ''' <summary>印刷先 (ここにはプリンターが無いので、用紙の大きさを持つだけ)</summary>
@@ -255,7 +245,6 @@ Namespace DataDynamics.ActiveReports.Document
         Private _customWidth As Single = 8.27F
         Private _customHeight As Single = 11.69F
 
-        Public Property PrinterName As String = ""
         Public ReadOnly Property PrinterSettings As New PrinterSettings
 
         Public Property PaperKind As Printing.PaperKind
@@ -354,19 +343,14 @@ Namespace DataDynamics.ActiveReports.Document
             End Get
         End Property
 
-        ''' <summary>印刷先のフォルダー (空ならレジストリの COMMON\TempPath)</summary>
-        Public Shared Property PrintFolder As String = ""
-
         ''' <summary>
         ''' 印刷。ここにはプリンターが無いので、ページを PNG ファイルにして TempPath のフォルダーへ書く。
         ''' </summary>
         Public Function Print(ByVal showPrintDialog As Boolean, ByVal showStatusDialog As Boolean, ByVal usePrintingThread As Boolean) As Boolean
-            Dim folder As String = PrintFolder
-            If String.IsNullOrEmpty(folder) Then
-                Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SoftWare\ELVEMEX\YShien2\COMMON")
-                    If key IsNot Nothing Then folder = CStr(key.GetValue("TempPath", ""))
-                End Using
-            End If
+            Dim folder As String = ""
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SoftWare\ELVEMEX\YShien2\COMMON")
+                If key IsNot Nothing Then folder = CStr(key.GetValue("TempPath", ""))
+            End Using
             If String.IsNullOrEmpty(folder) Then folder = IO.Path.GetTempPath()
             folder = folder.Replace("\"c, IO.Path.DirectorySeparatorChar)
             IO.Directory.CreateDirectory(folder)
@@ -379,10 +363,6 @@ Namespace DataDynamics.ActiveReports.Document
                 End Using
             Next
             Return True
-        End Function
-
-        Public Function Print() As Boolean
-            Return Print(True, True, False)
         End Function
 
         Private Shared Function SafeName(ByVal s As String) As String

@@ -19,8 +19,6 @@ Namespace DataDynamics.ActiveReports
         Solid = 0
         Dash
         Dot
-        DashDot
-        DashDotDot
         Transparent
     End Enum
 
@@ -46,10 +44,7 @@ Namespace DataDynamics.ActiveReports
 
     Public Enum SummaryFunc
         Sum = 0
-        Avg
         Count
-        Min
-        Max
     End Enum
 
     Public Enum SizeModes
@@ -58,21 +53,13 @@ Namespace DataDynamics.ActiveReports
         Zoom
     End Enum
 
-    Public Enum PictureAlignment
-        TopLeft = 0
-        TopRight
-        Center
-        BottomLeft
-        BottomRight
-    End Enum
-
     Public Enum VerticalTextAlignment
         Top = 0
         Middle
         Bottom
     End Enum
 
-    Public Enum TextAlignment
+    Friend Enum TextAlignment
         Left = 0
         Center
         Right
@@ -84,26 +71,6 @@ Namespace DataDynamics.ActiveReports
         Before
         After
         BeforeAfter
-    End Enum
-
-    Public Enum GroupKeepTogether
-        None = 0
-        FirstDetail
-        All
-    End Enum
-
-    Public Enum RepeatStyle
-        None = 0
-        OnPage
-        OnColumn
-        All
-        OnPageIncludeNoDetail
-    End Enum
-
-    Public Enum LayoutAction
-        MoveLayout = 1
-        NextRecord = 2
-        PrintSection = 4
     End Enum
 
 End Namespace

@@ -17,12 +17,9 @@ Namespace DataDynamics.ActiveReports
         Public Property Height As Single
         Public Property Visible As Boolean = True
         Public Property CanGrow As Boolean = True
-        Public Property CanShrink As Boolean
         Public Property KeepTogether As Boolean
         Public Property NewPage As NewPage = NewPage.None
         Public Property BackColor As Color = Color.Transparent
-        Public Property Tag As Object
-        Public Property PrintAtBottom As Boolean
 
         ''' <summary>このセクションに置かれたコントロール</summary>
         Public ReadOnly Property Controls As ControlCollection
@@ -52,7 +49,6 @@ Namespace DataDynamics.ActiveReports
         Inherits Section
         Public Property ColumnCount As Integer = 1
         Public Property ColumnSpacing As Single
-        Public Property ColumnDirection As Integer
     End Class
 
     Public Class PageHeader
@@ -63,26 +59,13 @@ Namespace DataDynamics.ActiveReports
         Inherits Section
     End Class
 
-    Public Class ReportHeader
-        Inherits Section
-    End Class
-
-    Public Class ReportFooter
-        Inherits Section
-    End Class
-
     Public Class GroupHeader
         Inherits Section
         Public Property DataField As String = ""
-        Public Property GroupKeepTogether As GroupKeepTogether = GroupKeepTogether.None
-        Public Property RepeatStyle As RepeatStyle = RepeatStyle.None
-        Public Property UnderlayNext As Boolean
-        Public Property ColumnLayout As Boolean = True
     End Class
 
     Public Class GroupFooter
         Inherits Section
-        Public Property ColumnLayout As Boolean = True
     End Class
 
     ''' <summary>レポートのセクション一覧 (並び順が印刷の順)</summary>
@@ -116,11 +99,6 @@ Namespace DataDynamics.ActiveReports
         Public Property PaperHeight As Single = 11
         Public Property PaperWidth As Single = 8.5F
         Public Property Orientation As Document.PageOrientation = Document.PageOrientation.Default
-        Public Property Gutter As Single
-        Public Property MirrorMargins As Boolean
-        Public Property DefaultPaperSize As Boolean = True
-        Public Property DefaultPaperSource As Boolean = True
-        Public Property PaperName As String = ""
 
         Public Property PaperKind As Printing.PaperKind
             Get

@@ -2,7 +2,7 @@
 Namespace DataDynamics.ActiveReports
 
     ''' <summary>コントロールの Style 文字列 ("font-family: ...; font-size: 9pt; text-align: center" など) を読んだもの</summary>
-    Public Class TextStyle
+    Friend Class TextStyle
         Public FontFamily As String = "ＭＳ 明朝"
         Public FontSize As Single = 9
         Public Bold As Boolean
@@ -10,8 +10,6 @@ Namespace DataDynamics.ActiveReports
         Public Underline As Boolean
         Public HAlign As TextAlignment = TextAlignment.Left
         Public VAlign As VerticalTextAlignment = VerticalTextAlignment.Top
-        Public HasHAlign As Boolean
-        Public HasVAlign As Boolean
         Public ForeColor As Color = Color.Black
         Public BackColor As Color = Color.Empty
         Public Wrap As Boolean = True
@@ -29,6 +27,8 @@ Namespace DataDynamics.ActiveReports
                 Dim key As String = part.Substring(0, i).Trim().ToLowerInvariant()
                 Dim v As String = part.Substring(i + 1).Trim().Trim("'"c, """"c).Trim()
                 Dim lv As String = v.ToLowerInvariant()
+                ' inherit は下地 (Normal) の値のまま
+                If lv = "inherit" OrElse lv = "" Then Continue For
                 Select Case key
                     Case "font-family"
                         If lv <> "inherit" AndAlso v <> "" Then st.FontFamily = v
@@ -43,7 +43,6 @@ Namespace DataDynamics.ActiveReports
                     Case "text-decoration"
                         st.Underline = lv.Contains("underline")
                     Case "text-align"
-                        st.HasHAlign = True
                         Select Case lv
                             Case "center" : st.HAlign = TextAlignment.Center
                             Case "right" : st.HAlign = TextAlignment.Right
@@ -51,7 +50,6 @@ Namespace DataDynamics.ActiveReports
                             Case Else : st.HAlign = TextAlignment.Left
                         End Select
                     Case "vertical-align"
-                        st.HasVAlign = True
                         Select Case lv
                             Case "middle" : st.VAlign = VerticalTextAlignment.Middle
                             Case "bottom" : st.VAlign = VerticalTextAlignment.Bottom
@@ -90,10 +88,41 @@ Namespace DataDynamics.ActiveReports
             If Underline Then fs = fs Or FontStyle.Underline
             Dim size As Single = Math.Max(1.0F, FontSize * scale)
             Try
-                Return New Font(FontFamily, size, fs, GraphicsUnit.Point)
+                Return New Font(LocalFamily(FontFamily), size, fs, GraphicsUnit.Point)
             Catch ex As Exception
                 Return New Font(Drawing.FontFamily.GenericSansSerif, size, fs, GraphicsUnit.Point)
             End Try
+        End Function
+
+        Private Shared _installed As HashSet(Of String)
+
+        ''' <summary>
+        ''' ここに無い Windows の書体は、ここにある日本語の書体に置き換える
+        ''' (ＭＳ ゴシック など等幅 → Noto Sans Mono CJK JP、Ｐゴシック → Noto Sans CJK JP、明朝 → Noto Serif CJK JP)
+        ''' </summary>
+        Public Shared Function LocalFamily(ByVal name As String) As String
+            If _installed Is Nothing Then
+                Dim names As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+                Try
+                    For Each f As Drawing.FontFamily In Drawing.FontFamily.Families
+                        names.Add(f.Name)
+                    Next
+                Catch ex As Exception
+                End Try
+                _installed = names
+            End If
+            If _installed.Contains(name) Then Return name
+            Dim n As String = name.Replace(" ", "").Replace("　", "").ToUpperInvariant()
+            Dim proportional As Boolean = n.Contains("Ｐ") OrElse n.Contains("UI") OrElse n.Contains("MSP")
+            Dim want As String
+            If n.Contains("明朝") OrElse n.Contains("MINCHO") OrElse n.Contains("TIMES") OrElse n.Contains("SERIF") Then
+                want = "Noto Serif CJK JP"
+            ElseIf (n.Contains("ゴシック") OrElse n.Contains("GOTHIC")) AndAlso Not proportional Then
+                want = "Noto Sans Mono CJK JP"
+            Else
+                want = "Noto Sans CJK JP"
+            End If
+            Return If(_installed.Contains(want), want, name)
         End Function
 
         Public Function Clone() As TextStyle

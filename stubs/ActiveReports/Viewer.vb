@@ -12,7 +12,6 @@ Namespace DataDynamics.ActiveReports.Toolbar
     ''' <summary>ツールバーの項目の基底</summary>
     Public Class Tool
         Private _visible As Boolean = True
-        Private _enabled As Boolean = True
         Private _caption As String = ""
 
         ''' <summary>一覧に入っているとき、変更を一覧へ知らせる</summary>
@@ -41,23 +40,12 @@ Namespace DataDynamics.ActiveReports.Toolbar
             End Set
         End Property
 
-        Public Property Enabled As Boolean
-            Get
-                Return _enabled
-            End Get
-            Set(ByVal value As Boolean)
-                _enabled = value
-                If Owner IsNot Nothing Then Owner.NotifyChanged()
-            End Set
-        End Property
         Public Property ImageIndex As Integer = -1
-        Public Property Tag As Object
     End Class
 
     Public Class Button
         Inherits Tool
         Public Property ButtonStyle As ButtonStyle = ButtonStyle.Icon
-        Public Property Pushed As Boolean
     End Class
 
     Public Class Separator
@@ -65,7 +53,7 @@ Namespace DataDynamics.ActiveReports.Toolbar
     End Class
 
     ''' <summary>ページ番号を入れる欄 (ビューワーの標準の項目)</summary>
-    Public Class TextBoxTool
+    Friend Class TextBoxTool
         Inherits Tool
     End Class
 
@@ -115,7 +103,6 @@ Namespace DataDynamics.ActiveReports.Toolbar
     ''' <summary>ビューワーのツールバー</summary>
     Public Class ViewerToolbar
         Public Property Font As Font = Control.DefaultFont
-        Public Property Visible As Boolean = True
         Public ReadOnly Property Tools As New ToolsCollection
     End Class
 
@@ -125,12 +112,10 @@ Namespace DataDynamics.ActiveReports.Viewer
 
     Public Enum ViewType
         Normal = 0
-        Multipage
-        Continuous
     End Enum
 
     ''' <summary>標準の道具の Id (ToolClick で見分ける)</summary>
-    Public Enum ToolIds
+    Friend Enum ToolIds
         TableOfContents = 1
         Print = 2
         Copy = 3
@@ -156,7 +141,7 @@ Namespace DataDynamics.ActiveReports.Viewer
         Public Property MultiplePageCols As Integer = 3
         Public Property MultiplePageRows As Integer = 2
         Public Property ViewType As ViewType = ViewType.Normal
-        Public Property Zoom As Single = 1
+        Friend Property Zoom As Single = 1
 
         ''' <summary>表示中のページ (0 から)</summary>
         Public Property CurrentPage As Integer
@@ -173,7 +158,6 @@ Namespace DataDynamics.ActiveReports.Viewer
     Public Class TableOfContentsSettings
         Public Property Text As String = ""
         Public Property Width As Integer = 200
-        Public Property Visible As Boolean
     End Class
 
     ''' <summary>ページを描くビューワー</summary>
@@ -308,7 +292,6 @@ Namespace DataDynamics.ActiveReports.Viewer
                 End If
                 item.Tag = tool
                 item.Visible = tool.Visible
-                item.Enabled = tool.Enabled
                 _strip.Items.Add(item)
             Next
             UpdatePageLabel()
@@ -326,7 +309,7 @@ Namespace DataDynamics.ActiveReports.Viewer
         End Sub
 
         ''' <summary>道具を押したときの働き (標準の道具) と ToolClick</summary>
-        Public Sub RunTool(ByVal tool As Global.DataDynamics.ActiveReports.Toolbar.Tool)
+        Private Sub RunTool(ByVal tool As Global.DataDynamics.ActiveReports.Toolbar.Tool)
             Dim count As Integer = If(_document Is Nothing, 0, _document.Pages.Count)
             Select Case CType(tool.Id, ToolIds)
                 Case ToolIds.Print

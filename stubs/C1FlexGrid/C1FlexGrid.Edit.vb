@@ -31,15 +31,16 @@ Namespace C1.Win.C1FlexGrid
         Private _editRow As Integer = -1
         Private _editCol As Integer = -1
         Private _editStartText As String = ""
+        Private _lastEditText As String = ""
         Private _mouseRow As Integer = -1
         Private _mouseCol As Integer = -1
         Private ReadOnly _hookedEditors As New HashSet(Of Control)
 
         Private Sub InitEditors()
-            _textEditor = New TextBox()
+            _textEditor = New GridTextBox()
             _textEditor.BorderStyle = BorderStyle.None
             _textEditor.Visible = False
-            _comboEditor = New ComboBox()
+            _comboEditor = New GridComboBox()
             _comboEditor.Visible = False
             _comboEditor.IntegralHeight = False
             Controls.Add(_textEditor)
@@ -112,16 +113,8 @@ Namespace C1.Win.C1FlexGrid
             Dim shift As Boolean = (ModifierKeys And Keys.Shift) <> 0
             Dim ctrl As Boolean = (ModifierKeys And Keys.Control) <> 0
             If _selectionMode = SelectionModeEnum.ListBox Then
-                If Not MoveTo(r, c, r, c) Then Exit Sub
-                If ctrl Then
-                    _rows(r)._selected = Not _rows(r)._selected
-                Else
-                    For Each rw As Row In _rows._list
-                        rw._selected = False
-                    Next
-                    _rows(r)._selected = True
-                End If
-                Invalidate()
+                ' クリックでその行だけ、Ctrl で印の切替、Shift で前の行からの範囲
+                MoveTo(r, c, r, c, If(ctrl, ListMark.Toggle, If(shift, ListMark.FromAnchor, ListMark.Only)), _row)
                 Exit Sub
             End If
             If shift AndAlso _row >= 0 Then
@@ -224,12 +217,8 @@ Namespace C1.Win.C1FlexGrid
             If r < _rows.Fixed OrElse r >= _rows.Count Then Exit Sub
             If e.Shift AndAlso _row >= 0 AndAlso _selectionMode <> SelectionModeEnum.ListBox Then
                 MoveTo(_row, _col, r, c)
-            ElseIf MoveTo(r, c, r, c) AndAlso _selectionMode = SelectionModeEnum.ListBox AndAlso Not e.Control Then
-                For Each rw As Row In _rows._list
-                    rw._selected = False
-                Next
-                _rows(r)._selected = True
-                Invalidate()
+            Else
+                MoveTo(r, c, r, c, If(e.Control, ListMark.None, ListMark.Only))
             End If
         End Sub
 
@@ -330,7 +319,11 @@ Namespace C1.Win.C1FlexGrid
             If custom IsNot Nothing Then
                 ed = custom
                 HookEditor(custom)
-                SetEditorValue(custom, GetData(row, col))
+                Try
+                    custom.Text = GetDataDisplay(row, col)
+                Catch ex As FormatException
+                    ' 読めない文字は渡さず、エディタの今の値から編集する
+                End Try
             ElseIf HasChoices(row, col) Then
                 FillCombo(row, col)
                 ed = _comboEditor
@@ -340,6 +333,7 @@ Namespace C1.Win.C1FlexGrid
                 ed = _textEditor
             End If
             _editStartText = ed.Text
+            _lastEditText = ed.Text
             _activeEditor = ed
             _editRow = row
             _editCol = col
@@ -350,10 +344,13 @@ Namespace C1.Win.C1FlexGrid
                 Return False
             End If
             _editing = True
-            Dim st As CellStyle = GetStyleDisplay(row, col)
-            ed.Font = st.Font
-            ed.BackColor = st.BackColor
-            ed.ForeColor = st.ForeColor
+            If custom Is Nothing Then
+                ' 既定のエディタはセルの書式で表示する (独自エディタは自分の書式のまま)
+                Dim st As CellStyle = GetStyleDisplay(row, col)
+                ed.Font = st.Font
+                ed.BackColor = st.BackColor
+                ed.ForeColor = st.ForeColor
+            End If
             If ed.Parent IsNot Me Then ed.Parent = Me
             PlaceEditor()
             ed.Visible = True
@@ -388,30 +385,6 @@ Namespace C1.Win.C1FlexGrid
             _comboEditor.SelectedIndex = _comboEditor.Items.IndexOf(current)
             If _comboEditor.DropDownStyle = ComboBoxStyle.DropDown Then _comboEditor.Text = current
         End Sub
-
-        ' 独自エディタ (日付など) に値を渡す: Value があればそれ、なければ Text
-        Private Shared Sub SetEditorValue(ByVal ed As Control, ByVal value As Object)
-            Dim p As Reflection.PropertyInfo = ed.GetType().GetProperty("Value")
-            If p IsNot Nothing AndAlso p.CanWrite Then
-                Try
-                    If value Is Nothing OrElse TypeOf value Is DBNull OrElse (TypeOf value Is String AndAlso CStr(value) = "") Then
-                        If Not p.PropertyType.IsValueType OrElse Nullable.GetUnderlyingType(p.PropertyType) IsNot Nothing Then p.SetValue(ed, Nothing, Nothing)
-                    Else
-                        Dim t As Type = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
-                        p.SetValue(ed, Convert.ChangeType(value, t), Nothing)
-                    End If
-                    Exit Sub
-                Catch ex As Exception
-                End Try
-            End If
-            ed.Text = If(value Is Nothing OrElse TypeOf value Is DBNull, "", value.ToString())
-        End Sub
-
-        Private Shared Function GetEditorValue(ByVal ed As Control) As Object
-            Dim p As Reflection.PropertyInfo = ed.GetType().GetProperty("Value")
-            If p IsNot Nothing AndAlso p.CanRead Then Return p.GetValue(ed, Nothing)
-            Return ed.Text
-        End Function
 
         ' エディタをセルの位置に置く
         Private Sub PlaceEditor()
@@ -450,10 +423,9 @@ Namespace C1.Win.C1FlexGrid
                             k += 1
                         Next
                     End If
-                ElseIf ed Is _comboEditor OrElse ed Is _textEditor Then
-                    newValue = ed.Text
                 Else
-                    newValue = GetEditorValue(ed)
+                    ' テキスト・コンボ・独自エディタ (日付など) はどれも表示の文字を値にする
+                    newValue = ed.Text
                 End If
                 EndEditor()
                 If changed AndAlso r < _rows.Count AndAlso c < _cols.Count Then SetData(r, c, newValue)
@@ -502,7 +474,11 @@ Namespace C1.Win.C1FlexGrid
         End Sub
 
         Private Sub Editor_Changed(ByVal sender As Object, ByVal e As EventArgs)
-            If _editing AndAlso sender Is _activeEditor AndAlso Not _finishing Then RaiseEvent ChangeEdit(Me, EventArgs.Empty)
+            If Not _editing OrElse sender IsNot _activeEditor OrElse _finishing Then Exit Sub
+            ' コンボは選択と文字の両方で通知が来るので、文字が変わったときだけ知らせる
+            If _activeEditor.Text = _lastEditText Then Exit Sub
+            _lastEditText = _activeEditor.Text
+            RaiseEvent ChangeEdit(Me, EventArgs.Empty)
         End Sub
 
         Private Sub Editor_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
@@ -531,6 +507,34 @@ Namespace C1.Win.C1FlexGrid
         End Sub
 
 #End Region
+
+    End Class
+
+    ' セル編集用のテキストボックス: Enter・Esc・上下キーをフォーム (AcceptButton など) に渡さずグリッドで扱う
+    Friend Class GridTextBox
+        Inherits TextBox
+
+        Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
+            Select Case keyData And Keys.KeyCode
+                Case Keys.Enter, Keys.Escape, Keys.Up, Keys.Down
+                    Return True
+            End Select
+            Return MyBase.IsInputKey(keyData)
+        End Function
+
+    End Class
+
+    ' セル編集用のコンボボックス: Enter・Esc をグリッドで扱う
+    Friend Class GridComboBox
+        Inherits ComboBox
+
+        Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
+            Select Case keyData And Keys.KeyCode
+                Case Keys.Enter, Keys.Escape
+                    Return True
+            End Select
+            Return MyBase.IsInputKey(keyData)
+        End Function
 
     End Class
 

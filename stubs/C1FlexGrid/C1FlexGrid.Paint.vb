@@ -152,14 +152,13 @@ Namespace C1.Win.C1FlexGrid
             EnsureLayout()
             row = -1 : col = -1
             Dim area As Rectangle = DataArea
-            If Not area.Contains(x, y) Then Exit Sub
+            If Not area.Contains(x, y) OrElse _rows.Count = 0 OrElse _cols.Count = 0 Then Exit Sub
             For r As Integer = 0 To _rows.Count - 1
                 If Not _rows(r)._visible Then Continue For
                 Dim top As Integer = _rowTop(r) - If(r >= _rows.Fixed, _scrollY, 0)
                 If r >= _rows.Fixed AndAlso top + _rows(r).HeightDisplay <= _fixedHeight Then Continue For
                 If y >= top AndAlso y < top + _rows(r).HeightDisplay Then row = r : Exit For
             Next
-            Dim lastCol As Integer = LastVisibleCol()
             For c As Integer = 0 To _cols.Count - 1
                 If Not _cols(c)._visible Then Continue For
                 Dim rc As Rectangle = CellRect(0, c)

@@ -355,16 +355,26 @@ Namespace C1.Win.C1FlexGrid
             Else
                 baseStyle = _styles.Normal
             End If
-            Dim result As New CellStyle(baseStyle.Name, _styles, baseStyle)
+            ' 名前は一番細かい書式 (セル、行、列、既定の順) のもの
+            Dim name As String = baseStyle.Name
             Dim c As Column = _cols(col)
-            c._colStyle.OverlayOnto(result)
-            If row >= 0 AndAlso row < _rows.Count Then
-                Dim r As Row = _rows(row)
-                If c._style IsNot Nothing Then c._style.OverlayOnto(result)
-                If r._style IsNot Nothing Then r._style.OverlayOnto(result)
-                Dim cs As CellStyle = Nothing
-                If r._cellStyles.TryGetValue(c, cs) Then cs.OverlayOnto(result)
+            Dim r As Row = If(row >= 0 AndAlso row < _rows.Count, _rows(row), Nothing)
+            Dim cs As CellStyle = Nothing
+            If r IsNot Nothing Then r._cellStyles.TryGetValue(c, cs)
+            ' 列の書式は見出し行には使わない
+            Dim colStyle As CellStyle = If(row >= _rows.Fixed, c._style, Nothing)
+            If cs IsNot Nothing Then
+                name = cs.Name
+            ElseIf r IsNot Nothing AndAlso r._style IsNot Nothing Then
+                name = r._style.Name
+            ElseIf colStyle IsNot Nothing Then
+                name = colStyle.Name
             End If
+            Dim result As New CellStyle(name, _styles, baseStyle)
+            If row >= _rows.Fixed Then c._colStyle.OverlayOnto(result)
+            If colStyle IsNot Nothing Then colStyle.OverlayOnto(result)
+            If r IsNot Nothing AndAlso r._style IsNot Nothing Then r._style.OverlayOnto(result)
+            If cs IsNot Nothing Then cs.OverlayOnto(result)
             Return result
         End Function
 
@@ -423,7 +433,16 @@ Namespace C1.Win.C1FlexGrid
 
         ''' <summary>カーソルを (row1, col1) に置き、(row2, col2) までを選ぶ</summary>
         Public Sub [Select](ByVal row1 As Integer, ByVal col1 As Integer, ByVal row2 As Integer, ByVal col2 As Integer)
-            MoveTo(row1, col1, row2, col2)
+            ' ListBox では範囲の行に選択の印を付ける (他の行の印は消す)
+            MoveTo(row1, col1, row2, col2, ListMark.Only)
+        End Sub
+
+        ' ListBox: 行 a から b までだけを選ぶ
+        Friend Sub SetListSelection(ByVal a As Integer, ByVal b As Integer)
+            For i As Integer = 0 To _rows.Count - 1
+                _rows(i)._selected = (i >= _rows.Fixed AndAlso i >= Math.Min(a, b) AndAlso i <= Math.Max(a, b))
+            Next
+            Invalidate()
         End Sub
 
         ''' <summary>選択範囲</summary>
@@ -433,20 +452,34 @@ Namespace C1.Win.C1FlexGrid
             End Get
         End Property
 
+        ' ListBox の行の印の付け方
+        Friend Enum ListMark
+            None = 0
+            Only = 1        ' row から rowSel までだけに印
+            Toggle = 2      ' row の印を切り替える
+            FromAnchor = 3  ' anchor から row までだけに印
+        End Enum
+
         ' カーソル・選択を動かす。Before で取りやめられたら False。
-        Friend Function MoveTo(ByVal row As Integer, ByVal col As Integer, ByVal rowSel As Integer, ByVal colSel As Integer) As Boolean
+        ' ListBox の印 (mark) は After の通知より前に付ける。
+        Friend Function MoveTo(ByVal row As Integer, ByVal col As Integer, ByVal rowSel As Integer, ByVal colSel As Integer,
+                               Optional ByVal mark As ListMark = ListMark.None, Optional ByVal anchor As Integer = -1) As Boolean
             If row >= _rows.Count Then row = _rows.Count - 1
             If col >= _cols.Count Then col = _cols.Count - 1
             If rowSel >= _rows.Count Then rowSel = _rows.Count - 1
             If colSel >= _cols.Count Then colSel = _cols.Count - 1
+            ' Row は1行だけ、Cell は1セルだけを選ぶ
+            If _selectionMode = SelectionModeEnum.Row Then rowSel = row
+            If _selectionMode = SelectionModeEnum.Cell Then rowSel = row : colSel = col
             If row < -1 Then row = -1
             If col < -1 Then col = -1
             If rowSel < -1 Then rowSel = -1
             If colSel < -1 Then colSel = -1
+            If _selectionMode <> SelectionModeEnum.ListBox Then mark = ListMark.None
             Dim oldRange As New CellRange(Me, _row, _col, _rowSel, _colSel)
             Dim newRange As New CellRange(Me, row, col, rowSel, colSel)
             Dim cursorMoves As Boolean = (row <> _row OrElse col <> _col)
-            Dim selMoves As Boolean = cursorMoves OrElse rowSel <> _rowSel OrElse colSel <> _colSel
+            Dim selMoves As Boolean = cursorMoves OrElse rowSel <> _rowSel OrElse colSel <> _colSel OrElse mark <> ListMark.None
             If Not selMoves Then Return True
 
             ' 編集中なら先に確定する (確定できなければ動かない)
@@ -462,6 +495,11 @@ Namespace C1.Win.C1FlexGrid
             If es.Cancel Then Return False
 
             _row = row : _col = col : _rowSel = rowSel : _colSel = colSel
+            Select Case mark
+                Case ListMark.Only : SetListSelection(row, rowSel)
+                Case ListMark.FromAnchor : SetListSelection(If(anchor >= _rows.Fixed, anchor, row), row)
+                Case ListMark.Toggle : If row >= _rows.Fixed Then _rows(row)._selected = Not _rows(row)._selected
+            End Select
             If _row >= 0 AndAlso _col >= 0 Then ShowCell(_row, _col)
             Invalidate()
             If cursorMoves Then RaiseEvent AfterRowColChange(Me, New RangeEventArgs(oldRange, newRange))
@@ -738,15 +776,19 @@ Namespace C1.Win.C1FlexGrid
         Private Sub ApplyColumnProps(ByVal c As Column, ByVal body As String)
             For Each kv As KeyValuePair(Of String, String) In CellStyle.SplitProps(body)
                 Dim v As String = kv.Value
-                Select Case kv.Key.Trim().ToLowerInvariant()
-                    Case "caption" : c.Caption = v
-                    Case "width" : c._width = Integer.Parse(v.Trim(), CultureInfo.InvariantCulture)
-                    Case "visible" : c._visible = Boolean.Parse(v.Trim())
-                    Case "allowediting" : c._allowEditing = Boolean.Parse(v.Trim())
-                    Case "allowmerging" : c._allowMerging = Boolean.Parse(v.Trim())
-                    Case "style" : c._colStyle.ParseProps(v)
-                    Case Else : c._colStyle.ApplyProp(kv.Key, v)
-                End Select
+                Try
+                    Select Case kv.Key.Trim().ToLowerInvariant()
+                        Case "caption" : c.Caption = v
+                        Case "width" : c._width = Integer.Parse(v.Trim(), CultureInfo.InvariantCulture)
+                        Case "visible" : c._visible = Boolean.Parse(v.Trim())
+                        Case "allowediting" : c._allowEditing = Boolean.Parse(v.Trim())
+                        Case "allowmerging" : c._allowMerging = Boolean.Parse(v.Trim())
+                        Case "style" : c._colStyle.ParseProps(v)
+                        Case Else : c._colStyle.ApplyProp(kv.Key, v)
+                    End Select
+                Catch ex As Exception When Not ex.Message.StartsWith("C1FlexGrid")
+                    Throw New FormatException(String.Format("C1FlexGrid ColumnInfo: 列 {0} の {1}:{2} が読めません ({3})", c.Index, kv.Key, v, ex.Message), ex)
+                End Try
             Next
         End Sub
 

@@ -169,12 +169,6 @@ Namespace C1.Win.C1FlexGrid
             If _wrap.HasValue Then target._wrap = _wrap
         End Sub
 
-        Friend ReadOnly Property HasOwnBackColor() As Boolean
-            Get
-                Return _back.HasValue
-            End Get
-        End Property
-
         Private Sub Changed()
             If _owner IsNot Nothing AndAlso _owner._grid IsNot Nothing Then _owner._grid.Invalidate()
         End Sub
@@ -187,6 +181,14 @@ Namespace C1.Win.C1FlexGrid
         End Sub
 
         Friend Function ApplyProp(ByVal key As String, ByVal value As String) As Boolean
+            Try
+                Return SetProp(key, value)
+            Catch ex As Exception
+                Throw New FormatException(String.Format("C1FlexGrid StyleInfo: {0}:{1} が読めません ({2})", key, value, ex.Message), ex)
+            End Try
+        End Function
+
+        Private Function SetProp(ByVal key As String, ByVal value As String) As Boolean
             Select Case key.Trim().ToLowerInvariant()
                 Case "backcolor" : _back = ParseColor(value)
                 Case "forecolor" : _fore = ParseColor(value)

@@ -331,8 +331,17 @@ Namespace Global.GrapeCity.Win.Calendar
         Public Property SelectionMode As SelectionMode = SelectionMode.Multiple
         Public Property MaxSelectionCount As Integer = 31
 
-        ''' <summary>Names of the holiday styles shown; all when none is named.</summary>
+        ''' <summary>Names of the holiday styles whose days are shown.</summary>
         Public Property ActiveHolidayStyles As String()
+            Get
+                Return _activeHolidayStyles
+            End Get
+            Set(ByVal value As String())
+                _activeHolidayStyles = If(value, New String() {})
+                RequestRedraw()
+            End Set
+        End Property
+        Private _activeHolidayStyles As String() = New String() {}
 
         Public Property HolidayStyles As HolidayStyleCollection
             Get
@@ -400,9 +409,22 @@ Namespace Global.GrapeCity.Win.Calendar
         ''' <summary>The month shown.</summary>
         Private ReadOnly Property ShownMonth As Date
             Get
+                If _displayMonth.HasValue Then Return _displayMonth.Value
                 Dim d As Date = If(_minDate.Year > 1900, _minDate, Date.Today)
                 Return New Date(d.Year, d.Month, 1)
             End Get
+        End Property
+        Private _displayMonth As Date?
+
+        ''' <summary>Month shown by a drop-down calendar (of a GcDate), which may be turned with the header arrows.</summary>
+        Friend Property DisplayMonth As Date
+            Get
+                Return ShownMonth
+            End Get
+            Set(ByVal value As Date)
+                _displayMonth = New Date(value.Year, value.Month, 1)
+                Invalidate()
+            End Set
         End Property
 
         Private Function HeaderHeight() As Integer
@@ -429,8 +451,7 @@ Namespace Global.GrapeCity.Win.Calendar
         Private Function HolidayColor(ByVal d As Date) As Color
             If _holidayStyles Is Nothing Then Return Color.Empty
             For i As Integer = 0 To _holidayStyles.Count - 1
-                If ActiveHolidayStyles IsNot Nothing AndAlso ActiveHolidayStyles.Length > 0 AndAlso
-                   Array.IndexOf(ActiveHolidayStyles, _holidayStyles.NameAt(i)) < 0 Then Continue For
+                If Array.IndexOf(_activeHolidayStyles, _holidayStyles.NameAt(i)) < 0 Then Continue For
                 Dim hs As HolidayStyle = _holidayStyles(i)
                 If hs.Holidays.Contains(d) AndAlso hs.SubStyle IsNot Nothing Then Return hs.SubStyle.BackColor
             Next
@@ -457,6 +478,10 @@ Namespace Global.GrapeCity.Win.Calendar
             g.FillRectangle(New SolidBrush(If(HeaderStyle IsNot Nothing, HeaderStyle.BackColor, SystemColors.Control)), headRect)
             TextRenderer.DrawText(g, headerText, If(HeaderStyle IsNot Nothing AndAlso HeaderStyle.Font IsNot Nothing, HeaderStyle.Font, Font),
                                   headRect, SystemColors.ControlText, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            If _displayMonth.HasValue Then
+                TextRenderer.DrawText(g, "◀", Font, New Rectangle(0, 0, Width \ 5, hh), SystemColors.ControlText, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+                TextRenderer.DrawText(g, "▶", Font, New Rectangle(Width - Width \ 5, 0, Width \ 5, hh), SystemColors.ControlText, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            End If
 
             ' Weekday titles
             Dim titles As String() = {"日", "月", "火", "水", "木", "金", "土"}
@@ -499,6 +524,11 @@ Namespace Global.GrapeCity.Win.Calendar
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             MyBase.OnMouseDown(e)
             If e.Button <> MouseButtons.Left OrElse Not Enabled Then Return
+            If _displayMonth.HasValue AndAlso e.Y < HeaderHeight() Then
+                If e.X < Width \ 5 Then DisplayMonth = _displayMonth.Value.AddMonths(-1)
+                If e.X > Width - Width \ 5 Then DisplayMonth = _displayMonth.Value.AddMonths(1)
+                Return
+            End If
             For index As Integer = 0 To 41
                 If CellRect(index).Contains(e.Location) Then
                     Dim day As Date? = DayAt(index)

@@ -16,11 +16,12 @@ Namespace Global.GrapeCity.Win.Editors.Fields
         Public Sub AddRange(ByVal fields As T())
             If fields Is Nothing Then Return
             For Each f As T In fields
-                MyBase.Add(f)
+                If f IsNot Nothing Then MyBase.Add(f)
             Next
         End Sub
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
+            If item Is Nothing Then Return
             MyBase.InsertItem(index, item)
             If _changed IsNot Nothing Then _changed()
         End Sub

@@ -441,25 +441,28 @@ Namespace Global.GrapeCity.Win.Editors
                 _popup.Close()
                 Return
             End If
-            Dim cal As New MonthCalendar()
-            cal.MaxSelectionCount = 1
-            cal.ShowToday = DropDownCalendar.ShowTodayMark
-            If _value.HasValue AndAlso _value.Value >= cal.MinDate Then cal.SetDate(_value.Value)
+            Dim cal As New GrapeCity.Win.Calendar.GcCalendar()
+            cal.Size = New Size(210, 180)
+            cal.Font = Font
+            cal.ShowTodayMark = DropDownCalendar.ShowTodayMark
+            cal.DisplayMonth = If(_value.HasValue AndAlso _value.Value.Year > 1900, _value.Value, Date.Today)
+            If _value.HasValue Then cal.Selections.Add(_value.Value.Date)
             Dim host As New ToolStripControlHost(cal)
             host.Margin = Padding.Empty
             host.Padding = Padding.Empty
+            host.AutoSize = False
+            host.Size = cal.Size
             _popup = New ToolStripDropDown()
             _popup.Padding = Padding.Empty
             _popup.Items.Add(host)
-            AddHandler cal.DateSelected, Sub(sender As Object, ev As DateRangeEventArgs)
-                                             Dim picked As Date = ev.Start.Date
-                                             If _value.HasValue Then picked = picked.Add(_value.Value.TimeOfDay)
-                                             _popup.Close()
-                                             Value = picked
-                                             Focus()
-                                         End Sub
+            AddHandler cal.ClickDate, Sub(sender As Object, ev As GrapeCity.Win.Calendar.ClickDateEventArgs)
+                                          Dim picked As Date = ev.Date
+                                          If _value.HasValue Then picked = picked.Add(_value.Value.TimeOfDay)
+                                          _popup.Close()
+                                          Value = picked
+                                          Focus()
+                                      End Sub
             _popup.Show(Me, New Point(0, Height))
-            cal.Focus()
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -139,7 +139,9 @@ Namespace Global.GrapeCity.Win.Editors
             For Each p As String In parts
                 If p <> "" Then any = True
             Next
-            If any Then
+            If any AndAlso PatternFields().Count = 0 Then
+                sb.Append(String.Concat(parts))
+            ElseIf any Then
                 Dim k As Integer = 0
                 Dim pending As New StringBuilder()
                 For Each f As MaskField In _fields

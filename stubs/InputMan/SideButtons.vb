@@ -16,19 +16,40 @@ Namespace Global.GrapeCity.Win.Editors
         Inherits SideButtonBase
 
         Friend Overrides Function CreateButtonControl(ByVal owner As EditBase) As Control
-            Dim b As New Button()
-            b.Text = "▼"
-            b.Font = New Font(FontFamily.GenericSansSerif, 6.0!)
-            b.Width = 16
-            b.Dock = DockStyle.Right
-            b.TabStop = False
-            b.FlatStyle = FlatStyle.Flat
-            b.Cursor = Cursors.Default
-            AddHandler b.Click, Sub(sender As Object, e As EventArgs)
-                                    If owner.Enabled AndAlso Not owner.ReadOnly Then owner.OnDropDownButtonClick()
-                                End Sub
-            Return b
+            Return New DropControl(owner)
         End Function
+
+        Private Class DropControl
+            Inherits Control
+
+            Private ReadOnly _owner As EditBase
+
+            Public Sub New(ByVal owner As EditBase)
+                _owner = owner
+                Width = 16
+                Dock = DockStyle.Right
+                TabStop = False
+                Cursor = Cursors.Default
+                SetStyle(ControlStyles.Selectable, False)
+            End Sub
+
+            Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+                MyBase.OnPaint(e)
+                Dim g As Graphics = e.Graphics
+                g.FillRectangle(SystemBrushes.Control, ClientRectangle)
+                ControlPaint.DrawBorder3D(g, ClientRectangle, Border3DStyle.Raised)
+                Dim cx As Integer = Width \ 2
+                Dim cy As Integer = Height \ 2
+                Dim brush As Brush = If(_owner.Enabled, SystemBrushes.ControlText, SystemBrushes.GrayText)
+                g.FillPolygon(brush, New Point() {New Point(cx - 4, cy - 2), New Point(cx + 5, cy - 2), New Point(cx, cy + 3)})
+            End Sub
+
+            Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+                MyBase.OnMouseDown(e)
+                If e.Button <> MouseButtons.Left OrElse Not _owner.Enabled OrElse _owner.ReadOnly Then Return
+                _owner.OnDropDownButtonClick()
+            End Sub
+        End Class
     End Class
 
     ''' <summary>Up/down buttons: the upper half counts up, the lower half down.</summary>

@@ -26,6 +26,11 @@ Partial Class MyApplication
 
         '多重起動チェック   
         YJVntPs = System.Diagnostics.Process.GetProcessesByName("YJmenu00")
+        ' Mono runs every program as the process "mono-sgen", so the menu is found by the program
+        ' it has loaded.
+        If YJVntPs.Length = 0 Then
+            YJVntPs = MonoProcessesOf("YJmenu00.exe")
+        End If
         ' Any running YJmenu00 process blocks the backup. The loop returns on the first match, so
         ' only one message shows.
         For Each YJWntPs As Process In YJVntPs
@@ -35,6 +40,32 @@ Partial Class MyApplication
         Next
 
         Return True
+
+    End Function
+
+    ''' <summary>
+    ''' Processes of the Mono runtime that have loaded the given program file.
+    ''' </summary>
+    Private Function MonoProcessesOf(ByVal ExeName As String) As Process()
+
+        Dim Found As New List(Of Process)
+
+        For Each RtName As String In New String() {"mono-sgen", "mono"}
+            For Each Ps As Process In System.Diagnostics.Process.GetProcessesByName(RtName)
+                Try
+                    For Each Md As ProcessModule In Ps.Modules
+                        If String.Compare(Md.ModuleName, ExeName, True) = 0 Then
+                            Found.Add(Ps)
+                            Exit For
+                        End If
+                    Next
+                Catch ex As Exception
+                    '終了したプロセス・読めないプロセスは数えない
+                End Try
+            Next
+        Next
+
+        Return Found.ToArray()
 
     End Function
 
