@@ -65,8 +65,8 @@ CREATE TABLE T003_JgySvc (
     Gekihen80 INTEGER,
     Gekihen90 INTEGER,
     SisetuKbn TEXT,
-    JininHaitiKbn INTEGER,
-    TeiinKbn INTEGER,
+    JininHaitiKbn TEXT,
+    TeiinKbn TEXT,
     KiboFrom INTEGER,
     KiboTo INTEGER,
     TokuteiJigyo INTEGER,
@@ -77,7 +77,8 @@ CREATE TABLE T003_JgySvc (
     TankiHontaiSvc INTEGER,
     IkouAntei INTEGER,
     SyoguKaizen INTEGER,
-    SyoguGensan INTEGER
+    SyoguGensan INTEGER,
+    Hkf_Rent INTEGER
 );
 
 CREATE TABLE T005_Hiyou (

@@ -193,7 +193,9 @@ Public Class QuaroViaTest
                                                                                fc.Add(e.Exception.GetType().Name & ":" & e.Exception.Message & vbLf & e.Exception.StackTrace)
                                                                            End SyncLock
                                                                        End Sub
-            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu,
+            Dim msgs As List(Of String) = Nothing
+            Try
+            msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu,
                 Sub(f, drv)
                     shown.Add(Txt(f, "LabelChiikiMei") & "|" & Txt(f, "LabelSyougaiKbn") & "|" & Txt(f, "LabelTanka") & "|" & Txt(f, "LabelJougenGaku") & "|" & Txt(f, "LabelHosokuTanka"))
                     Dim sl As C1FlexGrid = Grid(f, "FGridServiceList")
@@ -226,6 +228,9 @@ Public Class QuaroViaTest
                     Next
                     shown.Add(Txt(f, "LabelServiceSum") & "|" & Txt(f, "LabelKasanSum") & "|" & Txt(f, "LabelKyufuSum") & "|" & Txt(f, "LabelRiyoFutanSum") & "|" & Txt(f, "LabelKyufuSeikyuSum") & "|" & Txt(f, "LabelHiyoSum") & "|" & Txt(f, "LabelHosokuHiyouSum") & "|" & Txt(f, "LabelHosokuGaku") & "|" & Txt(f, "LabelHosokuNissu") & "|" & Txt(f, "LabelRiyoSeikyuSum"))
                 End Sub)
+            Catch ex As Exception
+                Assert.Equal("", ex.Message & String.Join(vbLf & "=====" & vbLf, fc))
+            End Try
             Assert.Equal("", String.Join(vbLf & "=====" & vbLf, fc) & String.Join(vbLf, msgs) & vbLf & String.Join(vbLf, shown) & vbLf & Kyj(env) & vbLf & KyjKo(env) & vbLf & KyjHiyo(env))
         End Using
     End Sub

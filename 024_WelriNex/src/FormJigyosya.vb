@@ -317,7 +317,7 @@ Public Class FormJigyosya
 
         ' 終了日＋１日を開始日に設定
         EventFlg = False
-        GcDateFrom.Value = DateAdd(DateInterval.Day, 1, GcDateTo.Value)
+        GcDateFrom.Value = DateAdd(DateInterval.Day, 1, GcDateTo.Value.Value)
 		GcDateTo.Value = Nothing
         EventFlg = True
 
@@ -731,9 +731,9 @@ Public Class FormJigyosya
         For i = 0 To dsJigyo.Tables(0).Rows.Count - 1
 
             With dsJigyo.Tables(0).Rows(i)
-                FGridMain(i + 1, 0) = ComProc.LongDateToString(.Item("FromDay"), DordaVo.ClassComProc.DateFormat.YMD, True, False)
+                FGridMain(i + 1, 0) = ComProc.LongDateToString(.Item("FromDay"), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                 FGridMain(i + 1, 1) = "～"
-                FGridMain(i + 1, 2) = ComProc.LongDateToString(.Item("ToDay"), DordaVo.ClassComProc.DateFormat.YMD, True, False)
+                FGridMain(i + 1, 2) = ComProc.LongDateToString(.Item("ToDay"), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                 FGridMain(i + 1, 3) = i
                 FGridMain(i + 1, 4) = "○"
             End With

@@ -11,7 +11,7 @@ Public Class FormMain
 
         ' ComDB is created here and dropped on close; every query on this form goes through it.
         ComDB = New IxtaTix.ClassComDB
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.Cls_ComDB, "", "", "")
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
 
         '事業者ボタン初期化
         JButtonEnabled()

@@ -461,7 +461,7 @@ Partial Public Class FormService
         EventFlg = False
         ' GcDateTo holds the latest period's end date, just loaded from row 1. The new period
         ' starts the next day, e.g. 2012/03/31 gives 2012/04/01.
-        GcDateFrom.Value = DateAdd(DateInterval.Day, 1, GcDateTo.Value)
+        GcDateFrom.Value = DateAdd(DateInterval.Day, 1, GcDateTo.Value.Value)
         GcDateTo.Value = Nothing
         EventFlg = True
 

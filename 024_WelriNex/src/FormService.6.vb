@@ -99,7 +99,7 @@ Partial Public Class FormService
 		myID = 0
 		If EditMode = EditType.ADD Then
 			Dim comClass As New IxtaTix.ClassComData
-			myID = comClass.GetNewID(IxtaTix.ClassComData.IDType.ServiceID)
+			myID = comClass.GetNewID(IxtaTix.ClassComData.IDType.JgySvcID)
 
 			comClass = Nothing
 

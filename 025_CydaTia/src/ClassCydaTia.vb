@@ -7,13 +7,13 @@ Public Class ClassCydaTia
         clsReg = Nothing
 
         ComDB = New IxtaTix.ClassComDB
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YJLIB, "", "", "")
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
 
         'その他事業区分マスター読込
         Dim cComData As New IxtaTix.ClassComData
         dsOther = New DataSet
         ' If this master read fails, no screen is shown and the cleanup below is skipped.
-        If cComData.OtherJgMasterRead(dsOther, IxtaTix.ClassComData.OtherJgType.Keiyaku, "OtherJgy") = False Then
+        If cComData.OtherJgMasterRead(dsOther, IxtaTix.ClassComData.OtherJgType.JogenJg, "OtherJgy") = False Then
             Exit Sub
         End If
         '都道府県マスター読込

@@ -34,7 +34,7 @@ Public Class FormKasan
 		Me.Text = "加算項目設定"
 
 		' データベース接続設定
-		Call ComDBSvc.DBInitSet(ClassComDB.YJDBName.ORACLE, "", "", "")
+		Call ComDBSvc.DBInitSet(ClassComDB.YJDBName.dbSvcCD, "", "", "")
 
 		'コントロールイベント初期化
 		For i = 0 To ComEvent.Length - 1
@@ -657,9 +657,9 @@ Public Class FormKasan
             ' グリッドへのデータ移送
             For row = 0 To dsKasan.Tables(0).Rows.Count - 1
                 dsPrs = dsKasan.Tables(0).Rows(row)
-                FGridRireki(row + 1, 0) = cls.LongDateToString(dsPrs.Item("FromDay"), ClassComProc.DateFormat.YYYYMMDD, True, False)
+                FGridRireki(row + 1, 0) = cls.LongDateToString(dsPrs.Item("FromDay"), ClassComProc.DateFormat.WaReki, True, False)
                 FGridRireki(row + 1, 1) = "～"
-                FGridRireki(row + 1, 2) = cls.LongDateToString(dsPrs.Item("ToDay"), ClassComProc.DateFormat.YYYYMMDD, True, False)
+                FGridRireki(row + 1, 2) = cls.LongDateToString(dsPrs.Item("ToDay"), ClassComProc.DateFormat.WaReki, True, False)
                 ' 削除時に利用するため、データセットの行番号を保持しておく
                 FGridRireki(row + 1, 3) = row
                 '既存データの場合はデータ有りフラグを設定する

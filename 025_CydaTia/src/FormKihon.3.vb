@@ -430,9 +430,9 @@ Partial Public Class FormKihon
                 ' FromDay and ToDay are stored as integers and converted for display, so the grid
                 ' text cannot be used in SQL. The delete reads FromDay back from the dataset for
                 ' this reason.
-                FGridRireki(i + 1, 0) = DordaVoSub.LongDateToString(CInt(dr("FromDay")), DateFormat.TYPE_WAREKI, True, False)
+                FGridRireki(i + 1, 0) = DordaVoSub.LongDateToString(CInt(dr("FromDay")), DateFormat.WaReki, True, False)
                 '期間（月）まで
-                FGridRireki(i + 1, 1) = DordaVoSub.LongDateToString(CInt(dr("ToDay")), DateFormat.TYPE_WAREKI, True, False)
+                FGridRireki(i + 1, 1) = DordaVoSub.LongDateToString(CInt(dr("ToDay")), DateFormat.WaReki, True, False)
                 '郵便番号
                 If dr("JkyPostCD").ToString() = "" Then
                     FGridRireki(i + 1, 2) = ""

@@ -31,7 +31,7 @@ Public Class FormServiceJigyo
         'その他事業所ファイルから該当の事業所情報を取る
         RS = New DataSet()
         dBCom = New IxtaTix.ClassComData()
-        Ret = dBCom.OtherJgMasterRead(RS, IxtaTix.ClassComData.OtherJgType.SERVICE, "OtherJgy")
+        Ret = dBCom.OtherJgMasterRead(RS, IxtaTix.ClassComData.OtherJgType.ServiceJg, "OtherJgy")
         dBCom = Nothing
         If Ret = False Then
             RS.Dispose()

@@ -36,7 +36,7 @@ Partial Public Class FormSikyuJouhou
         If EditMode = EditType.TYPE_NEW Then 'If 追加時かどうか
             '追加時のみ新規支給IDを採番する。
             ComDBa = New IxtaTix.ClassComData
-            ZenID = ComDBa.GetNewID(IxtaTix.ClassComData.IDType.TYPE_Shikyuu)
+            ZenID = ComDBa.GetNewID(IxtaTix.ClassComData.IDType.ShikyuID)
             ComDBa = Nothing
             If ZenID = -1 Then Return False
         Else
@@ -351,7 +351,7 @@ Partial Public Class FormSikyuJouhou
         FGridRiyoFtn.Rows.Add()
         RowNo = FGridRiyoFtn.Rows.Count - 1
 
-        FGridRiyoFtn(RowNo, 0) = ComClass.LongDateToString(WORKDATEFROM, DordaVo.ClassComProc.DateFormat.TYPE_gg_y_MM_d, True, False)
+        FGridRiyoFtn(RowNo, 0) = ComClass.LongDateToString(WORKDATEFROM, DordaVo.ClassComProc.DateFormat.WaReki, True, False)
         FGridRiyoFtn.SetUserData(RowNo, 0, WORKDATEFROM)
 
         FGridRiyoFtn(RowNo, 1) = "～"

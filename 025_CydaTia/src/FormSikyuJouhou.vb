@@ -58,8 +58,8 @@ Partial Public Class FormSikyuJouhou
 
                 FGridRireki(i + 1, 0) = dRow("SMeiKanji").ToString
                 FGridRireki(i + 1, 1) = dRow("JkyNo").ToString
-                FGridRireki(i + 1, 2) = ComClass.LongDateToString(CInt(dRow("FromDay")), ClassComProc.DateFormat.Year, True, False)
-                FGridRireki(i + 1, 3) = ComClass.LongDateToString(CInt(dRow("ToDay")), ClassComProc.DateFormat.Year, True, False)
+                FGridRireki(i + 1, 2) = ComClass.LongDateToString(CInt(dRow("FromDay")), ClassComProc.DateFormat.WaReki, True, False)
+                FGridRireki(i + 1, 3) = ComClass.LongDateToString(CInt(dRow("ToDay")), ClassComProc.DateFormat.WaReki, True, False)
 
                 Select Case dRow("SyougaiKbnN").ToString
                     ' This is a string comparison. Empty text, such as a null column, falls to

@@ -339,7 +339,6 @@ Namespace DataDynamics.ActiveReports
             PlaceSection(sec, _pageSettings.Margins.Left + colOffset, _curY)
             _curY += h
             _page.HasBody = True
-            sec.RaiseAfterPrint()
             If sec.NewPage = NewPage.After OrElse sec.NewPage = NewPage.BeforeAfter Then _newPagePending = True
             Return True
         End Function
@@ -404,7 +403,6 @@ Namespace DataDynamics.ActiveReports
                     _pageHeader.RaiseBeforePrint()
                     PlaceSection(_pageHeader, _pageSettings.Margins.Left, _curY)
                     _curY += _pageHeader.Height
-                    _pageHeader.RaiseAfterPrint()
                 End If
             End If
             For Each oc As OpenCross In carried
@@ -431,7 +429,6 @@ Namespace DataDynamics.ActiveReports
                     _pageFooter.RaiseBeforePrint()
                     PlaceSection(_pageFooter, _pageSettings.Margins.Left, y)
                     _curY = y + _pageFooter.Height
-                    _pageFooter.RaiseAfterPrint()
                 End If
             End If
             If _pageHeader IsNot Nothing Then CloseCross(_pageHeader, If(_pageFooter IsNot Nothing AndAlso _pageFooter.Visible, _pageFooter, Nothing))

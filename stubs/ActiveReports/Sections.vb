@@ -30,7 +30,6 @@ Namespace DataDynamics.ActiveReports
 
         Public Event Format As EventHandler
         Public Event BeforePrint As EventHandler
-        Public Event AfterPrint As EventHandler
 
         Friend Sub RaiseFormat()
             RaiseEvent Format(Me, EventArgs.Empty)
@@ -38,10 +37,6 @@ Namespace DataDynamics.ActiveReports
 
         Friend Sub RaiseBeforePrint()
             RaiseEvent BeforePrint(Me, EventArgs.Empty)
-        End Sub
-
-        Friend Sub RaiseAfterPrint()
-            RaiseEvent AfterPrint(Me, EventArgs.Empty)
         End Sub
     End Class
 
