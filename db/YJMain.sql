@@ -77,8 +77,7 @@ CREATE TABLE T003_JgySvc (
     TankiHontaiSvc INTEGER,
     IkouAntei INTEGER,
     SyoguKaizen INTEGER,
-    SyoguGensan INTEGER,
-    Hkf_Rent INTEGER
+    SyoguGensan INTEGER
 );
 
 CREATE TABLE T005_Hiyou (

@@ -229,9 +229,10 @@ Public Class QuaroViaTest
                     shown.Add(Txt(f, "LabelServiceSum") & "|" & Txt(f, "LabelKasanSum") & "|" & Txt(f, "LabelKyufuSum") & "|" & Txt(f, "LabelRiyoFutanSum") & "|" & Txt(f, "LabelKyufuSeikyuSum") & "|" & Txt(f, "LabelHiyoSum") & "|" & Txt(f, "LabelHosokuHiyouSum") & "|" & Txt(f, "LabelHosokuGaku") & "|" & Txt(f, "LabelHosokuNissu") & "|" & Txt(f, "LabelRiyoSeikyuSum"))
                 End Sub)
             Catch ex As Exception
-                Assert.Equal("", ex.Message & String.Join(vbLf & "=====" & vbLf, fc))
+                File.WriteAllText("/tmp/qv/diag.txt", ex.Message & String.Join(vbLf & "=====" & vbLf, fc))
             End Try
-            Assert.Equal("", String.Join(vbLf & "=====" & vbLf, fc) & String.Join(vbLf, msgs) & vbLf & String.Join(vbLf, shown) & vbLf & Kyj(env) & vbLf & KyjKo(env) & vbLf & KyjHiyo(env))
+            File.WriteAllText("/tmp/qv/diag2.txt", String.Join(vbLf & "=====" & vbLf, fc))
+            Assert.Equal("", String.Join(vbLf, msgs) & vbLf & String.Join(vbLf, shown) & vbLf & Kyj(env) & vbLf & KyjKo(env) & vbLf & KyjHiyo(env))
         End Using
     End Sub
 

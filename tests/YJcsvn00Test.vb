@@ -49,16 +49,16 @@ Public Class YJcsvn00Test
         Dim month As Integer = day \ 100
         Dim rate As String = If(code = "1001", "'91', '1001', '移動支援（身体介護あり）', 1000, 1, 90, 0", "'92', '2001', '日中一時支援（４時間）', 300, 0, 0, 500")
         Sql(env, "INSERT INTO T131_CksOyaSvc (CksOyaSvcID, JgyNo, ShikyuuKanriID, [Month], SvcDay, FromTime, ToTime, JisshiJikan, SvcSyuruiCD, SvcNxCD, SvcNxMei, Tanisuu, FutanKbn, KyufuRitsu, RiyoFtnGaku, NyuuryokuTime) VALUES (" &
-                 id & ", '" & Jgy & "', 11, " & month & ", " & day & ", '1899-12-30 09:00:00', '1899-12-30 11:00:00', 2, " & rate & ", '2024-04-01 10:00:00');")
+                 id & ", '" & Jgy & "', 11, " & month & ", " & day & ", '1899/12/30 09:00:00', '1899/12/30 11:00:00', 2, " & rate & ", '2024/04/01 10:00:00');")
         If withCost Then
             Sql(env, "INSERT INTO T133_CksKoHiyou (FukaTani, CksOyaSvcID, JgyNo, ShikyuuKanriID, [Month], SvcDay, SvcCD, SvcMei, TankaZk, TankaZn, Tax, Suuryou, TankaKei, TaxKei, Kingaku, NyuuryokuTime) VALUES (0, " &
-                     id & ", '" & Jgy & "', 11, " & month & ", " & day & ", '01', '昼食代', 550, 500, 50, 1, 500, 50, 550, '2024-04-01 10:00:00');")
+                     id & ", '" & Jgy & "', 11, " & month & ", " & day & ", '01', '昼食代', 550, 500, 50, 1, 500, 50, 550, '2024/04/01 10:00:00');")
         End If
     End Sub
 
     ''' <summary>The rows of T131 (ID|day|from|to|hours|kind|code|units|FutanKbn|rate|yen|remark).</summary>
     Private Shared Function Services(ByVal env As TestEnv) As String
-        Return Sql(env, "SELECT CksOyaSvcID || '|' || SvcDay || '|' || strftime('%H:%M', FromTime) || '|' || strftime('%H:%M', ToTime) || '|' || JisshiJikan || '|' || SvcSyuruiCD || '|' || SvcNxCD || '|' || Tanisuu || '|' || FutanKbn || '|' || KyufuRitsu || '|' || RiyoFtnGaku || '|' || IFNULL(Bikou, '') FROM T131_CksOyaSvc ORDER BY SvcDay, CksOyaSvcID;")
+        Return Sql(env, "SELECT CksOyaSvcID || '|' || SvcDay || '|' || substr(FromTime, 12, 5) || '|' || substr(ToTime, 12, 5) || '|' || printf('%g', JisshiJikan) || '|' || SvcSyuruiCD || '|' || SvcNxCD || '|' || Tanisuu || '|' || FutanKbn || '|' || printf('%g', KyufuRitsu) || '|' || RiyoFtnGaku || '|' || IFNULL(Bikou, '') FROM T131_CksOyaSvc ORDER BY SvcDay, CksOyaSvcID;")
     End Function
 
     ''' <summary>The rows of T133 (FukaTani|parent ID|day|code|amount).</summary>
@@ -287,17 +287,22 @@ Public Class YJcsvn00Test
             Seed(env)
             SeedService(env, 1, 20240405, "1001")
             Dim cell As String = ""
-            OnInput(
+            Dim msgs = OnInput(
                 Sub(f, drv)
+                    IO.File.AppendAllText("/tmp/h017/biko.log", "start:" & Grid(f, "FGridEntryService").Rows.Count & vbLf)
                     ClickRow(Grid(f, "FGridEntryService"), 3)
                     drv.OnForm("FormBiko",
                                Sub(b)
                                    YJKit.Ctl(b, "GcTextBiko").Text = "送迎あり"
+                                   IO.File.AppendAllText("/tmp/h017/biko.log", "set:" & YJKit.Ctl(b, "GcTextBiko").Text & vbLf)
                                    YJKit.Click(b, "ButtonSave")
+                                   IO.File.AppendAllText("/tmp/h017/biko.log", "dr:" & b.DialogResult.ToString & vbLf)
                                End Sub)
                     YJKit.Click(f, "ButtonBikou")
+                    IO.File.AppendAllText("/tmp/h017/biko.log", "after:" & Services(env) & vbLf)
                     cell = CStr(Grid(f, "FGridEntryService")(3, 7))
                 End Sub)
+            Assert.Empty(msgs)
             Assert.Equal("送迎あり", cell)
             Assert.EndsWith("|送迎あり", Services(env))
         End Using

@@ -215,4 +215,144 @@ Partial Public Class FormService
 
     End Sub
 
+    ' *************************************************************************************
+    '	機能：入力コントロールの配色設定（フォーカス時の背景色）
+    '	引数：なし
+    '	戻値：なし
+    '	機能：ComEvent に入力コントロールを順に結び付け、事業者名称とカナを
+    '	      ComKanaEvent に結び付ける（FormJigyosya_Load と同じ色）
+    '	備考：選択時に自分で背景色を変えるサービス種類・食費・光熱水費の
+    '	      ラジオボタンは除く
+    ' *************************************************************************************
+    Private Sub ControlBackColorSet()
+
+        Dim i As Integer = 0
+        Dim Ctrl As Control
+        Dim Pending As New System.Collections.Generic.Queue(Of Control)
+
+        'フリガナ入力コントロール
+        ComKanaEvent.BindControl(GcIme1, GcTextJigyosyaName, GcTextJigyosyaKana, Color.SandyBrown)
+
+        '入力コントロール
+        Pending.Enqueue(Me)
+        While Pending.Count > 0
+            For Each Ctrl In Pending.Dequeue().Controls
+                Pending.Enqueue(Ctrl)
+
+                Dim SetColor As Color = Color.Empty
+                If TypeOf Ctrl Is CheckBox Then
+                    SetColor = Color.LightCoral
+                ElseIf TypeOf Ctrl Is RadioButton Then
+                    If Ctrl.Name Like "RadioSvc*" Then SetColor = Color.LightCoral
+                ElseIf TypeOf Ctrl Is GrapeCity.Win.Editors.GcDate OrElse TypeOf Ctrl Is GrapeCity.Win.Editors.GcNumber _
+                    OrElse TypeOf Ctrl Is GrapeCity.Win.Editors.GcMask OrElse TypeOf Ctrl Is ComboBox _
+                    OrElse TypeOf Ctrl Is NumericUpDown Then
+                    SetColor = Color.SandyBrown
+                End If
+                If SetColor.IsEmpty Then Continue For
+
+                If i > ComEvent.Length - 1 Then
+                    ReDim Preserve ComEvent(i)
+                End If
+                ComEvent(i) = New ClassComEvent
+                ComEvent(i).BindControl(Ctrl, SetColor)
+                i += 1
+            Next
+        End While
+
+    End Sub
+
+    ' *************************************************************************************
+    '	機能：履歴一覧を表示する
+    '	引数：なし
+    '	戻値：True --- 正常、False --- 読込エラー
+    '	機能：EditJgySvcID の T003_JgySvc を開始日の降順で dsService に読み込み、
+    '	      新規作成の場合は初期値の行を１行作る
+    '	備考：列 0 開始日、1 ～、2 終了日、3 dsService の行番号、4 登録済は○
+    ' *************************************************************************************
+    Private Function ItiranShow() As Boolean
+
+        '一覧の初期化
+        FGridMain.Rows.Count = 1
+
+        Dim strSql As String = "SELECT * FROM T003_JgySvc"
+        strSql &= " WHERE JgySvcKanriID = " & EditJgySvcID
+        strSql &= " ORDER BY FromDay DESC"
+
+        If ComDB.DataFill(dsService, strSql, "T003", True) = False Then
+            Return False
+        End If
+
+        Dim i As Integer
+
+        If EditMode = EditType.ADD Then
+            dsService.Tables(0).Rows.Add()
+            With (dsService.Tables(0).Rows(0))
+                .Item("JgySvcKanriID") = EditJgySvcID
+                .Item("FromDay") = Now.ToString("yyyyMM01")
+                .Item("ToDay") = 99999999
+                .Item("JgyNo") = EditJigyoNo
+                .Item("PublicOrg") = 0
+                .Item("ShiteiKbn") = 0
+                .Item("SvcJgyMei") = EditJigyoName
+                .Item("SvcJgyMeiKana") = EditJigyoKana
+                .Item("Telephone") = EditTel
+                .Item("SvcSyuruiCD") = SelectServiceCD
+                .Item("SvcSyuruiMei") = SelectServiceName
+                .Item("TeiCyou") = 1
+                .Item("JinKetsu") = 1
+                .Item("Eiyou") = 1
+                .Item("ShiCyoukakuShien") = 1
+                .Item("Hkf_SyhFlg") = 2
+                .Item("Hkf_Syh_Brf") = 0
+                .Item("Hkf_Syh_Lnc") = 0
+                .Item("Hkf_Syh_Spr") = 0
+                .Item("Hkf_Syh_Day") = 1578
+                .Item("Hkf_KnsFlg") = 2
+                .Item("Hkf_Kns_Day") = 0
+                .Item("Hkf_Kns_Month") = 10000
+                .Item("Hkf_Rent") = 0
+                .Item("Gekihen80") = 0
+                .Item("Gekihen90") = 0
+                .Item("SisetuKbn") = ""
+                .Item("JininHaitiKbn") = ""
+                .Item("TeiinKbn") = ""
+                .Item("KiboFrom") = 1
+                .Item("KiboTo") = 999
+                .Item("TokuteiJigyo") = 1
+                .Item("FukusiSenmon") = 1
+                .Item("YakanSienRiyo") = 0
+                .Item("SvcRiyoTeiin") = 21
+                .Item("TankiKbn") = 2
+                .Item("TankiHontaiSvc") = DBNull.Value
+                .Item("IkouAntei") = 0
+                .Item("SyoguKaizen") = 1
+                .Item("SyoguGensan") = 0
+            End With
+        End If
+
+        EventFlg = False
+        FGridMain.Rows.Count = dsService.Tables(0).Rows.Count + 1
+        EventFlg = True
+
+        Dim ComProc As New DordaVo.ClassComProc
+
+        For i = 0 To dsService.Tables(0).Rows.Count - 1
+
+            With dsService.Tables(0).Rows(i)
+                FGridMain(i + 1, 0) = ComProc.LongDateToString(.Item("FromDay"), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
+                FGridMain(i + 1, 1) = "～"
+                FGridMain(i + 1, 2) = ComProc.LongDateToString(.Item("ToDay"), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
+                FGridMain(i + 1, 3) = i
+                ' 追加した行（未登録）は空欄：削除ボタンがデータセットの行番号を詰める
+                FGridMain(i + 1, 4) = IIf(.RowState = DataRowState.Added, "", "○")
+            End With
+        Next i
+
+        ComProc = Nothing
+
+        Return True
+
+    End Function
+
 End Class

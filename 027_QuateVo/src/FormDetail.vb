@@ -68,7 +68,7 @@ Public Class FormDetail
                     lngRow = .Rows.Count - 1
                     .Item(lngRow, 0) = _
                         cnComProc.LongDateToString(CInt(drRead("SvcDay")),
-                                                   DateFormat.YearMonthDayKJ3,
+                                                   DateFormat.Slash,
                                                    True, False) 'サービス提供日
                     .Item(lngRow, 1) = drRead("SvcCD")      'サービスコード
                     .Item(lngRow, 2) = drRead("SvcMei")     'サービス名称
@@ -101,7 +101,7 @@ Public Class FormDetail
                     GroupNextDay.Visible = False
 
                 Else
-                    Dim wkToday As Date = cnComProc.LongDateToString(CInt(drRead("SvcDay")), DateFormat.YearMonthDayKJ3, True, False)
+                    Dim wkToday As Date = cnComProc.LongDateToString(CInt(drRead("SvcDay")), DateFormat.Slash, True, False)
                     ' DateAdd carries over month and year ends, e.g. 3/31 becomes 4/1.
                     Dim wkNextDay As Date = DateAdd(DateInterval.Day, 1, wkToday)
                     Dim wkSvcGaku As Integer

@@ -315,7 +315,7 @@ Partial Public Class FormServiceInput
             Call KasanServiceCollect(SvcSelectRow, SvcHojoCD)
             ' B001, A039 and B014 are left out here and again when details are saved. Keep both
             ' lists the same.
-            For Row2 = EntrySvcCol.AddStart To EntrySvcCol.AddEndT1
+            For Row2 = EntrySvcCol.AddStart To EntrySvcCol.AddEnd
                 If SvcHojoCD(Row2).AddNo <> "B001" And _
                     SvcHojoCD(Row2).AddNo <> "A039" And _
                     SvcHojoCD(Row2).AddNo <> "B014" Then    'B001は金額計算時に算出　A039も人数で、人別にできる（特定事業所加算はＢＴ）
@@ -365,7 +365,7 @@ Partial Public Class FormServiceInput
                 If CleanFlg = False Then GoTo ExitHandler
             Next
             strDate = Format(keepDate, "yyyyMMdd")
-            For Row1 = EntrySvcCol.AddStart To EntrySvcCol.AddEndT1
+            For Row1 = EntrySvcCol.AddStart To EntrySvcCol.AddEnd
                 If SvcHojoCD(Row1).SvcCD <> "" And _
                     SvcHojoCD(Row1).AddNo <> "B001" And _
                     SvcHojoCD(Row1).AddNo <> "A039" And _

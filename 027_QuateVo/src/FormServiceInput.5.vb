@@ -625,11 +625,11 @@ Partial Public Class FormServiceInput
         For i As Integer = 0 To dsKeiyaku.Tables(0).Rows.Count - 1
             With dsKeiyaku.Tables(0).Rows(i)
                 '契約情報
-                strWork1 = clsComFnc.LongDateToString(.Item("FromDay"), ClassComProc.DateFormat.enmDateGengou, True, False)
+                strWork1 = clsComFnc.LongDateToString(.Item("FromDay"), ClassComProc.DateFormat.Slash, True, False)
                 strWork1 = strWork1 & " ～ "
                 ' A ToDay of 99999999 marks an open-ended contract, shown with nothing after "～".
                 If .Item("ToDay") <> 99999999 Then
-                    strWork1 = strWork1 & clsComFnc.LongDateToString(.Item("ToDay"), ClassComProc.DateFormat.enmDateGengou, True, False)
+                    strWork1 = strWork1 & clsComFnc.LongDateToString(.Item("ToDay"), ClassComProc.DateFormat.Slash, True, False)
                 End If
                 .Item("KeiyakuKikan") = strWork1
 

@@ -419,9 +419,6 @@ Namespace DataDynamics.ActiveReports
 
         Private ReadOnly _owner As Section
 
-        Public Sub New()
-        End Sub
-
         Friend Sub New(ByVal owner As Section)
             _owner = owner
         End Sub

@@ -275,6 +275,7 @@ Namespace DataDynamics.ActiveReports.Viewer
         ''' <summary>ツールバーを項目の一覧から作り直す (Visible の変更も反映する)</summary>
         Private Sub BuildStrip()
             _strip.Items.Clear()
+            _strip.Font = _toolbar.Font
             _pageLabel = Nothing
             For Each tool As Global.DataDynamics.ActiveReports.Toolbar.Tool In _toolbar.Tools
                 Dim item As ToolStripItem
