@@ -81,7 +81,7 @@ Public Class FormCSVMain
         ClassSelJgInfo = Nothing
 
         'DB接続
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YJMSTR5)
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain)
 
         'レジストリからYUCAの情報を取得
         ClassReg = New DordaVo.ClassComReg
@@ -558,12 +558,12 @@ Public Class FormCSVMain
             FGridCSVList(RowCount, 0) = False
 
             '種別＋対象月
-            MonthChar = ClassProc.LongDateToString(MyRed("Month"), ClassProc.DateFormat.Years, True, False) & "～"
+            MonthChar = ClassProc.LongDateToString(MyRed("Month"), ClassProc.DateFormat.Slash, True, False) & "～"
 
             If ClassProc.DBNullToZero(MyRed("MonthTo")) = 0 Then
-                MonthChar = MonthChar & ClassProc.LongDateToString(MyRed("Month"), ClassProc.DateFormat.Years, True, False)
+                MonthChar = MonthChar & ClassProc.LongDateToString(MyRed("Month"), ClassProc.DateFormat.Slash, True, False)
             Else
-                MonthChar = MonthChar & ClassProc.LongDateToString(MyRed("MonthTo"), ClassProc.DateFormat.Years, True, False)
+                MonthChar = MonthChar & ClassProc.LongDateToString(MyRed("MonthTo"), ClassProc.DateFormat.Slash, True, False)
             End If
 
 

@@ -425,7 +425,7 @@ TButtonPrint_End:
                     syoriTsuki = IIf(ProgramID = "J511", SelArry(1), SelArry(4))
                     ' CLng raises an error on a non-numeric month field, and nothing in this
                     ' function catches it.
-                    syoriTsuki = hCom.LongDateToString(CInt(CLng(syoriTsuki)), DordaVo.ClassComProc.DateFormat.yyyyMM, True, False)
+                    syoriTsuki = hCom.LongDateToString(CInt(CLng(syoriTsuki)), DordaVo.ClassComProc.DateFormat.Slash, True, False)
                     '受給者番号
                     Select Case ProgramID
                         Case "J511"
