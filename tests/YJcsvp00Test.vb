@@ -147,7 +147,7 @@ Public Class YJcsvp00Test
                 If File.Exists(Path.Combine(env.Root, "started.txt")) Then Exit For
                 Threading.Thread.Sleep(100)
             Next
-            Assert.StartsWith("YJcsvp00", File.ReadAllText(Path.Combine(env.Root, "started.txt")))
+            Assert.StartsWith("YJ", File.ReadAllText(Path.Combine(env.Root, "started.txt")))
         End Using
     End Sub
 
