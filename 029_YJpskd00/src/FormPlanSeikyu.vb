@@ -89,9 +89,9 @@ Public Class FormPlanSeikyu
 
         '各ＤＢとの接続に必要な情報をセット
         '   ○ゆう・介護ＤＢ
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YJData, "", "", "")           'ＤＢ種類
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")           'ＤＢ種類
         '   ○介護請求用ＤＢ
-        ComSvcDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YJSvcMst, "", "", "")      'ＤＢ種類
+        ComSvcDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbSvcCD, "", "", "")      'ＤＢ種類
 
         ' Both paths are used as prefixes with no separator added, so the stored values must end
         ' with one.
@@ -318,7 +318,7 @@ Public Class FormPlanSeikyu
         If InputSave(True) = False Then Exit Sub
 
         Dim ClsData As New IxtaTix.ClassComData
-        If ClsData.CSVInfoSet(LabelJigyoCD.Text, strCityCD, strFileName, IxtaTix.ClassComData.CSVType.SeikyuSvcPlan, strSvcYmF, strSvcYmT, strSeikyuYm) = False Then Exit Sub
+        If ClsData.CSVInfoSet(LabelJigyoCD.Text, strCityCD, strFileName, IxtaTix.ClassComData.CSVType.PlanSeikyu, strSvcYmF, strSvcYmT, strSeikyuYm) = False Then Exit Sub
         ClsData = Nothing
         MsgBox("伝送用ファイルの作成が完了しました。", MsgBoxStyle.Information, "ゆう！ケア")
 
@@ -642,7 +642,7 @@ Public Class FormPlanSeikyu
                     ' city, 4 recipient number, 6 kana name, 8 proxy kana, 9 monitoring date, 10
                     ' code, 11 units, 12 creation date.
                     FGridList(intRCnt, 1) = DrReadDB.Item("ShikyuuKanriID")     '見えない支給管理ID
-                    FGridList(intRCnt, 2) = ComProc.LongDateToString(strSvcYm, DordaVo.ClassComProc.DateFormat.管理名称年月, True, False)         'サービス提供年月
+                    FGridList(intRCnt, 2) = ComProc.LongDateToString(strSvcYm, DordaVo.ClassComProc.DateFormat.SeiReki, True, False)         'サービス提供年月
                     FGridList(intRCnt, 3) = DrReadDB.Item("ShicyousonCD")       '見えない市町村コード
                     FGridList(intRCnt, 4) = DrReadDB.Item("JkyNo")              '受給者番号
                     FGridList(intRCnt, 5) = DrReadDB.Item("JkySei") & "　" & DrReadDB.Item("JkyNa")                     '受給者名
@@ -654,7 +654,7 @@ Public Class FormPlanSeikyu
                         FGridList(intRCnt, 8) = DrReadDB.Item("JidouSeiKana") & " " & DrReadDB.Item("JidouNaKana")      '代行人名（カナ）
                     End If
                     If DrReadDB.Item("MonitorDay").ToString <> "" Then       'モニタリング日
-                        FGridList(intRCnt, 9) = ComProc.LongDateToString(DrReadDB.Item("MonitorDay"), DordaVo.ClassComProc.DateFormat.年月日, True, False)
+                        FGridList(intRCnt, 9) = ComProc.LongDateToString(DrReadDB.Item("MonitorDay"), DordaVo.ClassComProc.DateFormat.SeiReki, True, False)
                     End If
                     Dim cr As CellRange
                     'サービス種類から遡ってサービスコードのコンボボックス属性を設定
@@ -723,7 +723,7 @@ Public Class FormPlanSeikyu
                     Else    '   作成済
                         ' Only the date part of MadeTime is shown; a non-empty column 12 makes
                         ' InputSave UPDATE instead of INSERT.
-                        FGridList(intRCnt, 12) = ComProc.LongDateToString(Format(DrReadDB.Item("MadeTime"), "yyyyMMdd"), DordaVo.ClassComProc.DateFormat.年月日, True, False)
+                        FGridList(intRCnt, 12) = ComProc.LongDateToString(Format(DrReadDB.Item("MadeTime"), "yyyyMMdd"), DordaVo.ClassComProc.DateFormat.SeiReki, True, False)
                     End If
                 End If
             Loop
