@@ -230,33 +230,76 @@ Public Class JetSqlTest
     End Sub
 
     <Fact>
-    Public Sub MidLeftRightStrLenAndInStrWorkOnText()
+    Public Sub MidTakesThePartFromAPosition()
         Using env As New TestEnv
-            Dim db As ClassComDB = RulesDb(env,
-                "INSERT INTO M902_ShikyuCDList VALUES ('11', '1100', 'a', 20060401, 99999999), ('11', '1900', 'b', 20060401, 99999999);" &
-                "INSERT INTO M901_SvcCD VALUES ('511111', 100, '123456', NULL), ('521111', 200, '3', NULL), ('521112', 300, '12', '521000');" &
-                "INSERT INTO T101_KyjOyaSvc (SvcSyuruiCD, SvcDay, KhnSvcCD) VALUES ('31', 20240401, ''), ('31', 20240402, 'X'), ('31', 20240499, NULL);")
+            Dim db As ClassComDB = RulesDb(env, "INSERT INTO M902_ShikyuCDList VALUES ('11', '1100', 'a', 20060401, 99999999), ('11', '1900', 'b', 20060401, 99999999);")
             ' 025 FormSikyuNaiyou.2.vb
             Dim strSQL As String = "SELECT SvcNx1CD,SvcNx1Mei"
             strSQL = strSQL & " FROM M902_ShikyuCDList"
             strSQL = strSQL & " WHERE SvcSyuruiCD = '11'"
             strSQL = strSQL & " AND Mid(SvcNx1CD,2,1) <> '9'"
+            strSQL = strSQL & " AND FromDay <= " & "202404" & "31"
+            strSQL = strSQL & " AND ToDay >= " & "202404" & "01"
             Assert.Equal("1100", Column(db, strSQL))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LeftTakesTheFirstCharacters()
+        Using env As New TestEnv
+            Dim db As ClassComDB = RulesDb(env, "INSERT INTO M901_SvcCD VALUES ('511111', 100, '123456', NULL), ('521111', 200, '3', NULL), ('521112', 300, '12', '521000'), ('521113', 300, '12', '522000');")
             ' 029 FormPlanSeikyu.vb
-            Dim strSql2 As String = "SELECT SvcCD, Tanisu FROM M901_SvcCD WHERE Tanisu > 0"
-            strSql2 &= " AND LEFT(SvcCD,2) = '52'"
-            strSql2 &= " AND (DecSvcCD IS NULL"
-            strSql2 &= " OR DecSvcCD = '52" & 1 & "000')"
-            Assert.Equal("521111,521112", Column(db, strSql2 & " ORDER BY SvcCD"))
-            ' 026 FormJisseki.5.vb
-            Assert.Equal(20240401, One(db, "SELECT MIN(SvcDay) AS SvcDayMin FROM T101_KyjOyaSvc WHERE SvcSyuruiCD = '31' AND RIGHT(STR(SvcDay), 2) <> '99'"))
-            Assert.Equal(20240402, One(db, "SELECT MAX(SvcDay) AS SvcDayMax FROM T101_KyjOyaSvc WHERE SvcSyuruiCD = '31' AND RIGHT(STR(SvcDay), 2) <> '99'"))
+            Dim strSql As String = "SELECT SvcCD, Tanisu FROM M901_SvcCD"
+            strSql &= " WHERE Tanisu > 0"
+            strSql &= " AND LEFT(SvcCD,2) = '52'"
+            strSql &= " AND (DecSvcCD IS NULL"
+            strSql &= " OR DecSvcCD = '52" & 1 & "000')"
+            Assert.Equal("521111,521112", Column(db, strSql & " ORDER BY SvcCD"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RightOfStrTakesTheDayOfAServiceDate()
+        Using env As New TestEnv
+            Dim db As ClassComDB = RulesDb(env, "INSERT INTO T101_KyjOyaSvc (SvcSyuruiCD, SvcDay) VALUES ('31', 20240499), ('31', 20240402), ('31', 20240410);")
+            ' 026 FormJisseki.5.vb: a day part of 99 is not a service day.
+            Dim SQL As String = "SELECT MIN(SvcDay) AS SvcDayMin FROM " & "T101_KyjOyaSvc"
+            SQL = SQL & " WHERE SvcSyuruiCD = '31'"
+            SQL = SQL & " AND RIGHT(STR(SvcDay), 2) <> '99'"
+            Assert.Equal(20240402, One(db, SQL))
+            Assert.Equal(20240410, One(db, SQL.Replace("MIN(", "MAX(")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LenCountsTheCharacters()
+        Using env As New TestEnv
+            Dim db As ClassComDB = RulesDb(env, "INSERT INTO T101_KyjOyaSvc (SvcSyuruiCD, SvcDay, KhnSvcCD, NyuinGaihaku) VALUES ('31', 20240401, '', NULL), ('31', 20240402, 'X', NULL), ('31', 20240403, NULL, '入院');")
             ' 035 FormEdit.6.vb
-            Assert.Equal("20240402", Column(db, "SELECT SvcSyuruiCD, SvcDay FROM T101_KyjOyaSvc WHERE SvcSyuruiCD IN ('31') AND (Len([KhnSvcCD]) > 0 OR Len([NyuinGaihaku]) > 0 OR Len([CyoukiNyuin]) > 0) GROUP BY SvcSyuruiCD, SvcDay", 1))
+            Dim SQLStr1 As String = "SELECT SvcSyuruiCD, SvcDay"
+            SQLStr1 = SQLStr1 & " FROM T101_KyjOyaSvc"
+            SQLStr1 = SQLStr1 & " WHERE SvcSyuruiCD IN ('31')"
+            SQLStr1 = SQLStr1 & " AND (Len([KhnSvcCD]) > 0"
+            SQLStr1 = SQLStr1 & " OR Len([NyuinGaihaku]) > 0"
+            SQLStr1 = SQLStr1 & " OR Len([CyoukiNyuin]) > 0)"
+            SQLStr1 = SQLStr1 & " GROUP BY SvcSyuruiCD, SvcDay"
+            Assert.Equal("20240402,20240403", Column(db, SQLStr1, 1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InStrFindsAClassInTheList()
+        Using env As New TestEnv
+            Dim db As ClassComDB = RulesDb(env, "INSERT INTO M901_SvcCD VALUES ('111111', 100, '123456', NULL), ('111112', 200, '3', NULL), ('111113', 300, '120', NULL);")
             ' 028 ModuleQuaroVia.vb
             Dim strWhere As String = " WHERE Tanisu > 0"
             strWhere &= " AND (InStr(1, SyougaiKbn, '" & "2" & "') > 0)"
-            Assert.Equal("511111,521112", Column(db, "SELECT SvcCD FROM M901_SvcCD" & strWhere & " ORDER BY SvcCD"))
+            Assert.Equal("111111,111113", Column(db, "SELECT SvcCD FROM M901_SvcCD" & strWhere & " ORDER BY SvcCD"))
+            ' Class "0" also takes the rows listing all of 123456.
+            strWhere = " WHERE Tanisu > 0"
+            strWhere &= " AND (SyougaiKbn = '123456'"
+            strWhere &= " OR (InStr(1, SyougaiKbn, '0') > 0))"
+            Assert.Equal("111111,111113", Column(db, "SELECT SvcCD FROM M901_SvcCD" & strWhere & " ORDER BY SvcCD"))
         End Using
     End Sub
 
@@ -272,6 +315,8 @@ Public Class JetSqlTest
             Dim stamped As DateTime = CDate(One(db, "SELECT KaishiCSVTime FROM T026_Keiyaku"))
             Assert.InRange(stamped, DateTime.Now.AddMinutes(-5), DateTime.Now.AddMinutes(1))
             Assert.Equal(1, One(db, "SELECT COUNT(*) FROM T026_Keiyaku WHERE KaishiCSVTime <= Now() AND SyuuryouCSVTime IS NULL"))
+            ' A date worked out by the query is a date too.
+            Assert.Equal(stamped, One(db, "SELECT MAX(KaishiCSVTime) FROM T026_Keiyaku"))
         End Using
     End Sub
 

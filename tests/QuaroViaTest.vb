@@ -93,6 +93,10 @@ Public Class QuaroViaTest
                                    YJKit.Click(f, "ButtonShow")
                                    If onList IsNot Nothing Then onList(f, drv)
                                    If body IsNot Nothing Then
+                                       drv.OnForm(AddressOf YJKit.IsMessageBox, Sub(m)
+                                                                                     File.WriteAllText("/tmp/qv/stack.txt", YJKit.Driver.MessageText(m) & vbLf & Environment.StackTrace)
+                                                                                     m.Close()
+                                                                                 End Sub)
                                        ListGrid(f).Row = row
                                        drv.OnForm(Function(y) TypeOf y Is QuaroVia.FormServiceInput AndAlso y.Visible AndAlso
                                                       Not Application.OpenForms.OfType(Of YJComWait.FormWait)().Any(),

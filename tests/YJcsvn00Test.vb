@@ -289,17 +289,13 @@ Public Class YJcsvn00Test
             Dim cell As String = ""
             Dim msgs = OnInput(
                 Sub(f, drv)
-                    IO.File.AppendAllText("/tmp/h017/biko.log", "start:" & Grid(f, "FGridEntryService").Rows.Count & vbLf)
                     ClickRow(Grid(f, "FGridEntryService"), 3)
                     drv.OnForm("FormBiko",
                                Sub(b)
                                    YJKit.Ctl(b, "GcTextBiko").Text = "送迎あり"
-                                   IO.File.AppendAllText("/tmp/h017/biko.log", "set:" & YJKit.Ctl(b, "GcTextBiko").Text & vbLf)
                                    YJKit.Click(b, "ButtonSave")
-                                   IO.File.AppendAllText("/tmp/h017/biko.log", "dr:" & b.DialogResult.ToString & vbLf)
                                End Sub)
                     YJKit.Click(f, "ButtonBikou")
-                    IO.File.AppendAllText("/tmp/h017/biko.log", "after:" & Services(env) & vbLf)
                     cell = CStr(Grid(f, "FGridEntryService")(3, 7))
                 End Sub)
             Assert.Empty(msgs)

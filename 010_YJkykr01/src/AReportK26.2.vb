@@ -179,7 +179,7 @@ Partial Public Class AReportK26
             fldTmp = Detail.Controls("fldFKeiyakuRyou_" & Format(iX, "00"))
             fldTmp.Text = strSakusei
             fldTmp = Detail.Controls("fldFFromDay_" & Format(iX, "00"))
-            fldTmp.Text = Proc.LongDateToString(drStart("KeiyakuBi"), DordaVo.ClassComProc.DateFormat.eFmt_gggyNmNd, False, False)
+            fldTmp.Text = Proc.LongDateToString(drStart("KeiyakuBi"), DordaVo.ClassComProc.DateFormat.WaReki, False, False)
             chkTmp = Detail.Controls("chkFRiyuu1_" & Format(iX, "00"))
             ' Riyuu 1 ticks the first start box and 3 ticks the second.
             chkTmp.Checked = IIf(drStart("Riyuu") = 1, True, False)
@@ -195,7 +195,7 @@ Partial Public Class AReportK26
             fldTmp = Detail.Controls("fldTNo_" & Format(iX, "00"))
             fldTmp.Text = IIf(drEnd("YobiranFlg") = 1, "*", "") & drEnd("JgyKinyuuranNo").ToString
             fldTmp = Detail.Controls("fldTToDay_" & Format(iX, "00"))
-            fldTmp.Text = Proc.LongDateToString(drEnd("KeiyakuBi"), DordaVo.ClassComProc.DateFormat.eFmt_gggyNmNd, False, False)
+            fldTmp.Text = Proc.LongDateToString(drEnd("KeiyakuBi"), DordaVo.ClassComProc.DateFormat.WaReki, False, False)
             strSakusei = drEnd("TeikyouRyou")
             Select Case drEnd("ShikyuTani")
                 Case 0

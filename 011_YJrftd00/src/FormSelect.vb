@@ -52,7 +52,7 @@ Public Class FormSelect
         ComEvent(2).BindControl(Me.GcDatePrintDay, Drawing.Color.SandyBrown)
         ComEvent(3).BindControl(Me.GcTextCSVTitle, Drawing.Color.SandyBrown)
 
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YujeDB, "", "", "")
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
 
         Dim objReg As New DordaVo.ClassComReg
         CSVPath = objReg.ReadRegValue("COMMON", "CsvPath")
@@ -74,7 +74,7 @@ Public Class FormSelect
 
         '他事業者登録情報を取得
         Dim cls As New IxtaTix.ClassComData
-        If cls.OtherJgMasterRead(dsOtherJigyo, IxtaTix.ClassComData.OtherJgType.Other, "OtherJgy") = False Then
+        If cls.OtherJgMasterRead(dsOtherJigyo, IxtaTix.ClassComData.OtherJgType.JogenJg, "OtherJgy") = False Then
             Me.Close()
             cls = Nothing
             Exit Sub
@@ -230,7 +230,7 @@ Public Class FormSelect
         Dim cls As New IxtaTix.ClassComData
         ' The service month is passed as both the start and the end month.
         If cls.CSVInfoSet(LabelJigyoCD.Text, _
-                       "000000", CsvFileIni, IxtaTix.ClassComData.CSVType.Fixed4, _
+                       "000000", CsvFileIni, IxtaTix.ClassComData.CSVType.RiyoFutan, _
                        wSvcMonth, wSvcMonth, wPrintDay) = False Then GoTo EndSub
         '以上
         cls = Nothing

@@ -81,7 +81,7 @@ Public Class FormSelect
         CType(ComEvent(4), JaldeTro.ClassComEvent).BindControl(Me.GcTextCSVTitle, System.Drawing.Color.SandyBrown)
 
         '操作Ｍデータベースアクセス準備------------------------------------
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YTYOUSA, "", "", "")
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
 
         'レジストリクラスインスタンス生成-----------------------------------
         Dim ComReg As New DordaVo.ClassComReg
@@ -112,7 +112,7 @@ Public Class FormSelect
         Dim ComData As New IxtaTix.ClassComData
         If ComData.OtherJgMasterRead( _
                 dsOtherJigyo, _
-                IxtaTix.ClassComData.OtherJgType.co_OtherJgy, _
+                IxtaTix.ClassComData.OtherJgType.ServiceJg, _
                 "OtherJgy") = False Then
             Me.Close()
             ComData = Nothing
@@ -393,7 +393,7 @@ Public Class FormSelect
         If ComData.CSVInfoSet(Me.LabelJigyoCD.Text, _
                             "000000", _
                             FileName, _
-                            IxtaTix.ClassComData.CSVType.co_SvJougenResult, _
+                            IxtaTix.ClassComData.CSVType.JogenKanri, _
                             SvcMonth_From, _
                             SvcMonth_To, _
                             ReceptMonth _
@@ -509,7 +509,8 @@ Public Class FormSelect
     '全選択、全解除処理
     Private Sub TButtonAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TButtonAllSelect.Click, TButtonAllCancel.Click
         'プレビュー・印刷対象状態を更新
-        With Me.FGridList.GetCellRange(1, 0, Me.FGridList.Rows.Count - 1, 0)
+        Dim CheckRange As C1.Win.C1FlexGrid.CellRange = Me.FGridList.GetCellRange(1, 0, Me.FGridList.Rows.Count - 1, 0)
+        With CheckRange
             'ボタン使用可能状態取得（選択項目あり）
             If Sender Is TButtonAllSelect Then
                 .Data = True
@@ -688,7 +689,7 @@ Public Class FormSelect
                 Me.FGridList(i, 1) = UserReader("SKanriID")
                 Me.FGridList(i, 2) = ComProc.LongDateToString( _
                                     UserReader("Month"), _
-                                    DordaVo.ClassComProc.DateFormat.co_YMBar, True, False)
+                                    DordaVo.ClassComProc.DateFormat.SeiReki, True, False)
                 Me.FGridList(i, 3) = UserReader("ShicyousonCD")
                 Me.FGridList(i, 4) = UserReader("JkyNo")
                 Me.FGridList(i, 5) = UserReader("JkySei") & "　" & UserReader("JkyNa")
@@ -712,7 +713,7 @@ Public Class FormSelect
                 Me.FGridList(i, 14) = UserReader("Sm_JgkRslGakuFst")
                 Me.FGridList(i, 15) = ComProc.LongDateToString( _
                                     Format(UserReader("InpTimeFst"), "yyyyMMdd"), _
-                                    DordaVo.ClassComProc.DateFormat.co_YYYYMMDD, True, False)
+                                    DordaVo.ClassComProc.DateFormat.Slash, True, False)
                 'サービス他事業所一覧のストック
                 Me.FGridList(i, 16) = OtherJgList
 

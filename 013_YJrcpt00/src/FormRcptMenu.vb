@@ -185,7 +185,7 @@ Public Class FormRcptMenu
 
         ' 契約報告書作成画面をモーダルで表示
         Me.Hide()                                                   ' メニュー画面を隠す
-        Dim frmKeiyakuMain As New YJkykd00.FormKeiyaku()            ' 契約報告書作成画面クラス
+        Dim frmKeiyakuMain As New ContractReport.FormKeiyaku()            ' 契約報告書作成画面クラス
         frmKeiyakuMain.ShowDialog()                                 ' 契約報告書作成画面を開く
         frmKeiyakuMain = Nothing                                    ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示

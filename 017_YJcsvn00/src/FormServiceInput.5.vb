@@ -47,17 +47,17 @@ Partial Public Class FormServiceInput
                     ' reports that as an overflow.
                     strTani = Mid(strTani, 1, strTani.Length - 1)
 
-                    ' A user-data flag of 1 makes the cell a benefit rate, so the co-payment is
-                    ' the remaining percentage: cost 10500 at rate 90 gives a co-payment of 1050
-                    ' and a benefit of 9450.
+                    ' A user-data flag of 1 means the cell shows the co-payment percentage (100 -
+                    ' KyufuRitsu), so intRate is the benefit rate: cost 10500 at rate 90 gives
+                    ' intHutan 9450 (the benefit) and intKyufu 1050 (the co-payment).
                     If .GetUserData(i, 6) = 1 Then     '給付率
                         intRate = 100 - CInt(strTani)
 
                         intHutan = Fix(intHiyo * intRate / 100)
                         intKyufu = intHiyo - intHutan
                     Else
-                        ' In the other case the cell value and the cost go to MinValue to give the
-                        ' benefit, and whatever is left of the cost is the co-payment.
+                        ' In the other case the cell is the co-payment in yen, capped at the cost
+                        ' (intKyufu); the rest of the cost is the benefit (intHutan).
                         intKyufu = cmProc.MinValue(CInt(strTani), intHiyo)
                         intHutan = intHiyo - intKyufu
                     End If
@@ -74,6 +74,7 @@ Partial Public Class FormServiceInput
         End Try
 
         '表示
+        ' intKyufuSeikyuSum holds the co-payments and intHutanSum the benefits (see above).
         LabelServiceSum.Text = Format(intServiceSum, "#,##0")
         LabelKyufuSum.Text = Format(intServiceSum, "#,##0")
         LabelRiyoFutanSum.Text = Format(intKyufuSeikyuSum, "#,##0")

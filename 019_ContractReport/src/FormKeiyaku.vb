@@ -79,8 +79,8 @@ Public Class FormKeiyaku
         ComEvent(2).BindControl(RadioMiSakusei, Color.LightCoral)
         ComEvent(3).BindControl(RadioAllKeiyaku, Color.LightCoral)
 
-        ComDB.DBInitSet(ClassComDB.YJDBName.YJ_LOCAL, "", "", "") 'DB初期値設定（ローカルデータベース）をセット
-        ComSvcDB.DBInitSet(ClassComDB.YJDBName.YJ_SVCMSTLOCAL, "", "", "") 'DB初期値設定（介護報酬マスタ）をセット
+        ComDB.DBInitSet(ClassComDB.YJDBName.dbMain, "", "", "") 'DB初期値設定（ローカルデータベース）をセット
+        ComSvcDB.DBInitSet(ClassComDB.YJDBName.dbSvcCD, "", "", "") 'DB初期値設定（介護報酬マスタ）をセット
 
         ''--- リストフォーム共通の情報
         Dim ClassComReg As New DordaVo.ClassComReg()
@@ -429,7 +429,7 @@ Public Class FormKeiyaku
             ' and formatted date. MakeKeiyakuHokokuData reads these values back.
             Me.FGridList.SetUserData(keiyakuCnt, 5, DBSqlRs("SvcSyuruiCD"))
             Me.FGridList.SetUserData(keiyakuCnt, 6, DBSqlRs("SvcNx1CD"))
-            Me.FGridList(keiyakuCnt, 7) = ClassComProc.LongDateToString(CInt(DBSqlRs("KeiyakuBi")), DordaVo.ClassComProc.DateFormat.YearMonthAndDayWithWeek, True, False)
+            Me.FGridList(keiyakuCnt, 7) = ClassComProc.LongDateToString(CInt(DBSqlRs("KeiyakuBi")), DordaVo.ClassComProc.DateFormat.Slash, True, False)
             Me.FGridList.SetUserData(keiyakuCnt, 7, DBSqlRs("KeiyakuBi"))
             FGridList(keiyakuCnt, 8) = DBSqlRs("Riyuu")
 
@@ -437,7 +437,7 @@ Public Class FormKeiyaku
             If DBSqlRs("CSVTime").ToString = "" Then
                 Me.FGridList(keiyakuCnt, 9) = ""
             Else
-                Me.FGridList(keiyakuCnt, 9) = ClassComProc.LongDateToString(CInt(Format(DBSqlRs("CSVTime"), "yyyyMMdd")), DordaVo.ClassComProc.DateFormat.YearMonthAndDayWithWeek, True, False)
+                Me.FGridList(keiyakuCnt, 9) = ClassComProc.LongDateToString(CInt(Format(DBSqlRs("CSVTime"), "yyyyMMdd")), DordaVo.ClassComProc.DateFormat.Slash, True, False)
             End If
             Me.FGridList(keiyakuCnt, 10) = DBSqlRs("JgyKinyuuranNo")
             Me.FGridList(keiyakuCnt, 11) = DBSqlRs("YobiranFlg")

@@ -278,6 +278,8 @@ Partial Public Class FormKeiyaku
         SQL = SQL & " ORDER BY T026.FromDay,T026.SvcSyuruiCD,T026.SvcNx1CD"
         If ComDB.DataFill(dsKeiyaku, SQL, "T026", True) = False Then Return False
 
+        '数量は時間（2.5時間など）を持つため実数の列にする
+        DoubleColumnSet(dsKeiyaku, "KeiyakuRyou", "AddKeiyakuRyou")
         With dsKeiyaku.Tables(0)
             If .Columns.Contains("HiyouSyuruiRyakusyou") = False Then .Columns.Add("HiyouSyuruiRyakusyou", GetType(String))
             If .Columns.Contains("SvcNx1Mei") = False Then .Columns.Add("SvcNx1Mei", GetType(String))
@@ -304,6 +306,26 @@ Partial Public Class FormKeiyaku
         Return True
 
     End Function
+
+    ''' <summary>
+    ''' データセットの先頭テーブルの指定列を実数（Double）の列に置き換える
+    ''' </summary>
+    Private Sub DoubleColumnSet(ByVal ds As DataSet, ByVal ParamArray names() As String)
+        Dim src As DataTable = ds.Tables(0)
+        Dim dst As DataTable = src.Clone()
+        For Each n As String In names
+            If dst.Columns.Contains(n) Then
+                dst.Columns(n).ReadOnly = False
+                dst.Columns(n).DataType = GetType(Double)
+            End If
+        Next
+        For Each dr As DataRow In src.Rows
+            dst.ImportRow(dr)
+        Next
+        dst.AcceptChanges()
+        ds.Tables.Remove(src)
+        ds.Tables.Add(dst)
+    End Sub
 
     ''' <summary>
     ''' 契約データ1件を一覧の1行に表示する（列は KeiyakuSave の画面反映と同じ）
@@ -621,18 +643,18 @@ Partial Public Class FormKeiyaku
             Else
                 RadioFoodDay.Checked = True
             End If
-            GcNumberBreakfast.Value = cm.DBNullToZero(FGridHosoku(RowNo, 4))
-            GcNumberLunch.Value = cm.DBNullToZero(FGridHosoku(RowNo, 5))
-            GcNumberSupper.Value = cm.DBNullToZero(FGridHosoku(RowNo, 6))
-            GcNumberFoodDay.Value = cm.DBNullToZero(FGridHosoku(RowNo, 7))
+            GcNumberBreakfast.Value = CDec(cm.DBNullToZero(FGridHosoku(RowNo, 4)))
+            GcNumberLunch.Value = CDec(cm.DBNullToZero(FGridHosoku(RowNo, 5)))
+            GcNumberSupper.Value = CDec(cm.DBNullToZero(FGridHosoku(RowNo, 6)))
+            GcNumberFoodDay.Value = CDec(cm.DBNullToZero(FGridHosoku(RowNo, 7)))
             If cm.DBNullToZero(FGridHosoku(RowNo, 8)) = 1 Then
                 RadioLightDay.Checked = True
             Else
                 RadioLightMonth.Checked = True
             End If
-            GcNumberLightDay.Value = cm.DBNullToZero(FGridHosoku(RowNo, 9))
-            GcNumberLightMonth.Value = cm.DBNullToZero(FGridHosoku(RowNo, 10))
-            GcNumberRent.Value = cm.DBNullToZero(FGridHosoku(RowNo, 11))
+            GcNumberLightDay.Value = CDec(cm.DBNullToZero(FGridHosoku(RowNo, 9)))
+            GcNumberLightMonth.Value = CDec(cm.DBNullToZero(FGridHosoku(RowNo, 10)))
+            GcNumberRent.Value = CDec(cm.DBNullToZero(FGridHosoku(RowNo, 11)))
         End If
         EventFlg = True
         HosokuControlEnabled(EditMode = EditType.TYPE_FROM Or EditMode = EditType.TYPE_CORRECT)
@@ -720,7 +742,7 @@ Partial Public Class FormKeiyaku
             Return False
         End If
         iFrom = CInt(Format(GcDateFrom.Value, "yyyyMMdd"))
-        iTo = IIf(GcDateTo.Value.HasValue, CInt(Format(GcDateTo.Value, "yyyyMMdd")), 99999999)
+        iTo = If(GcDateTo.Value.HasValue, CInt(Format(GcDateTo.Value, "yyyyMMdd")), 99999999)
         If iFrom > iTo Then
             MsgBox("契約開始日と契約終了日が逆転しています。", MsgBoxStyle.Exclamation, "ゆう！ケア")
             GcDateTo.Focus()

@@ -235,12 +235,56 @@ Partial Public Class FormServiceInput
         dsHojo.Dispose()
         objCom = Nothing
 
+        '契約支給量を超えたサービスに印を付ける
+        MarkKeiyakuOver()
+
         FGridEntryService.EndUpdate()
         GcCalendarService.Redraw = True
 
         Return True
 
     End Function
+
+    '=========================================================
+    '機能      :契約支給量を超えたサービス行の開始時間に「Over」書式を付ける
+    '
+    '機能説明  :日付順に契約（サービス内容・期間）ごとの提供量を積み上げ、
+    '　　　　　：契約量を超えた行から印を付ける。提供量は時間数
+    '　　　　　：（訪問介護の通院等乗降介助は回数）。
+    '=========================================================
+    Private Sub MarkKeiyakuOver()
+        Dim decUsed() As Decimal
+        Dim intRow As Integer
+        Dim intK As Integer
+        Dim strCD As String
+        Dim intDay As Integer
+
+        If dsKeiyaku Is Nothing Then Exit Sub
+        ReDim decUsed(dsKeiyaku.Tables(0).Rows.Count)
+
+        With FGridEntryService
+            For intRow = .Rows.Fixed To .Rows.Count - 1
+                strCD = CStr(.GetUserData(intRow, EntrySvcCol.ServiceMei))
+                intDay = CInt(.GetUserData(intRow, EntrySvcCol.SvcDay))
+                For intK = 0 To dsKeiyaku.Tables(0).Rows.Count - 1
+                    With dsKeiyaku.Tables(0).Rows(intK)
+                        If (.Item("SvcNx1CD") = strCD & "0" Or .Item("SvcNx1CD") = "0" & strCD) _
+                                And .Item("FromDay") <= intDay And .Item("ToDay") >= intDay Then
+                            If SelSvcSyuruiCD = "11" And strCD = "5" Then
+                                decUsed(intK) += 1
+                            Else
+                                decUsed(intK) += TimeToNumber(CStr(FGridEntryService.Item(intRow, EntrySvcCol.JikanSu)))
+                            End If
+                            If decUsed(intK) > CDec(.Item("KeiyakuRyou")) Then
+                                FGridEntryService.SetCellStyle(intRow, EntrySvcCol.TimeFrom, FGridEntryService.Styles("Over"))
+                            End If
+                            Exit For
+                        End If
+                    End With
+                Next
+            Next
+        End With
+    End Sub
 
     '加算番号から一覧の加算列を求める（該当なしは-1）
     Private Function AddNoToCol(ByVal AddNo As String) As Integer

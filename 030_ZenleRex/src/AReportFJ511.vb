@@ -142,7 +142,7 @@ EndSection:
 
     ' The month is taken from the first selected row only. Every detail row's lookups use it.
     Me.strCurMonth = CSVItem(1)
-    w_DateString = cProc.LongDateToString(PrintDate, ClassComProc.DateFormat.W_YMD_KAN_FORM, True, False)
+    w_DateString = cProc.LongDateToString(PrintDate, ClassComProc.DateFormat.WaReki, True, False)
 
     '作成日付(和暦)
     Me.fldNengou1.Text = Mid(w_DateString, 1, 2)
@@ -177,7 +177,7 @@ EndSection:
     Me.fldJgyMei.Text = CSVItem(5)
 
     '空欄日付 (ここには出力年月が入る)
-    w_DateString = cProc.LongDateToString(strCurMonth, ClassComProc.DateFormat.W_YMD_KAN_FORM, True, False)
+    w_DateString = cProc.LongDateToString(strCurMonth, ClassComProc.DateFormat.WaReki, True, False)
 
     Me.fldNengou2.Text = Mid(w_DateString, 1, 2)
     cARep.StringCutSetControl("fldYearH2_", 2, CInt(Mid(w_DateString, 3, 2)), Me.PageHeader.Controls)

@@ -21,6 +21,18 @@ Namespace Global.GrapeCity.Win.Editors
             MyBase.New(container)
         End Sub
 
+        ''' <summary>As on Windows, Nothing is "" and the same text raises no TextChanged.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                If value Is Nothing Then value = ""
+                If value = MyBase.Text Then Return
+                MyBase.Text = value
+            End Set
+        End Property
+
         ''' <summary>Characters that may be typed; "" takes any.</summary>
         Public Property Format As String = ""
 

@@ -1,4 +1,4 @@
-' Stand-in: ADOX (Catalog, Tables, Table, Properties) and Jet linked tables over SQLite files.
+' Stand-in: ADOX (Catalog, Tables, Table, Properties), Jet linked tables and JRO's CompactDatabase over SQLite files.
 Option Strict Off
 Imports System.IO
 Imports Mono.Data.Sqlite

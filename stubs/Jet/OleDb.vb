@@ -96,15 +96,13 @@ Namespace Global.OleDb
                 Throw New OleDbException("ファイル '" & _dataSource & "' が見つかりませんでした。")
             End If
             JetFunctions.RegisterAll()
-            _inner = New SqliteConnection("Data Source=" & path & ";Version=3;FailIfMissing=True;Pooling=False")
+            ' WAL: 読み込み中の接続があっても別の接続から書ける（Jet と同じ振る舞い）
+            _inner = New SqliteConnection("Data Source=" & path & ";Version=3;FailIfMissing=True;Pooling=False;Journal Mode=WAL")
             Try
                 _inner.Open()
                 Using cmd As SqliteCommand = _inner.CreateCommand()
                     cmd.CommandText = "PRAGMA busy_timeout=5000"
                     cmd.ExecuteNonQuery()
-                    ' 読み込み中でも別の接続から書けるように（Jet と同じ振る舞い）
-                    cmd.CommandText = "PRAGMA journal_mode=WAL"
-                    cmd.ExecuteScalar()
                 End Using
                 JetLinks.AttachAll(_inner)
             Catch ex As SqliteException
@@ -116,12 +114,18 @@ Namespace Global.OleDb
 
         Public Overrides Sub Close()
             If _inner IsNot Nothing Then
-                If _trn IsNot Nothing Then
-                    _trn.Dispose()
-                End If
-                _inner.Close()
-                _inner.Dispose()
-                _inner = Nothing
+                Try
+                    If _trn IsNot Nothing Then
+                        _trn.Dispose()
+                    End If
+                    _inner.Close()
+                    _inner.Dispose()
+                Catch ex As SqliteException
+                    ' 開いたままのリーダーがあっても接続は閉じたことにする
+                Finally
+                    _trn = Nothing
+                    _inner = Nothing
+                End Try
             End If
         End Sub
 
@@ -481,9 +485,13 @@ Namespace Global.OleDb
             _rd = rd
         End Sub
 
-        Private Function IsDateColumn(ByVal i As Integer) As Boolean
+        Private _declared As Boolean()
+
+        ''' <summary>列ごとに、宣言された型があるか、日付の型か。</summary>
+        Private Sub LoadColumnTypes()
             If _dateCols Is Nothing OrElse _dateCols.Length <> _rd.FieldCount Then
                 ReDim _dateCols(_rd.FieldCount - 1)
+                ReDim _declared(_rd.FieldCount - 1)
                 For c As Integer = 0 To _rd.FieldCount - 1
                     Dim tn As String = ""
                     Try
@@ -491,11 +499,20 @@ Namespace Global.OleDb
                     Catch ex As Exception
                     End Try
                     tn = If(tn, "").ToUpperInvariant()
+                    _declared(c) = tn <> ""
                     _dateCols(c) = tn.Contains("DATE") OrElse tn.Contains("TIME")
                 Next
             End If
+        End Sub
+
+        ''' <summary>宣言が DATETIME などの列。</summary>
+        Private Function IsDateColumn(ByVal i As Integer) As Boolean
+            LoadColumnTypes()
             Return _dateCols(i)
         End Function
+
+        ''' <summary>保存形式の日付文字列。</summary>
+        Private Shared ReadOnly StoredDate As New Regex("^\d{4}/\d{2}/\d{2} \d{2}:\d{2}:\d{2}$")
 
         Public Overrides ReadOnly Property Depth As Integer
             Get
@@ -612,6 +629,11 @@ Namespace Global.OleDb
             Catch ex As FormatException
                 v = RawValue(ordinal)
             End Try
+            ' 式の列（MAX(日付) など）でも保存形式の日付なら日付として返す
+            If TypeOf v Is String AndAlso Not _declared(ordinal) AndAlso StoredDate.IsMatch(CStr(v)) Then
+                Dim d As DateTime
+                If JetValue.TryParseDate(v, d) Then Return d
+            End If
             Return JetValue.FromStorage(v)
         End Function
 
@@ -837,10 +859,11 @@ Namespace Global.OleDb
         Protected Overrides Sub SetRowUpdatingHandler(adapter As DbDataAdapter)
             Dim a As OleDbDataAdapter = DirectCast(adapter, OleDbDataAdapter)
             If a Is Nothing Then Exit Sub
+            ' 基底クラスは付け替えの前（外すときは付けたまま）にこれを呼ぶ
             If Object.ReferenceEquals(MyBase.DataAdapter, adapter) Then
-                AddHandler a.RowUpdating, AddressOf OnAdapterRowUpdating
-            Else
                 RemoveHandler a.RowUpdating, AddressOf OnAdapterRowUpdating
+            Else
+                AddHandler a.RowUpdating, AddressOf OnAdapterRowUpdating
             End If
         End Sub
 
