@@ -40,7 +40,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub ExecuteSQLWritesAndGetScalarReadsBack()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Dim db As ClassComDB = MainDb()
             Assert.True(db.ExecuteSQL("INSERT INTO T071_OtherJgy (JgyNo, JgyMei, JgkFlg, SvcFlg) VALUES ('1310000001', '他事業所Ａ', 1, 0)", True))
 
@@ -62,7 +61,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub OpenReaderGivesRowsByNameAndIndexWithJetTypes()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain", "INSERT INTO T201_CSVInfo (FileType, [Month], JgyNo, CSVTitle, MadeTime) VALUES ('S', 202404, '1310000001', 'a', '2024/04/05 09:08:07');" &
                                "INSERT INTO T201_CSVInfo (FileType, [Month], JgyNo, CSVTitle, MadeTime) VALUES ('K', 202405, '1310000001', 'b', NULL);")
             Dim db As ClassComDB = MainDb()
@@ -87,7 +85,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub DataFillFillsTheNamedTableAndClearsOnRequest()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain", "INSERT INTO T071_OtherJgy VALUES ('2', 'B', 0, 1); INSERT INTO T071_OtherJgy VALUES ('1', 'A', 1, 0);")
             Dim db As ClassComDB = MainDb()
             Dim ds As New DataSet
@@ -106,7 +103,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub DataSetUpdateWritesChangedAddedAndDeletedRowsByPrimaryKey()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain", "INSERT INTO T201_CSVInfo (CSVInfoID, FileType, JgyNo, CSVTitle) VALUES (1, 'S', '1', 'one');" &
                                "INSERT INTO T201_CSVInfo (CSVInfoID, FileType, JgyNo, CSVTitle) VALUES (2, 'K', '1', 'two');")
             Dim db As ClassComDB = MainDb()
@@ -141,7 +137,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub ARolledBackTransactionLeavesNothingAndACommittedOneStays()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Dim db As ClassComDB = MainDb()
             Assert.True(db.OpenConnection())
 
@@ -168,8 +163,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub TableLinkMakesTheServiceMasterReadableFromTheMainFile()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
-            MakeDb(env, "YJSvcCD")
             Sql(env, "YJSvcCD", "INSERT INTO M901_SvcCD (SvcCD, SvcMei, Tanisu) VALUES ('111111', '居宅介護', 250);")
             Dim db As ClassComDB = MainDb()
             Assert.True(db.TableLink(ClassComDB.YJDBName.dbSvcCD, "M901_SvcCD"))
@@ -195,7 +188,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub DBCompactWritesACompactedCopyAndCopiesItBackWhenAsked()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain", "INSERT INTO T071_OtherJgy VALUES ('1', 'kept', 1, 0);")
             Dim work As String = Path.Combine(env.Root, "Work")
             Directory.CreateDirectory(work)
@@ -219,7 +211,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub ABadStatementShowsTheErrorAndReturnsFalse()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Dim results As New List(Of Boolean)
             Dim msgs As List(Of String) = WithMessages(
                 Sub()
@@ -247,7 +238,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub GetNewIDNumbersEachKindFromItsOwnTable()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain", "INSERT INTO T021_JkyID VALUES (41, '2020/01/01 00:00:00');")
             Dim data As New ClassComData
             Assert.Equal(1, data.GetNewID(ClassComData.IDType.JgySvcID))
@@ -266,7 +256,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub CityMasterReadTakesTheMainRowOfEachCity()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain", "INSERT INTO T011_Shicyouson (ShicyousonCD, FukushiCD, SMeiKanji) VALUES ('131024', '0', '中央区');" &
                                "INSERT INTO T011_Shicyouson (ShicyousonCD, FukushiCD, SMeiKanji) VALUES ('131016', '1', '千代田区福祉');" &
                                "INSERT INTO T011_Shicyouson (ShicyousonCD, FukushiCD, SMeiKanji) VALUES ('131016', '0', '千代田区');")
@@ -282,7 +271,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub CityMasterReadWarnsWhenNoCityIsRegistered()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Dim ok As Boolean = True
             Dim msgs As List(Of String) = WithMessages(Sub() ok = New ClassComData().CityMasterRead(New DataSet, "C"))
             Assert.False(ok)
@@ -293,7 +281,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub JigyoMasterReadGivesTheLatestHistoryOfEachOffice()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain", "INSERT INTO T001_JgyBase (JgyNo, FromDay, ToDay, JgyMei) VALUES ('1310000001', 20060401, 20090331, '旧名');" &
                                "INSERT INTO T001_JgyBase (JgyNo, FromDay, ToDay, JgyMei) VALUES ('1310000001', 20090401, 99999999, '新名');" &
                                "INSERT INTO T001_JgyBase (JgyNo, FromDay, ToDay, JgyMei) VALUES ('1310000002', 20070401, 99999999, '二');")
@@ -317,7 +304,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub OtherJgMasterReadSelectsByProviderType()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain", "INSERT INTO T071_OtherJgy VALUES ('3', 'both', 1, 1);" &
                                "INSERT INTO T071_OtherJgy VALUES ('1', 'cap', 1, 0);" &
                                "INSERT INTO T071_OtherJgy VALUES ('2', 'svc', 0, 1);" &
@@ -341,7 +327,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub CSVInfoSetReplacesTheRowOfItsOfficeAndTitle()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain", "INSERT INTO T201_CSVInfo (FileType, [Month], JgyNo, CSVTitle) VALUES ('S', 202401, '1310000001', '請求');" &
                                "INSERT INTO T201_CSVInfo (FileType, [Month], JgyNo, CSVTitle) VALUES ('S', 202401, '1310000002', '請求');")
             Dim data As New ClassComData
@@ -363,7 +348,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub TheFourSubqueriesGiveTheLatestHistoryRowOfEachKey()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain",
                 "INSERT INTO T001_JgyBase (JgyNo, FromDay, ToDay, JgyMei) VALUES ('A', 20070401, 20080331, 'old'), ('A', 20080401, 99999999, 'new');" &
                 "INSERT INTO T003_JgySvc (JgySvcKanriID, FromDay, ToDay, SvcJgyMei) VALUES (5, 20070401, 20080331, 'old'), (5, 20080401, 99999999, 'new');" &
@@ -388,7 +372,6 @@ Public Class IxtaTixTest
     <Fact>
     Public Sub ReportLookupsFindNamesForTheMonth()
         Using env As New TestEnv
-            MakeDb(env, "YJMain")
             Sql(env, "YJMain",
                 "INSERT INTO T001_JgyBase (JgyNo, FromDay, ToDay, JgyMei, PostCD, Address, Telephone, KanriMei, KanriPost) VALUES" &
                 " ('1310000001', 20060401, 20090331, '旧事業所', '1000001', '旧住所', '03 - 1111 - 2222', '旧管理者', '代表'), " &
