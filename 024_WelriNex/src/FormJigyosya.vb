@@ -659,6 +659,8 @@ Public Class FormJigyosya
 
         ' 保存フラグの設定
         SaveFlg = True
+        ' 保存ボタンの DialogResult(OK) は保存前に閉じようとして取り消されるため、保存後に改めて閉じる
+        Me.DialogResult = DialogResult.OK
 
     End Sub
 

@@ -308,6 +308,8 @@ Partial Public Class FormService
 
 		' Reached only after a commit, so SaveFlg marks a completed save.
 		SaveFlg = True
+		' 保存ボタンの DialogResult(OK) は保存前に閉じようとして取り消されるため、保存後に改めて閉じる
+		Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class
