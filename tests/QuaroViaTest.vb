@@ -63,13 +63,14 @@ Public Class QuaroViaTest
             "('B014', 'SyoguKaizen', 'B', 80, '処遇改善', 1, 1, 20120401, 99999999);" &
             "INSERT INTO M901_SvcCD (SvcCD, SvcMei, Tanisu, GensanRitu, SvcSyuruiCD, AddNo, AddValue, SyougaiKbn, KiboFrom, KiboTo, PublicOrg, SiteiKijun, TeiCyou, JinKetsu, Eiyou, TankiKbn, FromDay, ToDay) VALUES " &
             "('321111', '施設入所支援４', 400, 0, '32', NULL, NULL, '456', 0, 999, 0, 0, 0, 0, 1, 0, 20120401, 99999999)," &
-            "('325010', '入院外泊時加算', 320, 0, '32', 'A005', NULL, NULL, 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
-            "('325020', '長期入院時支援特別加算', 76, 0, '32', 'A014', NULL, NULL, 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
-            "('326000', '福祉・介護職員処遇改善加算Ⅰ', 86, 0, '32', 'B014', 1, NULL, 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
+            "('325010', '入院外泊時加算', 320, 0, '32', 'A005', NULL, '0123456', 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
+            "('325020', '長期入院時支援特別加算', 76, 0, '32', 'A014', NULL, '0123456', 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
+            "('326000', '福祉・介護職員処遇改善加算Ⅰ', 86, 0, '32', 'B014', 1, '0123456', 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
             "('221111', '生活介護４', 600, 0, '22', NULL, NULL, '4', 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
-            "('226010', '送迎加算', 21, 0, '22', 'A029', NULL, NULL, 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
-            "('226020', '医療連携体制加算', 500, 0, '22', 'C004', NULL, NULL, 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
-            "('226000', '福祉・介護職員処遇改善加算Ⅰ', 44, 0, '22', 'B014', 1, NULL, 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999);")
+            "('226010', '送迎加算', 21, 0, '22', 'A029', NULL, '0123456', 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
+            "('226020', '医療連携体制加算', 500, 0, '22', 'C004', NULL, '0123456', 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
+            "('226000', '福祉・介護職員処遇改善加算Ⅰ', 44, 0, '22', 'B014', 1, '0123456', 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999)," &
+            "('226030', '上限額管理加算', 150, 0, '22', 'A027', NULL, '0123456', 0, 999, 0, 0, 0, 0, 0, 0, 20120401, 99999999);")
     End Sub
 
     ''' <summary>
@@ -93,10 +94,6 @@ Public Class QuaroViaTest
                                    YJKit.Click(f, "ButtonShow")
                                    If onList IsNot Nothing Then onList(f, drv)
                                    If body IsNot Nothing Then
-                                       drv.OnForm(AddressOf YJKit.IsMessageBox, Sub(m)
-                                                                                     File.WriteAllText("/tmp/qv/stack.txt", YJKit.Driver.MessageText(m) & vbLf & Environment.StackTrace)
-                                                                                     m.Close()
-                                                                                 End Sub)
                                        ListGrid(f).Row = row
                                        drv.OnForm(Function(y) TypeOf y Is QuaroVia.FormServiceInput AndAlso y.Visible AndAlso
                                                       Not Application.OpenForms.OfType(Of YJComWait.FormWait)().Any(),
@@ -183,44 +180,50 @@ Public Class QuaroViaTest
         End Using
     End Sub
 
+    ''' <summary>The row of a list grid whose column col holds value (first match).</summary>
+    Private Shared Function RowOf(ByVal g As C1FlexGrid, ByVal col As Integer, ByVal value As Object) As Integer
+        For r As Integer = g.Rows.Fixed To g.Rows.Count - 1
+            If Convert.ToString(g(r, col)) = Convert.ToString(value) Then Return r
+        Next
+        Throw New ArgumentException("no row with " & Convert.ToString(value))
+    End Function
+
+    ''' <summary>The month's totals as the labels show them.</summary>
+    Private Shared Function Totals(ByVal f As Form) As String
+        Return String.Join("|", {Txt(f, "LabelServiceSum"), Txt(f, "LabelKasanSum"), Txt(f, "LabelKyufuSum"), Txt(f, "LabelRiyoFutanSum"),
+                                 Txt(f, "LabelKyufuSeikyuSum"), Txt(f, "LabelHiyoSum"), Txt(f, "LabelHosokuHiyouSum"), Txt(f, "LabelHosokuGaku"),
+                                 Txt(f, "LabelHosokuNissu"), Txt(f, "LabelRiyoSeikyuSum")})
+    End Function
+
     '==================================================================
     ' FormServiceInput 居住系: add, change, delete a day, delete the month, costs, totals
     '==================================================================
     <Fact>
-    Public Sub KyojyuAddDaysWithDefaultsAndCosts()
+    Public Sub KyojyuAddDaysWithDefaultsCostsAndTotals()
         Using env As New TestEnv
             Seed(env)
             Dim shown As New List(Of String)
-            Dim fc As New List(Of String)
-            AddHandler AppDomain.CurrentDomain.FirstChanceException, Sub(o, e)
-                                                                           SyncLock fc
-                                                                               fc.Add(e.Exception.GetType().Name & ":" & e.Exception.Message & vbLf & e.Exception.StackTrace)
-                                                                           End SyncLock
-                                                                       End Sub
-            Dim msgs As List(Of String) = Nothing
-            Try
-            msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu,
+            Dim inputTime As Object = Nothing
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu,
                 Sub(f, drv)
                     shown.Add(Txt(f, "LabelChiikiMei") & "|" & Txt(f, "LabelSyougaiKbn") & "|" & Txt(f, "LabelTanka") & "|" & Txt(f, "LabelJougenGaku") & "|" & Txt(f, "LabelHosokuTanka"))
+                    ' The list: the base service, then the additions in column order (A005 col 12, A014 col 15).
                     Dim sl As C1FlexGrid = Grid(f, "FGridServiceList")
                     Dim lst As New List(Of String)
                     For r As Integer = 1 To sl.Rows.Count - 1
-                        lst.Add(String.Join(",", {sl(r, 0), sl(r, 1), sl(r, 3), sl(r, 4), sl(r, 6), sl(r, 7)}))
-                    Next
-                    shown.Add(String.Join(" / ", lst))
-                    Dim hd As C1FlexGrid = Grid(f, "FGridHiyoDayList")
-                    lst.Clear()
-                    For r As Integer = 1 To hd.Rows.Count - 1
-                        lst.Add(String.Join(",", {hd(r, 1), hd(r, 2), hd(r, 10), hd(r, 12), hd(r, 13)}))
+                        lst.Add(String.Join(",", {sl(r, 1), sl(r, 3), sl(r, 4), sl(r, 6), sl(r, 7)}))
                     Next
                     shown.Add(String.Join(" / ", lst))
                     YJKit.Click(f, "ButtonNew")
+                    ' New: the base service and the recipient's A014 (T038) are checked, A005 is not;
+                    ' every daily cost with DefaultFlg and the meal/utility subsidies are checked.
                     lst.Clear()
                     For r As Integer = 1 To sl.Rows.Count - 1
                         lst.Add(CStr(sl(r, 0)))
                     Next
+                    Dim hd As C1FlexGrid = Grid(f, "FGridHiyoDayList")
                     For r As Integer = 1 To hd.Rows.Count - 1
-                        lst.Add(CStr(hd(r, 0)))
+                        lst.Add(hd(r, 1) & "=" & CStr(hd(r, 0)))
                     Next
                     shown.Add(String.Join(",", lst) & "|" & Txt(f, "ComboSvcJyokyo"))
                     Calendar(f).Selections.Add(#4/6/2024#)
@@ -228,15 +231,335 @@ Public Class QuaroViaTest
                     YJKit.Click(f, "ButtonSave")
                     Dim g As C1FlexGrid = Grid(f, "FGridEntryService")
                     For r As Integer = g.Rows.Fixed To g.Rows.Count - 1
-                        shown.Add(String.Join("|", {g(r, 0), g(r, 1), g(r, 5), g(r, 6), g(r, 7), g(r, 8), g(r, 10), g(r, 12), g(r, 15), g.GetUserData(r, 15)}))
+                        shown.Add(String.Join("|", {g(r, 0), g(r, 1), g(r, 5), g(r, 6), g(r, 7), g(r, 10), g(r, 12), g(r, 15), g.GetUserData(r, 15)}))
                     Next
-                    shown.Add(Txt(f, "LabelServiceSum") & "|" & Txt(f, "LabelKasanSum") & "|" & Txt(f, "LabelKyufuSum") & "|" & Txt(f, "LabelRiyoFutanSum") & "|" & Txt(f, "LabelKyufuSeikyuSum") & "|" & Txt(f, "LabelHiyoSum") & "|" & Txt(f, "LabelHosokuHiyouSum") & "|" & Txt(f, "LabelHosokuGaku") & "|" & Txt(f, "LabelHosokuNissu") & "|" & Txt(f, "LabelRiyoSeikyuSum"))
+                    ' The count row: units and the number of days with each mark.
+                    shown.Add(String.Join("|", {g(2, 5), g(2, 6), g(2, 7), g(2, 15)}))
+                    shown.Add(Totals(f))
+                End Sub,
+                afterList:=Sub(f) inputTime = ListGrid(f)(2, 11))
+            Assert.Empty(msgs)
+            Assert.Equal("三級地|区分４|10.60|9,300|500", shown(0))
+            Assert.Equal("321111,施設入所支援４,400,0,1 / 325010,入院外泊時加算,320,12,0 / 325020,長期入院時支援特別加算,76,15,1", shown(1))
+            Assert.Equal("True,False,True,01=True,HYCDSYHBRF=True,HYCDSYHLNC=True,HYCDSYHSPR=True,HYCDKNSDAY=True|在施設", shown(2))
+            Assert.Equal("2024/04/06|0|400|76|○|○||○|325020,76", shown(3))
+            Assert.Equal("2024/04/08|0|400|76|○|○||○|325020,76", shown(4))
+            Assert.Equal("800|152|2|2", shown(5))
+            ' 800 units and 152 addition units at 10.60 yen; 10% co-payment under the 9,300 cap;
+            ' the subsidy is 500 yen a day for 2 days against 2,600 yen of meal/utility costs.
+            Assert.Equal("8,480|1,611|10,091|1,009|9,082|440|2,600|1,000|2|3,049", shown(6))
+            Assert.Equal("1|20240406|0|321111|400|76||325020|HYCDSYHBRFHYCDKNSDAY|" & vbLf &
+                         "2|20240408|0|321111|400|76||325020|HYCDSYHBRFHYCDKNSDAY|", Kyj(env))
+            Assert.Equal("1|0||321111|400" & vbLf & "1|1|A014|325020|76" & vbLf & "2|0||321111|400" & vbLf & "2|1|A014|325020|76", KyjKo(env))
+            Assert.Equal(String.Join(vbLf, {"0|1|20240406|01|220|0", "0|1|20240406|HYCDKNSDAY|100|1", "0|1|20240406|HYCDSYHBRF|300|1", "0|1|20240406|HYCDSYHLNC|400|1", "0|1|20240406|HYCDSYHSPR|500|1",
+                                            "0|2|20240408|01|220|0", "0|2|20240408|HYCDKNSDAY|100|1", "0|2|20240408|HYCDSYHBRF|300|1", "0|2|20240408|HYCDSYHLNC|400|1", "0|2|20240408|HYCDSYHSPR|500|1"}), KyjHiyo(env))
+            ' Back on the list the row shows an input time (DialogResult Yes).
+            Assert.IsType(Of Date)(inputTime)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KyojyuChangeADayAndItsRemark()
+        Using env As New TestEnv
+            Seed(env)
+            Dim shown As New List(Of String)
+            OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu,
+                Sub(f, drv)
+                    YJKit.Click(f, "ButtonNew")
+                    Calendar(f).Selections.Add(#4/6/2024#)
+                    Calendar(f).Selections.Add(#4/8/2024#)
+                    YJKit.Click(f, "ButtonSave")
+                    Dim g As C1FlexGrid = Grid(f, "FGridEntryService")
+                    ClickRow(g, 4)
+                    ' The row fills the status, the list checks, its cost row and the calendar.
+                    Dim sl As C1FlexGrid = Grid(f, "FGridServiceList")
+                    Dim hd As C1FlexGrid = Grid(f, "FGridHiyoDayList")
+                    shown.Add(Txt(f, "ComboSvcJyokyo") & "|" & CStr(sl(1, 0)) & CStr(sl(2, 0)) & CStr(sl(3, 0)) & "|" &
+                              CStr(hd(RowOf(hd, 1, "HYCDSYHBRF"), 0)) & "|" & Grid(f, "FGridEntryHiyo").Rows.Selected.Count & "|" &
+                              Format(Calendar(f).Selections(0), "yyyyMMdd"))
+                    YJKit.Click(f, "ButtonEdit")
+                    ' 入院: the status, the 入院外泊 addition, no breakfast.
+                    Combo(f, "ComboSvcJyokyo").SelectedIndex = 1
+                    sl(2, 0) = True
+                    hd(RowOf(hd, 1, "HYCDSYHBRF"), 0) = False
+                    YJKit.Click(f, "ButtonSave")
+                    shown.Add(String.Join("|", {g(4, 0), g(4, 1), g(4, 6), g(4, 7), g(4, 12), g.GetUserData(4, 12)}))
+                    ' The remark of 4/6 through FormBiko.
+                    ClickRow(g, 3)
+                    drv.OnForm("FormBiko",
+                               Sub(b)
+                                   YJKit.Ctl(b, "GcTextBiko").Text = "通院" & vbCrLf & "付添"
+                                   YJKit.Click(b, "ButtonSave")
+                               End Sub)
+                    YJKit.Click(f, "ButtonBikou")
+                    shown.Add(CStr(g(3, 82)))
                 End Sub)
-            Catch ex As Exception
-                File.WriteAllText("/tmp/qv/diag.txt", ex.Message & String.Join(vbLf & "=====" & vbLf, fc))
-            End Try
-            File.WriteAllText("/tmp/qv/diag2.txt", String.Join(vbLf & "=====" & vbLf, fc))
-            Assert.Equal("", String.Join(vbLf, msgs) & vbLf & String.Join(vbLf, shown) & vbLf & Kyj(env) & vbLf & KyjKo(env) & vbLf & KyjHiyo(env))
+            Assert.Equal("在施設|TrueFalseTrue|True|1|20240408", shown(0))
+            Assert.Equal("2024/04/08|1|396||○|325010,320", shown(1))
+            ' Line breaks are dropped by FormBiko.
+            Assert.Equal("通院付添", shown(2))
+            Assert.Equal("1|20240406|0|321111|400|76||325020|HYCDSYHBRFHYCDKNSDAY|通院付添" & vbLf &
+                         "2|20240408|1|321111|400|396|325010|325020|HYCDKNSDAY|", Kyj(env))
+            Assert.Equal("1|0||321111|400" & vbLf & "1|1|A014|325020|76" & vbLf & "2|0||321111|400" & vbLf & "2|1|A005|325010|320" & vbLf & "2|1|A014|325020|76", KyjKo(env))
+            Assert.Equal("0|2|20240408|01|220|0,0|2|20240408|HYCDKNSDAY|100|1,0|2|20240408|HYCDSYHLNC|400|1,0|2|20240408|HYCDSYHSPR|500|1",
+                         String.Join(",", KyjHiyo(env).Split(CChar(vbLf)).Where(Function(l) l.Contains("20240408"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KyojyuDeleteADayThenTheMonth()
+        Using env As New TestEnv
+            Seed(env)
+            Dim afterOne As String = "", afterAll As String = ""
+            Dim inputTime As Object = "x"
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu,
+                Sub(f, drv)
+                    YJKit.Click(f, "ButtonNew")
+                    Calendar(f).Selections.Add(#4/1/2024#)
+                    Calendar(f).Selections.Add(#4/2/2024#)
+                    Calendar(f).Selections.Add(#4/3/2024#)
+                    YJKit.Click(f, "ButtonSave")
+                    ClickRow(Grid(f, "FGridEntryService"), 4)
+                    YJKit.Click(f, "ButtonDelete")
+                    afterOne = Kyj(env).Split(CChar(vbLf)).Length & "|" & KyjKo(env).Split(CChar(vbLf)).Length & "|" & KyjHiyo(env).Split(CChar(vbLf)).Length & "|" &
+                               Grid(f, "FGridEntryService").Rows.Count & "|" & Txt(f, "LabelServiceSum")
+                    YJKit.Click(f, "ButtonAllDelete")
+                    afterAll = Grid(f, "FGridEntryService").Rows.Count & "|" & Grid(f, "FGridEntryHiyo").Rows.Count & "|" & Txt(f, "LabelKyufuSum")
+                End Sub,
+                afterList:=Sub(f) inputTime = ListGrid(f)(2, 11))
+            Assert.Equal({"選択されたサービスを削除します。" & vbCrLf & "同時に入力された費用も削除します。" & vbCrLf & vbCrLf & "よろしいですか？",
+                          "当月入力済みの「サービス」「加算」「費用」をすべて削除します。" & vbCrLf & vbCrLf & "よろしいですか？"}, msgs)
+            ' 4/2 and its additions and costs are gone; two days stay.
+            Assert.Equal("2|4|10|5|8,480", afterOne)
+            Assert.Equal("3|3|0", afterAll)
+            Assert.Equal("", Kyj(env) & KyjKo(env) & KyjHiyo(env))
+            ' All deleted: the list's input time is cleared (DialogResult No).
+            Assert.Null(inputTime)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CostOnlyMonthlyAndInputChecks()
+        Using env As New TestEnv
+            Seed(env)
+            Dim shown As New List(Of String)
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu,
+                Sub(f, drv)
+                    ' A new service needs a day.
+                    YJKit.Click(f, "ButtonNew")
+                    YJKit.Click(f, "ButtonSave")
+                    YJKit.Click(f, "ButtonCancel")
+                    ' Cost only, monthly: stored alone (parent -1) on the month's last day.
+                    CType(YJKit.Ctl(f, "RadioHiyou"), RadioButton).Checked = True
+                    YJKit.Click(f, "ButtonNew")
+                    CType(YJKit.Ctl(f, "TabHiyo"), TabControl).SelectedIndex = 1
+                    Dim hm As C1FlexGrid = Grid(f, "FGridHiyoMonthList")
+                    hm(RowOf(hm, 1, "02"), 0) = True
+                    shown.Add(Txt(f, "LabelHiyoMonthSum"))
+                    YJKit.Click(f, "ButtonSave")
+                    Dim eh As C1FlexGrid = Grid(f, "FGridEntryHiyo")
+                    shown.Add(String.Join("|", {eh.Rows.Count, eh(3, 0), eh(3, 1), eh(3, 4), eh(3, 5), eh(3, 7)}) & "|" & Txt(f, "LabelHiyoSum") & "|" & Txt(f, "LabelRiyoSeikyuSum"))
+                    ' The month's cost is there already.
+                    YJKit.Click(f, "ButtonNew")
+                    CType(YJKit.Ctl(f, "TabHiyo"), TabControl).SelectedIndex = 1
+                    hm(RowOf(hm, 1, "02"), 0) = True
+                    YJKit.Click(f, "ButtonSave")
+                    YJKit.Click(f, "ButtonCancel")
+                End Sub)
+            Assert.Equal({"日付を選択してください。", "当月の月単位費用は登録済みです。修正で変更してください。"}, msgs)
+            Assert.Equal("1,100", shown(0))
+            Assert.Equal("4|2024/04/30|0|1100|1|1100|1,100|1,100", shown(1))
+            Assert.Equal("1|-1|20240430|02|1100|0", KyjHiyo(env))
+            Assert.Equal("", Kyj(env))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADayIsEnteredOnce()
+        Using env As New TestEnv
+            Seed(env)
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu,
+                Sub(f, drv)
+                    YJKit.Click(f, "ButtonNew")
+                    Calendar(f).Selections.Add(#4/6/2024#)
+                    YJKit.Click(f, "ButtonSave")
+                    YJKit.Click(f, "ButtonNew")
+                    Calendar(f).Selections.Add(#4/5/2024#)
+                    Calendar(f).Selections.Add(#4/6/2024#)
+                    YJKit.Click(f, "ButtonSave")
+                    YJKit.Click(f, "ButtonCancel")
+                End Sub)
+            Assert.Equal({"選択された日は登録済みです。修正で変更してください。"}, msgs)
+            Assert.Equal("1|20240406|0|321111|400|76||325020|HYCDSYHBRFHYCDKNSDAY|", Kyj(env))
+        End Using
+    End Sub
+
+    '==================================================================
+    ' FormServiceInput 日中活動系: times, transport both ways, medical link, 上限管理
+    '==================================================================
+    Private Shared Function Nck(ByVal env As TestEnv) As String
+        Return Sql(env, "SELECT NckOyaSvcID || '|' || SvcDay || '|' || IFNULL(substr(FromTime, 12, 5), '') || '|' || IFNULL(substr(ToTime, 12, 5), '') || '|' || IFNULL(Jikansu, '') || '|' || IFNULL(SvcStyle, '') || '|' || IFNULL(KhnSvcCD, '') || '|' || KhTanisuu || '|' || KsTanisuu || '|' || IFNULL(SougeiIn, '') || '|' || IFNULL(SougeiOut, '') || '|' || IFNULL(IryoRenkei, '') || '|' || IFNULL(JougenKanri, '') FROM T111_NckOyaSvc ORDER BY SvcDay, NckOyaSvcID;")
+    End Function
+
+    Private Shared Function NckKo(ByVal env As TestEnv) As String
+        Return Sql(env, "SELECT NckOyaSvcID || '|' || RecordKbn || '|' || IFNULL(AddNo, '') || '|' || SvcCD || '|' || SvcMei || '|' || Tanisuu FROM T112_NckKoSvc ORDER BY NckOyaSvcID, RecordKbn, AddNo, SvcMei;")
+    End Function
+
+    <Fact>
+    Public Sub NiccyuDayWithTimesTransportMedicalAndCapManagement()
+        Using env As New TestEnv
+            Seed(env)
+            Dim shown As New List(Of String)
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Niccyu,
+                Sub(f, drv)
+                    Dim sl As C1FlexGrid = Grid(f, "FGridServiceList")
+                    Dim lst As New List(Of String)
+                    For r As Integer = 1 To sl.Rows.Count - 1
+                        lst.Add(String.Join(",", {sl(r, 3), sl(r, 6), sl.Rows(r).Visible}))
+                    Next
+                    shown.Add(String.Join(" / ", lst) & "|" & YJKit.Ctl(f, "PanelTime").Visible & "|" & YJKit.Ctl(f, "CheckJougenKanri").Visible)
+                    YJKit.Click(f, "ButtonNew")
+                    ' Default times 9:00-15:00 (no INI); transport both ways and the medical link.
+                    shown.Add(Txt(f, "ComboTimeFrom") & "|" & Txt(f, "ComboTimeTo") & "|" & Txt(f, "LabelJikanSu"))
+                    sl(2, 0) = True
+                    sl(3, 0) = True
+                    sl(4, 0) = True
+                    Calendar(f).Selections.Add(#4/3/2024#)
+                    YJKit.Click(f, "ButtonSave")
+                    Dim g As C1FlexGrid = Grid(f, "FGridEntryService")
+                    shown.Add(String.Join("|", {g(3, 0), g(3, 3), g(3, 4), g(3, 5), g(3, 6), g(3, 23), g.GetUserData(3, 23), g(3, 27)}))
+                    ' The row reads back into the list: both transport rows and the first medical row.
+                    YJKit.Click(f, "ButtonGridClear")
+                    ClickRow(g, 3)
+                    shown.Add(CStr(sl(1, 0)) & CStr(sl(2, 0)) & CStr(sl(3, 0)) & CStr(sl(4, 0)) & CStr(sl(5, 0)))
+                    ' 上限管理: a month row of 150 units.
+                    CType(YJKit.Ctl(f, "CheckJougenKanri"), CheckBox).Checked = True
+                    shown.Add(Txt(f, "LabelServiceSum") & "|" & Txt(f, "LabelKasanSum") & "|" & g.Rows.Count)
+                End Sub, row:=1)
+            Assert.Empty(msgs)
+            Assert.Equal("生活介護４,0,True / 送迎加算（迎え）,23,True / 送迎加算（送り）,23,True / 医療連携体制加算,27,True / 医療連携体制加算,27,True / 上限額管理加算,-1,False|True|True", shown(0))
+            Assert.Equal("09:00|15:00|06:00", shown(1))
+            Assert.Equal("2024/04/03|09:00|15:00|600|542|往復|226010,21,226010,21|○", shown(2))
+            Assert.Equal("TrueTrueTrueTrueFalse", shown(3))
+            ' 600 units and 542 + 150 addition units at 10.70 yen.
+            Assert.Equal("6,420|7,404|4", shown(4))
+            Assert.Equal("1|20240403|09:00|15:00|6.0|0|221111|600|542|226010|226010|226020|" & vbLf &
+                         "2|20240430||||||0|150||||-1", Nck(env))
+            Assert.Equal("1|0||221111|生活介護４|600" & vbLf & "1|1|A029|226010|送迎加算（迎え）|21" & vbLf & "1|1|A029|226010|送迎加算（送り）|21" & vbLf & "1|1|C004|226020|医療連携体制加算|500" & vbLf &
+                         "2|1|A027|226030|上限額管理加算|150", NckKo(env))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NiccyuChangeADayThenDeleteDays()
+        Using env As New TestEnv
+            Seed(env)
+            Dim shown As New List(Of String)
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Niccyu,
+                Sub(f, drv)
+                    Dim sl As C1FlexGrid = Grid(f, "FGridServiceList")
+                    Dim g As C1FlexGrid = Grid(f, "FGridEntryService")
+                    YJKit.Click(f, "ButtonNew")
+                    sl(2, 0) = True
+                    sl(3, 0) = True
+                    Calendar(f).Selections.Add(#4/3/2024#)
+                    Calendar(f).Selections.Add(#4/4/2024#)
+                    YJKit.Click(f, "ButtonSave")
+                    ' 4/4: home at 12:00, picked up but not driven home.
+                    ClickRow(g, 4)
+                    YJKit.Click(f, "ButtonEdit")
+                    Combo(f, "ComboTimeTo").SelectedIndex = Combo(f, "ComboTimeTo").Items.IndexOf("12:00")
+                    sl(3, 0) = False
+                    YJKit.Click(f, "ButtonSave")
+                    shown.Add(String.Join("|", {g(4, 0), g(4, 4), g(4, 6), g(4, 23), g.GetUserData(4, 23)}))
+                    shown.Add(Nck(env))
+                    ' Delete 4/3, then the whole month.
+                    ClickRow(g, 3)
+                    YJKit.Click(f, "ButtonDelete")
+                    shown.Add(Nck(env) & "#" & NckKo(env) & "#" & (g.Rows.Count - g.Rows.Fixed))
+                    YJKit.Click(f, "ButtonAllDelete")
+                    shown.Add(Nck(env) & NckKo(env) & "#" & (g.Rows.Count - g.Rows.Fixed))
+                End Sub, row:=1)
+            Assert.Equal(2, msgs.Count)
+            Assert.Equal("2024/04/04|12:00|21|迎|226010,21", shown(0))
+            Assert.Equal("1|20240403|09:00|15:00|6.0|0|221111|600|42|226010|226010||" & vbLf &
+                         "2|20240404|09:00|12:00|3.0|0|221111|600|21|226010|||", shown(1))
+            Assert.Equal("2|20240404|09:00|12:00|3.0|0|221111|600|21|226010|||#" &
+                         "2|0||221111|生活介護４|600" & vbLf & "2|1|A029|226010|送迎加算（迎え）|21#1", shown(2))
+            Assert.Equal("#0", shown(3))
+        End Using
+    End Sub
+
+    '==================================================================
+    ' 処遇改善: the month row (SvcDay yyyymm99) follows the month's units
+    '==================================================================
+    <Fact>
+    Public Sub SyoguKaizenMonthRowFollowsTheUnits()
+        Using env As New TestEnv
+            Seed(env, syogu:=2)
+            Dim shown As New List(Of String)
+            OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu,
+                Sub(f, drv)
+                    YJKit.Click(f, "ButtonNew")
+                    Calendar(f).Selections.Add(#4/6/2024#)
+                    YJKit.Click(f, "ButtonSave")
+                    shown.Add(Grid(f, "FGridEntryService").Rows.Count & "|" & Txt(f, "LabelKasanSum"))
+                    YJKit.Click(f, "ButtonNew")
+                    Calendar(f).Selections.Add(#4/7/2024#)
+                    YJKit.Click(f, "ButtonSave")
+                    shown.Add(Grid(f, "FGridEntryService").Rows.Count & "|" & Txt(f, "LabelKasanSum"))
+                End Sub)
+            ' 476 units a day: 41 (8.6%) for one day, 82 for two; the month row is not a day row.
+            Assert.Equal("4|1,240", shown(0))
+            Assert.Equal("5|2,480", shown(1))
+            Assert.Equal("0|0|82", Sql(env, "SELECT Joukyou || '|' || KhTanisuu || '|' || KsTanisuu FROM T101_KyjOyaSvc WHERE SvcDay = 20240499;"))
+            Assert.Equal("326000|82", Sql(env, "SELECT SyoguKaizen || '|' || KsTanisuu FROM T101_KyjOyaSvc WHERE SvcDay = 20240499;"))
+            Assert.Equal("B014|326000|82", Sql(env, "SELECT AddNo || '|' || SvcCD || '|' || Tanisuu FROM T102_KyjKoSvc WHERE SvcDay = 20240499;"))
+        End Using
+    End Sub
+
+    '==================================================================
+    ' FormSelect サービス展開: a month of standard services from the contracts
+    '==================================================================
+    <Fact>
+    Public Sub ExpandTheMonthFromTheContracts()
+        Using env As New TestEnv
+            Seed(env)
+            Dim label As String = ""
+            Dim times As New List(Of Boolean)
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu, Nothing,
+                onList:=Sub(f, drv)
+                            YJKit.Click(f, "ButtonAllSelect")
+                            drv.OnForm("FormTenkai",
+                                       Sub(t)
+                                           label = Txt(t, "LabelMonth")
+                                           YJKit.Click(t, "ButtonOK")
+                                       End Sub)
+                            YJKit.Click(f, "ButtonSvcTenkai")
+                            For r As Integer = 1 To 2
+                                times.Add(Convert.ToString(ListGrid(f)(r, 11)) <> "")
+                            Next
+                        End Sub)
+            Assert.Equal("４月分", label)
+            Assert.Equal({"展開が完了しました。"}, msgs)
+            Assert.Equal({True, True}, times)
+            ' 佐藤 (ID 12) from the contract's first day 4/10, 山田 (ID 11) the whole month with his A014.
+            Assert.Equal("12|21|20240410|20240430|400|0" & vbLf & "11|30|20240401|20240430|400|76",
+                         Sql(env, "SELECT ShikyuuKanriID || '|' || COUNT(*) || '|' || MIN(SvcDay) || '|' || MAX(SvcDay) || '|' || MAX(KhTanisuu) || '|' || MAX(KsTanisuu) FROM T101_KyjOyaSvc GROUP BY ShikyuuKanriID ORDER BY MIN(KyjOyaSvcID);"))
+            Assert.Equal("0|30|30", Sql(env, "SELECT SUM(Joukyou) || '|' || COUNT(CyoukiNyuin) || '|' || COUNT(HkfSyhBrf) FROM T101_KyjOyaSvc WHERE ShikyuuKanriID = 11;"))
+            Assert.Equal("11|60" & vbLf & "12|21", Sql(env, "SELECT ShikyuuKanriID || '|' || COUNT(*) FROM T102_KyjKoSvc GROUP BY ShikyuuKanriID ORDER BY ShikyuuKanriID;"))
+            ' Costs: the default daily cost for both, the four subsidy items for 山田.
+            Assert.Equal("11|150|45600" & vbLf & "12|21|4620", Sql(env, "SELECT ShikyuuKanriID || '|' || COUNT(*) || '|' || SUM(Kingaku) FROM T103_KyjKoHiyou GROUP BY ShikyuuKanriID ORDER BY ShikyuuKanriID;"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TeikyoPrintNeedsAChosenRecipient()
+        Using env As New TestEnv
+            Seed(env)
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu, Nothing,
+                onList:=Sub(f, drv) YJKit.Click(f, "ButtonTeikyoPrint"))
+            Assert.Equal({"出力する受給者を選択してください。"}, msgs)
         End Using
     End Sub
 

@@ -39,8 +39,8 @@ Module ModuleBelbeRen
         Dim FilePath As String
         Dim RegClass As New DordaVo.ClassComReg
 
-        '正規な起動かを調べる
-        If ComandLine.Length = 0 OrElse Mid(ComandLine(0), 1, 2) <> "YJ" Then
+        '正規な起動かを調べる（メニュー "YJ..." または単独起動の入力プログラム QuaroVia から）
+        If ComandLine.Length = 0 OrElse (Mid(ComandLine(0), 1, 2) <> "YJ" AndAlso ComandLine(0) <> "QuaroVia") Then
             MsgBox("不正な起動です。", MsgBoxStyle.Exclamation, "ゆう！ケア")
             End
         End If
