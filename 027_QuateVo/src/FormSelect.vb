@@ -391,11 +391,10 @@ Public Class FormSelect
         Dim UpdTime As Object
 
         RowCurrent = FGridList.Row
-        '行が選ばれていないときは先頭の受給者
-        If RowCurrent < FGridList.Rows.Fixed Then
-            RowCurrent = FGridList.Rows.Fixed
+        If RowCurrent < FGridList.Rows.Fixed Or RowCurrent > FGridList.Rows.Count - 1 Then
+            MsgBox("受給者を選択してください。", vbExclamation + vbOKOnly, "ゆう！ケア")
+            Return
         End If
-        If RowCurrent > FGridList.Rows.Count - 1 Then Return
 
         '選択項目をグローバル項目にセット（IDは数値のみ）
         strSelJgSvcID = CInt(LabelJigyoCD.Tag).ToString

@@ -276,7 +276,7 @@ Partial Public Class FormServiceInput
                                 decUsed(intK) += TimeToNumber(CStr(FGridEntryService.Item(intRow, EntrySvcCol.JikanSu)))
                             End If
                             If decUsed(intK) > CDec(.Item("KeiyakuRyou")) Then
-                                FGridEntryService.SetCellStyle(intRow, EntrySvcCol.TimeFrom, FGridEntryService.Styles("Over"))
+                                FGridEntryService.GetCellRange(intRow, EntrySvcCol.TimeFrom).Style = FGridEntryService.Styles("Over")
                             End If
                             Exit For
                         End If

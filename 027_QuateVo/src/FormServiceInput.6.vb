@@ -347,7 +347,7 @@ EXIT_PROC:
             StyleNAme = "ComboSvcCD" & RowPos
             FGridServiceList.Styles.Add(StyleNAme)
             FGridServiceList.Styles(StyleNAme).ComboList = ComboList1
-            FGridServiceList.SetCellStyle(RowPos, 2, FGridServiceList.Styles(StyleNAme))
+            FGridServiceList.GetCellRange(RowPos, 2).Style = FGridServiceList.Styles(StyleNAme)
             AryWork = ComboList1.Split("|")
             ' The first combo entry becomes the row's initial value.
             FGridServiceList(RowPos, 1) = AryWork(0)
@@ -355,14 +355,14 @@ EXIT_PROC:
             StyleNAme = "ComboSvcMei" & RowPos
             FGridServiceList.Styles.Add(StyleNAme)
             FGridServiceList.Styles(StyleNAme).ComboList = ComboList2
-            FGridServiceList.SetCellStyle(RowPos, 3, FGridServiceList.Styles(StyleNAme))
+            FGridServiceList.GetCellRange(RowPos, 3).Style = FGridServiceList.Styles(StyleNAme)
             AryWork = ComboList2.Split("|")
             FGridServiceList(RowPos, 3) = AryWork(0)
 
             StyleNAme = "ComboTanisu" & RowPos
             FGridServiceList.Styles.Add(StyleNAme)
             FGridServiceList.Styles(StyleNAme).ComboList = ComboList3
-            FGridServiceList.SetCellStyle(RowPos, 5, FGridServiceList.Styles(StyleNAme))
+            FGridServiceList.GetCellRange(RowPos, 5).Style = FGridServiceList.Styles(StyleNAme)
             AryWork = ComboList3.Split("|")
             FGridServiceList(RowPos, 4) = AryWork(0)
 

@@ -537,9 +537,8 @@ Partial Public Class FormServiceInput
 
         If mode <> DataType.SvcOnly Then
             StrSQL = "DELETE FROM T033_KoHiyou" & WhereString
-            ' In charge-only mode with a parent ID, the delete narrows to one charge record: that
-            ' parent, unit and day.
-            If mode = DataType.HiyoOnly And OyaID >= 0 Then
+            ' In charge-only mode a cost without a parent (ID -1) narrows to that unit and day.
+            If mode = DataType.HiyoOnly And OyaID < 0 Then
                 StrSQL = StrSQL & " AND OyaSvcID = " & OyaID
                 StrSQL = StrSQL & " AND FukaTani = " & SanteiTani
                 StrSQL = StrSQL & " AND SvcDay = " & intSvcDate

@@ -694,7 +694,6 @@ Module ModuleMakeService
                 .NextDay = NextDay
                 .AddNo = IIf(Idou, "A035", "")
             End With
-            i += 1
         Next
         dv.Dispose()
         dv = Nothing

@@ -283,7 +283,7 @@ Namespace C1.Win.C1FlexGrid
         End Function
 
         ''' <summary>セルに値を置く (列の DataType があればその型にする)。CellChanged を起こす。</summary>
-        Friend Function SetData(ByVal row As Integer, ByVal col As Integer, ByVal value As Object) As Boolean
+        Public Function SetData(ByVal row As Integer, ByVal col As Integer, ByVal value As Object) As Boolean
             Dim r As Row = _rows(row)
             Dim c As Column = _cols(col)
             Dim t As Type = GetStyleDisplay(row, col).DataType

@@ -2,7 +2,7 @@
 Namespace C1.Win.C1FlexGrid
 
     ''' <summary>セルの範囲 (r1,c1)-(r2,c2)</summary>
-    Public Structure CellRange
+    Public Class CellRange
 
         Friend _grid As C1FlexGrid
         Public r1 As Integer
@@ -78,7 +78,7 @@ Namespace C1.Win.C1FlexGrid
             End Get
         End Property
 
-    End Structure
+    End Class
 
     Public Delegate Sub RangeEventHandler(ByVal sender As Object, ByVal e As RangeEventArgs)
     Public Delegate Sub RowColEventHandler(ByVal sender As Object, ByVal e As RowColEventArgs)
