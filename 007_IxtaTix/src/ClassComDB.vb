@@ -489,4 +489,60 @@ Public Class ClassComDB
 
     End Function
 
+    ' ==========================================================================
+    ' 値をパラメータ（?）で渡す版。SQL文の ? に Values を順に当てる。
+    ' ==========================================================================
+    Private Function ParamCommand(ByVal strSQL As String, ByVal Values() As Object) As OleDbCommand
+        Dim cmd As New OleDbCommand(strSQL, con)
+        If IsNothing(trn) = False Then
+            cmd.Transaction = trn
+        End If
+        For i As Integer = 0 To Values.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, If(Values(i), DBNull.Value))
+        Next
+        Return cmd
+    End Function
+
+    'SQL文を実行（パラメータ付き）
+    Public Function ExecuteSQL(ByVal strSQL As String, ByVal Values() As Object) As Boolean
+        Try
+            Using cmd As OleDbCommand = ParamCommand(strSQL, Values)
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            Call New DordaVo.ClassComProc().SystemErrMsgShow("データ更新エラー", ex.Message)
+            My.Application.Log.WriteException(ex)
+            Return False
+        End Try
+        Return True
+    End Function
+
+    'データ取得（パラメータ付き）
+    Public Function OpenReader(ByRef dr As OleDbDataReader, ByVal strSQL As String, ByVal Values() As Object) As Boolean
+        Try
+            Using cmd As OleDbCommand = ParamCommand(strSQL, Values)
+                dr = cmd.ExecuteReader()
+            End Using
+        Catch ex As Exception
+            Call New DordaVo.ClassComProc().SystemErrMsgShow("データ取得エラー", ex.Message)
+            My.Application.Log.WriteException(ex)
+            Return False
+        End Try
+        Return True
+    End Function
+
+    '単一値の取得（パラメータ付き）
+    Public Function GetScalar(ByVal strSQL As String, ByRef scalarObject As Object, ByVal Values() As Object) As Boolean
+        Try
+            Using cmd As OleDbCommand = ParamCommand(strSQL, Values)
+                scalarObject = cmd.ExecuteScalar()
+            End Using
+        Catch ex As Exception
+            Call New DordaVo.ClassComProc().SystemErrMsgShow("データ取得エラー", ex.Message)
+            My.Application.Log.WriteException(ex)
+            Return False
+        End Try
+        Return True
+    End Function
+
 End Class
