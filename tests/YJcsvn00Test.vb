@@ -12,8 +12,8 @@ Imports GrapeCity.Win.Calendar
 Public Class YJcsvn00Test
 
     Private Const Jgy As String = "1310000001"
-    ''' <summary>The list rows (sorted by kana): 1 = 佐藤 (ID 12), 2 = 山田 (ID 11).</summary>
-    Private Const RowSato As Integer = 1, RowYamada As Integer = 2
+    ''' <summary>The list row of 山田 (ID 11); the list is sorted by kana, so 佐藤 (ID 12) is row 1.</summary>
+    Private Const RowYamada As Integer = 2
 
     Private Shared Function Sql(ByVal env As TestEnv, ByVal text As String) As String
         Return YJKit.Sql(env, "YJMain", text).Replace(vbCrLf, vbLf)
@@ -200,8 +200,8 @@ Public Class YJcsvn00Test
                     shown.Add(Txt(f, "ComboTimeFrom") & "|" & Txt(f, "ComboTimeTo") & "|" & Txt(f, "LabelJikanSu") & "|" & Txt(f, "ComboServiceMei") & "|" & Txt(f, "LabelRiyoFutan") & Txt(f, "LabelFutanTani"))
                     ' The daily cost with DefaultFlg is checked for a new entry.
                     shown.Add(CStr(Grid(f, "FGridHiyoDayList")(1, 0)) & "|" & Combo(f, "ComboTimeFrom").Items.Count)
-                    Calendar(f).Selections.Add(#4/6/2024#)
-                    Calendar(f).Selections.Add(#4/8/2024#)
+                    Calendar(f).PerformClickDate(#4/6/2024#)
+                    Calendar(f).PerformClickDate(#4/8/2024#)
                     YJKit.Click(f, "ButtonSave")
                     Dim g As C1FlexGrid = Grid(f, "FGridEntryService")
                     For r As Integer = g.Rows.Fixed To g.Rows.Count - 1
@@ -258,12 +258,16 @@ Public Class YJcsvn00Test
             SeedService(env, 1, 20240405, "1001")
             SeedService(env, 2, 20240412, "2001")
             SeedService(env, 3, 20240510, "1001")
-            Dim afterOne As String = "", afterAll As String = ""
+            Dim afterOne As String = "", afterAll As String = "", marks As String = ""
             Dim inputTime As Object = "x"
             Dim msgs = OnInput(
                 Sub(f, drv)
+                    ' The cost calendar marks the days 5 and 12 (row = day within ten, column = tens).
+                    Dim days As C1FlexGrid = Grid(f, "FGridEntryHiyoDay")
+                    marks = days.GetCellRange(5, 0).StyleDisplay.Name & "|" & days.GetCellRange(2, 1).StyleDisplay.Name
                     ClickRow(Grid(f, "FGridEntryService"), 3)
                     YJKit.Click(f, "ButtonDelete")
+                    marks &= "|" & days.GetCellRange(5, 0).StyleDisplay.Name & "|" & days.GetCellRange(2, 1).StyleDisplay.Name
                     afterOne = Services(env).Split(CChar(vbLf)).Length & "|" & Costs(env)
                     YJKit.Click(f, "ButtonAllDelete")
                     afterAll = Grid(f, "FGridEntryService").Rows.Count & "|" & Grid(f, "FGridEntryHiyo").Rows.Count
@@ -272,6 +276,8 @@ Public Class YJcsvn00Test
             Assert.Equal({"選択されたサービスを削除します。" & vbCrLf & "同時に入力された費用も削除します。" & vbCrLf & vbCrLf & "よろしいですか？",
                           "当月入力済みの「サービス」「加算」「費用」をすべて削除します。" & vbCrLf & vbCrLf & "よろしいですか？"}, msgs)
             Assert.Equal("2|0|2|20240412|01|550" & vbLf & "0|3|20240510|01|550", afterOne)
+            ' Day 12 is a Friday; day 5's mark goes with its cost.
+            Assert.Equal("Entry|Entry|Normal|Entry", marks)
             ' Only the header rows stay; May is another month and stays.
             Assert.Equal("3|3", afterAll)
             Assert.Equal("3|20240510|09:00|11:00|2|91|1001|1000|1|90|0|", Services(env))
@@ -315,13 +321,13 @@ Public Class YJcsvn00Test
                     Check(f, "RadioService")
                     visible.Add(Grid(f, "FGridEntryHiyoDay").Visible & "|" & Grid(f, "FGridEntryHiyo").Visible)
                     YJKit.Click(f, "ButtonNew")
-                    Calendar(f).Selections.Add(#4/3/2024#)
+                    Calendar(f).PerformClickDate(#4/3/2024#)
                     YJKit.Click(f, "ButtonSave")
                     ' Cost only, daily: the cost stands alone (parent ID -1).
                     Check(f, "RadioHiyou")
                     visible.Add(Grid(f, "FGridEntryHiyoDay").Visible & "|" & Grid(f, "FGridEntryHiyo").Visible & "|" & YJKit.Ctl(f, "ButtonBikou").Enabled)
                     YJKit.Click(f, "ButtonNew")
-                    Calendar(f).Selections.Add(#4/10/2024#)
+                    Calendar(f).PerformClickDate(#4/10/2024#)
                     YJKit.Click(f, "ButtonSave")
                     ' Cost only, monthly: stored on the month's last day.
                     YJKit.Click(f, "ButtonNew")
@@ -368,7 +374,7 @@ Public Class YJcsvn00Test
                     YJKit.Click(f, "ButtonNew")
                     YJKit.Click(f, "ButtonSave")
                     ' No time.
-                    Calendar(f).Selections.Add(#4/2/2024#)
+                    Calendar(f).PerformClickDate(#4/2/2024#)
                     Combo(f, "ComboTimeTo").SelectedIndex = -1
                     CType(YJKit.Ctl(f, "GcDateTimeTo"), GrapeCity.Win.Editors.GcDate).Value = Nothing
                     YJKit.Click(f, "ButtonSave")
@@ -380,13 +386,13 @@ Public Class YJcsvn00Test
                     ' Cost only with no cost checked, then a day that has its cost already.
                     Check(f, "RadioHiyou")
                     YJKit.Click(f, "ButtonNew")
-                    Calendar(f).Selections.Add(#4/2/2024#)
+                    Calendar(f).PerformClickDate(#4/2/2024#)
                     Grid(f, "FGridHiyoDayList")(1, 0) = False
                     YJKit.Click(f, "ButtonSave")
                     Grid(f, "FGridHiyoDayList")(1, 0) = True
                     YJKit.Click(f, "ButtonSave")
                     YJKit.Click(f, "ButtonNew")
-                    Calendar(f).Selections.Add(#4/2/2024#)
+                    Calendar(f).PerformClickDate(#4/2/2024#)
                     YJKit.Click(f, "ButtonSave")
                     YJKit.Click(f, "ButtonCancel")
                 End Sub)
@@ -395,6 +401,80 @@ Public Class YJcsvn00Test
             Assert.Equal("08:00", hours)
             Assert.Equal("1|20240402|22:00|06:00|8|91|1001|1000|1|90|0|", Services(env))
             Assert.Equal("0|-1|20240402|01|550" & vbLf & "0|1|20240402|01|550", Costs(env))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RowChoiceChecksAndGridSelectAll()
+        Using env As New TestEnv
+            Seed(env)
+            SeedService(env, 1, 20240405, "1001")
+            SeedService(env, 2, 20240412, "2001")
+            Dim days As New List(Of String)
+            Dim msgs = OnInput(
+                Sub(f, drv)
+                    ' Nothing chosen: edit, delete and remark refuse.
+                    YJKit.Click(f, "ButtonEdit")
+                    YJKit.Click(f, "ButtonDelete")
+                    YJKit.Click(f, "ButtonBikou")
+                    ' Select all: both rows, and the calendar shows their days.
+                    YJKit.Click(f, "ButtonGridSelect")
+                    days.Add(Grid(f, "FGridEntryService").Rows.Selected.Count & "|" &
+                             String.Join(",", Enumerable.Range(0, Calendar(f).Selections.Count).Select(Function(i) Format(Calendar(f).Selections(i), "dd"))))
+                    YJKit.Click(f, "ButtonEdit")
+                    YJKit.Click(f, "ButtonBikou")
+                End Sub)
+            Assert.Equal({"修正するサービスまたは費用を選択してください。", "削除するサービスまたは費用を選択してください。", "編集する行を選択してください。",
+                          "複数のサービスまたは費用が選択されています。" & vbCrLf & "修正は１つずつ行ってください。",
+                          "複数の行が選択されています。" & vbCrLf & "修正は１行ずつ行ってください。"}, msgs)
+            Assert.Equal({"2|05,12"}, days)
+            ' Nothing changed.
+            Assert.Equal(2, Services(env).Split(CChar(vbLf)).Length)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CalendarDayPicksItsRows()
+        Using env As New TestEnv
+            Seed(env)
+            SeedService(env, 1, 20240405, "1001")
+            SeedService(env, 2, 20240412, "2001")
+            Dim seen As New List(Of String)
+            OnInput(
+                Sub(f, drv)
+                    ' A day clicked outside editing selects the rows of that day and shows the first.
+                    Calendar(f).PerformClickDate(#4/12/2024#)
+                    Dim g As C1FlexGrid = Grid(f, "FGridEntryService")
+                    seen.Add(String.Join(",", g.Rows.Selected.Select(Function(r) r.Index)) & "|" & Txt(f, "ComboServiceMei") & "|" & Txt(f, "LabelJikanSu"))
+                    ' Clicked again, the day and its rows are let go.
+                    Calendar(f).PerformClickDate(#4/12/2024#)
+                    seen.Add(g.Rows.Selected.Count & "|" & Calendar(f).Selections.Count)
+                End Sub)
+            Assert.Equal({"4|日中一時支援（４時間）|02:00", "0|0"}, seen)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 一覧クリア drops the rows' selection and the calendar's days (the code sets Row = -1, which
+    ''' in C1FlexGrid's ListBox mode leaves no row selected), so a delete after it finds nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub GridClearDropsTheSelection()
+        Using env As New TestEnv
+            Seed(env)
+            SeedService(env, 1, 20240405, "1001")
+            SeedService(env, 2, 20240412, "2001")
+            Dim after As String = ""
+            Dim msgs = OnInput(
+                Sub(f, drv)
+                    YJKit.Click(f, "ButtonGridSelect")
+                    YJKit.Click(f, "ButtonGridClear")
+                    after = Grid(f, "FGridEntryService").Rows.Selected.Count & "|" & Calendar(f).Selections.Count
+                    YJKit.Click(f, "ButtonDelete")
+                End Sub)
+            Assert.Equal("0|0", after)
+            Assert.Equal({"削除するサービスまたは費用を選択してください。"}, msgs)
+            Assert.Equal(2, Services(env).Split(CChar(vbLf)).Length)
         End Using
     End Sub
 

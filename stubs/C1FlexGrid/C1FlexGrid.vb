@@ -411,7 +411,8 @@ Namespace C1.Win.C1FlexGrid
             Set(ByVal value As Integer)
                 Dim c As Integer = _col
                 If value >= 0 AndAlso c < 0 Then c = Math.Min(_cols.Fixed, _cols.Count - 1)
-                MoveTo(value, c, value, c)
+                ' A cursor taken off the grid (-1) also drops the ListBox marks.
+                MoveTo(value, c, value, c, If(value < 0, ListMark.Only, ListMark.None))
             End Set
         End Property
 
