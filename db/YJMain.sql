@@ -829,7 +829,7 @@ CREATE TABLE T301_IryBas (
 
 CREATE TABLE T302_IryDtl (
     IryBasID INTEGER,
-    SvcKbn INTEGER
+    SvcKbn TEXT
 );
 
 CREATE TABLE T901_Zokugara (

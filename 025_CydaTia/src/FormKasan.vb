@@ -598,6 +598,9 @@ Public Class FormKasan
 
 		MsgBox("加算情報を保存しました。", MsgBoxStyle.Information, "ゆう！ケア")
 		SaveFlg = True
+		' Mono already ran FormClosing (and cancelled it) when ButtonSave set DialogResult, before
+		' this handler; setting it again closes the form now that the save is done.
+		Me.DialogResult = DialogResult.OK
 	End Sub
 
     ''' <summary>

@@ -222,9 +222,9 @@ Partial Public Class FormKeiyaku
         SQL = SQL & " LEFT JOIN T011_Shicyouson AS T011"
         SQL = SQL & " ON (T024.ShicyousonCD = T011.ShicyousonCD"
         SQL = SQL & " AND T011.FukushiCD = '0')"
-        SQL = SQL & " WHERE T024.JkyID = " & JkyID
+        SQL = SQL & " WHERE T024.JkyID = ?"
         SQL = SQL & " ORDER BY T024.FromDay DESC"
-        If ComDB.DataFill(dsSikyu, SQL, "T024", True) = False Then Return False
+        If ParamFill(ComDB, dsSikyu, SQL, "T024", JkyID) = False Then Return False
 
         '契約できるサービス（支給内容）
         SQL = "SELECT T025.ShikyuuKanriID,T025.FromDay,T025.ToDay,T025.HiyouSyuruiCD"
@@ -233,9 +233,9 @@ Partial Public Class FormKeiyaku
         SQL = SQL & " FROM T025_JkySkyNx AS T025"
         SQL = SQL & " LEFT JOIN T902_SvcSyuruiList AS T902"
         SQL = SQL & " ON T025.SvcSyuruiCD = T902.SvcSyuruiCD"
-        SQL = SQL & " WHERE T025.JkyID = " & JkyID
+        SQL = SQL & " WHERE T025.JkyID = ?"
         SQL = SQL & " ORDER BY T025.FromDay DESC,T025.SvcSyuruiCD,T025.SvcNx1CD"
-        If ComDB.DataFill(dsService, SQL, "T025", True) = False Then Return False
+        If ParamFill(ComDB, dsService, SQL, "T025", JkyID) = False Then Return False
 
         'サービス内容名称
         SQL = "SELECT SvcSyuruiCD,SvcNx1CD,SvcNx1Mei,FromDay,ToDay FROM M902_ShikyuCDList"
@@ -274,9 +274,9 @@ Partial Public Class FormKeiyaku
         SQL = SQL & " ON T026.JgySvcKanriID = T003.JgySvcKanriID)"
         SQL = SQL & " LEFT JOIN T051_AddKeiyaku AS T051"
         SQL = SQL & " ON T026.KeiyakuID = T051.KeiyakuID"
-        SQL = SQL & " WHERE T026.JkyID = " & JkyID
+        SQL = SQL & " WHERE T026.JkyID = ?"
         SQL = SQL & " ORDER BY T026.FromDay,T026.SvcSyuruiCD,T026.SvcNx1CD"
-        If ComDB.DataFill(dsKeiyaku, SQL, "T026", True) = False Then Return False
+        If ParamFill(ComDB, dsKeiyaku, SQL, "T026", JkyID) = False Then Return False
 
         '数量は時間（2.5時間など）を持つため実数の列にする
         DoubleColumnSet(dsKeiyaku, "KeiyakuRyou", "AddKeiyakuRyou")
@@ -433,11 +433,11 @@ Partial Public Class FormKeiyaku
     Private Sub SvcJigyoComboSet(ByVal SvcCD As String)
         Dim SQL As String
         SQL = "SELECT * FROM (" & T003NewSQL() & ") AS T003"
-        SQL = SQL & " WHERE T003.SvcSyuruiCD = '" & Replace(SvcCD, "'", "''") & "'"
+        SQL = SQL & " WHERE T003.SvcSyuruiCD = ?"
         SQL = SQL & " ORDER BY T003.JgyNo,T003.JgySvcKanriID"
         EventFlg = False
         ComboJigyo.Items.Clear()
-        If ComDB.DataFill(dsSvcJigyo, SQL, "T003", True) = True Then
+        If ParamFill(ComDB, dsSvcJigyo, SQL, "T003", SvcCD) = True Then
             For Each dr As DataRow In dsSvcJigyo.Tables(0).Rows
                 ComboJigyo.Items.Add(dr("JgyNo").ToString & ":" & dr("SvcJgyMei").ToString)
             Next
@@ -578,10 +578,10 @@ Partial Public Class FormKeiyaku
         If GroupHosoku.Visible = False Then Exit Sub
 
         SQL = "SELECT * FROM T030_HosokuKyufu"
-        SQL = SQL & " WHERE ShikyuuKanriID = " & ShikyuuKanriID
-        SQL = SQL & " AND JgySvcKanriID = " & JgySvcKanriID
+        SQL = SQL & " WHERE ShikyuuKanriID = ?"
+        SQL = SQL & " AND JgySvcKanriID = ?"
         SQL = SQL & " ORDER BY FromDay DESC"
-        If ComDB.DataFill(ds, SQL, "T030", True) = True Then
+        If ParamFill(ComDB, ds, SQL, "T030", ShikyuuKanriID, JgySvcKanriID) = True Then
             EventFlg = False
             FGridHosoku.Rows.Count = ds.Tables(0).Rows.Count + 1
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
@@ -803,11 +803,11 @@ Partial Public Class FormKeiyaku
                 Return 0
         End Select
         SQL = "SELECT COUNT(*) FROM M902_ShikyuCDList"
-        SQL = SQL & " WHERE SvcSyuruiCD = '" & Replace(svsyu, "'", "''") & "'"
-        SQL = SQL & " AND SvcNx1CD = '" & Replace(nx1, "'", "''") & "'"
-        SQL = SQL & " AND FromDay <= " & CInt(yyyyMM) & "31"
-        SQL = SQL & " AND ToDay >= " & CInt(yyyyMM) & "01"
-        If ComDBSvc.GetScalar(SQL, obj, True) = False Then Return 0
+        SQL = SQL & " WHERE SvcSyuruiCD = ?"
+        SQL = SQL & " AND SvcNx1CD = ?"
+        SQL = SQL & " AND FromDay <= ?"
+        SQL = SQL & " AND ToDay >= ?"
+        If ParamScalar(ComDBSvc, SQL, obj, svsyu, nx1, CInt(yyyyMM) * 100 + 31, CInt(yyyyMM) * 100 + 1) = False Then Return 0
         Return CInt(obj)
     End Function
 #End Region
@@ -1362,31 +1362,31 @@ Partial Public Class FormKeiyaku
             '同じ支給決定・事業者の契約がほかに無い時だけ、補足給付・加算も削除する
             obj = New Object
             SQL = "SELECT COUNT(*) FROM T026_Keiyaku"
-            SQL = SQL & " WHERE ShikyuuKanriID = " & CInt(.Item("ShikyuuKanriID"))
-            SQL = SQL & " AND JgySvcKanriID = " & CInt(.Item("JgySvcKanriID"))
-            SQL = SQL & " AND KeiyakuID <> " & CInt(.Item("KeiyakuID"))
-            If ComDB.GetScalar(SQL, obj, True) = False Then Exit Sub
+            SQL = SQL & " WHERE ShikyuuKanriID = ?"
+            SQL = SQL & " AND JgySvcKanriID = ?"
+            SQL = SQL & " AND KeiyakuID <> ?"
+            If ParamScalar(ComDB, SQL, obj, .Item("ShikyuuKanriID"), .Item("JgySvcKanriID"), .Item("KeiyakuID")) = False Then Exit Sub
 
             If ComDB.OpenConnection() = False Then Exit Sub
             ComDB.BeginTransaction()
 
-            SQL = "DELETE FROM T026_Keiyaku WHERE KeiyakuID = " & CInt(.Item("KeiyakuID"))
-            flg = ComDB.ExecuteSQL(SQL, False)
+            SQL = "DELETE FROM T026_Keiyaku WHERE KeiyakuID = ?"
+            flg = ComDB.ExecuteSQL(SQL, New Object() {.Item("KeiyakuID")})
             If flg = True Then
-                SQL = "DELETE FROM T051_AddKeiyaku WHERE KeiyakuID = " & CInt(.Item("KeiyakuID"))
-                flg = ComDB.ExecuteSQL(SQL, False)
+                SQL = "DELETE FROM T051_AddKeiyaku WHERE KeiyakuID = ?"
+                flg = ComDB.ExecuteSQL(SQL, New Object() {.Item("KeiyakuID")})
             End If
             If flg = True And CInt(obj) = 0 Then
                 SQL = "DELETE FROM T030_HosokuKyufu"
-                SQL = SQL & " WHERE ShikyuuKanriID = " & CInt(.Item("ShikyuuKanriID"))
-                SQL = SQL & " AND JgySvcKanriID = " & CInt(.Item("JgySvcKanriID"))
-                flg = ComDB.ExecuteSQL(SQL, False)
+                SQL = SQL & " WHERE ShikyuuKanriID = ?"
+                SQL = SQL & " AND JgySvcKanriID = ?"
+                flg = ComDB.ExecuteSQL(SQL, New Object() {.Item("ShikyuuKanriID"), .Item("JgySvcKanriID")})
                 If flg = True Then
                     SQL = "DELETE FROM T038_JkyAdd"
-                    SQL = SQL & " WHERE SKanriID = " & CInt(.Item("ShikyuuKanriID"))
-                    SQL = SQL & " AND SvcSyuruiCD = '" & Replace(.Item("SvcSyuruiCD").ToString, "'", "''") & "'"
-                    SQL = SQL & " AND JgySvcKanriID = " & CInt(.Item("JgySvcKanriID"))
-                    flg = ComDB.ExecuteSQL(SQL, False)
+                    SQL = SQL & " WHERE SKanriID = ?"
+                    SQL = SQL & " AND SvcSyuruiCD = ?"
+                    SQL = SQL & " AND JgySvcKanriID = ?"
+                    flg = ComDB.ExecuteSQL(SQL, New Object() {.Item("ShikyuuKanriID"), .Item("SvcSyuruiCD").ToString, .Item("JgySvcKanriID")})
                 End If
             End If
 
@@ -1425,7 +1425,7 @@ Partial Public Class FormKeiyaku
                 frm.AddSikyuID = CInt(.Item("ShikyuuKanriID"))
                 frm.AddService = .Item("SvcSyuruiCD").ToString
                 frm.AddJigyoSvcID = CInt(.Item("JgySvcKanriID"))
-                frm.ShowDialog(Me)
+                frm.ShowDialog()
             End Using
         End With
     End Sub

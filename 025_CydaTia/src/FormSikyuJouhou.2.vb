@@ -330,7 +330,7 @@ Partial Public Class FormSikyuJouhou
             End If
 
             ' The new period starts the day after the latest period ends.
-            WORKDATEFROM = Format(DateAdd(DateInterval.Day, 1, FGridRiyoFtn(1, 2)), "yyyyMMdd")
+            WORKDATEFROM = Format(DateAdd(DateInterval.Day, 1, CDate(Format(CInt(FGridRiyoFtn.GetUserData(1, 2)), "####/##/##"))), "yyyyMMdd")
         Else
 
             If GcDateRiyoFtnFrom.Value Is Nothing Then

@@ -274,10 +274,10 @@ Partial Public Class FormSikyuJouhou
         '上限額管理の対象事業所（T037）
         SQL = "SELECT T037.JgyNo,T071.JgyMei FROM T037_JgkSvcJgy AS T037"
         SQL = SQL & " LEFT JOIN T071_OtherJgy AS T071 ON T037.JgyNo = T071.JgyNo"
-        SQL = SQL & " WHERE T037.ShikyuuKanriID = " & CInt(dr("ShikyuuKanriID"))
-        SQL = SQL & " AND T037.FromDay = " & CInt(dr("FromDay"))
+        SQL = SQL & " WHERE T037.ShikyuuKanriID = ?"
+        SQL = SQL & " AND T037.FromDay = ?"
         SQL = SQL & " ORDER BY T037.JgyNo"
-        If ComDB.DataFill(ds, SQL, "T037", True) = True Then
+        If ParamFill(ComDB, ds, SQL, "T037", dr("ShikyuuKanriID"), dr("FromDay")) = True Then
             FGridJigyo.Rows.Count = ds.Tables("T037").Rows.Count + 1
             For i = 0 To ds.Tables("T037").Rows.Count - 1
                 FGridJigyo(i + 1, 0) = ds.Tables("T037").Rows(i)("JgyNo").ToString
@@ -287,9 +287,9 @@ Partial Public Class FormSikyuJouhou
 
         '利用者負担額（T039）
         SQL = "SELECT * FROM T039_RyoFtn"
-        SQL = SQL & " WHERE ShikyuuKanriID = " & CInt(dr("ShikyuuKanriID"))
+        SQL = SQL & " WHERE ShikyuuKanriID = ?"
         SQL = SQL & " ORDER BY FromDay DESC"
-        If ComDB.DataFill(ds, SQL, "T039", False) = True Then
+        If ParamFill(ComDB, ds, SQL, "T039", dr("ShikyuuKanriID")) = True Then
             EventFlg = False
             FGridRiyoFtn.Rows.Count = ds.Tables("T039").Rows.Count + 1
             For i = 0 To ds.Tables("T039").Rows.Count - 1
@@ -314,9 +314,9 @@ Partial Public Class FormSikyuJouhou
 
         '補足給付額（T040）
         SQL = "SELECT * FROM T040_HskKyfGaku"
-        SQL = SQL & " WHERE ShikyuuKanriID = " & CInt(dr("ShikyuuKanriID"))
+        SQL = SQL & " WHERE ShikyuuKanriID = ?"
         SQL = SQL & " ORDER BY FromDay DESC"
-        If ComDB.DataFill(ds, SQL, "T040", False) = True Then
+        If ParamFill(ComDB, ds, SQL, "T040", dr("ShikyuuKanriID")) = True Then
             EventFlg = False
             FGridHosoku.Rows.Count = ds.Tables("T040").Rows.Count + 1
             For i = 0 To ds.Tables("T040").Rows.Count - 1
@@ -511,7 +511,7 @@ Partial Public Class FormSikyuJouhou
         Dim i As Integer, j As Integer
         Dim found As Boolean
         Using frm As New FormServiceJigyo
-            If frm.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
             If CStr(frm.JigyoNo) = "" Then Exit Sub
             JgyNo = Split(CStr(frm.JigyoNo), ",")
             JgyMei = Split(CStr(frm.JigyoName), ",")
@@ -757,11 +757,11 @@ Partial Public Class FormSikyuJouhou
 
         '期間内の契約があれば削除しない
         SQL = "SELECT COUNT(*) FROM T026_Keiyaku"
-        SQL = SQL & " WHERE ShikyuuKanriID = " & CInt(dr("ShikyuuKanriID"))
-        SQL = SQL & " AND FromDay <= " & CInt(dr("ToDay"))
-        SQL = SQL & " AND ToDay >= " & CInt(dr("FromDay"))
+        SQL = SQL & " WHERE ShikyuuKanriID = ?"
+        SQL = SQL & " AND FromDay <= ?"
+        SQL = SQL & " AND ToDay >= ?"
         obj = New Object
-        If ComDB.GetScalar(SQL, obj, True) = False Then Exit Sub
+        If ParamScalar(ComDB, SQL, obj, dr("ShikyuuKanriID"), dr("ToDay"), dr("FromDay")) = False Then Exit Sub
         If CInt(obj) > 0 Then
             MsgBox("この支給決定期間には契約情報があります。" & vbCrLf & _
                    "削除する場合は、先に" & vbCrLf & _
@@ -777,24 +777,24 @@ Partial Public Class FormSikyuJouhou
         If ComDB.OpenConnection() = False Then Exit Sub
         ComDB.BeginTransaction()
         SQL = "DELETE FROM T024_Shikyuu"
-        SQL = SQL & " WHERE ShikyuuKanriID = " & CInt(dr("ShikyuuKanriID"))
-        SQL = SQL & " AND FromDay = " & CInt(dr("FromDay"))
-        flg = ComDB.ExecuteSQL(SQL, False)
+        SQL = SQL & " WHERE ShikyuuKanriID = ?"
+        SQL = SQL & " AND FromDay = ?"
+        flg = ComDB.ExecuteSQL(SQL, New Object() {dr("ShikyuuKanriID"), dr("FromDay")})
         If flg = True Then
             SQL = "DELETE FROM T037_JgkSvcJgy"
-            SQL = SQL & " WHERE ShikyuuKanriID = " & CInt(dr("ShikyuuKanriID"))
-            SQL = SQL & " AND FromDay = " & CInt(dr("FromDay"))
-            flg = ComDB.ExecuteSQL(SQL, False)
+            SQL = SQL & " WHERE ShikyuuKanriID = ?"
+            SQL = SQL & " AND FromDay = ?"
+            flg = ComDB.ExecuteSQL(SQL, New Object() {dr("ShikyuuKanriID"), dr("FromDay")})
         End If
         '同じ支給IDの期間がほかに無ければ、利用者負担・補足給付・支給内容も削除
         If flg = True Then
             obj = New Object
-            SQL = "SELECT COUNT(*) FROM T024_Shikyuu WHERE ShikyuuKanriID = " & CInt(dr("ShikyuuKanriID"))
-            flg = ComDB.GetScalar(SQL, obj, False)
+            SQL = "SELECT COUNT(*) FROM T024_Shikyuu WHERE ShikyuuKanriID = ?"
+            flg = ComDB.GetScalar(SQL, obj, New Object() {dr("ShikyuuKanriID")})
             If flg = True AndAlso CInt(obj) = 0 Then
                 For Each tbl As String In New String() {"T039_RyoFtn", "T040_HskKyfGaku", "T025_JkySkyNx", "T052_AddSkyNx"}
-                    SQL = "DELETE FROM " & tbl & " WHERE ShikyuuKanriID = " & CInt(dr("ShikyuuKanriID"))
-                    flg = ComDB.ExecuteSQL(SQL, False)
+                    SQL = "DELETE FROM " & tbl & " WHERE ShikyuuKanriID = ?"
+                    flg = ComDB.ExecuteSQL(SQL, New Object() {dr("ShikyuuKanriID")})
                     If flg = False Then Exit For
                 Next
             End If

@@ -258,9 +258,9 @@ Partial Public Class FormSikyuNaiyou
         SQL = SQL & " LEFT JOIN T011_Shicyouson AS T011"
         SQL = SQL & " ON (T024.ShicyousonCD = T011.ShicyousonCD"
         SQL = SQL & " AND T011.FukushiCD = '0')"
-        SQL = SQL & " WHERE T024.JkyID = " & CInt(FGridJukyu(SelectJukyuRowNo, 7))
+        SQL = SQL & " WHERE T024.JkyID = ?"
         SQL = SQL & " ORDER BY T024.FromDay DESC"
-        If ComDB.DataFill(dsSikyu, SQL, "T024", True) = False Then Return False
+        If ParamFill(ComDB, dsSikyu, SQL, "T024", CInt(FGridJukyu(SelectJukyuRowNo, 7))) = False Then Return False
 
         EventFlg = False
         FGridRireki.Rows.Count = dsSikyu.Tables(0).Rows.Count + 1
@@ -303,9 +303,9 @@ Partial Public Class FormSikyuNaiyou
         SQL = SQL & " FROM T025_JkySkyNx AS T025"
         SQL = SQL & " LEFT JOIN T052_AddSkyNx AS T052"
         SQL = SQL & " ON T025.JkySkyNxID = T052.JkySkyNxID"
-        SQL = SQL & " WHERE T025.ShikyuuKanriID = " & ShikyuuKanriID
+        SQL = SQL & " WHERE T025.ShikyuuKanriID = ?"
         SQL = SQL & " ORDER BY T025.FromDay,T025.SvcSyuruiCD,T025.SvcNx1CD"
-        If ComDB.DataFill(dsNaiyou, SQL, "T025", True) = False Then Return False
+        If ParamFill(ComDB, dsNaiyou, SQL, "T025", ShikyuuKanriID) = False Then Return False
 
         '名称（M902）
         SQL = "SELECT SvcSyuruiCD,SvcSyuruiMei,SvcNx1CD,SvcNx1Mei,FromDay,ToDay FROM M902_ShikyuCDList"
@@ -492,13 +492,13 @@ Partial Public Class FormSikyuNaiyou
         If ComDBSvc.OpenConnection() = False Then Exit Sub
         strSQL = "SELECT SvcSyuruiCD,MAX(SvcSyuruiMei) AS SvcMei"
         strSQL = strSQL & " FROM M902_ShikyuCDList"
-        strSQL = strSQL & " WHERE FromDay <= " & CInt(NenGetu) & "31"
-        strSQL = strSQL & " AND ToDay >= " & CInt(NenGetu) & "01"
+        strSQL = strSQL & " WHERE FromDay <= ?"
+        strSQL = strSQL & " AND ToDay >= ?"
         strSQL = strSQL & " GROUP BY SvcSyuruiCD"
         strSQL = strSQL & " ORDER BY SvcSyuruiCD"
         OleDbReader = Nothing
         EventFlg = False
-        If ComDBSvc.OpenReader(OleDbReader, strSQL) = True Then
+        If ComDBSvc.OpenReader(OleDbReader, strSQL, New Object() {CInt(NenGetu) * 100 + 31, CInt(NenGetu) * 100 + 1}) = True Then
             Do Until OleDbReader.Read = False
                 If SvcHiyouSyurui(OleDbReader("SvcSyuruiCD").ToString) = Hiyou Then
                     ComboSvcSyurui.Items.Add(OleDbReader("SvcSyuruiCD").ToString & ":" & OleDbReader("SvcMei").ToString)
@@ -760,13 +760,15 @@ Partial Public Class FormSikyuNaiyou
         If SikyuRowNo < 1 Then Exit Sub
 
         SQL = "SELECT COUNT(*) FROM T026_Keiyaku"
-        SQL = SQL & " WHERE ShikyuuKanriID = " & CInt(FGridRireki(FGridRireki.Row, 7))
-        SQL = SQL & " AND SvcSyuruiCD = '" & Replace(FGridSikyu(SikyuRowNo, 0).ToString, "'", "''") & "'"
-        SQL = SQL & " AND SvcNx1CD = '" & Replace(FGridSikyu.GetUserData(SikyuRowNo, 2).ToString, "'", "''") & "'"
-        SQL = SQL & " AND FromDay <= " & CInt(FGridSikyu.GetUserData(SikyuRowNo, 5))
-        SQL = SQL & " AND ToDay >= " & CInt(FGridSikyu.GetUserData(SikyuRowNo, 4))
+        SQL = SQL & " WHERE ShikyuuKanriID = ?"
+        SQL = SQL & " AND SvcSyuruiCD = ?"
+        SQL = SQL & " AND SvcNx1CD = ?"
+        SQL = SQL & " AND FromDay <= ?"
+        SQL = SQL & " AND ToDay >= ?"
         obj = New Object
-        If ComDB.GetScalar(SQL, obj, True) = False Then Exit Sub
+        If ParamScalar(ComDB, SQL, obj, CInt(FGridRireki(FGridRireki.Row, 7)), FGridSikyu(SikyuRowNo, 0).ToString, _
+                       FGridSikyu.GetUserData(SikyuRowNo, 2).ToString, CInt(FGridSikyu.GetUserData(SikyuRowNo, 5)), _
+                       CInt(FGridSikyu.GetUserData(SikyuRowNo, 4))) = False Then Exit Sub
         If CInt(obj) > 0 Then
             MsgBox("このサービスは契約情報作成済みです。" & vbCrLf & _
                    "削除する場合は、先に" & vbCrLf & _
@@ -781,11 +783,11 @@ Partial Public Class FormSikyuNaiyou
 
         If ComDB.OpenConnection() = False Then Exit Sub
         ComDB.BeginTransaction()
-        SQL = "DELETE FROM T025_JkySkyNx WHERE JkySkyNxID = " & CInt(FGridSikyu(SikyuRowNo, 8))
-        flg = ComDB.ExecuteSQL(SQL, False)
+        SQL = "DELETE FROM T025_JkySkyNx WHERE JkySkyNxID = ?"
+        flg = ComDB.ExecuteSQL(SQL, New Object() {CInt(FGridSikyu(SikyuRowNo, 8))})
         If flg = True Then
-            SQL = "DELETE FROM T052_AddSkyNx WHERE JkySkyNxID = " & CInt(FGridSikyu(SikyuRowNo, 8))
-            flg = ComDB.ExecuteSQL(SQL, False)
+            SQL = "DELETE FROM T052_AddSkyNx WHERE JkySkyNxID = ?"
+            flg = ComDB.ExecuteSQL(SQL, New Object() {CInt(FGridSikyu(SikyuRowNo, 8))})
         End If
         If flg = True Then
             ComDB.Commit()
