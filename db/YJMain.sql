@@ -636,6 +636,7 @@ CREATE TABLE T101_KyjOyaSvc (
     KsTanisuu INTEGER,
     JougenKanri INTEGER,
     Bikou TEXT,
+    JskCSVMadeTime DATETIME,
     NyuuryokuTime DATETIME,
     Joukyou INTEGER,
     HkfSyhBrf INTEGER,
@@ -711,6 +712,7 @@ CREATE TABLE T111_NckOyaSvc (
     KsTanisuu INTEGER,
     JougenKanri INTEGER,
     Bikou TEXT,
+    JskCSVMadeTime DATETIME,
     NyuuryokuTime DATETIME,
     SvcStyle INTEGER,
     ShisetsuGai INTEGER

@@ -30,7 +30,7 @@ Public Class AReportIryouKoujo
         Next
 
         'タイトル部編集
-        wkPrtDate = cmCheck.LongDateToString(ModuleYJiryk01.HakkouDate, DordaVo.ClassComProc.DateFormat.KanjiYYYYNenMMGatuDD, True, False)
+        wkPrtDate = cmCheck.LongDateToString(ModuleYJiryk01.HakkouDate, DordaVo.ClassComProc.DateFormat.WaReki, True, False)
 
         '年
         Me.fldPrtNengou.Text = Mid(wkPrtDate, 1, 2)
@@ -102,7 +102,7 @@ Public Class AReportIryouKoujo
                     If .Item("JkyBirthday").ToString <> "" Then
                         ' When the birthday is blank, the era circles, birth date and age all stay
                         ' empty.
-                        wkPrtDate = cmCheck.LongDateToString(CInt(.Item("JkyBirthday")), DordaVo.ClassComProc.DateFormat.KanjiYYYYNenMMGatuDD, True, False)
+                        wkPrtDate = cmCheck.LongDateToString(CInt(.Item("JkyBirthday")), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
 
                         'NOTE:和暦選択
                         Me.shpMeiji.Visible = (Mid(wkPrtDate, 1, 1) = "明")
@@ -116,7 +116,7 @@ Public Class AReportIryouKoujo
                         Me.fldBirthDay.Text = Val(Mid(wkPrtDate, 9, 2))
 
                         '年齢
-                        Me.fldAge.Text = StrConv(cmCheck.CalcuAge(wkPrtDate, Now), VbStrConv.Wide)
+                        Me.fldAge.Text = StrConv(cmCheck.CalcuAge(CDate(Format(CInt(.Item("JkyBirthday")), "####/##/##")), Now), VbStrConv.Wide)
 
                     End If
 
@@ -139,7 +139,7 @@ Public Class AReportIryouKoujo
                     Me.fldIshiMei.Text = .Item("IryDrMei").ToString
 
                     'From年月日
-                    wkPrtDate = cmCheck.LongDateToString(CInt(.Item("FromDay")), DordaVo.ClassComProc.DateFormat.KanjiYYYYNenMMGatuDD, True, False)
+                    wkPrtDate = cmCheck.LongDateToString(CInt(.Item("FromDay")), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
 
                     '年
                     Me.fldFromNengou.Text = Mid(wkPrtDate, 1, 2)
@@ -150,7 +150,7 @@ Public Class AReportIryouKoujo
                     Me.fldFromDay.Text = StrConv(Val(Mid(wkPrtDate, 9, 2)), VbStrConv.Wide)
 
                     'To年月日
-                    wkPrtDate = cmCheck.LongDateToString(CInt(.Item("ToDay")), DordaVo.ClassComProc.DateFormat.KanjiYYYYNenMMGatuDD, True, False)
+                    wkPrtDate = cmCheck.LongDateToString(CInt(.Item("ToDay")), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
 
                     '年
                     Me.fldToNengou.Text = Mid(wkPrtDate, 1, 2)

@@ -72,7 +72,7 @@ Module ModuleYJiryk01
             End
         End Try
 
-        ComDB.DBInitSet(ClassComDB.YJDBName.CYJSHCDB, "", "", "")
+        ComDB.DBInitSet(ClassComDB.YJDBName.dbMain, "", "", "")
         ' If the connection fails, the selection file is closed before ending.
         If ComDB.OpenConnection = False Then
             Call trCSV.Close()

@@ -17,6 +17,10 @@ Public Class FormSelect
     ''' There is one event helper per bound input, at indexes 0 to 4.
     ''' </summary>
     Private ComEvent(4) As JaldeTro.ClassComEvent
+    'DB操作クラス（ローカルDB）
+    Private ComDB As IxtaTix.ClassComDB
+    '一時ファイル作成パス
+    Private TempPath As String
 
     Private Sub FormSelect_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         '事業所マスターデータテーブルの解放
@@ -68,7 +72,7 @@ Public Class FormSelect
 
         'ezCom（DB）クラスの設定（ローカルDB）
         ComDB = New IxtaTix.ClassComDB
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.ekyudb, "", "", "")
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
         '一時ファイル作成パス
         Dim ComReg As New DordaVo.ClassComReg
         TempPath = ComReg.ReadRegValue("COMMON", "TempPath")
@@ -77,7 +81,7 @@ Public Class FormSelect
         'リンクテーブルの削除
         ComDB.DeleteLinkTable("M901_SvcCD")
         'リンクテーブルの作成
-        If Not ComDB.TableLink(IxtaTix.ClassComDB.YJDBName.kaipodb, "M901_SvcCD", "", "", "") Then
+        If Not ComDB.TableLink(IxtaTix.ClassComDB.YJDBName.dbSvcCD, "M901_SvcCD", "", "", "") Then
             Me.Close()
             Return
         End If
@@ -577,8 +581,8 @@ ExitSub:
                 SexStyle = CStr(IIf(DRead("JidouSex") = 0, "M", "W"))
             End If
             ' Integer division by 100 drops the day digits, turning yyyyMMdd into the yyyyMM value
-            ' the YearMonth format takes.
-            Me.FGridList.Item(i, 7) = ComProc.LongDateToString(DRead("FromDay") \ 100, DordaVo.ClassComProc.DateFormat.YearMonth, True, False) & " ～ " & ComProc.LongDateToString(DRead("ToDay") \ 100, DordaVo.ClassComProc.DateFormat.YearMonth, True, False)
+            ' LongDateToString shows as year and month.
+            Me.FGridList.Item(i, 7) = ComProc.LongDateToString(DRead("FromDay") \ 100, DordaVo.ClassComProc.DateFormat.Slash, True, False) & " ～ " & ComProc.LongDateToString(DRead("ToDay") \ 100, DordaVo.ClassComProc.DateFormat.Slash, True, False)
             Me.FGridList.Item(i, 8) = ComProc.DBNullToZero(DRead("RyoFtnSum"))
             ' Columns 10 and 11 below are hidden and carry IryBasID and JkyID for change, delete
             ' and print.
