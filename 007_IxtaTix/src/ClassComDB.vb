@@ -545,4 +545,21 @@ Public Class ClassComDB
         Return True
     End Function
 
+    'DataFill（パラメータ付き）
+    Public Function DataFill(ByRef ds As DataSet, ByVal strSQL As String, ByVal TableName As String, ByVal Values() As Object) As Boolean
+        Try
+            Using adp As New OleDbDataAdapter(strSQL, strConn)
+                For i As Integer = 0 To Values.Length - 1
+                    adp.SelectCommand.Parameters.AddWithValue("@p" & i, If(Values(i), DBNull.Value))
+                Next
+                adp.Fill(ds, TableName)
+            End Using
+        Catch ex As Exception
+            Call New DordaVo.ClassComProc().SystemErrMsgShow("データ取得エラー", ex.Message)
+            My.Application.Log.WriteException(ex)
+            Return False
+        End Try
+        Return True
+    End Function
+
 End Class
