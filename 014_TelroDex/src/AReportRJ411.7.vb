@@ -75,7 +75,7 @@ Partial Public Class AReportRJ411
         strCurMonth = KihonRecord(4)
 
         '年月部
-        StrDate = ComProc.LongDateToString(CInt(strCurMonth), DordaVo.ClassComProc.DateFormat.eJYY_M_Day, True, False)
+        StrDate = ComProc.LongDateToString(CInt(strCurMonth), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
         ' The fixed positions assume the formatted date keeps its first two characters for
         ' fldNengou, the year at 3-4 and the month at 6-7. CInt drops a leading zero, e.g. "05" is
         ' printed as "5".
