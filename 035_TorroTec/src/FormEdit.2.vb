@@ -163,7 +163,7 @@ Partial Public Class FormEdit
         '年月（サービス提供分・請求分）
         ComProc = New DordaVo.ClassComProc
         ' strCurMonth must be a numeric yyyymm string because it goes through CInt.
-        strMonth = ComProc.LongDateToString(CInt(strCurMonth), DordaVo.ClassComProc.DateFormat.kanji, False, False)
+        strMonth = ComProc.LongDateToString(CInt(strCurMonth), DordaVo.ClassComProc.DateFormat.SeiReki, False, False)
         LabelSvcMonth.Text = StrConv(strMonth, VbStrConv.Wide)    '利用年月
 
         'コンボボックスに設定

@@ -447,22 +447,20 @@ Partial Public Class FormEdit
         If OverFlow Then
             MsgBox("オーバーフローが発生しているため保存できません。" & vbCrLf & vbCrLf & _
              "単位数・回数を確認してください。", MsgBoxStyle.Exclamation, "ゆう！ケア")
-            ' Every abandoned path sets CloseCancel. A successful save leaves it unchanged.
-            CloseCancel = True
+            ' Every abandoned path leaves the screen open; only a successful save closes it (Yes).
             Exit Sub
         End If
 
         If MsgBox("編集中の請求データを保存します。" & vbCrLf & vbCrLf & _
         "よろしいですか？", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "ゆう！ケア") _
         = vbCancel Then
-            CloseCancel = True
             Exit Sub
         End If
 
         If Not SaveData() Then
-            CloseCancel = True
             Exit Sub
         End If
+        Me.DialogResult = Windows.Forms.DialogResult.Yes
 
     End Sub
 
@@ -470,18 +468,17 @@ Partial Public Class FormEdit
         If MsgBox("編集中の請求データを削除します。" & vbCrLf & vbCrLf & _
                     "よろしいですか？", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "ゆう！ケア") _
             = vbCancel Then
-            CloseCancel = True
             Exit Sub
         End If
 
         If DeleteData(False) = False Then
-            CloseCancel = True
             Exit Sub
         End If
 
         MsgBox("削除しました。", MsgBoxStyle.Information, "ゆう！ケア")
         ' EditOn is cleared only after a confirmed, successful delete.
         EditOn = False
+        Me.DialogResult = Windows.Forms.DialogResult.No
     End Sub
 
     Private Sub ButtonEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEnd.Click

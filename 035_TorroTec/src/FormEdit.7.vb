@@ -210,10 +210,10 @@ Partial Public Class FormEdit
             If dvNissu.Item(i)("SvcSyuruiCD").ToString <> "" Then
                 '1列目
                 FGridNissu(rowIndex, 2) = dvNissu.Item(i)("SvcSyuruiCD")
-                dateText = cProc.LongDateToString(dvNissu.Item(i)("FromDay"), ClassComProc.DateFormat.Format3, True, False)
+                dateText = cProc.LongDateToString(dvNissu.Item(i)("FromDay"), ClassComProc.DateFormat.Slash, True, False)
                 ' An open-ended date is shown as a blank cell.
                 FGridNissu(rowIndex, 4) = IIf(dateText = "無期限", "", dateText)
-                dateText = cProc.LongDateToString(dvNissu.Item(i)("ToDay"), ClassComProc.DateFormat.Format3, True, False)
+                dateText = cProc.LongDateToString(dvNissu.Item(i)("ToDay"), ClassComProc.DateFormat.Slash, True, False)
                 FGridNissu(rowIndex, 6) = IIf(dateText = "無期限", "", dateText)
                 '2列目
                 FGridNissu(rowIndex, 8) = dvNissu.Item(i)("RiyouNissuu")

@@ -711,7 +711,7 @@ Partial Class FormEdit
         '
         Me.ButtonSave.Anchor = System.Windows.Forms.AnchorStyles.Top
         Me.ButtonSave.BackColor = System.Drawing.SystemColors.Control
-        Me.ButtonSave.DialogResult = System.Windows.Forms.DialogResult.Yes
+        Me.ButtonSave.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonSave.Location = New System.Drawing.Point(870, 558)
         Me.ButtonSave.Name = "ButtonSave"
         Me.ButtonSave.Size = New System.Drawing.Size(120, 40)
@@ -723,7 +723,7 @@ Partial Class FormEdit
         '
         Me.ButtonDelete.Anchor = System.Windows.Forms.AnchorStyles.Top
         Me.ButtonDelete.BackColor = System.Drawing.SystemColors.Control
-        Me.ButtonDelete.DialogResult = System.Windows.Forms.DialogResult.No
+        Me.ButtonDelete.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonDelete.Location = New System.Drawing.Point(870, 604)
         Me.ButtonDelete.Name = "ButtonDelete"
         Me.ButtonDelete.Size = New System.Drawing.Size(120, 34)

@@ -180,13 +180,13 @@ Public Class FormNissuKanri
             ' come from the user data set in ShowSvcList, and an empty period falls back to
             ' strCurMonth.
             If GcDateMonthFrom.Value.ToString = "" Then
-                WK_String = .GetUserData(CurRow, 2).ToString
+                WK_String = Com.NothingToBlank(.GetUserData(CurRow, 2))
                 If WK_String = "" Then WK_String = strCurMonth
                 GcDateMonthFrom.Value = CDate(Com.LongDateToString(CInt(WK_String), DordaVo.ClassComProc.DateFormat.Seireki, True, False))
             End If
 
             If GcDateMonthTo.Value.ToString = "" Then
-                WK_String = .GetUserData(CurRow, 3).ToString
+                WK_String = Com.NothingToBlank(.GetUserData(CurRow, 3))
                 If WK_String = "" Then WK_String = strCurMonth
                 GcDateMonthTo.Value = CDate(Com.LongDateToString(CInt(WK_String), DordaVo.ClassComProc.DateFormat.Seireki, True, False))
             End If

@@ -23,10 +23,10 @@ Public Class FormSelect
         Me.Text = "ゆう！ケア／支援費・請求　" & Me.Text
 
         ComDB = New IxtaTix.ClassComDB()
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YJSvcData)
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain)
 
         ComSvcDB = New IxtaTix.ClassComDB()
-        ComSvcDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YJSvcMeisyou)
+        ComSvcDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbSvcCD)
 
         '事業者選択(単一)
         Dim StrcSIInfo As DordaVo.ClassComSelJgInfo = New DordaVo.ClassComSelJgInfo()
@@ -292,15 +292,16 @@ Public Class FormSelect
             If readerMeisai("InputTime").ToString() = "" Then
                 Me.FGridList(intCount, 8) = ""
             Else
-                Me.FGridList(intCount, 8) = ClsComProc.LongDateToString(Format(readerMeisai("InputTime"), "yyyyMMdd"), DordaVo.ClassComProc.DateFormat.ConvType0, True)
+                Me.FGridList(intCount, 8) = ClsComProc.LongDateToString(Format(readerMeisai("InputTime"), "yyyyMMdd"), DordaVo.ClassComProc.DateFormat.Slash, True)
             End If
 
-            ' Columns 9 and 10 stay Nothing for form 99, which SeikyuEdit reads as no cost-cap
-            ' data. The header ID rides as user data on column 9.
+            ' Columns 9 and 10 stay Nothing for form 99, and for a recipient without a cap-management
+            ' header or result (NULL), which SeikyuEdit reads as no cost-cap data. The header ID
+            ' rides as user data on column 9.
             If Yoshiki <> "99" Then
-                Me.FGridList(intCount, 9) = readerMeisai("JGKInpTime")
+                Me.FGridList(intCount, 9) = IIf(IsDBNull(readerMeisai("JGKInpTime")), Nothing, readerMeisai("JGKInpTime"))
                 Me.FGridList.SetUserData(intCount, 9, readerMeisai("JGKHeaderID"))
-                Me.FGridList(intCount, 10) = readerMeisai("JGKTakeTime")
+                Me.FGridList(intCount, 10) = IIf(IsDBNull(readerMeisai("JGKTakeTime")), Nothing, readerMeisai("JGKTakeTime"))
             End If
 
             Me.FGridList.Rows(intCount).Style = Me.FGridList.Styles.Item(Sex)
@@ -364,7 +365,7 @@ Public Class FormSelect
             Case Windows.Forms.DialogResult.Yes
                 Dim ClsComProc As New DordaVo.ClassComProc
 
-                Me.FGridList(intRow, 8) = ClsComProc.LongDateToString(Now.ToString("yyyyMMdd"), DordaVo.ClassComProc.DateFormat.ConvType0, True, False)
+                Me.FGridList(intRow, 8) = ClsComProc.LongDateToString(Now.ToString("yyyyMMdd"), DordaVo.ClassComProc.DateFormat.Slash, True, False)
                 ClsComProc = Nothing
                 If frmEdit.JogenKekkaGet = True Then
                     Me.FGridList(intRow, 10) = Me.FGridList(intRow, 8)

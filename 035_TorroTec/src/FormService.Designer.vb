@@ -74,7 +74,7 @@ Partial Class FormService
         '
         'ButtonOK
         '
-        Me.ButtonOK.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.ButtonOK.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonOK.Location = New System.Drawing.Point(12, 189)
         Me.ButtonOK.Name = "ButtonOK"
         Me.ButtonOK.Size = New System.Drawing.Size(258, 34)

@@ -23,8 +23,8 @@ Public Class FormService
     ''' <remarks></remarks>
     Private Sub FormService_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' OK's DialogResult closes the form even when its handler exits early. This blocks exactly
-        ' one close and resets the flag, so Cancel or a later OK still closes.
+        ' OK closes the form from its handler only once a service is chosen, so nothing sets the
+        ' flag now; when set, it blocks exactly one close and resets.
         If CloseCancel = True Then
             e.Cancel = True
             CloseCancel = False
@@ -73,12 +73,12 @@ Public Class FormService
             End If
         Next
 
-        ' With nothing selected, warn the user and keep the dialog open.
+        ' With nothing selected, warn the user and keep the dialog open; otherwise close with OK.
         If SelectSvcList = "" Then
             MsgBox("取り込むサービスを選択してください。", MsgBoxStyle.Exclamation, "ゆう！ケア")
-            CloseCancel = True
             Exit Sub
         End If
+        Me.DialogResult = Windows.Forms.DialogResult.OK
 
     End Sub
 
