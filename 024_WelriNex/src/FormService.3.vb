@@ -276,10 +276,11 @@ Partial Public Class FormService
         FGridMain.Rows.Count = 1
 
         Dim strSql As String = "SELECT * FROM T003_JgySvc"
-        strSql &= " WHERE JgySvcKanriID = " & EditJgySvcID
+        strSql &= " WHERE JgySvcKanriID = ?"
         strSql &= " ORDER BY FromDay DESC"
 
-        If ComDB.DataFill(dsService, strSql, "T003", True) = False Then
+        dsService.Clear()
+        If ComDB.DataFill(dsService, strSql, "T003", New Object() {EditJgySvcID}) = False Then
             Return False
         End If
 

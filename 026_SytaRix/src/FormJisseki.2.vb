@@ -79,7 +79,7 @@ Partial Public Class FormJisseki
         ComEvent(6).BindControl(RadioJisseki, System.Drawing.Color.LightCoral)
         ComEvent(7).BindControl(CheckHelper, System.Drawing.Color.LightCoral)
 
-        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.YOUNET, "", "", "")
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
 
         'レジストリ読み込み
         Dim cn As New DordaVo.ClassComReg
@@ -415,7 +415,7 @@ Partial Public Class FormJisseki
         'クラスのインスタンス作成
         Dim cnCD As New IxtaTix.ClassComData
 
-        If cnCD.CSVInfoSet(SelJigyoCD, stCityCD, stName, IxtaTix.ClassComData.CSVType.shien, stYMSvcFrom, stYMSvcTo, stYMReceipt) = False Then
+        If cnCD.CSVInfoSet(SelJigyoCD, stCityCD, stName, IxtaTix.ClassComData.CSVType.JissekiKiroku, stYMSvcFrom, stYMSvcTo, stYMReceipt) = False Then
             Return
         End If
 

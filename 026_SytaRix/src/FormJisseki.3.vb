@@ -275,7 +275,7 @@ CallPrintExit:
             '支給管理ID
             Me.FGridList(i, 1) = OyaReader("ShikyuuKanriID")
             '作成年月
-            Me.FGridList(i, 2) = cProcess.LongDateToString(CInt(OyaReader("Month")), DordaVo.ClassComProc.DateFormat.JYearMonth, True, False)
+            Me.FGridList(i, 2) = cProcess.LongDateToString(CInt(OyaReader("Month")), DordaVo.ClassComProc.DateFormat.SeiReki, True, False)
             '市町村コード
             Me.FGridList(i, 3) = OyaReader("ShicyousonCD")
             '受給者番号
@@ -303,7 +303,7 @@ CallPrintExit:
             If OyaReader("CSVMadeMax").ToString = "" Then
                 Me.FGridList(i, 10) = ""
             Else
-                Me.FGridList(i, 10) = cProcess.LongDateToString(CInt(Format(OyaReader("CSVMadeMax"), "yyyyMMdd")), DordaVo.ClassComProc.DateFormat.JYMD, True, False)
+                Me.FGridList(i, 10) = cProcess.LongDateToString(CInt(Format(OyaReader("CSVMadeMax"), "yyyyMMdd")), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
             End If
 
             '補足の給付額を表示する

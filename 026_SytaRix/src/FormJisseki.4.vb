@@ -45,7 +45,7 @@ Partial Public Class FormJisseki
         Dim strDate As String
         ' The day before the 1st of the target month, e.g. 202404 gives 20240401 minus one day, so
         ' 20240331.
-        strDate = Format(DateAdd(DateInterval.Day, -1, ComClass.LongDateToString(CInt(strCurMonth & "01"), DordaVo.ClassComProc.DateFormat.Seireki, True, False)), "yyyyMMdd")
+        strDate = Format(DateAdd(DateInterval.Day, -1, CDate(ComClass.LongDateToString(CInt(strCurMonth & "01"), DordaVo.ClassComProc.DateFormat.Seireki, True, False))), "yyyyMMdd")
 
         '*********** 当月末日付の算出 **********
         Dim EndDate As String

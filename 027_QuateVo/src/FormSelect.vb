@@ -250,22 +250,23 @@ Public Class FormSelect
         ComSQL = New ClassComSQL
 
         'サービス年月の契約情報があるか判定する為の条件
-        SQLWhere = " WHERE FromDay <= " & strMonth & "31"
-        SQLWhere = SQLWhere & " AND ToDay >= " & strMonth & "01"
+        ' 値はパラメータ（?）で渡す：SQLWhere を使う３か所とも 月末日, 月初日 の順
+        SQLWhere = " WHERE FromDay <= ?"
+        SQLWhere = SQLWhere & " AND ToDay >= ?"
 
         'サービスにおける契約がある支給管理IDを抽出
         SQLStrK = "SELECT ShikyuuKanriID"
         SQLStrK = SQLStrK & " FROM T026_Keiyaku"
         SQLStrK = SQLStrK & SQLWhere
-        SQLStrK = SQLStrK & " AND JgySvcKanriID = " & WorkJigyoID
+        SQLStrK = SQLStrK & " AND JgySvcKanriID = ?"
         SQLStrK = SQLStrK & " GROUP BY ShikyuuKanriID"
 
         'サービス年月のサービスがある支給管理IDを抽出
         SQLStrS = "SELECT ShikyuuKanriID"
         SQLStrS = SQLStrS & ", Max(NyuuryokuTime) AS NyuuryokuTimeMax"
         SQLStrS = SQLStrS & " FROM T031_OyaSvc"
-        SQLStrS = SQLStrS & " WHERE JgySvcKanriID = " & WorkJigyoID
-        SQLStrS = SQLStrS & " AND Month = " & strMonth
+        SQLStrS = SQLStrS & " WHERE JgySvcKanriID = ?"
+        SQLStrS = SQLStrS & " AND Month = ?"
         SQLStrS = SQLStrS & " GROUP BY ShikyuuKanriID"
 
         '該当する契約内容がある人のSQL文を作成
@@ -303,7 +304,11 @@ Public Class FormSelect
 
         MyReader = Nothing
 
-        If ComDB.OpenReader(MyReader, SQLText) = False Then
+        '? の順：T026（月末日, 月初日, 事業者サービスID）、T024New・T022New（月末日, 月初日）、T031（事業者サービスID, 年月）
+        If ComDB.OpenReader(MyReader, SQLText, New Object() {CInt(strMonth & "31"), CInt(strMonth & "01"), CInt(WorkJigyoID),
+                                                             CInt(strMonth & "31"), CInt(strMonth & "01"),
+                                                             CInt(strMonth & "31"), CInt(strMonth & "01"),
+                                                             CInt(WorkJigyoID), CInt(strMonth)}) = False Then
             ComDB.CloseConnection()
             Return
         End If
@@ -429,17 +434,20 @@ Public Class FormSelect
             Case Windows.Forms.DialogResult.Retry
                 SQLText = "SELECT Max(NyuuryokuTime)"
                 SQLText = SQLText & " FROM T031_OyaSvc"
-                SQLText = SQLText & " WHERE JgySvcKanriID = " & strSelJgSvcID
-                SQLText = SQLText & " AND Month = " & strCurMonth
-                SQLText = SQLText & " AND ShikyuuKanriID = " & strCurShikyuID
+                SQLText = SQLText & " WHERE JgySvcKanriID = ?"
+                SQLText = SQLText & " AND Month = ?"
+                SQLText = SQLText & " AND ShikyuuKanriID = ?"
 
                 UpdTime = New Object
 
-                If ComDB.GetScalar(SQLText, UpdTime, True) = True Then
-                    FGridList(RowCurrent, 11) = Nothing
-                    If UpdTime IsNot Nothing AndAlso IsDBNull(UpdTime) = False Then
-                        FGridList(RowCurrent, 11) = UpdTime
+                If ComDB.OpenConnection() = True Then
+                    If ComDB.GetScalar(SQLText, UpdTime, New Object() {CInt(strSelJgSvcID), CInt(strCurMonth), CInt(strCurShikyuID)}) = True Then
+                        FGridList(RowCurrent, 11) = Nothing
+                        If UpdTime IsNot Nothing AndAlso IsDBNull(UpdTime) = False Then
+                            FGridList(RowCurrent, 11) = UpdTime
+                        End If
                     End If
+                    ComDB.CloseConnection()
                 End If
         End Select
 

@@ -30,6 +30,29 @@ Partial Public Class FormServiceInput
     Private Const RcdTypeIdou As Integer = 1        '移動介護時間
     Private Const RcdTypeUnten As Integer = 2       '運転時間
 
+    '対象月データの条件（strSQLWhere と同じ条件、値は ? で渡す：SQLWhereValues）
+    Private Const SQLWhereParam As String = " WHERE ShikyuuKanriID = ? AND JgySvcKanriID = ? AND Month = ?"
+
+    '=========================================================
+    '機能      :SQLWhereParam の値（支給管理ID・事業所サービス管理ID・年月）に
+    '　　　　　：Others を続けたパラメータ配列を返す
+    '=========================================================
+    Private Function SQLWhereValues(ByVal ParamArray Others() As Object) As Object()
+        Dim Values As New System.Collections.Generic.List(Of Object)
+        Values.Add(CInt(strCurShikyuID))
+        Values.Add(CInt(strSelJgSvcID))
+        Values.Add(CInt(strCurMonth))
+        Values.AddRange(Others)
+        Return Values.ToArray()
+    End Function
+
+    '=========================================================
+    '機能      :時刻を Jet の時刻のみの値（1899/12/30 の時分秒）にする
+    '=========================================================
+    Private Function JetTime(ByVal Value As Date) As Date
+        Return New Date(1899, 12, 30, Value.Hour, Value.Minute, Value.Second)
+    End Function
+
 #Region "画面表示"
 
     '=========================================================
@@ -77,25 +100,25 @@ Partial Public Class FormServiceInput
         End With
 
         '加算明細
-        strSQL = "SELECT OyaSvcID, AddNo, SvcCD FROM T032_KoSvc" & strSQLWhere
+        strSQL = "SELECT OyaSvcID, AddNo, SvcCD FROM T032_KoSvc" & SQLWhereParam
         strSQL &= " AND AddNo IS NOT NULL"
         dsKo = New DataSet
-        If ComDB.DataFill(dsKo, strSQL, "KoSvc", False) = False Then
+        If ComDB.DataFill(dsKo, strSQL, "KoSvc", SQLWhereValues()) = False Then
             Return False
         End If
 
         '提供時間・移動時間・担当者・備考
-        strSQL = "SELECT * FROM T036_OyaSvcHojo" & strSQLWhere
+        strSQL = "SELECT * FROM T036_OyaSvcHojo" & SQLWhereParam
         strSQL &= " ORDER BY OyaSvcID, RcdType, StartTime"
         dsHojo = New DataSet
-        If ComDB.DataFill(dsHojo, strSQL, "Hojo", False) = False Then
+        If ComDB.DataFill(dsHojo, strSQL, "Hojo", SQLWhereValues()) = False Then
             dsKo.Dispose()
             Return False
         End If
 
-        strSQL = "SELECT * FROM T031_OyaSvc" & strSQLWhere
+        strSQL = "SELECT * FROM T031_OyaSvc" & SQLWhereParam
         strSQL &= " ORDER BY SvcDay, OyaSvcID"
-        If ComDB.OpenReader(dr, strSQL) = False Then
+        If ComDB.OpenReader(dr, strSQL, SQLWhereValues()) = False Then
             dsKo.Dispose()
             dsHojo.Dispose()
             Return False
@@ -342,11 +365,11 @@ Partial Public Class FormServiceInput
         strSQL &= ", 0 AS HskKyfSum"
         strSQL &= ", Sum(Kingaku) AS TktHyoSum"
         strSQL &= " FROM T033_KoHiyou"
-        strSQL &= strSQLWhere
+        strSQL &= SQLWhereParam
         strSQL &= " GROUP BY FukaTani, OyaSvcID, SvcDay"
         strSQL &= " ORDER BY FukaTani, SvcDay"
         dr = Nothing
-        If Not ComDB.OpenReader(dr, strSQL) Then
+        If Not ComDB.OpenReader(dr, strSQL, SQLWhereValues()) Then
             Return False
         End If
 
@@ -533,18 +556,22 @@ Partial Public Class FormServiceInput
         '費用のみの新規登録で、すでに登録された日（月）があるとき
         If EditMode = EditType.modeNew And DispMode = DataType.HiyoOnly Then
             Dim strSelDate As String = ""
+            Dim SelDays As New System.Collections.Generic.List(Of Object)
             Dim strSQL As String
             Dim vnt0 As Object
+            Dim blnGet As Boolean
 
+            '選択日は日ごとに ? を置き、値（yyyyMMdd）はパラメータで渡す
             With GcCalendarService
                 For i = 0 To .Selections.Count - 1
                     If strSelDate <> "" Then strSelDate &= ","
-                    strSelDate &= Format(.Selections(i), "yyyyMMdd")
+                    strSelDate &= "?"
+                    SelDays.Add(CInt(Format(.Selections(i), "yyyyMMdd")))
                 Next
             End With
 
             strSQL = "SELECT COUNT(SvcDay) FROM T033_KoHiyou"
-            strSQL &= strSQLWhere
+            strSQL &= SQLWhereParam
             If Not HiyoMonth Then
                 '単独の日ごと費用は親サービスID -1
                 strSQL &= " AND OyaSvcID = -1"
@@ -552,9 +579,15 @@ Partial Public Class FormServiceInput
                 strSQL &= " AND SvcDay IN (" & strSelDate & ")"
             Else
                 strSQL &= " AND FukaTani = 1"
+                SelDays.Clear()
             End If
             vnt0 = New Object
-            If ComDB.GetScalar(strSQL, vnt0, True) Then
+            blnGet = ComDB.OpenConnection()
+            If blnGet Then
+                blnGet = ComDB.GetScalar(strSQL, vnt0, SQLWhereValues(SelDays.ToArray()))
+                ComDB.CloseConnection()
+            End If
+            If blnGet Then
                 If CInt(vnt0) > 0 Then
                     If HiyoMonth Then
                         strMsg = "当月の月単位費用は登録済みです。"
@@ -656,8 +689,8 @@ InputCheckExit:
                 OyaID = OyaID + 1
             Else
                 '修正は明細を作り直す
-                strSQL = "DELETE FROM T032_KoSvc WHERE OyaSvcID = " & OyaID
-                If ComDB.ExecuteSQL(strSQL, False) = False Then Return False
+                strSQL = "DELETE FROM T032_KoSvc WHERE OyaSvcID = ?"
+                If ComDB.ExecuteSQL(strSQL, New Object() {OyaID}) = False Then Return False
             End If
 
             '時刻は時分のみで計算する
@@ -756,33 +789,41 @@ InputCheckExit:
                                         ByVal Syukei As Boolean) As Boolean
 
         Dim strSQL As String
+        Dim Values As New System.Collections.Generic.List(Of Object)
         Dim intFutari As Integer = IIf(Svc.NinMe <= 3, 1, 0)
         Dim blnJoukou As Boolean = (SelSvcSyuruiCD = "11" And Svc.SvcNx1ACD = "5")   '通院等乗降介助
 
         If mode = EditType.modeEdit Then
             strSQL = "UPDATE T031_OyaSvc"
-            strSQL &= " SET SvcDay = " & CInt(strDay)
-            strSQL &= ", SvcNx1ACD = '" & Replace(Svc.SvcNx1ACD, "'", "''") & "'"
-            strSQL &= ", SvcNx1AMei = '" & Replace(Svc.SvcNx1AMei, "'", "''") & "'"
-            strSQL &= ", SyuukeiFlg = " & IIf(Syukei, "True", "False")
-            strSQL &= ", HlpType = " & Svc.HelpType
-            strSQL &= ", Ninzuu = " & Svc.NinMe
-            strSQL &= ", FutariFlg = " & intFutari
-            strSQL &= ", JoukouKaijo = " & IIf(blnJoukou, "True", "False")
-            strSQL &= ", IdouKaigo = " & IIf(Svc.IdouJikanSu > 0, "True", "False")
-            strSQL &= ", JisshiJikan = " & Trim(Str(Svc.JikanSu))
-            strSQL &= ", Shinya1 = " & Trim(Str(ZoneTime.Sinya1Jikansu / 60))
-            strSQL &= ", Soucyou = " & Trim(Str(ZoneTime.SoucyoJikansu / 60))
-            strSQL &= ", Niccyuu = " & Trim(Str(ZoneTime.NiccyuJikansu / 60))
-            strSQL &= ", Yakan = " & Trim(Str(ZoneTime.YakanJikansu / 60))
-            strSQL &= ", Shinya2 = " & Trim(Str(ZoneTime.Sinya2Jikansu / 60))
-            strSQL &= ", Idou = " & Trim(Str(Svc.IdouJikanSu))
-            strSQL &= ", KhTanisuu = " & (Svc.KihonTaniToday + Svc.KihonTaniNext)
-            strSQL &= ", KhTanisuu_Td = " & Svc.KihonTaniToday
-            strSQL &= ", KhTanisuu_Nd = " & Svc.KihonTaniNext
-            strSQL &= ", KsTanisuu = " & Svc.KasanTani
+            strSQL &= " SET SvcDay = ?"
+            strSQL &= ", SvcNx1ACD = ?"
+            strSQL &= ", SvcNx1AMei = ?"
+            strSQL &= ", SyuukeiFlg = ?"
+            strSQL &= ", HlpType = ?"
+            strSQL &= ", Ninzuu = ?"
+            strSQL &= ", FutariFlg = ?"
+            strSQL &= ", JoukouKaijo = ?"
+            strSQL &= ", IdouKaigo = ?"
+            strSQL &= ", JisshiJikan = ?"
+            strSQL &= ", Shinya1 = ?"
+            strSQL &= ", Soucyou = ?"
+            strSQL &= ", Niccyuu = ?"
+            strSQL &= ", Yakan = ?"
+            strSQL &= ", Shinya2 = ?"
+            strSQL &= ", Idou = ?"
+            strSQL &= ", KhTanisuu = ?"
+            strSQL &= ", KhTanisuu_Td = ?"
+            strSQL &= ", KhTanisuu_Nd = ?"
+            strSQL &= ", KsTanisuu = ?"
             strSQL &= ", NyuuryokuTime = NOW"
-            strSQL &= " WHERE OyaSvcID = " & OyaID
+            strSQL &= " WHERE OyaSvcID = ?"
+            Values.AddRange(New Object() {CInt(strDay), If(Svc.SvcNx1ACD, ""), If(Svc.SvcNx1AMei, ""), Syukei,
+                                          Svc.HelpType, Svc.NinMe, intFutari, blnJoukou, (Svc.IdouJikanSu > 0),
+                                          Svc.JikanSu, ZoneTime.Sinya1Jikansu / 60, ZoneTime.SoucyoJikansu / 60,
+                                          ZoneTime.NiccyuJikansu / 60, ZoneTime.YakanJikansu / 60,
+                                          ZoneTime.Sinya2Jikansu / 60, Svc.IdouJikanSu,
+                                          (Svc.KihonTaniToday + Svc.KihonTaniNext), Svc.KihonTaniToday,
+                                          Svc.KihonTaniNext, Svc.KasanTani, OyaID})
         Else
             strSQL = "INSERT INTO T031_OyaSvc"
             strSQL &= " (OyaSvcID"
@@ -795,38 +836,24 @@ InputCheckExit:
             strSQL &= ", KhTanisuu, KhTanisuu_Td, KhTanisuu_Nd, KsTanisuu"
             strSQL &= ", NyuuryokuTime"
             strSQL &= ") VALUES ("
-            strSQL &= CStr(OyaID)
-            strSQL &= ", " & strCurShikyuID
-            strSQL &= ", " & strSelJgSvcID
-            strSQL &= ", " & strCurMonth
-            strSQL &= ", '" & Replace(SelJigyoCD, "'", "''") & "'"
-            strSQL &= ", '" & Replace(SelSvcSyuruiCD, "'", "''") & "'"
-            strSQL &= ", " & CInt(strDay)
-            strSQL &= ", '" & Replace(Svc.SvcNx1ACD, "'", "''") & "'"
-            strSQL &= ", '" & Replace(Svc.SvcNx1AMei, "'", "''") & "'"
-            strSQL &= ", " & IIf(Syukei, "True", "False")
-            strSQL &= ", " & Svc.HelpType
-            strSQL &= ", " & Svc.NinMe
-            strSQL &= ", " & intFutari
-            strSQL &= ", " & IIf(blnJoukou, "True", "False")
-            strSQL &= ", " & IIf(Svc.IdouJikanSu > 0, "True", "False")
-            strSQL &= ", False"
-            strSQL &= ", " & Trim(Str(Svc.JikanSu))
-            strSQL &= ", " & Trim(Str(ZoneTime.Sinya1Jikansu / 60))
-            strSQL &= ", " & Trim(Str(ZoneTime.SoucyoJikansu / 60))
-            strSQL &= ", " & Trim(Str(ZoneTime.NiccyuJikansu / 60))
-            strSQL &= ", " & Trim(Str(ZoneTime.YakanJikansu / 60))
-            strSQL &= ", " & Trim(Str(ZoneTime.Sinya2Jikansu / 60))
-            strSQL &= ", " & Trim(Str(Svc.IdouJikanSu))
-            strSQL &= ", " & (Svc.KihonTaniToday + Svc.KihonTaniNext)
-            strSQL &= ", " & Svc.KihonTaniToday
-            strSQL &= ", " & Svc.KihonTaniNext
-            strSQL &= ", " & Svc.KasanTani
+            strSQL &= "?, ?, ?, ?, ?, ?, ?, ?, ?"
+            strSQL &= ", ?, ?, ?, ?, ?, ?, False"
+            strSQL &= ", ?, ?, ?, ?, ?, ?, ?"
+            strSQL &= ", ?, ?, ?, ?"
             strSQL &= ", NOW"
             strSQL &= ")"
+            Values.AddRange(New Object() {OyaID, CInt(strCurShikyuID), CInt(strSelJgSvcID), CInt(strCurMonth),
+                                          If(SelJigyoCD, ""), If(SelSvcSyuruiCD, ""), CInt(strDay),
+                                          If(Svc.SvcNx1ACD, ""), If(Svc.SvcNx1AMei, ""),
+                                          Syukei, Svc.HelpType, Svc.NinMe, intFutari, blnJoukou, (Svc.IdouJikanSu > 0),
+                                          Svc.JikanSu, ZoneTime.Sinya1Jikansu / 60, ZoneTime.SoucyoJikansu / 60,
+                                          ZoneTime.NiccyuJikansu / 60, ZoneTime.YakanJikansu / 60,
+                                          ZoneTime.Sinya2Jikansu / 60, Svc.IdouJikanSu,
+                                          (Svc.KihonTaniToday + Svc.KihonTaniNext), Svc.KihonTaniToday,
+                                          Svc.KihonTaniNext, Svc.KasanTani})
         End If
 
-        Return ComDB.ExecuteSQL(strSQL, False)
+        Return ComDB.ExecuteSQL(strSQL, Values.ToArray())
 
     End Function
 
@@ -852,27 +879,28 @@ InputCheckExit:
         If mode = EditType.modeEdit Then
             '移動介護の行は作り直す
             strSQL = "DELETE FROM T036_OyaSvcHojo"
-            strSQL &= " WHERE OyaSvcID = " & OyaID
-            strSQL &= " AND RcdType = " & RcdTypeIdou
-            If ComDB.ExecuteSQL(strSQL, False) = False Then Return False
+            strSQL &= " WHERE OyaSvcID = ?"
+            strSQL &= " AND RcdType = ?"
+            If ComDB.ExecuteSQL(strSQL, New Object() {OyaID, RcdTypeIdou}) = False Then Return False
 
             strSQL = "SELECT Count(*) FROM T036_OyaSvcHojo"
-            strSQL &= " WHERE OyaSvcID = " & OyaID
-            strSQL &= " AND RcdType = " & RcdTypeService
-            If ComDB.GetScalar(strSQL, objVal, False) = False Then Return False
+            strSQL &= " WHERE OyaSvcID = ?"
+            strSQL &= " AND RcdType = ?"
+            If ComDB.GetScalar(strSQL, objVal, New Object() {OyaID, RcdTypeService}) = False Then Return False
         End If
 
         If mode = EditType.modeEdit AndAlso CInt(objVal) > 0 Then
             strSQL = "UPDATE T036_OyaSvcHojo"
-            strSQL &= " SET SvcDay = " & CInt(strDay)
-            strSQL &= ", FutariFlg = " & intFutari
-            strSQL &= ", StartTime = #" & Format(SvcTime.TimeFrom, "HH:mm:ss") & "#"
-            strSQL &= ", EndTime = #" & Format(SvcTime.TimeTo, "HH:mm:ss") & "#"
-            strSQL &= ", HelperID = " & Svc.HelperID
-            strSQL &= ", Ninzuu = " & Svc.FukusuNinzu
-            strSQL &= " WHERE OyaSvcID = " & OyaID
-            strSQL &= " AND RcdType = " & RcdTypeService
-            If ComDB.ExecuteSQL(strSQL, False) = False Then Return False
+            strSQL &= " SET SvcDay = ?"
+            strSQL &= ", FutariFlg = ?"
+            strSQL &= ", StartTime = ?"
+            strSQL &= ", EndTime = ?"
+            strSQL &= ", HelperID = ?"
+            strSQL &= ", Ninzuu = ?"
+            strSQL &= " WHERE OyaSvcID = ?"
+            strSQL &= " AND RcdType = ?"
+            If ComDB.ExecuteSQL(strSQL, New Object() {CInt(strDay), intFutari, JetTime(SvcTime.TimeFrom), JetTime(SvcTime.TimeTo),
+                                                      Svc.HelperID, Svc.FukusuNinzu, OyaID, RcdTypeService}) = False Then Return False
         Else
             If InsertHojoData(OyaID, strDay, intFutari, RcdTypeService, SvcTime, Svc.HelperID, Svc.FukusuNinzu) = False Then
                 Return False
@@ -918,21 +946,13 @@ InputCheckExit:
         strSQL &= ", ShikyuuKanriID, JgySvcKanriID, [Month], JgyNo, SvcDay"
         strSQL &= ", FutariFlg, RcdType, StartTime, EndTime, HelperID, Ninzuu"
         strSQL &= ") VALUES ("
-        strSQL &= CStr(OyaID)
-        strSQL &= ", " & strCurShikyuID
-        strSQL &= ", " & strSelJgSvcID
-        strSQL &= ", " & strCurMonth
-        strSQL &= ", '" & Replace(SelJigyoCD, "'", "''") & "'"
-        strSQL &= ", " & CInt(strDay)
-        strSQL &= ", " & FutariFlg
-        strSQL &= ", " & RcdType
-        strSQL &= ", #" & Format(HojoTime.TimeFrom, "HH:mm:ss") & "#"
-        strSQL &= ", #" & Format(HojoTime.TimeTo, "HH:mm:ss") & "#"
-        strSQL &= ", " & HelperID
-        strSQL &= ", " & Ninzuu
+        strSQL &= "?, ?, ?, ?, ?, ?"
+        strSQL &= ", ?, ?, ?, ?, ?, ?"
         strSQL &= ")"
 
-        Return ComDB.ExecuteSQL(strSQL, False)
+        Return ComDB.ExecuteSQL(strSQL, New Object() {OyaID, CInt(strCurShikyuID), CInt(strSelJgSvcID), CInt(strCurMonth),
+                                                      If(SelJigyoCD, ""), CInt(strDay), FutariFlg, RcdType,
+                                                      JetTime(HojoTime.TimeFrom), JetTime(HojoTime.TimeTo), HelperID, Ninzuu})
     End Function
 
     '=========================================================
@@ -967,30 +987,24 @@ InputCheckExit:
         strSQL &= ", Tanisuu, Suuryou, TanisuuSum, JisshiJikan"
         strSQL &= ", NyuuryokuTime"
         strSQL &= ") VALUES ("
-        strSQL &= CStr(OyaID)
-        strSQL &= ", " & intKbn
-        strSQL &= ", " & strCurShikyuID
-        strSQL &= ", " & strSelJgSvcID
-        strSQL &= ", " & strCurMonth
-        strSQL &= ", '" & Replace(SelJigyoCD, "'", "''") & "'"
-        strSQL &= ", " & CInt(strDay)
-        strSQL &= ", " & objCom.SQLEditBlankToNULL(objCom.NothingToBlank(ServiceCD.AddNo))
-        strSQL &= ", '" & Replace(ServiceCD.SvcCD, "'", "''") & "'"
-        ' サービスコード "xxNNMM" → 種類 xx、NN、MM
-        strSQL &= ", '" & Replace(Mid(ServiceCD.SvcCD, 1, 2), "'", "''") & "'"
-        strSQL &= ", '" & Replace(Mid(ServiceCD.SvcCD, 3, 2), "'", "''") & "'"
-        strSQL &= ", '" & Replace(Mid(ServiceCD.SvcCD, 5, 2), "'", "''") & "'"
-        strSQL &= ", '" & Replace(objCom.NothingToBlank(SvcNx1ACD), "'", "''") & "'"
-        strSQL &= ", '" & Replace(objCom.NothingToBlank(ServiceCD.SvcMei), "'", "''") & "'"
-        strSQL &= ", " & ServiceCD.Tanisu
-        strSQL &= ", " & intKaisu
-        strSQL &= ", " & ServiceCD.Tanisu * intKaisu
-        strSQL &= ", " & Trim(Str(decJikan))
+        strSQL &= "?, ?"
+        strSQL &= ", ?, ?, ?"
+        strSQL &= ", ?, ?, ?, ?, ?"
+        strSQL &= ", ?, ?, ?, ?"
+        strSQL &= ", ?, ?, ?, ?"
         strSQL &= ", NOW"
         strSQL &= ")"
+        ' 加算番号なしは NULL。サービスコード "xxNNMM" → 種類 xx、NN、MM
+        Dim Values() As Object = {OyaID, intKbn, CInt(strCurShikyuID), CInt(strSelJgSvcID), CInt(strCurMonth),
+                                  If(SelJigyoCD, ""), CInt(strDay),
+                                  If(objCom.NothingToBlank(ServiceCD.AddNo) = "", Nothing, ServiceCD.AddNo),
+                                  If(ServiceCD.SvcCD, ""),
+                                  If(Mid(ServiceCD.SvcCD, 1, 2), ""), If(Mid(ServiceCD.SvcCD, 3, 2), ""), If(Mid(ServiceCD.SvcCD, 5, 2), ""),
+                                  objCom.NothingToBlank(SvcNx1ACD), objCom.NothingToBlank(ServiceCD.SvcMei),
+                                  ServiceCD.Tanisu, intKaisu, ServiceCD.Tanisu * intKaisu, decJikan}
         objCom = Nothing
 
-        Return ComDB.ExecuteSQL(strSQL, False)
+        Return ComDB.ExecuteSQL(strSQL, Values)
 
     End Function
 
@@ -1124,17 +1138,17 @@ InputCheckExit:
         ComDB.BeginTransaction()
 
         '既存の月レコードの削除
-        strSQL = "DELETE FROM T031_OyaSvc" & strSQLWhere & " AND SvcDay = " & strMonthDay
-        blnRc = ComDB.ExecuteSQL(strSQL, False)
+        strSQL = "DELETE FROM T031_OyaSvc" & SQLWhereParam & " AND SvcDay = ?"
+        blnRc = ComDB.ExecuteSQL(strSQL, SQLWhereValues(CInt(strMonthDay)))
         If blnRc Then
-            strSQL = "DELETE FROM T032_KoSvc" & strSQLWhere & " AND SvcDay = " & strMonthDay
-            blnRc = ComDB.ExecuteSQL(strSQL, False)
+            strSQL = "DELETE FROM T032_KoSvc" & SQLWhereParam & " AND SvcDay = ?"
+            blnRc = ComDB.ExecuteSQL(strSQL, SQLWhereValues(CInt(strMonthDay)))
         End If
 
         If blnRc And JigyoServiceInfo.SyoguKaizen >= 2 Then
-            strSQL = "SELECT Sum(TanisuuSum) FROM T032_KoSvc" & strSQLWhere
+            strSQL = "SELECT Sum(TanisuuSum) FROM T032_KoSvc" & SQLWhereParam
             strSQL &= " AND (AddNo IS NULL OR AddNo <> 'B014')"
-            blnRc = ComDB.GetScalar(strSQL, objVal, False)
+            blnRc = ComDB.GetScalar(strSQL, objVal, SQLWhereValues())
             intTanisu = 0
             If blnRc AndAlso objVal IsNot Nothing AndAlso Not IsDBNull(objVal) Then
                 intTanisu = CInt(objVal)
@@ -1160,21 +1174,17 @@ InputCheckExit:
                     strSQL &= ", KhTanisuu, KhTanisuu_Td, KhTanisuu_Nd, KsTanisuu"
                     strSQL &= ", NyuuryokuTime"
                     strSQL &= ") VALUES ("
-                    strSQL &= CStr(intOyaID)
-                    strSQL &= ", " & strCurShikyuID
-                    strSQL &= ", " & strSelJgSvcID
-                    strSQL &= ", " & strCurMonth
-                    strSQL &= ", '" & Replace(SelJigyoCD, "'", "''") & "'"
-                    strSQL &= ", '" & Replace(SelSvcSyuruiCD, "'", "''") & "'"
-                    strSQL &= ", " & strMonthDay
+                    strSQL &= "?, ?, ?, ?"
+                    strSQL &= ", ?, ?, ?"
                     strSQL &= ", '0', '加算'"
                     strSQL &= ", False, 0, 0, 0"
                     strSQL &= ", False, False, False"
                     strSQL &= ", 0, 0, 0, 0, 0, 0, 0"
-                    strSQL &= ", 0, 0, 0, " & intTanisu
+                    strSQL &= ", 0, 0, 0, ?"
                     strSQL &= ", NOW"
                     strSQL &= ")"
-                    blnRc = ComDB.ExecuteSQL(strSQL, False)
+                    blnRc = ComDB.ExecuteSQL(strSQL, New Object() {intOyaID, CInt(strCurShikyuID), CInt(strSelJgSvcID), CInt(strCurMonth),
+                                                                   If(SelJigyoCD, ""), If(SelSvcSyuruiCD, ""), CInt(strMonthDay), intTanisu})
                 End If
                 If blnRc Then
                     blnRc = SaveServiceMeisaiData(intOyaID, strMonthDay, AddCD, "0")

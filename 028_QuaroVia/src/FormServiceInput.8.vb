@@ -131,6 +131,16 @@ EXIT_PROC:
 
 #Region "        *** 画面表示ロジック ***        "
 
+    '対象月データの条件（strSQLWhere と同じ条件、値は ? で渡す：SQLWhereValues）
+    Private Const SQLWhereParam As String = " WHERE ShikyuuKanriID = ? AND JgySvcKanriID = ? AND Month = ?"
+
+    '--------------------------------------------------------------------
+    '   SQLWhereParam の値（支給管理ID・事業所サービス管理ID・年月）
+    '--------------------------------------------------------------------
+    Private Function SQLWhereValues() As Object()
+        Return New Object() {CInt(strCurShikyuID), strSelJgSvcID, CInt(strCurMonth)}
+    End Function
+
     '--------------------------------------------------------------------
     '   入力データの再表示（ComDB は開いていること）
     '--------------------------------------------------------------------
@@ -184,15 +194,15 @@ EXIT_PROC:
         End With
 
         '子サービス（単位数の取得用）
-        strSQL = "SELECT * FROM " & KoSvcTable & strSQLWhere
+        strSQL = "SELECT * FROM " & KoSvcTable & SQLWhereParam
         dsKo = New DataSet
-        If ComDB.DataFill(dsKo, strSQL, "KoSvc", False) = False Then
+        If ComDB.DataFill(dsKo, strSQL, "KoSvc", SQLWhereValues()) = False Then
             Return False
         End If
 
-        strSQL = "SELECT * FROM " & OyaSvcTable & strSQLWhere
+        strSQL = "SELECT * FROM " & OyaSvcTable & SQLWhereParam
         strSQL &= " ORDER BY SvcDay, " & OyaIDField
-        If ComDB.OpenReader(dr, strSQL) = False Then
+        If ComDB.OpenReader(dr, strSQL, SQLWhereValues()) = False Then
             dsKo.Dispose()
             Return False
         End If
@@ -373,10 +383,10 @@ EXIT_PROC:
         strSQL &= ", Sum(IIf(HskKyfFlg = 1, Kingaku, 0)) AS HskKyfSum"
         strSQL &= ", Sum(IIf(HskKyfFlg = 1, 0, Kingaku)) AS TktHyoSum"
         strSQL &= " FROM " & KoHiyoTable
-        strSQL &= strSQLWhere
+        strSQL &= SQLWhereParam
         strSQL &= " GROUP BY FukaTani, " & OyaIDField & ", SvcDay"
         strSQL &= " ORDER BY FukaTani, SvcDay"
-        If ComDB.OpenReader(dr, strSQL) = False Then
+        If ComDB.OpenReader(dr, strSQL, SQLWhereValues()) = False Then
             Return False
         End If
 

@@ -8,7 +8,6 @@ Imports YJComWait
 Partial Public Class AReportJ1401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Friend WithEvents fldWDay As DataDynamics.ActiveReports.TextBox
 
 #Region "プロパティ定数の定義"
 

@@ -14,8 +14,6 @@ Partial Public Class AReportJ1401_02
 
     'この行はコンポーネント デザイナに必要です。
 
-    '明細最大行数
-    Const MAX_ROWS As Int64 = 25
 
     ''' <summary>
     ''' DebuggerNonUserCode makes the debugger step over this constructor. InitializeComponent is

@@ -39,7 +39,7 @@ Module ModuleJissekiReport
         Yoshiki = KihonRecord(8)            '様式
 
         Dim strYYYYMM As String
-        strYYYYMM = cDsp.LongDateToString(strCurMonth, DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+        strYYYYMM = cDsp.LongDateToString(strCurMonth, DordaVo.ClassComProc.DateFormat.WaReki, True, False)
 
         '当月末日
         LastDay = cDsp.MonthLastDay(strCurMonth)
@@ -186,7 +186,7 @@ Module ModuleJissekiReport
                 ' example, in a 30-day month row 31 shows "31" with a blank weekday.
                 If RowNo <= LastDay Then
                     '曜日
-                    strWDay = Format(CDate(cDsp.LongDateToString(strCurMonth & Format(RowNo, "00"), DordaVo.ClassComProc.DateFormat.YYYY_MM_DD, True, False)), "ddd")
+                    strWDay = Format(CDate(cDsp.LongDateToString(strCurMonth & Format(RowNo, "00"), DordaVo.ClassComProc.DateFormat.Slash, True, False)), "ddd")
                 End If
 
                 If DataNon = False Then
@@ -208,11 +208,11 @@ Module ModuleJissekiReport
                     If CSVItem(21) = "1" Then
                         '過年月の場合
                         '前月を求める
-                        strWork2 = Format(DateAdd(DateInterval.Month, -1, CDate(cDsp.LongDateToString(strCurMonth & "01", DordaVo.ClassComProc.DateFormat.YYYY_MM_DD, True, False))), "yyyyMM")
-                        strWDay = Format(CDate(cDsp.LongDateToString(strWork2 & Format(CInt(CSVItem(10)), "00"), DordaVo.ClassComProc.DateFormat.YYYY_MM_DD, True, False)), "ddd")
+                        strWork2 = Format(DateAdd(DateInterval.Month, -1, CDate(cDsp.LongDateToString(strCurMonth & "01", DordaVo.ClassComProc.DateFormat.Slash, True, False))), "yyyyMM")
+                        strWDay = Format(CDate(cDsp.LongDateToString(strWork2 & Format(CInt(CSVItem(10)), "00"), DordaVo.ClassComProc.DateFormat.Slash, True, False)), "ddd")
                     Else
                         '通常（請求月のデータ）
-                        strWDay = Format(CDate(cDsp.LongDateToString(strCurMonth & Format(CInt(CSVItem(10)), "00"), DordaVo.ClassComProc.DateFormat.YYYY_MM_DD, True, False)), "ddd")
+                        strWDay = Format(CDate(cDsp.LongDateToString(strCurMonth & Format(CInt(CSVItem(10)), "00"), DordaVo.ClassComProc.DateFormat.Slash, True, False)), "ddd")
                     End If
                     DataShori = True
                 End If
@@ -737,7 +737,7 @@ Module ModuleJissekiReport
                                 ' point smaller so the value fits the box. The smaller font is set
                                 ' on the control itself.
                                 If txt1.Text.Length >= 6 Then
-                                    font1 = New System.Drawing.Font(txt1.Font.FontFamily, txt1.Font.Size - 0.5, txt1.Font.Style)
+                                    font1 = New System.Drawing.Font(txt1.Font.FontFamily, txt1.Font.Size - 0.5F, txt1.Font.Style)
                                     txt1.Font = font1
                                 End If
                                 If txt1.Text = "0" Then
@@ -748,7 +748,7 @@ Module ModuleJissekiReport
                             If KihonRecord(26) <> "" Then
                                 txt1.Text = Format(CSng(Mid(KihonRecord(26), 1, 3) & "." & Mid(KihonRecord(26), 4)), "#,##0.##")
                                 If txt1.Text.Length >= 6 Then
-                                    font1 = New System.Drawing.Font(txt1.Font.FontFamily, txt1.Font.Size - 0.5, txt1.Font.Style)
+                                    font1 = New System.Drawing.Font(txt1.Font.FontFamily, txt1.Font.Size - 0.5F, txt1.Font.Style)
                                     txt1.Font = font1
                                 End If
                                 If txt1.Text = "0" Then
@@ -1018,9 +1018,9 @@ Module ModuleJissekiReport
                         Case "fldNSKaisiY"
                             '入所開始日
                             If KihonRecord(65) <> "" Then
-                                ' The year uses characters 3 to 4 of the YYYY_MM string from
+                                ' The year uses characters 3 to 4 of the WaReki string from
                                 ' LongDateToString, the same way the header year is built.
-                                strWork = cDsp.LongDateToString(KihonRecord(65), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(65), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldNSKaisiM"
@@ -1037,7 +1037,7 @@ Module ModuleJissekiReport
                         Case "fldNS30DtY"
                             '入所３０日到達日
                             If KihonRecord(66) <> "" Then
-                                strWork = cDsp.LongDateToString(KihonRecord(66), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(66), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldNS30DtM"
@@ -1054,7 +1054,7 @@ Module ModuleJissekiReport
                             End If
                         Case "fldTSNyuSanY"
                             If KihonRecord(68) <> "" Then
-                                strWork = cDsp.LongDateToString(KihonRecord(68), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(68), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldTSNyuSanM"
@@ -1067,7 +1067,7 @@ Module ModuleJissekiReport
                             End If
                         Case "fldTSTaiY"
                             If KihonRecord(69) <> "" Then
-                                strWork = cDsp.LongDateToString(KihonRecord(69), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(69), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldTSTaiM"
@@ -1080,7 +1080,7 @@ Module ModuleJissekiReport
                             End If
                         Case "fldTSTaiSanY"
                             If KihonRecord(70) <> "" Then
-                                strWork = cDsp.LongDateToString(KihonRecord(70), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(70), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldTSTaiSanM"
@@ -1094,7 +1094,7 @@ Module ModuleJissekiReport
                         Case "fldSKKaisiY"
                             '短期入所開始
                             If KihonRecord(71) <> "" Then
-                                strWork = cDsp.LongDateToString(KihonRecord(71), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(71), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldSKKaisiM"
@@ -1107,7 +1107,7 @@ Module ModuleJissekiReport
                             End If
                         Case "fldSK30DtY"
                             If KihonRecord(72) <> "" Then
-                                strWork = cDsp.LongDateToString(KihonRecord(72), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(72), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldSK30DtM"
@@ -1124,7 +1124,7 @@ Module ModuleJissekiReport
                             End If
                         Case "fldTINyuSanY"
                             If KihonRecord(74) <> "" Then
-                                strWork = cDsp.LongDateToString(KihonRecord(74), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(74), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldTINyuSanM"
@@ -1137,7 +1137,7 @@ Module ModuleJissekiReport
                             End If
                         Case "fldTITaiY"
                             If KihonRecord(75) <> "" Then
-                                strWork = cDsp.LongDateToString(KihonRecord(75), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(75), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldTITaiM"
@@ -1150,7 +1150,7 @@ Module ModuleJissekiReport
                             End If
                         Case "fldTITaiSanY"
                             If KihonRecord(76) <> "" Then
-                                strWork = cDsp.LongDateToString(KihonRecord(76), DordaVo.ClassComProc.DateFormat.YYYY_MM, True, False)
+                                strWork = cDsp.LongDateToString(KihonRecord(76), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
                                 txt1.Text = CInt(Mid(strWork, 3, 2)).ToString
                             End If
                         Case "fldTITaiSanM"

@@ -74,14 +74,14 @@ Module ModuleZalroFen
 
 
         'ＤＢ
-        ComDB.DBInitSet(ClassComDB.YJDBName.DB_YOKAIGODB, "", "", "")
+        ComDB.DBInitSet(ClassComDB.YJDBName.dbMain, "", "", "")
         If ComDB.OpenConnection() Then
         Else
             trCSV.Close()
             End
         End If
         'サービスＤＢ
-        ComSvcDB.DBInitSet(ClassComDB.YJDBName.DB_SERVICEDB, "", "", "")
+        ComSvcDB.DBInitSet(ClassComDB.YJDBName.dbSvcCD, "", "", "")
         If ComSvcDB.OpenConnection() Then
         Else
             ' Both the CSV reader and the first DB are closed before exiting.

@@ -1,0 +1,155 @@
+' 様式の欄の配置: ModuleJissekiReport が名前で探す欄を、その節（PageHeader / Detail / PageFooter）に並べる
+Partial Public Class AReportJ1101
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.PageHeader = New DataDynamics.ActiveReports.PageHeader
+        Me.Detail = New DataDynamics.ActiveReports.Detail
+        Me.PageFooter = New DataDynamics.ActiveReports.PageFooter
+        '
+        'PageHeader
+        '
+        Me.Label8 = ReportLabel("Label8", 0.0!, 0.0!, 0.7!, 0.2!)
+        Me.Label6 = ReportLabel("Label6", 0.7!, 0.0!, 0.7!, 0.2!)
+        Me.Label2 = ReportLabel("Label2", 1.4!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_01 = ReportTextBox("fldJkyNo_01", 2.1!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_02 = ReportTextBox("fldJkyNo_02", 2.8!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_03 = ReportTextBox("fldJkyNo_03", 3.5!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_04 = ReportTextBox("fldJkyNo_04", 4.2!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_05 = ReportTextBox("fldJkyNo_05", 4.9!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_06 = ReportTextBox("fldJkyNo_06", 5.6!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_07 = ReportTextBox("fldJkyNo_07", 6.3!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_08 = ReportTextBox("fldJkyNo_08", 0.0!, 0.2!, 0.7!, 0.2!)
+        Me.fldJkyNo_09 = ReportTextBox("fldJkyNo_09", 0.7!, 0.2!, 0.7!, 0.2!)
+        Me.fldJkyNo_10 = ReportTextBox("fldJkyNo_10", 1.4!, 0.2!, 0.7!, 0.2!)
+        Me.Label3 = ReportLabel("Label3", 2.1!, 0.2!, 0.7!, 0.2!)
+        Me.fldJkyMei = ReportTextBox("fldJkyMei", 2.8!, 0.2!, 0.7!, 0.2!)
+        Me.Label4 = ReportLabel("Label4", 3.5!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_01 = ReportTextBox("fldJgyNo_01", 4.2!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_02 = ReportTextBox("fldJgyNo_02", 4.9!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_03 = ReportTextBox("fldJgyNo_03", 5.6!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_04 = ReportTextBox("fldJgyNo_04", 6.3!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_05 = ReportTextBox("fldJgyNo_05", 0.0!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_06 = ReportTextBox("fldJgyNo_06", 0.7!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_07 = ReportTextBox("fldJgyNo_07", 1.4!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_08 = ReportTextBox("fldJgyNo_08", 2.1!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_09 = ReportTextBox("fldJgyNo_09", 2.8!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_10 = ReportTextBox("fldJgyNo_10", 3.5!, 0.4!, 0.7!, 0.2!)
+        Me.Label1 = ReportLabel("Label1", 4.2!, 0.4!, 0.7!, 0.2!)
+        Me.fldKeiyakuRyou = ReportTextBox("fldKeiyakuRyou", 4.9!, 0.4!, 0.7!, 0.2!)
+        Me.Label7 = ReportLabel("Label7", 5.6!, 0.4!, 0.7!, 0.2!)
+        Me.fldTopMonth = ReportTextBox("fldTopMonth", 6.3!, 0.4!, 0.7!, 0.2!)
+        Me.fldTopYear = ReportTextBox("fldTopYear", 0.0!, 0.6!, 0.7!, 0.2!)
+        Me.Label5 = ReportLabel("Label5", 0.7!, 0.6!, 0.7!, 0.2!)
+        Me.fldJgyMei = ReportTextBox("fldJgyMei", 1.4!, 0.6!, 0.7!, 0.2!)
+        Me.Label9 = ReportLabel("Label9", 2.1!, 0.6!, 0.7!, 0.2!)
+        Me.Label10 = ReportLabel("Label10", 2.8!, 0.6!, 0.7!, 0.2!)
+        Me.Label13 = ReportLabel("Label13", 3.5!, 0.6!, 0.7!, 0.2!)
+        Me.Label12 = ReportLabel("Label12", 4.2!, 0.6!, 0.7!, 0.2!)
+        Me.Label67 = ReportLabel("Label67", 4.9!, 0.6!, 0.7!, 0.2!)
+        Me.Label68 = ReportLabel("Label68", 5.6!, 0.6!, 0.7!, 0.2!)
+        Me.Label69 = ReportLabel("Label69", 6.3!, 0.6!, 0.7!, 0.2!)
+        Me.Label89 = ReportLabel("Label89", 0.0!, 0.8!, 0.7!, 0.2!)
+        Me.Label90 = ReportLabel("Label90", 0.7!, 0.8!, 0.7!, 0.2!)
+        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Label8, Me.Label6, Me.Label2, Me.fldJkyNo_01, Me.fldJkyNo_02, Me.fldJkyNo_03, Me.fldJkyNo_04, Me.fldJkyNo_05, Me.fldJkyNo_06, Me.fldJkyNo_07, Me.fldJkyNo_08, Me.fldJkyNo_09, Me.fldJkyNo_10, Me.Label3, Me.fldJkyMei, Me.Label4, Me.fldJgyNo_01, Me.fldJgyNo_02, Me.fldJgyNo_03, Me.fldJgyNo_04, Me.fldJgyNo_05, Me.fldJgyNo_06, Me.fldJgyNo_07, Me.fldJgyNo_08, Me.fldJgyNo_09, Me.fldJgyNo_10, Me.Label1, Me.fldKeiyakuRyou, Me.Label7, Me.fldTopMonth, Me.fldTopYear, Me.Label5, Me.fldJgyMei, Me.Label9, Me.Label10, Me.Label13, Me.Label12, Me.Label67, Me.Label68, Me.Label69, Me.Label89, Me.Label90})
+        Me.PageHeader.Height = 1.05!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Detail
+        '
+        Me.fldDay = ReportTextBox("fldDay", 0.0!, 0.0!, 0.875!, 0.25!)
+        Me.fldWDay = ReportTextBox("fldWDay", 0.875!, 0.0!, 0.875!, 0.25!)
+        Me.fldSrvJyokyo = ReportTextBox("fldSrvJyokyo", 1.75!, 0.0!, 0.875!, 0.25!)
+        Me.fldNyuinGh = ReportTextBox("fldNyuinGh", 2.625!, 0.0!, 0.875!, 0.25!)
+        Me.fldNyuinSien = ReportTextBox("fldNyuinSien", 3.5!, 0.0!, 0.875!, 0.25!)
+        Me.fldSyokuTk = ReportTextBox("fldSyokuTk", 4.375!, 0.0!, 0.875!, 0.25!)
+        Me.lblConfSeal = ReportLabel("lblConfSeal", 5.25!, 0.0!, 0.875!, 0.25!)
+        Me.fldBikou = ReportTextBox("fldBikou", 6.125!, 0.0!, 0.875!, 0.25!)
+        Me.Detail.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.fldDay, Me.fldWDay, Me.fldSrvJyokyo, Me.fldNyuinGh, Me.fldNyuinSien, Me.fldSyokuTk, Me.lblConfSeal, Me.fldBikou})
+        Me.Detail.Height = 0.25!
+        Me.Detail.Name = "Detail"
+        '
+        'PageFooter
+        '
+        Me.Label112 = ReportLabel("Label112", 0.0!, 0.0!, 0.7!, 0.2!)
+        Me.fldNS30DtD = ReportTextBox("fldNS30DtD", 0.7!, 0.0!, 0.7!, 0.2!)
+        Me.Label113 = ReportLabel("Label113", 1.4!, 0.0!, 0.7!, 0.2!)
+        Me.Label114 = ReportLabel("Label114", 2.1!, 0.0!, 0.7!, 0.2!)
+        Me.Label115 = ReportLabel("Label115", 2.8!, 0.0!, 0.7!, 0.2!)
+        Me.Label116 = ReportLabel("Label116", 3.5!, 0.0!, 0.7!, 0.2!)
+        Me.fldNSSanNissu = ReportTextBox("fldNSSanNissu", 4.2!, 0.0!, 0.7!, 0.2!)
+        Me.Label119 = ReportLabel("Label119", 4.9!, 0.0!, 0.7!, 0.2!)
+        Me.Label121 = ReportLabel("Label121", 5.6!, 0.0!, 0.7!, 0.2!)
+        Me.Label122 = ReportLabel("Label122", 6.3!, 0.0!, 0.7!, 0.2!)
+        Me.Label123 = ReportLabel("Label123", 0.0!, 0.2!, 0.7!, 0.2!)
+        Me.fldTSNyuSanY = ReportTextBox("fldTSNyuSanY", 0.7!, 0.2!, 0.7!, 0.2!)
+        Me.Label124 = ReportLabel("Label124", 1.4!, 0.2!, 0.7!, 0.2!)
+        Me.fldTSNyuSanM = ReportTextBox("fldTSNyuSanM", 2.1!, 0.2!, 0.7!, 0.2!)
+        Me.Label125 = ReportLabel("Label125", 2.8!, 0.2!, 0.7!, 0.2!)
+        Me.fldTSNyuSanD = ReportTextBox("fldTSNyuSanD", 3.5!, 0.2!, 0.7!, 0.2!)
+        Me.Label126 = ReportLabel("Label126", 4.2!, 0.2!, 0.7!, 0.2!)
+        Me.Label127 = ReportLabel("Label127", 4.9!, 0.2!, 0.7!, 0.2!)
+        Me.Label128 = ReportLabel("Label128", 5.6!, 0.2!, 0.7!, 0.2!)
+        Me.Label129 = ReportLabel("Label129", 6.3!, 0.2!, 0.7!, 0.2!)
+        Me.fldTSTaiY = ReportTextBox("fldTSTaiY", 0.0!, 0.4!, 0.7!, 0.2!)
+        Me.Label130 = ReportLabel("Label130", 0.7!, 0.4!, 0.7!, 0.2!)
+        Me.fldTSTaiM = ReportTextBox("fldTSTaiM", 1.4!, 0.4!, 0.7!, 0.2!)
+        Me.Label131 = ReportLabel("Label131", 2.1!, 0.4!, 0.7!, 0.2!)
+        Me.fldTSTaiD = ReportTextBox("fldTSTaiD", 2.8!, 0.4!, 0.7!, 0.2!)
+        Me.Label132 = ReportLabel("Label132", 3.5!, 0.4!, 0.7!, 0.2!)
+        Me.Label133 = ReportLabel("Label133", 4.2!, 0.4!, 0.7!, 0.2!)
+        Me.Label134 = ReportLabel("Label134", 4.9!, 0.4!, 0.7!, 0.2!)
+        Me.Label135 = ReportLabel("Label135", 5.6!, 0.4!, 0.7!, 0.2!)
+        Me.fldTSTaiSanY = ReportTextBox("fldTSTaiSanY", 6.3!, 0.4!, 0.7!, 0.2!)
+        Me.Label136 = ReportLabel("Label136", 0.0!, 0.6!, 0.7!, 0.2!)
+        Me.Label137 = ReportLabel("Label137", 0.7!, 0.6!, 0.7!, 0.2!)
+        Me.Label138 = ReportLabel("Label138", 1.4!, 0.6!, 0.7!, 0.2!)
+        Me.fldTSTaiSanM = ReportTextBox("fldTSTaiSanM", 2.1!, 0.6!, 0.7!, 0.2!)
+        Me.Label139 = ReportLabel("Label139", 2.8!, 0.6!, 0.7!, 0.2!)
+        Me.fldTSTaiSanD = ReportTextBox("fldTSTaiSanD", 3.5!, 0.6!, 0.7!, 0.2!)
+        Me.Label140 = ReportLabel("Label140", 4.2!, 0.6!, 0.7!, 0.2!)
+        Me.fldSyokuTkSum = ReportTextBox("fldSyokuTkSum", 4.9!, 0.6!, 0.7!, 0.2!)
+        Me.Label141 = ReportLabel("Label141", 5.6!, 0.6!, 0.7!, 0.2!)
+        Me.Label32 = ReportLabel("Label32", 6.3!, 0.6!, 0.7!, 0.2!)
+        Me.Label44 = ReportLabel("Label44", 0.0!, 0.8!, 0.7!, 0.2!)
+        Me.fldNyuinGhSum = ReportTextBox("fldNyuinGhSum", 0.7!, 0.8!, 0.7!, 0.2!)
+        Me.Label91 = ReportLabel("Label91", 1.4!, 0.8!, 0.7!, 0.2!)
+        Me.fldNyuinSienSum = ReportTextBox("fldNyuinSienSum", 2.1!, 0.8!, 0.7!, 0.2!)
+        Me.Label92 = ReportLabel("Label92", 2.8!, 0.8!, 0.7!, 0.2!)
+        Me.Label93 = ReportLabel("Label93", 3.5!, 0.8!, 0.7!, 0.2!)
+        Me.Label103 = ReportLabel("Label103", 4.2!, 0.8!, 0.7!, 0.2!)
+        Me.Line14 = ReportLine("Line14", 0.0!, 1.44!, 7.0!, 1.44!)
+        Me.Label104 = ReportLabel("Label104", 5.6!, 0.8!, 0.7!, 0.2!)
+        Me.fldNSKaisiY = ReportTextBox("fldNSKaisiY", 6.3!, 0.8!, 0.7!, 0.2!)
+        Me.Label105 = ReportLabel("Label105", 0.0!, 1.0!, 0.7!, 0.2!)
+        Me.fldNSKaisiM = ReportTextBox("fldNSKaisiM", 0.7!, 1.0!, 0.7!, 0.2!)
+        Me.Label106 = ReportLabel("Label106", 1.4!, 1.0!, 0.7!, 0.2!)
+        Me.fldNSKaisiD = ReportTextBox("fldNSKaisiD", 2.1!, 1.0!, 0.7!, 0.2!)
+        Me.Label107 = ReportLabel("Label107", 2.8!, 1.0!, 0.7!, 0.2!)
+        Me.Label108 = ReportLabel("Label108", 3.5!, 1.0!, 0.7!, 0.2!)
+        Me.Label109 = ReportLabel("Label109", 4.2!, 1.0!, 0.7!, 0.2!)
+        Me.Label110 = ReportLabel("Label110", 4.9!, 1.0!, 0.7!, 0.2!)
+        Me.fldNS30DtY = ReportTextBox("fldNS30DtY", 5.6!, 1.0!, 0.7!, 0.2!)
+        Me.Label111 = ReportLabel("Label111", 6.3!, 1.0!, 0.7!, 0.2!)
+        Me.fldNS30DtM = ReportTextBox("fldNS30DtM", 0.0!, 1.2!, 0.7!, 0.2!)
+        Me.PageFooter.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Label112, Me.fldNS30DtD, Me.Label113, Me.Label114, Me.Label115, Me.Label116, Me.fldNSSanNissu, Me.Label119, Me.Label121, Me.Label122, Me.Label123, Me.fldTSNyuSanY, Me.Label124, Me.fldTSNyuSanM, Me.Label125, Me.fldTSNyuSanD, Me.Label126, Me.Label127, Me.Label128, Me.Label129, Me.fldTSTaiY, Me.Label130, Me.fldTSTaiM, Me.Label131, Me.fldTSTaiD, Me.Label132, Me.Label133, Me.Label134, Me.Label135, Me.fldTSTaiSanY, Me.Label136, Me.Label137, Me.Label138, Me.fldTSTaiSanM, Me.Label139, Me.fldTSTaiSanD, Me.Label140, Me.fldSyokuTkSum, Me.Label141, Me.Label32, Me.Label44, Me.fldNyuinGhSum, Me.Label91, Me.fldNyuinSienSum, Me.Label92, Me.Label93, Me.Label103, Me.Line14, Me.Label104, Me.fldNSKaisiY, Me.Label105, Me.fldNSKaisiM, Me.Label106, Me.fldNSKaisiD, Me.Label107, Me.Label108, Me.Label109, Me.Label110, Me.fldNS30DtY, Me.Label111, Me.fldNS30DtM})
+        Me.PageFooter.Height = 1.45!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'AReportJ1101
+        '
+        Me.MasterReport = False
+        Me.PageSettings.Margins.Bottom = 0.0!
+        Me.PageSettings.Margins.Left = 0.75!
+        Me.PageSettings.Margins.Right = 0.0!
+        Me.PageSettings.Margins.Top = 0.5!
+        Me.PageSettings.PaperHeight = 11.0!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.PrintWidth = 7.0!
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.PageFooter)
+    End Sub
+
+End Class

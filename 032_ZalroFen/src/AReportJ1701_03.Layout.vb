@@ -1,0 +1,148 @@
+' 様式の欄の配置: ModuleJissekiReport が名前で探す欄を、その節（PageHeader / Detail / PageFooter）に並べる
+Partial Public Class AReportJ1701_03
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.PageHeader = New DataDynamics.ActiveReports.PageHeader
+        Me.Detail = New DataDynamics.ActiveReports.Detail
+        Me.PageFooter = New DataDynamics.ActiveReports.PageFooter
+        '
+        'PageHeader
+        '
+        Me.Label8 = ReportLabel("Label8", 0.0!, 0.0!, 0.7!, 0.2!)
+        Me.Label6 = ReportLabel("Label6", 0.7!, 0.0!, 0.7!, 0.2!)
+        Me.Label2 = ReportLabel("Label2", 1.4!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_01 = ReportTextBox("fldJkyNo_01", 2.1!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_02 = ReportTextBox("fldJkyNo_02", 2.8!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_03 = ReportTextBox("fldJkyNo_03", 3.5!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_04 = ReportTextBox("fldJkyNo_04", 4.2!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_05 = ReportTextBox("fldJkyNo_05", 4.9!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_06 = ReportTextBox("fldJkyNo_06", 5.6!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_07 = ReportTextBox("fldJkyNo_07", 6.3!, 0.0!, 0.7!, 0.2!)
+        Me.fldJkyNo_08 = ReportTextBox("fldJkyNo_08", 0.0!, 0.2!, 0.7!, 0.2!)
+        Me.fldJkyNo_09 = ReportTextBox("fldJkyNo_09", 0.7!, 0.2!, 0.7!, 0.2!)
+        Me.fldJkyNo_10 = ReportTextBox("fldJkyNo_10", 1.4!, 0.2!, 0.7!, 0.2!)
+        Me.Label3 = ReportLabel("Label3", 2.1!, 0.2!, 0.7!, 0.2!)
+        Me.fldJkyMei = ReportTextBox("fldJkyMei", 2.8!, 0.2!, 0.7!, 0.2!)
+        Me.Label4 = ReportLabel("Label4", 3.5!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_01 = ReportTextBox("fldJgyNo_01", 4.2!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_02 = ReportTextBox("fldJgyNo_02", 4.9!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_03 = ReportTextBox("fldJgyNo_03", 5.6!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_04 = ReportTextBox("fldJgyNo_04", 6.3!, 0.2!, 0.7!, 0.2!)
+        Me.fldJgyNo_05 = ReportTextBox("fldJgyNo_05", 0.0!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_06 = ReportTextBox("fldJgyNo_06", 0.7!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_07 = ReportTextBox("fldJgyNo_07", 1.4!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_08 = ReportTextBox("fldJgyNo_08", 2.1!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_09 = ReportTextBox("fldJgyNo_09", 2.8!, 0.4!, 0.7!, 0.2!)
+        Me.fldJgyNo_10 = ReportTextBox("fldJgyNo_10", 3.5!, 0.4!, 0.7!, 0.2!)
+        Me.Label1 = ReportLabel("Label1", 4.2!, 0.4!, 0.7!, 0.2!)
+        Me.fldKeiyakuRyou = ReportTextBox("fldKeiyakuRyou", 4.9!, 0.4!, 0.7!, 0.2!)
+        Me.Label7 = ReportLabel("Label7", 5.6!, 0.4!, 0.7!, 0.2!)
+        Me.fldTopMonth = ReportTextBox("fldTopMonth", 6.3!, 0.4!, 0.7!, 0.2!)
+        Me.fldTopYear = ReportTextBox("fldTopYear", 0.0!, 0.6!, 0.7!, 0.2!)
+        Me.Label5 = ReportLabel("Label5", 0.7!, 0.6!, 0.7!, 0.2!)
+        Me.fldJgyMei = ReportTextBox("fldJgyMei", 1.4!, 0.6!, 0.7!, 0.2!)
+        Me.Label9 = ReportLabel("Label9", 2.1!, 0.6!, 0.7!, 0.2!)
+        Me.Label10 = ReportLabel("Label10", 2.8!, 0.6!, 0.7!, 0.2!)
+        Me.Label13 = ReportLabel("Label13", 3.5!, 0.6!, 0.7!, 0.2!)
+        Me.Label12 = ReportLabel("Label12", 4.2!, 0.6!, 0.7!, 0.2!)
+        Me.Label67 = ReportLabel("Label67", 4.9!, 0.6!, 0.7!, 0.2!)
+        Me.Label68 = ReportLabel("Label68", 5.6!, 0.6!, 0.7!, 0.2!)
+        Me.Label147 = ReportLabel("Label147", 6.3!, 0.6!, 0.7!, 0.2!)
+        Me.Label69 = ReportLabel("Label69", 0.0!, 0.8!, 0.7!, 0.2!)
+        Me.Label89 = ReportLabel("Label89", 0.7!, 0.8!, 0.7!, 0.2!)
+        Me.Label90 = ReportLabel("Label90", 1.4!, 0.8!, 0.7!, 0.2!)
+        Me.Label148 = ReportLabel("Label148", 2.1!, 0.8!, 0.7!, 0.2!)
+        Me.Label154 = ReportLabel("Label154", 2.8!, 0.8!, 0.7!, 0.2!)
+        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Label8, Me.Label6, Me.Label2, Me.fldJkyNo_01, Me.fldJkyNo_02, Me.fldJkyNo_03, Me.fldJkyNo_04, Me.fldJkyNo_05, Me.fldJkyNo_06, Me.fldJkyNo_07, Me.fldJkyNo_08, Me.fldJkyNo_09, Me.fldJkyNo_10, Me.Label3, Me.fldJkyMei, Me.Label4, Me.fldJgyNo_01, Me.fldJgyNo_02, Me.fldJgyNo_03, Me.fldJgyNo_04, Me.fldJgyNo_05, Me.fldJgyNo_06, Me.fldJgyNo_07, Me.fldJgyNo_08, Me.fldJgyNo_09, Me.fldJgyNo_10, Me.Label1, Me.fldKeiyakuRyou, Me.Label7, Me.fldTopMonth, Me.fldTopYear, Me.Label5, Me.fldJgyMei, Me.Label9, Me.Label10, Me.Label13, Me.Label12, Me.Label67, Me.Label68, Me.Label147, Me.Label69, Me.Label89, Me.Label90, Me.Label148, Me.Label154})
+        Me.PageHeader.Height = 1.05!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Detail
+        '
+        Me.fldSogeiO = ReportTextBox("fldSogeiO", 0.0!, 0.0!, 0.538!, 0.25!)
+        Me.fldSogeiH = ReportTextBox("fldSogeiH", 0.538!, 0.0!, 0.538!, 0.25!)
+        Me.Label16 = ReportLabel("Label16", 1.077!, 0.0!, 0.538!, 0.25!)
+        Me.fldDay = ReportTextBox("fldDay", 1.615!, 0.0!, 0.538!, 0.25!)
+        Me.fldWDay = ReportTextBox("fldWDay", 2.154!, 0.0!, 0.538!, 0.25!)
+        Me.fldJFrom = ReportTextBox("fldJFrom", 2.692!, 0.0!, 0.538!, 0.25!)
+        Me.fldJTo = ReportTextBox("fldJTo", 3.231!, 0.0!, 0.538!, 0.25!)
+        Me.fldJHomonSien = ReportTextBox("fldJHomonSien", 3.769!, 0.0!, 0.538!, 0.25!)
+        Me.fldSyokuTk = ReportTextBox("fldSyokuTk", 4.308!, 0.0!, 0.538!, 0.25!)
+        Me.fldBikou = ReportTextBox("fldBikou", 4.846!, 0.0!, 0.538!, 0.25!)
+        Me.lblConfSeal = ReportLabel("lblConfSeal", 5.385!, 0.0!, 0.538!, 0.25!)
+        Me.fldSisetuGai = ReportTextBox("fldSisetuGai", 5.923!, 0.0!, 0.538!, 0.25!)
+        Me.fldSrvJyokyo = ReportTextBox("fldSrvJyokyo", 6.462!, 0.0!, 0.538!, 0.25!)
+        Me.Detail.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.fldSogeiO, Me.fldSogeiH, Me.Label16, Me.fldDay, Me.fldWDay, Me.fldJFrom, Me.fldJTo, Me.fldJHomonSien, Me.fldSyokuTk, Me.fldBikou, Me.lblConfSeal, Me.fldSisetuGai, Me.fldSrvJyokyo})
+        Me.Detail.Height = 0.25!
+        Me.Detail.Name = "Detail"
+        '
+        'PageFooter
+        '
+        Me.fldSK30DtY = ReportTextBox("fldSK30DtY", 0.0!, 0.0!, 0.7!, 0.2!)
+        Me.Label111 = ReportLabel("Label111", 0.7!, 0.0!, 0.7!, 0.2!)
+        Me.fldSK30DtM = ReportTextBox("fldSK30DtM", 1.4!, 0.0!, 0.7!, 0.2!)
+        Me.Label112 = ReportLabel("Label112", 2.1!, 0.0!, 0.7!, 0.2!)
+        Me.fldSK30DtD = ReportTextBox("fldSK30DtD", 2.8!, 0.0!, 0.7!, 0.2!)
+        Me.Label113 = ReportLabel("Label113", 3.5!, 0.0!, 0.7!, 0.2!)
+        Me.Label114 = ReportLabel("Label114", 4.2!, 0.0!, 0.7!, 0.2!)
+        Me.Label115 = ReportLabel("Label115", 4.9!, 0.0!, 0.7!, 0.2!)
+        Me.Label116 = ReportLabel("Label116", 5.6!, 0.0!, 0.7!, 0.2!)
+        Me.fldSKSanNissu = ReportTextBox("fldSKSanNissu", 6.3!, 0.0!, 0.7!, 0.2!)
+        Me.Label119 = ReportLabel("Label119", 0.0!, 0.2!, 0.7!, 0.2!)
+        Me.Label121 = ReportLabel("Label121", 0.7!, 0.2!, 0.7!, 0.2!)
+        Me.fldSyokuTkSum = ReportTextBox("fldSyokuTkSum", 1.4!, 0.2!, 0.7!, 0.2!)
+        Me.Label141 = ReportLabel("Label141", 2.1!, 0.2!, 0.7!, 0.2!)
+        Me.fldPageCnt = ReportTextBox("fldPageCnt", 2.8!, 0.2!, 0.7!, 0.2!)
+        Me.Label61 = ReportLabel("Label61", 3.5!, 0.2!, 0.7!, 0.2!)
+        Me.fldPageNo = ReportTextBox("fldPageNo", 4.2!, 0.2!, 0.7!, 0.2!)
+        Me.Label62 = ReportLabel("Label62", 4.9!, 0.2!, 0.7!, 0.2!)
+        Me.Label149 = ReportLabel("Label149", 5.6!, 0.2!, 0.7!, 0.2!)
+        Me.Label150 = ReportLabel("Label150", 6.3!, 0.2!, 0.7!, 0.2!)
+        Me.Label151 = ReportLabel("Label151", 0.0!, 0.4!, 0.7!, 0.2!)
+        Me.fldSisetuGaiR = ReportTextBox("fldSisetuGaiR", 0.7!, 0.4!, 0.7!, 0.2!)
+        Me.fldSisetuGaiT = ReportTextBox("fldSisetuGaiT", 1.4!, 0.4!, 0.7!, 0.2!)
+        Me.Label153 = ReportLabel("Label153", 2.1!, 0.4!, 0.7!, 0.2!)
+        Me.Label152 = ReportLabel("Label152", 2.8!, 0.4!, 0.7!, 0.2!)
+        Me.Label14 = ReportLabel("Label14", 3.5!, 0.4!, 0.7!, 0.2!)
+        Me.Label15 = ReportLabel("Label15", 4.2!, 0.4!, 0.7!, 0.2!)
+        Me.Label11 = ReportLabel("Label11", 4.9!, 0.4!, 0.7!, 0.2!)
+        Me.fldSogeiSum = ReportTextBox("fldSogeiSum", 5.6!, 0.4!, 0.7!, 0.2!)
+        Me.Label103 = ReportLabel("Label103", 6.3!, 0.4!, 0.7!, 0.2!)
+        Me.Label32 = ReportLabel("Label32", 0.0!, 0.6!, 0.7!, 0.2!)
+        Me.Label44 = ReportLabel("Label44", 0.7!, 0.6!, 0.7!, 0.2!)
+        Me.fldJHomonSienSum = ReportTextBox("fldJHomonSienSum", 1.4!, 0.6!, 0.7!, 0.2!)
+        Me.Label92 = ReportLabel("Label92", 2.1!, 0.6!, 0.7!, 0.2!)
+        Me.Label93 = ReportLabel("Label93", 2.8!, 0.6!, 0.7!, 0.2!)
+        Me.Line14 = ReportLine("Line14", 0.0!, 1.04!, 7.0!, 1.04!)
+        Me.Label104 = ReportLabel("Label104", 4.2!, 0.6!, 0.7!, 0.2!)
+        Me.fldSKKaisiY = ReportTextBox("fldSKKaisiY", 4.9!, 0.6!, 0.7!, 0.2!)
+        Me.Label105 = ReportLabel("Label105", 5.6!, 0.6!, 0.7!, 0.2!)
+        Me.fldSKKaisiM = ReportTextBox("fldSKKaisiM", 6.3!, 0.6!, 0.7!, 0.2!)
+        Me.Label106 = ReportLabel("Label106", 0.0!, 0.8!, 0.7!, 0.2!)
+        Me.fldSKKaisiD = ReportTextBox("fldSKKaisiD", 0.7!, 0.8!, 0.7!, 0.2!)
+        Me.Label107 = ReportLabel("Label107", 1.4!, 0.8!, 0.7!, 0.2!)
+        Me.Label108 = ReportLabel("Label108", 2.1!, 0.8!, 0.7!, 0.2!)
+        Me.Label109 = ReportLabel("Label109", 2.8!, 0.8!, 0.7!, 0.2!)
+        Me.Label110 = ReportLabel("Label110", 3.5!, 0.8!, 0.7!, 0.2!)
+        Me.PageFooter.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.fldSK30DtY, Me.Label111, Me.fldSK30DtM, Me.Label112, Me.fldSK30DtD, Me.Label113, Me.Label114, Me.Label115, Me.Label116, Me.fldSKSanNissu, Me.Label119, Me.Label121, Me.fldSyokuTkSum, Me.Label141, Me.fldPageCnt, Me.Label61, Me.fldPageNo, Me.Label62, Me.Label149, Me.Label150, Me.Label151, Me.fldSisetuGaiR, Me.fldSisetuGaiT, Me.Label153, Me.Label152, Me.Label14, Me.Label15, Me.Label11, Me.fldSogeiSum, Me.Label103, Me.Label32, Me.Label44, Me.fldJHomonSienSum, Me.Label92, Me.Label93, Me.Line14, Me.Label104, Me.fldSKKaisiY, Me.Label105, Me.fldSKKaisiM, Me.Label106, Me.fldSKKaisiD, Me.Label107, Me.Label108, Me.Label109, Me.Label110})
+        Me.PageFooter.Height = 1.05!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'AReportJ1701_03
+        '
+        Me.MasterReport = False
+        Me.PageSettings.Margins.Bottom = 0.0!
+        Me.PageSettings.Margins.Left = 0.75!
+        Me.PageSettings.Margins.Right = 0.0!
+        Me.PageSettings.Margins.Top = 0.5!
+        Me.PageSettings.PaperHeight = 11.0!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.PrintWidth = 7.0!
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.PageFooter)
+    End Sub
+
+End Class
