@@ -896,3 +896,6 @@ CREATE TABLE WK401_KYM (
 );
 
 INSERT INTO T000_Version ([Version]) VALUES ('1.0.0');
+
+-- 続柄: the recipient screen (025 FormKihon) and the certificate (023 FormEdit) can't open without them.
+INSERT INTO T901_Zokugara (ZokugaraID, ZokugaraMei, DispNo) VALUES (1, '父', 1), (2, '母', 2), (3, '祖父', 3), (4, '祖母', 4), (5, '兄弟姉妹', 5), (6, 'その他', 6), (9, '本人', 61);

@@ -32,7 +32,7 @@ Public Class YJiryk00Test
         Next
         ' Claims of the year before that for 佐藤 stay outside the list's period.
         s.AppendFormat("INSERT INTO T041_RM_Header (ShikyuuKanriID,JgyNo,[Month],RMType) VALUES (2,'{0}',{1},1);", JgyNo, (Yr - 1) * 100 + 5)
-        s.Append("INSERT INTO T901_Zokugara VALUES (1,'父',1),(2,'母',2),(9,'本人',61);")
+        s.Append("DELETE FROM T901_Zokugara; INSERT INTO T901_Zokugara VALUES (1,'父',1),(2,'母',2),(9,'本人',61);")
         MasterKit.Sql(env, s.ToString())
     End Sub
 
