@@ -76,6 +76,8 @@ Partial Public Class AReportChiikiMeisai
         Me.PageSettings.Margins.Bottom = PaperHeight - 0.01
 
         '請求データからサービス内容を作成する
+        ' この様式に日数・処遇改善の欄は無いので、その行では改ページしない
+        pHead = 99 : pTail = 99
         Call MeisaiDataRead(pHead, 13, 4, pTail)
 
 
@@ -111,10 +113,10 @@ Partial Public Class AReportChiikiMeisai
 
             '市町村コード
             clsReport.StringCutSetControl("fldScyCD_", 6, KihonRecord(5), PageHeader.Controls)
-            ' Positions 3–4 and 6–7 of the KanjiBlank-formatted date are read as the year and
+            ' Positions 3–4 and 6–7 of the WaReki-formatted date are read as the year and
             ' month. These offsets depend on that format's layout, and CInt fails if they are not
             ' digits.
-            mstrNengetuH = clsComReport.LongDateToString(CInt(mkNengetu), DordaVo.ClassComProc.DateFormat.KanjiBlank, True, False)
+            mstrNengetuH = clsComReport.LongDateToString(CInt(mkNengetu), DordaVo.ClassComProc.DateFormat.WaReki, True, False)
             ' 請求年
             clsReport.StringCutSetControl("fldYear_", 2, CInt(Mid(mstrNengetuH, 3, 2)), PageHeader.Controls)
             ' 請求月

@@ -77,7 +77,7 @@ Partial Public Class AReportSJ131_02
 
         ' Runs in ReportStart, before the first FetchData, so the end test sees the loaded
         ' records.
-        MeisaiDataRead(MeisaiType.ShoboDay, 10, 2, 2)
+        MeisaiDataRead(2, 10, 2, 2)
 
     End Sub
 

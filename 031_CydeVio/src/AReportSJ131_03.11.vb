@@ -125,10 +125,10 @@ Partial Public Class AReportSJ131_03
         If ModuleSeikyuReport.PageNo = 1 Then
             ModuleSeikyuReport.MeisaiPageHeaderFormat(Me)
             '2017/02/07 修正開始 窓口問合せNo.557
-            If Not (ModuleCydeVio.KihonRecord.Item(15) = "99") Then
+            If Not (ModuleCydeVio.KihonRecord(15) = "99") Then
                 ' A value of "99" leaves the box as designed; otherwise the first character is
                 ' dropped and the rest is widened, e.g. "12" prints as "２".
-                Me.fldSyougaiKbn.Text = StrConv(Mid(ModuleCydeVio.KihonRecord.Item(15), 2), vbWide)
+                Me.fldSyougaiKbn.Text = StrConv(Mid(ModuleCydeVio.KihonRecord(15), 2), vbWide)
             End If
             '2017/02/07 修正終了 窓口問合せNo.557
         End If
@@ -148,13 +148,13 @@ Partial Public Class AReportSJ131_03
         ' to fldTkfScySky_05.
         With New YJComPreview.ClassAReportProc
             '事業所番号
-            .StringCutSetControl("fldNKJgyNo_", 10, ModuleCydeVio.KihonRecord.Item(19), Me.Detail.Controls)
+            .StringCutSetControl("fldNKJgyNo_", 10, ModuleCydeVio.KihonRecord(19), Me.Detail.Controls)
             '日数
-            .StringCutSetControl("fldNKNissuu_", 2, ModuleCydeVio.KihonRecord.Item(20), Me.Detail.Controls)
+            .StringCutSetControl("fldNKNissuu_", 2, ModuleCydeVio.KihonRecord(20), Me.Detail.Controls)
 
             '２０１０集計分類追加による修正 ***ここから
             'OtherJigyoMei関数を呼び、事業所名称を取得する。
-            Me.fldNKJgyMei.Text = ModuleCydeVio.ComReport.OtherJigyoMei(ModuleCydeVio.KihonRecord.Item(19))
+            Me.fldNKJgyMei.Text = ModuleCydeVio.ComReport.OtherJigyoMei(ModuleCydeVio.KihonRecord(19))
             '２０１０集計分類追加による修正 ***ここまで
 
             If ModuleCydeVio.TeikyoPrint = True Then
@@ -162,10 +162,10 @@ Partial Public Class AReportSJ131_03
                 ' not written.
                 ModuleSeikyuReport.TextBackColorGraySet("fldTkfScySky_", 5, Me.Detail.Controls)
             Else
-                .StringCutSetControl("fldTkfScySky_", 5, ModuleCydeVio.KihonRecord.Item(35), Me.Detail.Controls)
+                .StringCutSetControl("fldTkfScySky_", 5, ModuleCydeVio.KihonRecord(35), Me.Detail.Controls)
             End If
             ' The special-fee total is written whether or not the claim boxes are greyed.
-            .StringCutSetControl("fldTkfSgk_", 5, ModuleCydeVio.KihonRecord.Item(36), Me.Detail.Controls)
+            .StringCutSetControl("fldTkfSgk_", 5, ModuleCydeVio.KihonRecord(36), Me.Detail.Controls)
 
         End With
     End Sub

@@ -29,7 +29,7 @@ Partial Public Class AReportSJ312
 			Dim pflg As Boolean
 
 			'請求年月
-            dt = cpc.LongDateToString(CInt(SeikyuBi), DateFormat.Nendo, True, False)
+            dt = cpc.LongDateToString(CInt(SeikyuBi), DateFormat.WaReki, True, False)
             ' This relies on LongDateToString putting the year at characters 3–4, the month at 6–7
             ' and the day at 9–10. CInt drops a leading zero before the value is made full-width,
             ' so "05" prints as "５".
@@ -68,7 +68,7 @@ Partial Public Class AReportSJ312
             fldJgyKanrisyaMei.Text = syuno(4)
 
             'サービス提供年月(年)
-			dt = cpc.LongDateToString(CInt(syym), DateFormat.Nendo, True, False)
+			dt = cpc.LongDateToString(CInt(syym), DateFormat.WaReki, True, False)
 			' The year is passed as text and keeps its leading zero, while the month below goes
 			' through CInt and loses it.
 			ap.StringCutSetControl("fldYear2_", 2, Mid(dt, 3, 2), PageHeader.Controls)
@@ -155,7 +155,7 @@ Partial Public Class AReportSJ312
 
 
 		'提供開始年月
-        tmp = cpc.LongDateToString(CInt(CSVItem(11)), DateFormat.Nendo, True, False)
+        tmp = cpc.LongDateToString(CInt(CSVItem(11)), DateFormat.WaReki, True, False)
 
 		ap.StringCutSetControl("fldYearD_", 2, CInt(Mid(tmp, 3, 2)), Detail.Controls)
         ap.StringCutSetControl("fldMonthD_", 2, CInt(Mid(tmp, 6, 2)), Detail.Controls)

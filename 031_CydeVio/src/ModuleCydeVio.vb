@@ -68,12 +68,12 @@ Module ModuleCydeVio
             End
         End Try
         'データベースオープン
-        ComDB.DBInitSet(ClassComDB.YJDBName.YJDB, "", "", "")
+        ComDB.DBInitSet(ClassComDB.YJDBName.dbMain, "", "", "")
         If Not ComDB.OpenConnection() Then
             trCSV.Close()
             End
         End If
-        ComSvcDB.DBInitSet(ClassComDB.YJDBName.DB_DEFAULT, "", "", "")
+        ComSvcDB.DBInitSet(ClassComDB.YJDBName.dbSvcCD, "", "", "")
         If Not ComSvcDB.OpenConnection() Then
             trCSV.Close()
             ComDB.CloseConnection()

@@ -139,7 +139,7 @@ Module ModuleSeikyuReport
         ' to 1 for the first page. Later pages get blank contract-month and total cells instead.
         If PageNo = 1 Then
             '請求年月
-            YM = objCR.LongDateToString(CInt(SeikyuBi), ClassComProc.DateFormat.Gengou, True, False)
+            YM = objCR.LongDateToString(CInt(SeikyuBi), ClassComProc.DateFormat.WaReki, True, False)
             TXT = rptMe.Sections("PageHeader").Controls("fldYear1")
             ' This relies on the layout of the era-date string: year in characters 3-4, month in
             ' 6-7 and day in 9-10. CInt drops a leading zero, so "05" becomes 5 and prints as the
@@ -183,7 +183,7 @@ Module ModuleSeikyuReport
             TXT.Text = JigyoInfo(4)
 
             '契約年月
-            YM = objCR.LongDateToString(CInt(KeiyakuYM), ClassComProc.DateFormat.Gengou, True, False)
+            YM = objCR.LongDateToString(CInt(KeiyakuYM), ClassComProc.DateFormat.WaReki, True, False)
             ' The year is passed as the two characters with any leading zero, while the month goes
             ' through CInt and loses it.
             objCP.StringCutSetControl("fldYear2_", 2, Mid(YM, 3, 2), rptMe.Sections("PageHeader").Controls)
@@ -409,7 +409,7 @@ Module ModuleSeikyuReport
             If KihonRecord(15) <> "" Then
                 TXT = rptMe.Sections("Detail").Controls("fldCntTkf")  '特定入所者サービス計（回数）
                 TXT.Text = Format(CInt(KihonRecord(15)), "#,##0")
-                If KihonRecord(16) <> "" Then
+                If KihonRecord(16) <> "" AndAlso rptMe.Sections("Detail").Controls("fldHiyouTkf") IsNot Nothing Then
                     TXT = rptMe.Sections("Detail").Controls("fldHiyouTkf")  '特定入所者サービス計（費用額）
                     TXT.Text = Format(CInt(KihonRecord(16)), "#,##0")
                 End If
@@ -515,7 +515,7 @@ Module ModuleSeikyuReport
             objCP.StringCutSetControl("fldJctNo_", 6, KihonRecord(8), rptMe.Sections("PageHeader").Controls)         '保険者番号
         End If
         '中央
-        YM = objCR.LongDateToString(CInt(KeiyakuYM), ClassComProc.DateFormat.Gengou, True, False)  '請求年月
+        YM = objCR.LongDateToString(CInt(KeiyakuYM), ClassComProc.DateFormat.WaReki, True, False)  '請求年月
         objCP.StringCutSetControl("fldYear_", 2, CInt(Mid(YM, 3, 2)), rptMe.Sections("PageHeader").Controls)      '請求年月
         objCP.StringCutSetControl("fldMonth_", 2, CInt(Mid(YM, 6, 2)), rptMe.Sections("PageHeader").Controls)       '請求年月
         objCP.StringCutSetControl("fldJkyNo_", 10, KihonRecord(7), rptMe.Sections("PageHeader").Controls)        '受給者番号
@@ -581,13 +581,13 @@ Module ModuleSeikyuReport
                 ' An empty start or end date leaves that row's date cells blank instead of
                 ' reaching CInt.
                 If Col(9) <> "" Then
-                    YM = objCR.LongDateToString(CInt(Col(9)), ClassComProc.DateFormat.Gengou, True, False)
+                    YM = objCR.LongDateToString(CInt(Col(9)), ClassComProc.DateFormat.WaReki, True, False)
                     objCP.StringCutSetControl("fldYearS" & Month & "_", 2, CInt(Mid(YM, 3, 2)), rptMe.Sections("Detail").Controls)
                     objCP.StringCutSetControl("fldMonthS" & Month & "_", 2, CInt(Mid(YM, 6, 2)), rptMe.Sections("Detail").Controls)
                     objCP.StringCutSetControl("fldDayS" & Month & "_", 2, CInt(Mid(YM, 9, 2)), rptMe.Sections("Detail").Controls)
                 End If
                 If Col(10) <> "" Then
-                    YM = objCR.LongDateToString(CInt(Col(10)), ClassComProc.DateFormat.Gengou, True, False)
+                    YM = objCR.LongDateToString(CInt(Col(10)), ClassComProc.DateFormat.WaReki, True, False)
                     objCP.StringCutSetControl("fldYearE" & Month & "_", 2, CInt(Mid(YM, 3, 2)), rptMe.Sections("Detail").Controls)
                     objCP.StringCutSetControl("fldMonthE" & Month & "_", 2, CInt(Mid(YM, 6, 2)), rptMe.Sections("Detail").Controls)
                     objCP.StringCutSetControl("fldDayE" & Month & "_", 2, CInt(Mid(YM, 9, 2)), rptMe.Sections("Detail").Controls)
@@ -608,7 +608,7 @@ Module ModuleSeikyuReport
                 Else
                     Tekiyou = Val(Col(12))
                 End If
-                If Tekiyou <> "0" Then
+                If Tekiyou <> "0" AndAlso rptMe.Sections("Detail").Controls("fldNyuin" & Month & "_01") IsNot Nothing Then
                     objCP.StringCutSetControl("fldNyuin" & Month & "_", 2, Tekiyou, rptMe.Sections("Detail").Controls)          '入院・特記など
                 End If
                 If Col(2) = "J131" Then    '訪問入浴のとき
@@ -684,10 +684,10 @@ Module ModuleSeikyuReport
                 objCP.StringCutSetControl("fldKyfSky" & Month & "_", 6, Col(15), rptMe.Sections("Detail").Controls)   '基準該費請求額
                 objCP.StringCutSetControl("fldKyfRyoFtn" & Month & "_", 6, Col(16), rptMe.Sections("Detail").Controls)   '基準該費利用者負担額
                 objCP.StringCutSetControl("fldJgnCyo" & Month & "_", 6, Col(17), rptMe.Sections("Detail").Controls)   '上限額調整
-                If Col(18) <> "" Then
+                If Col(18) <> "" AndAlso rptMe.Sections("Detail").Controls("fldAtpJgyGen" & Month & "_01") IsNot Nothing Then
                     objCP.StringCutSetControl("fldAtpJgyGen" & Month & "_", 6, Col(18), rptMe.Sections("Detail").Controls)    '上限管理結果額（事業所負担）
                 End If
-                If Col(19) <> "" Then
+                If Col(19) <> "" AndAlso rptMe.Sections("Detail").Controls("fldAtpRyoFtn" & Month & "_01") IsNot Nothing Then
                     objCP.StringCutSetControl("fldAtpRyoFtn" & Month & "_", 6, Col(19), rptMe.Sections("Detail").Controls)   'アセスメント利用者負額
                 End If
                 objCP.StringCutSetControl("fldCyoRyoFtn" & Month & "_", 6, Col(20), rptMe.Sections("Detail").Controls)   '調整後の利用者負担額
@@ -695,7 +695,7 @@ Module ModuleSeikyuReport
                 If Not TeikyoPrint Then
                     objCP.StringCutSetControl("fldDecRyoFtn" & Month & "_", 6, Col(22), rptMe.Sections("Detail").Controls)   '実際の利用者負担額
                     objCP.StringCutSetControl("fldRcpKigKyf" & Month & "_", 6, Col(23), rptMe.Sections("Detail").Controls)   '請求額集計欄－該費基準額請求
-                    If Col(24) <> "" Then
+                    If Col(24) <> "" AndAlso rptMe.Sections("Detail").Controls("fldRcpKsfSvc" & Month & "_01") IsNot Nothing Then
                         objCP.StringCutSetControl("fldRcpKsfSvc" & Month & "_", 6, Col(24), rptMe.Sections("Detail").Controls)  '請求額集計欄－訓練給付・相談支援給付
                     End If
                     ' Unlike the Val test above, CInt throws if KeiyakuYM is not numeric.
@@ -730,10 +730,10 @@ Module ModuleSeikyuReport
             objCP.StringCutSetControl("fldKyfTnsSum_", 6, KihonRecord(21), rptMe.Sections("Detail").Controls)    '単位数計
             objCP.StringCutSetControl("fldHyoTtlSum_", 6, KihonRecord(22), rptMe.Sections("Detail").Controls)    '費用額計
             objCP.StringCutSetControl("fldJgnCyoSum_", 6, KihonRecord(23), rptMe.Sections("Detail").Controls)    '上限額調整計
-            If KihonRecord(24) <> "" Then
+            If KihonRecord(24) <> "" AndAlso rptMe.Sections("Detail").Controls("fldAtpJgyGenSum_01") IsNot Nothing Then
                 objCP.StringCutSetControl("fldAtpJgyGenSum_", 6, KihonRecord(24), rptMe.Sections("Detail").Controls)  'アセスメント事業所負担上限額
             End If
-            If KihonRecord(25) <> "" Then
+            If KihonRecord(25) <> "" AndAlso rptMe.Sections("Detail").Controls("fldAtpRyoFtnSum_01") IsNot Nothing Then
                 objCP.StringCutSetControl("fldAtpRyoFtnSum_", 6, KihonRecord(25), rptMe.Sections("Detail").Controls)    'アセスメント利用者負担額
             End If
             objCP.StringCutSetControl("fldCyoRyoFtnSum_", 6, KihonRecord(26), rptMe.Sections("Detail").Controls)    '調整後の利用者負担額
@@ -741,7 +741,7 @@ Module ModuleSeikyuReport
             If Not TeikyoPrint Then
                 objCP.StringCutSetControl("fldDecRyoFtnSum_", 6, KihonRecord(28), rptMe.Sections("Detail").Controls)  '実際の利用者負担額計
                 objCP.StringCutSetControl("fldRcpKigKyfSum_", 6, KihonRecord(29), rptMe.Sections("Detail").Controls)  '請求額集計欄－該費基準額請求計
-                If KihonRecord(30) <> "" Then
+                If KihonRecord(30) <> "" AndAlso rptMe.Sections("Detail").Controls("fldRcpKsfSvcSum_01") IsNot Nothing Then
                     objCP.StringCutSetControl("fldRcpKsfSvcSum_", 6, KihonRecord(30), rptMe.Sections("Detail").Controls)    '請求額集計欄－訓練給付・相談支援給付
                 End If
                 If CInt(KeiyakuYM) < 201404 Then
@@ -772,7 +772,7 @@ Module ModuleSeikyuReport
                 JoseiAdd = IIf(objRs("JosAddRcpFlg") = 1, False, True)
             End If
         End If
-        objRs.Close() : objRs = Nothing
+        If objRs IsNot Nothing Then objRs.Close() : objRs = Nothing
     End Function
 
     ''' <summary>
@@ -798,7 +798,7 @@ Module ModuleSeikyuReport
                 KenMei = objRs("SeikyuKenMei").ToString & "知事"
             End If
         End If
-        objRs.Close() : objRs = Nothing
+        If objRs IsNot Nothing Then objRs.Close() : objRs = Nothing
     End Function
     ''' <summary>
     ''' This looks up the service name through ComSvcDB, not ComDB. It returns an empty string when

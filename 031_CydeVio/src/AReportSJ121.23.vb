@@ -1,0 +1,742 @@
+Partial Public Class AReportSJ121
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    ' 原本に無かった部品。fldTns01_04 から fldTekiyou03 までの欄の配置を、
+    ' 同じ名前の欄を持つ兄弟帳票 (AReportSJ121_02) から位置を合わせて写した。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart7()
+        Me.fldTns01_04.CanGrow = False
+        Me.fldTns01_04.Height = 0.1770833!
+        Me.fldTns01_04.Left = 3.395767!
+        Me.fldTns01_04.MultiLine = False
+        Me.fldTns01_04.Name = "fldTns01_04"
+        Me.fldTns01_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldTns01_04.Text = Nothing
+        Me.fldTns01_04.Top = 0.8860899!
+        Me.fldTns01_04.Width = 0.1770833!
+        '
+        'fldCnt01_01
+        '
+        Me.fldCnt01_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt01_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldCnt01_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt01_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldCnt01_01.CanGrow = False
+        Me.fldCnt01_01.Height = 0.1770833!
+        Me.fldCnt01_01.Left = 3.572851!
+        Me.fldCnt01_01.MultiLine = False
+        Me.fldCnt01_01.Name = "fldCnt01_01"
+        Me.fldCnt01_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldCnt01_01.Text = "99"
+        Me.fldCnt01_01.Top = 0.8860899!
+        Me.fldCnt01_01.Width = 0.1873849!
+        '
+        'fldCnt01_02
+        '
+        Me.fldCnt01_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt01_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldCnt01_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt01_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldCnt01_02.CanGrow = False
+        Me.fldCnt01_02.Height = 0.1770833!
+        Me.fldCnt01_02.Left = 3.749934!
+        Me.fldCnt01_02.MultiLine = False
+        Me.fldCnt01_02.Name = "fldCnt01_02"
+        Me.fldCnt01_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldCnt01_02.Text = Nothing
+        Me.fldCnt01_02.Top = 0.8860899!
+        Me.fldCnt01_02.Width = 0.1770833!
+        '
+        'fldSvcTns01_01
+        '
+        Me.fldSvcTns01_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_01.CanGrow = False
+        Me.fldSvcTns01_01.Height = 0.1770833!
+        Me.fldSvcTns01_01.Left = 3.927017!
+        Me.fldSvcTns01_01.MultiLine = False
+        Me.fldSvcTns01_01.Name = "fldSvcTns01_01"
+        Me.fldSvcTns01_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns01_01.Text = "99"
+        Me.fldSvcTns01_01.Top = 0.8860899!
+        Me.fldSvcTns01_01.Width = 0.1875494!
+        '
+        'fldSvcTns01_02
+        '
+        Me.fldSvcTns01_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns01_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_02.CanGrow = False
+        Me.fldSvcTns01_02.Height = 0.1770833!
+        Me.fldSvcTns01_02.Left = 4.104101!
+        Me.fldSvcTns01_02.MultiLine = False
+        Me.fldSvcTns01_02.Name = "fldSvcTns01_02"
+        Me.fldSvcTns01_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns01_02.Text = Nothing
+        Me.fldSvcTns01_02.Top = 0.8860899!
+        Me.fldSvcTns01_02.Width = 0.1770833!
+        '
+        'fldSvcTns01_03
+        '
+        Me.fldSvcTns01_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns01_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_03.CanGrow = False
+        Me.fldSvcTns01_03.Height = 0.1770833!
+        Me.fldSvcTns01_03.Left = 4.281184!
+        Me.fldSvcTns01_03.MultiLine = False
+        Me.fldSvcTns01_03.Name = "fldSvcTns01_03"
+        Me.fldSvcTns01_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns01_03.Text = Nothing
+        Me.fldSvcTns01_03.Top = 0.8860899!
+        Me.fldSvcTns01_03.Width = 0.1770833!
+        '
+        'fldSvcTns01_04
+        '
+        Me.fldSvcTns01_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns01_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_04.CanGrow = False
+        Me.fldSvcTns01_04.Height = 0.1770833!
+        Me.fldSvcTns01_04.Left = 4.458267!
+        Me.fldSvcTns01_04.MultiLine = False
+        Me.fldSvcTns01_04.Name = "fldSvcTns01_04"
+        Me.fldSvcTns01_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns01_04.Text = Nothing
+        Me.fldSvcTns01_04.Top = 0.8860899!
+        Me.fldSvcTns01_04.Width = 0.1770833!
+        '
+        'fldSvcTns01_05
+        '
+        Me.fldSvcTns01_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns01_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns01_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns01_05.CanGrow = False
+        Me.fldSvcTns01_05.Height = 0.1770833!
+        Me.fldSvcTns01_05.Left = 4.635351!
+        Me.fldSvcTns01_05.MultiLine = False
+        Me.fldSvcTns01_05.Name = "fldSvcTns01_05"
+        Me.fldSvcTns01_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns01_05.Text = Nothing
+        Me.fldSvcTns01_05.Top = 0.8860899!
+        Me.fldSvcTns01_05.Width = 0.1770833!
+        '
+        'fldTekiyou01
+        '
+        Me.fldTekiyou01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTekiyou01.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTekiyou01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTekiyou01.CanGrow = False
+        Me.fldTekiyou01.Height = 0.1770833!
+        Me.fldTekiyou01.Left = 4.812434!
+        Me.fldTekiyou01.MultiLine = False
+        Me.fldTekiyou01.Name = "fldTekiyou01"
+        Me.fldTekiyou01.Style = "font-family: 'ＭＳ ゴシック'; font-size: 8pt; vertical-align: middle; ddo-char-set: 1"
+        Me.fldTekiyou01.Text = "１２３４５６７８９●１２３４５６７"
+        Me.fldTekiyou01.Top = 0.8860899!
+        Me.fldTekiyou01.Width = 1.947917!
+        '
+        'fldSvcNxMei02
+        '
+        Me.fldSvcNxMei02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcNxMei02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcNxMei02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcNxMei02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcNxMei02.CanGrow = False
+        Me.fldSvcNxMei02.Height = 0.1875668!
+        Me.fldSvcNxMei02.Left = 0.395767!
+        Me.fldSvcNxMei02.Name = "fldSvcNxMei02"
+        Me.fldSvcNxMei02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 7pt; vertical-align: middle; ddo-char-set: 1"
+        Me.fldSvcNxMei02.Text = "１２３４５６７８９●１２３４５６７８９●１２３４５６７８"
+        Me.fldSvcNxMei02.Top = 1.063173!
+        Me.fldSvcNxMei02.Width = 1.40625!
+        '
+        'fldSvcCD02_01
+        '
+        Me.fldSvcCD02_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD02_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_01.CanGrow = False
+        Me.fldSvcCD02_01.Height = 0.1770833!
+        Me.fldSvcCD02_01.Left = 1.802017!
+        Me.fldSvcCD02_01.MultiLine = False
+        Me.fldSvcCD02_01.Name = "fldSvcCD02_01"
+        Me.fldSvcCD02_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD02_01.Text = Nothing
+        Me.fldSvcCD02_01.Top = 1.063173!
+        Me.fldSvcCD02_01.Width = 0.1770833!
+        '
+        'fldSvcCD02_02
+        '
+        Me.fldSvcCD02_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_02.CanGrow = False
+        Me.fldSvcCD02_02.Height = 0.1770833!
+        Me.fldSvcCD02_02.Left = 1.979101!
+        Me.fldSvcCD02_02.MultiLine = False
+        Me.fldSvcCD02_02.Name = "fldSvcCD02_02"
+        Me.fldSvcCD02_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD02_02.Text = Nothing
+        Me.fldSvcCD02_02.Top = 1.063173!
+        Me.fldSvcCD02_02.Width = 0.1770833!
+        '
+        'fldSvcCD02_03
+        '
+        Me.fldSvcCD02_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_03.CanGrow = False
+        Me.fldSvcCD02_03.Height = 0.1770833!
+        Me.fldSvcCD02_03.Left = 2.156184!
+        Me.fldSvcCD02_03.MultiLine = False
+        Me.fldSvcCD02_03.Name = "fldSvcCD02_03"
+        Me.fldSvcCD02_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD02_03.Text = Nothing
+        Me.fldSvcCD02_03.Top = 1.063173!
+        Me.fldSvcCD02_03.Width = 0.1770833!
+        '
+        'fldSvcCD02_04
+        '
+        Me.fldSvcCD02_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_04.CanGrow = False
+        Me.fldSvcCD02_04.Height = 0.1770833!
+        Me.fldSvcCD02_04.Left = 2.333267!
+        Me.fldSvcCD02_04.MultiLine = False
+        Me.fldSvcCD02_04.Name = "fldSvcCD02_04"
+        Me.fldSvcCD02_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD02_04.Text = Nothing
+        Me.fldSvcCD02_04.Top = 1.063173!
+        Me.fldSvcCD02_04.Width = 0.1770833!
+        '
+        'fldSvcCD02_05
+        '
+        Me.fldSvcCD02_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_05.CanGrow = False
+        Me.fldSvcCD02_05.Height = 0.1770833!
+        Me.fldSvcCD02_05.Left = 2.510351!
+        Me.fldSvcCD02_05.MultiLine = False
+        Me.fldSvcCD02_05.Name = "fldSvcCD02_05"
+        Me.fldSvcCD02_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD02_05.Text = Nothing
+        Me.fldSvcCD02_05.Top = 1.063173!
+        Me.fldSvcCD02_05.Width = 0.1770833!
+        '
+        'fldSvcCD02_06
+        '
+        Me.fldSvcCD02_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD02_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD02_06.CanGrow = False
+        Me.fldSvcCD02_06.Height = 0.1770833!
+        Me.fldSvcCD02_06.Left = 2.687434!
+        Me.fldSvcCD02_06.MultiLine = False
+        Me.fldSvcCD02_06.Name = "fldSvcCD02_06"
+        Me.fldSvcCD02_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD02_06.Text = Nothing
+        Me.fldSvcCD02_06.Top = 1.063173!
+        Me.fldSvcCD02_06.Width = 0.1770833!
+        '
+        'fldTns02_01
+        '
+        Me.fldTns02_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns02_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTns02_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns02_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns02_01.CanGrow = False
+        Me.fldTns02_01.Height = 0.1770833!
+        Me.fldTns02_01.Left = 2.864517!
+        Me.fldTns02_01.MultiLine = False
+        Me.fldTns02_01.Name = "fldTns02_01"
+        Me.fldTns02_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldTns02_01.Text = Nothing
+        Me.fldTns02_01.Top = 1.063173!
+        Me.fldTns02_01.Width = 0.1874509!
+        '
+        'fldTns02_02
+        '
+        Me.fldTns02_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns02_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns02_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns02_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns02_02.CanGrow = False
+        Me.fldTns02_02.Height = 0.1770833!
+        Me.fldTns02_02.Left = 3.041601!
+        Me.fldTns02_02.MultiLine = False
+        Me.fldTns02_02.Name = "fldTns02_02"
+        Me.fldTns02_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldTns02_02.Text = Nothing
+        Me.fldTns02_02.Top = 1.063173!
+        Me.fldTns02_02.Width = 0.1770833!
+        '
+        'fldTns02_03
+        '
+        Me.fldTns02_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns02_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns02_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns02_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns02_03.CanGrow = False
+        Me.fldTns02_03.Height = 0.1770833!
+        Me.fldTns02_03.Left = 3.218684!
+        Me.fldTns02_03.MultiLine = False
+        Me.fldTns02_03.Name = "fldTns02_03"
+        Me.fldTns02_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldTns02_03.Text = Nothing
+        Me.fldTns02_03.Top = 1.063173!
+        Me.fldTns02_03.Width = 0.1770833!
+        '
+        'fldTns02_04
+        '
+        Me.fldTns02_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns02_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns02_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns02_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns02_04.CanGrow = False
+        Me.fldTns02_04.Height = 0.1770833!
+        Me.fldTns02_04.Left = 3.395767!
+        Me.fldTns02_04.MultiLine = False
+        Me.fldTns02_04.Name = "fldTns02_04"
+        Me.fldTns02_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldTns02_04.Text = Nothing
+        Me.fldTns02_04.Top = 1.063173!
+        Me.fldTns02_04.Width = 0.1770833!
+        '
+        'fldCnt02_01
+        '
+        Me.fldCnt02_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt02_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldCnt02_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt02_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldCnt02_01.CanGrow = False
+        Me.fldCnt02_01.Height = 0.1770833!
+        Me.fldCnt02_01.Left = 3.572851!
+        Me.fldCnt02_01.MultiLine = False
+        Me.fldCnt02_01.Name = "fldCnt02_01"
+        Me.fldCnt02_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldCnt02_01.Text = Nothing
+        Me.fldCnt02_01.Top = 1.063173!
+        Me.fldCnt02_01.Width = 0.1873849!
+        '
+        'fldCnt02_02
+        '
+        Me.fldCnt02_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt02_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldCnt02_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt02_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldCnt02_02.CanGrow = False
+        Me.fldCnt02_02.Height = 0.1770833!
+        Me.fldCnt02_02.Left = 3.749934!
+        Me.fldCnt02_02.MultiLine = False
+        Me.fldCnt02_02.Name = "fldCnt02_02"
+        Me.fldCnt02_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldCnt02_02.Text = Nothing
+        Me.fldCnt02_02.Top = 1.063173!
+        Me.fldCnt02_02.Width = 0.1770833!
+        '
+        'fldSvcTns02_01
+        '
+        Me.fldSvcTns02_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns02_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns02_01.CanGrow = False
+        Me.fldSvcTns02_01.Height = 0.1770833!
+        Me.fldSvcTns02_01.Left = 3.927017!
+        Me.fldSvcTns02_01.MultiLine = False
+        Me.fldSvcTns02_01.Name = "fldSvcTns02_01"
+        Me.fldSvcTns02_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns02_01.Text = Nothing
+        Me.fldSvcTns02_01.Top = 1.063173!
+        Me.fldSvcTns02_01.Width = 0.1875494!
+        '
+        'fldSvcTns02_02
+        '
+        Me.fldSvcTns02_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns02_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns02_02.CanGrow = False
+        Me.fldSvcTns02_02.Height = 0.1770833!
+        Me.fldSvcTns02_02.Left = 4.104102!
+        Me.fldSvcTns02_02.MultiLine = False
+        Me.fldSvcTns02_02.Name = "fldSvcTns02_02"
+        Me.fldSvcTns02_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns02_02.Text = Nothing
+        Me.fldSvcTns02_02.Top = 1.084006!
+        Me.fldSvcTns02_02.Width = 0.1770833!
+        '
+        'fldSvcTns02_03
+        '
+        Me.fldSvcTns02_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns02_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns02_03.CanGrow = False
+        Me.fldSvcTns02_03.Height = 0.1770833!
+        Me.fldSvcTns02_03.Left = 4.281185!
+        Me.fldSvcTns02_03.MultiLine = False
+        Me.fldSvcTns02_03.Name = "fldSvcTns02_03"
+        Me.fldSvcTns02_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns02_03.Text = Nothing
+        Me.fldSvcTns02_03.Top = 1.084006!
+        Me.fldSvcTns02_03.Width = 0.1770833!
+        '
+        'fldSvcTns02_04
+        '
+        Me.fldSvcTns02_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns02_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns02_04.CanGrow = False
+        Me.fldSvcTns02_04.Height = 0.1770833!
+        Me.fldSvcTns02_04.Left = 4.458268!
+        Me.fldSvcTns02_04.MultiLine = False
+        Me.fldSvcTns02_04.Name = "fldSvcTns02_04"
+        Me.fldSvcTns02_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns02_04.Text = Nothing
+        Me.fldSvcTns02_04.Top = 1.084006!
+        Me.fldSvcTns02_04.Width = 0.1770833!
+        '
+        'fldSvcTns02_05
+        '
+        Me.fldSvcTns02_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns02_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns02_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns02_05.CanGrow = False
+        Me.fldSvcTns02_05.Height = 0.1770833!
+        Me.fldSvcTns02_05.Left = 4.635352!
+        Me.fldSvcTns02_05.MultiLine = False
+        Me.fldSvcTns02_05.Name = "fldSvcTns02_05"
+        Me.fldSvcTns02_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns02_05.Text = Nothing
+        Me.fldSvcTns02_05.Top = 1.084006!
+        Me.fldSvcTns02_05.Width = 0.1770833!
+        '
+        'fldTekiyou02
+        '
+        Me.fldTekiyou02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTekiyou02.Border.RightColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou02.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTekiyou02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTekiyou02.CanGrow = False
+        Me.fldTekiyou02.Height = 0.1770833!
+        Me.fldTekiyou02.Left = 4.812435!
+        Me.fldTekiyou02.MultiLine = False
+        Me.fldTekiyou02.Name = "fldTekiyou02"
+        Me.fldTekiyou02.Style = "font-family: 'ＭＳ ゴシック'; font-size: 8pt; vertical-align: middle; ddo-char-set: 1"
+        Me.fldTekiyou02.Text = "１２３４５６７８９●１２３４５６７"
+        Me.fldTekiyou02.Top = 1.084006!
+        Me.fldTekiyou02.Width = 1.947917!
+        '
+        'fldSvcNxMei03
+        '
+        Me.fldSvcNxMei03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcNxMei03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcNxMei03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcNxMei03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcNxMei03.CanGrow = False
+        Me.fldSvcNxMei03.Height = 0.187648!
+        Me.fldSvcNxMei03.Left = 0.395768!
+        Me.fldSvcNxMei03.Name = "fldSvcNxMei03"
+        Me.fldSvcNxMei03.Style = "font-family: 'ＭＳ ゴシック'; font-size: 7pt; vertical-align: middle; ddo-char-set: 1"
+        Me.fldSvcNxMei03.Text = "１２３４５６７８９●１２３４５６７８９●１２３４５６７８"
+        Me.fldSvcNxMei03.Top = 1.26109!
+        Me.fldSvcNxMei03.Width = 1.40625!
+        '
+        'fldSvcCD03_01
+        '
+        Me.fldSvcCD03_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcCD03_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_01.CanGrow = False
+        Me.fldSvcCD03_01.Height = 0.1770833!
+        Me.fldSvcCD03_01.Left = 1.802018!
+        Me.fldSvcCD03_01.MultiLine = False
+        Me.fldSvcCD03_01.Name = "fldSvcCD03_01"
+        Me.fldSvcCD03_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD03_01.Text = Nothing
+        Me.fldSvcCD03_01.Top = 1.26109!
+        Me.fldSvcCD03_01.Width = 0.1770833!
+        '
+        'fldSvcCD03_02
+        '
+        Me.fldSvcCD03_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_02.CanGrow = False
+        Me.fldSvcCD03_02.Height = 0.1770833!
+        Me.fldSvcCD03_02.Left = 1.979102!
+        Me.fldSvcCD03_02.MultiLine = False
+        Me.fldSvcCD03_02.Name = "fldSvcCD03_02"
+        Me.fldSvcCD03_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD03_02.Text = Nothing
+        Me.fldSvcCD03_02.Top = 1.26109!
+        Me.fldSvcCD03_02.Width = 0.1770833!
+        '
+        'fldSvcCD03_03
+        '
+        Me.fldSvcCD03_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_03.CanGrow = False
+        Me.fldSvcCD03_03.Height = 0.1770833!
+        Me.fldSvcCD03_03.Left = 2.156185!
+        Me.fldSvcCD03_03.MultiLine = False
+        Me.fldSvcCD03_03.Name = "fldSvcCD03_03"
+        Me.fldSvcCD03_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD03_03.Text = Nothing
+        Me.fldSvcCD03_03.Top = 1.26109!
+        Me.fldSvcCD03_03.Width = 0.1770833!
+        '
+        'fldSvcCD03_04
+        '
+        Me.fldSvcCD03_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_04.CanGrow = False
+        Me.fldSvcCD03_04.Height = 0.1770833!
+        Me.fldSvcCD03_04.Left = 2.333268!
+        Me.fldSvcCD03_04.MultiLine = False
+        Me.fldSvcCD03_04.Name = "fldSvcCD03_04"
+        Me.fldSvcCD03_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD03_04.Text = Nothing
+        Me.fldSvcCD03_04.Top = 1.26109!
+        Me.fldSvcCD03_04.Width = 0.1770833!
+        '
+        'fldSvcCD03_05
+        '
+        Me.fldSvcCD03_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_05.CanGrow = False
+        Me.fldSvcCD03_05.Height = 0.1770833!
+        Me.fldSvcCD03_05.Left = 2.510352!
+        Me.fldSvcCD03_05.MultiLine = False
+        Me.fldSvcCD03_05.Name = "fldSvcCD03_05"
+        Me.fldSvcCD03_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD03_05.Text = Nothing
+        Me.fldSvcCD03_05.Top = 1.26109!
+        Me.fldSvcCD03_05.Width = 0.1770833!
+        '
+        'fldSvcCD03_06
+        '
+        Me.fldSvcCD03_06.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_06.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcCD03_06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcCD03_06.CanGrow = False
+        Me.fldSvcCD03_06.Height = 0.1770833!
+        Me.fldSvcCD03_06.Left = 2.687435!
+        Me.fldSvcCD03_06.MultiLine = False
+        Me.fldSvcCD03_06.Name = "fldSvcCD03_06"
+        Me.fldSvcCD03_06.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcCD03_06.Text = Nothing
+        Me.fldSvcCD03_06.Top = 1.26109!
+        Me.fldSvcCD03_06.Width = 0.1770833!
+        '
+        'fldTns03_01
+        '
+        Me.fldTns03_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns03_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldTns03_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns03_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns03_01.CanGrow = False
+        Me.fldTns03_01.Height = 0.1770833!
+        Me.fldTns03_01.Left = 2.864518!
+        Me.fldTns03_01.MultiLine = False
+        Me.fldTns03_01.Name = "fldTns03_01"
+        Me.fldTns03_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldTns03_01.Text = Nothing
+        Me.fldTns03_01.Top = 1.26109!
+        Me.fldTns03_01.Width = 0.1874509!
+        '
+        'fldTns03_02
+        '
+        Me.fldTns03_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns03_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns03_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns03_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns03_02.CanGrow = False
+        Me.fldTns03_02.Height = 0.1770833!
+        Me.fldTns03_02.Left = 3.041602!
+        Me.fldTns03_02.MultiLine = False
+        Me.fldTns03_02.Name = "fldTns03_02"
+        Me.fldTns03_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldTns03_02.Text = Nothing
+        Me.fldTns03_02.Top = 1.26109!
+        Me.fldTns03_02.Width = 0.1770833!
+        '
+        'fldTns03_03
+        '
+        Me.fldTns03_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns03_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns03_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns03_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns03_03.CanGrow = False
+        Me.fldTns03_03.Height = 0.1770833!
+        Me.fldTns03_03.Left = 3.218685!
+        Me.fldTns03_03.MultiLine = False
+        Me.fldTns03_03.Name = "fldTns03_03"
+        Me.fldTns03_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldTns03_03.Text = Nothing
+        Me.fldTns03_03.Top = 1.26109!
+        Me.fldTns03_03.Width = 0.1770833!
+        '
+        'fldTns03_04
+        '
+        Me.fldTns03_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns03_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns03_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTns03_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldTns03_04.CanGrow = False
+        Me.fldTns03_04.Height = 0.1770833!
+        Me.fldTns03_04.Left = 3.395768!
+        Me.fldTns03_04.MultiLine = False
+        Me.fldTns03_04.Name = "fldTns03_04"
+        Me.fldTns03_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldTns03_04.Text = Nothing
+        Me.fldTns03_04.Top = 1.26109!
+        Me.fldTns03_04.Width = 0.1770833!
+        '
+        'fldCnt03_01
+        '
+        Me.fldCnt03_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt03_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldCnt03_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt03_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldCnt03_01.CanGrow = False
+        Me.fldCnt03_01.Height = 0.1770833!
+        Me.fldCnt03_01.Left = 3.572852!
+        Me.fldCnt03_01.MultiLine = False
+        Me.fldCnt03_01.Name = "fldCnt03_01"
+        Me.fldCnt03_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldCnt03_01.Text = Nothing
+        Me.fldCnt03_01.Top = 1.26109!
+        Me.fldCnt03_01.Width = 0.1873849!
+        '
+        'fldCnt03_02
+        '
+        Me.fldCnt03_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt03_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldCnt03_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldCnt03_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldCnt03_02.CanGrow = False
+        Me.fldCnt03_02.Height = 0.1770833!
+        Me.fldCnt03_02.Left = 3.749935!
+        Me.fldCnt03_02.MultiLine = False
+        Me.fldCnt03_02.Name = "fldCnt03_02"
+        Me.fldCnt03_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldCnt03_02.Text = Nothing
+        Me.fldCnt03_02.Top = 1.26109!
+        Me.fldCnt03_02.Width = 0.1770833!
+        '
+        'fldSvcTns03_01
+        '
+        Me.fldSvcTns03_01.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+        Me.fldSvcTns03_01.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns03_01.CanGrow = False
+        Me.fldSvcTns03_01.Height = 0.1770833!
+        Me.fldSvcTns03_01.Left = 3.927018!
+        Me.fldSvcTns03_01.MultiLine = False
+        Me.fldSvcTns03_01.Name = "fldSvcTns03_01"
+        Me.fldSvcTns03_01.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns03_01.Text = Nothing
+        Me.fldSvcTns03_01.Top = 1.26109!
+        Me.fldSvcTns03_01.Width = 0.1875494!
+        '
+        'fldSvcTns03_02
+        '
+        Me.fldSvcTns03_02.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns03_02.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns03_02.CanGrow = False
+        Me.fldSvcTns03_02.Height = 0.1770833!
+        Me.fldSvcTns03_02.Left = 4.104102!
+        Me.fldSvcTns03_02.MultiLine = False
+        Me.fldSvcTns03_02.Name = "fldSvcTns03_02"
+        Me.fldSvcTns03_02.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns03_02.Text = Nothing
+        Me.fldSvcTns03_02.Top = 1.26109!
+        Me.fldSvcTns03_02.Width = 0.1770833!
+        '
+        'fldSvcTns03_03
+        '
+        Me.fldSvcTns03_03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns03_03.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns03_03.CanGrow = False
+        Me.fldSvcTns03_03.Height = 0.1770833!
+        Me.fldSvcTns03_03.Left = 4.281185!
+        Me.fldSvcTns03_03.MultiLine = False
+        Me.fldSvcTns03_03.Name = "fldSvcTns03_03"
+        Me.fldSvcTns03_03.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-set: 1" & ""
+        Me.fldSvcTns03_03.Text = Nothing
+        Me.fldSvcTns03_03.Top = 1.26109!
+        Me.fldSvcTns03_03.Width = 0.1770833!
+        '
+        'fldSvcTns03_04
+        '
+        Me.fldSvcTns03_04.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns03_04.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns03_04.CanGrow = False
+        Me.fldSvcTns03_04.Height = 0.1770833!
+        Me.fldSvcTns03_04.Left = 4.458268!
+        Me.fldSvcTns03_04.MultiLine = False
+        Me.fldSvcTns03_04.Name = "fldSvcTns03_04"
+        Me.fldSvcTns03_04.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-s" & "et: 1"
+        Me.fldSvcTns03_04.Text = Nothing
+        Me.fldSvcTns03_04.Top = 1.26109!
+        Me.fldSvcTns03_04.Width = 0.1770833!
+        '
+        'fldSvcTns03_05
+        '
+        Me.fldSvcTns03_05.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns03_05.Border.TopColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldSvcTns03_05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.fldSvcTns03_05.CanGrow = False
+        Me.fldSvcTns03_05.Height = 0.1770833!
+        Me.fldSvcTns03_05.Left = 4.635352!
+        Me.fldSvcTns03_05.MultiLine = False
+        Me.fldSvcTns03_05.Name = "fldSvcTns03_05"
+        Me.fldSvcTns03_05.Style = "font-family: 'ＭＳ ゴシック'; text-align: center; vertical-align: middle; ddo-char-s" & "et: 1"
+        Me.fldSvcTns03_05.Text = Nothing
+        Me.fldSvcTns03_05.Top = 1.26109!
+        Me.fldSvcTns03_05.Width = 0.1770833!
+        Me.fldTekiyou03.Border.LeftColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.fldTekiyou03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.ThickSolid
+    End Sub
+End Class
