@@ -71,7 +71,7 @@ Public Class AReportSeikyu
         Dim clProc As New DordaVo.ClassComProc
 
         '対象年月（年月指定）
-        Me.fldNengetsu.Text = clProc.LongDateToString(SvcMonth, DordaVo.ClassComProc.DateFormat.YYYYMMonthC, False, False) & "分"
+        Me.fldNengetsu.Text = clProc.LongDateToString(SvcMonth, DordaVo.ClassComProc.DateFormat.WaReki, False, False) & "分"
         '事業所情報出力
         Me.fldJigyoMei.Text = ComSelJg.JgyMei       '事業所名
         ' The provider number is wrapped in parentheses to match the layout sample "(1234567890)".

@@ -12,6 +12,11 @@ Public Class AReportSeikyu2Ren
 
     Const MAX_ROWS As Long = 2
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     Private Sub AReportSeikyu2_FetchData(ByVal sender As System.Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' Data ends once RowNo reaches MAX_ROWS.
         If RowNo = MAX_ROWS Then

@@ -3,6 +3,11 @@ Public Class AReportSeikyu3Ren
     '2018.12.02 高額対応での変更
     Private Const MAX_ROWS As Long = 3
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     '行数を規定値にするメソッド(Yousiki1でのみ使用)
     Private Sub AReportSeikyu3_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
 

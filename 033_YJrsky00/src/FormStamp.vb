@@ -14,7 +14,8 @@ Public Class FormStamp
 
         PictureStamp.Image = Nothing
         If stampFile <> "" Then
-            PictureStamp.Load(DataPath & stampFile)
+            ' Read through the file system (DataPath ends with "\"), not by the picture box itself.
+            PictureStamp.Image = Image.FromStream(New IO.MemoryStream(My.Computer.FileSystem.ReadAllBytes(DataPath & stampFile)))
         End If
         'OKボタンは押せない状態にする
         ButtonOK.Enabled = False

@@ -119,7 +119,7 @@ Partial Public Class AReportMeisai
             lblTitle1.Text = ReportTitle
             lblSyoukan.Visible = IIf(CSVItem(18) = 0, True, False)
 
-            fldSeikyuubi.Text = MblmProc.LongDateToString(CInt(PrintDate), ClassComProc.DateFormat.NenGappi, False, False)
+            fldSeikyuubi.Text = MblmProc.LongDateToString(CInt(PrintDate), ClassComProc.DateFormat.WaReki, False, False)
 
             fldJkyMei.Text = CSVItem(2)
 
@@ -141,7 +141,7 @@ Partial Public Class AReportMeisai
             fldJgyTelephone.Text = TelNoFormat(ComSelJg.TelNo)
 
             ' SvcMonth & "01" forms the first day of the service month as a yyyymmdd number.
-            strSeikyuuBi = MblmProc.LongDateToString(CInt(SvcMonth & "01"), ClassComProc.DateFormat.NenGappi, False, False)
+            strSeikyuuBi = MblmProc.LongDateToString(CInt(SvcMonth & "01"), ClassComProc.DateFormat.WaReki, False, False)
             fldSvcDay.Text = strSeikyuuBi & " ～ " & MblmProc.MonthLastDay(SvcMonth) & "日"
 
             fldCityMei.Text = CSVItem(4)
@@ -195,7 +195,7 @@ Partial Public Class AReportMeisai
         ' Values above 31 are not calendar days, so the day cell stays blank for them.
         If drMeisai(0) <= 31 Then
             'MemberReferenceError対応_20120523_1_Start
-            strDay = MblmProc.LongDateToString(CInt(CInt(SvcMonth) * 100 + drMeisai(0)), ClassComProc.DateFormat.NenTsukiHi, False, True)
+            strDay = MblmProc.LongDateToString(CInt(CInt(SvcMonth) * 100 + drMeisai(0)), ClassComProc.DateFormat.Slash, False, True)
             ' Only the last three characters of the formatted date are kept after the day number.
             fldDay.Text = drMeisai(0) & Right(strDay, 3)
             'MemberReferenceError対応_20120523_1_End

@@ -32,6 +32,11 @@ Public Class AReportSeikyuA5
     Private FontMincho7 As New System.Drawing.Font("ＭＳ 明朝", 7)
     Private FontMincho8 As New System.Drawing.Font("ＭＳ 明朝", 8)
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     Private Sub AReportMeisaiA5_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         '_______________________________________________________________
         ' 機能: レポートデータのフェッチ処理
@@ -200,7 +205,7 @@ Public Class AReportSeikyuA5
 
             '　請求年月日
             strDate = comProc.LongDateToString(ModuleMineRix.PrintDate, _
-                                               DordaVo.ClassComProc.DateFormat.YearMonthDay, True, False)
+                                               DordaVo.ClassComProc.DateFormat.WaReki, True, False)
 
             ' This relies on fixed positions in the returned string. CInt drops the leading zero,
             ' so "05" becomes 5.
@@ -210,7 +215,7 @@ Public Class AReportSeikyuA5
 
             '　提供月
             strDate = comProc.LongDateToString(ModuleMineRix.SvcMonth, _
-                                               DordaVo.ClassComProc.DateFormat.YearMonthDay, True, False)
+                                               DordaVo.ClassComProc.DateFormat.WaReki, True, False)
             fldSvcYear.Text = Mid(strDate, 1, 2) & " " & CInt(Mid(strDate, 3, 2))
             fldSvcMonth.Text = CInt(Mid(strDate, 6, 2))
             '利用者負担額
@@ -380,7 +385,8 @@ Public Class AReportSeikyuA5
 
             '印影ファイル名が設定済みであれば画像を表示する
             If ModuleMineRix.StampFile <> "" Then
-                Me.imgStamp.Image = System.Drawing.Image.FromFile(ModuleMineRix.StampFile)
+                ' Read through the file system (the path is built with "\"), not by the image library itself.
+                Me.imgStamp.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(My.Computer.FileSystem.ReadAllBytes(ModuleMineRix.StampFile)))
             End If
         End If
     End Sub

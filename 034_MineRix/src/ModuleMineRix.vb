@@ -101,14 +101,14 @@ Module ModuleMineRix
             End
         End Try
 
-        ComDB.DBInitSet(ClassComDB.YJDBName.STSKDB, "", "", "")
+        ComDB.DBInitSet(ClassComDB.YJDBName.dbMain, "", "", "")
         If ComDB.OpenConnection = False Then
             trCSV.Close()
             End
         End If
 
         'KH-3000 対応
-        ComSvcDB.DBInitSet(ClassComDB.YJDBName.SVCDB, "", "", "")
+        ComSvcDB.DBInitSet(ClassComDB.YJDBName.dbSvcCD, "", "", "")
         ' Each failure path closes what is already open before End.
         If ComSvcDB.OpenConnection = False Then
             trCSV.Close()
