@@ -142,6 +142,7 @@ Public Class CydeVioTest
             Assert.Equal("千代田区長", CydeVioKit.Of(p, "fldSyucyouMei").Single())
             ' Two rows of 13,936 make the subtotal and the amount claimed.
             Assert.Equal("27872", CydeVioKit.Boxes(p, "fldRcpSumF_", 6))
+            Assert.Equal("1", CydeVioKit.Boxes(p, "fldPageCnt_", 2))
         End Using
     End Sub
 

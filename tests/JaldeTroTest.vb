@@ -159,6 +159,8 @@ Friend Module YJKit
         th.IsBackground = True
         th.Start()
         If Not th.Join(TimeSpan.FromMinutes(2)) Then
+            ' A screen left hanging would answer the next tests' message boxes: it is stopped.
+            th.Abort()
             Throw New TimeoutException("the screen did not come back")
         End If
         If err IsNot Nothing Then ExceptionDispatchInfo.Capture(err).Throw()

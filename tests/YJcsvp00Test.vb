@@ -133,10 +133,14 @@ Public Class YJcsvp00Test
                                       Dim list As C1FlexGrid = CType(MasterKit.Ctl(p, "FGridList"), C1FlexGrid)
                                       listed = CStr(list(1, 2)) & "|" & CStr(list(1, 3)) & "|" & CStr(list(1, 7))
                                       list(1, 0) = True
-                                      MasterKit.Press(p, "TButtonPreview")
-                                      p.Close()
+                                      ' Pressed after this step, so that a message box it shows is answered and noted.
+                                      p.BeginInvoke(New MethodInvoker(Sub()
+                                                                          MasterKit.Press(p, "TButtonPreview")
+                                                                          p.Close()
+                                                                      End Sub))
                                   End Sub)
                        YJKit.Click(f, "ButtonPrint")
+                       Assert.Empty(drv.Unexpected)
                    End Sub)
             Assert.Equal("131016|0000000001|1", listed)
             Dim info() As String = File.ReadAllLines(Path.Combine(env.Root, "Temp", "YJPrtInfo.txt"))

@@ -240,6 +240,7 @@ Public Class YJrsky00Test
             Dim images As Integer
             Dim pages = RunReport("MineRix", "ModuleMineRix", docName, images)
             Assert.Equal(0, images)
+            Assert.Equal(2, pages.Count)
             Assert.Equal({"請求書", "請求金額", "50,000"}, pages(0).Take(3))
 
             ' The stamp is chosen on FormStamp (a picture outside the data folder) and saved.
