@@ -52,8 +52,6 @@ Namespace DataDynamics.ActiveReports
         Private _openCross As List(Of OpenCross)
         Private _running As Boolean
 
-        Private Const PageCountMark As String = ChrW(&HE000) & "PAGECOUNT" & ChrW(&HE001)
-
         ''' <summary>ヘッダーで始まりフッターで終わる線・四角</summary>
         Private Class OpenCross
             Public Control As CrossSectionControl
@@ -150,10 +148,13 @@ Namespace DataDynamics.ActiveReports
             CloseGroups(0)
             If _page IsNot Nothing Then EndPage()
 
-            ' 総ページ数を入れる
+            ' 総ページ数の欄は、各ページに置いた文字を総ページ数にする
             Dim total As Integer = _runPages.Count
-            For Each p As Global.DataDynamics.ActiveReports.Document.Page In _runPages
-                p.ReplaceText(PageCountMark, total.ToString())
+            For Each t As TextBox In _sections.SelectMany(Function(s) s.Controls.OfType(Of TextBox)()).Where(Function(b) b.SummaryType = SummaryType.PageCount AndAlso b.SummaryRunning = SummaryRunning.None)
+                t.Value = total
+                For Each p As Global.DataDynamics.ActiveReports.Document.Page In _runPages
+                    p.ReplaceText(t.Name, t.Text)
+                Next
             Next
             RaiseEvent ReportEnd(Me, EventArgs.Empty)
         End Sub
@@ -292,11 +293,8 @@ Namespace DataDynamics.ActiveReports
             For Each c As ARControl In sec.Controls
                 Dim t As TextBox = TryCast(c, TextBox)
                 If t IsNot Nothing AndAlso t.SummaryType = SummaryType.PageCount Then
-                    If t.SummaryRunning = SummaryRunning.None Then
-                        t.Text = PageCountMark
-                    Else
-                        t.Value = _pageNumber
-                    End If
+                    ' 総ページ数の欄 (SummaryRunning.None) も、実行中に読めばここまでのページ数
+                    t.Value = _pageNumber
                 ElseIf t IsNot Nothing AndAlso t.SummaryType <> SummaryType.None AndAlso sec IsNot _detail Then
                     If t.SummaryFunc = SummaryFunc.Count Then
                         t.Value = t.SummaryCount
@@ -386,7 +384,8 @@ Namespace DataDynamics.ActiveReports
 
         Private Sub StartPage()
             Dim pr As Global.DataDynamics.ActiveReports.Document.Printer = Document.Printer
-            _page = New Global.DataDynamics.ActiveReports.Document.Page(pr.PaperWidth, pr.PaperHeight)
+            ' 横置きではページの幅と高さが用紙の高さと幅になる
+            _page = New Global.DataDynamics.ActiveReports.Document.Page(If(pr.Landscape, pr.PaperHeight, pr.PaperWidth), If(pr.Landscape, pr.PaperWidth, pr.PaperHeight))
             _runPages.Add(_page)
             Document.Pages.Add(_page)
             _pageNumber += 1

@@ -127,9 +127,10 @@ Namespace DataDynamics.ActiveReports.Document
             Next
         End Sub
 
-        Friend Sub ReplaceText(ByVal mark As String, ByVal value As String)
+        ''' <summary>その名前のコントロールが置いた文字を入れ替える (総ページ数をあとから入れる)</summary>
+        Friend Sub ReplaceText(ByVal name As String, ByVal value As String)
             For Each it As PageItem In _items
-                If it.Kind = PageItemKind.Text AndAlso it.Text.Contains(mark) Then it.Text = it.Text.Replace(mark, value)
+                If it.Kind = PageItemKind.Text AndAlso it.Name = name Then it.Text = value
             Next
         End Sub
 
@@ -280,27 +281,25 @@ Namespace DataDynamics.ActiveReports.Document
             End Select
         End Function
 
-        ''' <summary>用紙の幅 (インチ、横置きなら入れ替わる)</summary>
+        ''' <summary>用紙の幅 (インチ、用紙の縦置きのまま。横置きでもページの高さになるだけで入れ替わらない)</summary>
         Public Property PaperWidth As Single
             Get
-                Dim s As SizeF = PortraitSize()
-                Return If(_landscape, s.Height, s.Width)
+                Return PortraitSize().Width
             End Get
             Set(ByVal value As Single)
                 _paperKind = Printing.PaperKind.Custom
-                If _landscape Then _customHeight = value Else _customWidth = value
+                _customWidth = value
             End Set
         End Property
 
-        ''' <summary>用紙の高さ (インチ、横置きなら入れ替わる)</summary>
+        ''' <summary>用紙の高さ (インチ、用紙の縦置きのまま)</summary>
         Public Property PaperHeight As Single
             Get
-                Dim s As SizeF = PortraitSize()
-                Return If(_landscape, s.Width, s.Height)
+                Return PortraitSize().Height
             End Get
             Set(ByVal value As Single)
                 _paperKind = Printing.PaperKind.Custom
-                If _landscape Then _customWidth = value Else _customHeight = value
+                _customHeight = value
             End Set
         End Property
 
