@@ -133,11 +133,10 @@ Public Class YJcsvp00Test
                                       Dim list As C1FlexGrid = CType(MasterKit.Ctl(p, "FGridList"), C1FlexGrid)
                                       listed = CStr(list(1, 2)) & "|" & CStr(list(1, 3)) & "|" & CStr(list(1, 7))
                                       list(1, 0) = True
-                                      ' Pressed after this step, so that a message box it shows is answered and noted.
-                                      p.BeginInvoke(New MethodInvoker(Sub()
-                                                                          MasterKit.Press(p, "TButtonPreview")
-                                                                          p.Close()
-                                                                      End Sub))
+                                      MasterKit.Press(p, "TButtonPreview")
+                                      ' The screen refuses to close while the program it started runs.
+                                      ClaimsKit.EndReport(CType(p.GetType().GetField("hPrintProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(p), Process))
+                                      p.Close()
                                   End Sub)
                        YJKit.Click(f, "ButtonPrint")
                        Assert.Empty(drv.Unexpected)

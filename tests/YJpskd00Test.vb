@@ -13,7 +13,7 @@ Public Class YJpskd00Test
     Private Shared Sub Prepare(ByVal env As TestEnv, ByVal svc As String)
         Call New DordaVo.ClassComSelJgInfo With {.JgyNo = JgyNo, .JgyMei = "相談支援ゆう"}.OutputJgInfo()
         Dim s As New Text.StringBuilder
-        s.Append("INSERT INTO T011_Shicyouson (ShicyousonCD,FukushiCD,SMeiKanji) VALUES ('131016','0','千代田区');")
+        s.Append("INSERT INTO T011_Shicyouson (ShicyousonCD,FukushiCD,SMeiKanji,JosAddRcpFlg) VALUES ('131016','0','千代田区',0);")
         s.Append("INSERT INTO T001_JgyBase (JgyNo,FromDay,ToDay,KyuuchiKbn,JgyMei) VALUES ('" & JgyNo & "',20000101,99999999,'TK','相談支援ゆう');")
         s.Append("INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,TK) VALUES ('51',1060);")
         Dim people = {Tuple.Create(1, "山田", "太郎", "ﾔﾏﾀﾞ", "0000000001"), Tuple.Create(2, "佐藤", "花子", "ｻﾄｳ", "0000000002"),
@@ -118,6 +118,28 @@ Public Class YJpskd00Test
                               End Sub)
             Assert.Contains("モニタリング日を入力してください。", msgs)
             Assert.Equal("0", MasterKit.Sql(env, "SELECT COUNT(*) FROM T048_SK_Meisai;"))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub PreviewListsBothClientsWithTheirAmounts()
+        Using env As New TestEnv
+            Prepare(env, "52")
+            Dim proc As Process = Nothing
+            OnList(#4/1/2024#,
+                   Sub(f, g, drv)
+                       FillRows(g, "52", "2024/04/10")
+                       MasterKit.Press(f, "TButtonPreview")
+                       proc = CType(f.GetType().GetField("hPrintProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Process)
+                       ClaimsKit.EndReport(proc)
+                   End Sub)
+            ' The program it started was ended; its start is run here, as CydeVio's tests do.
+            Assert.EndsWith("CydeVio.exe", proc.StartInfo.FileName)
+            Dim docName As String = Nothing
+            Dim pages = CydeVioKit.PreviewPages(docName)
+            Assert.Equal(1, pages.Count)
+            Assert.Contains("佐藤　花子", CydeVioKit.Of(pages(0), "fldJkyMei"))
+            Assert.Contains("山田　太郎", CydeVioKit.Of(pages(0), "fldJkyMei"))
+            Assert.Equal("27872", CydeVioKit.Boxes(pages(0), "fldRcpSumF_", 6))
         End Using
     End Sub
 End Class
