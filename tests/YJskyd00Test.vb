@@ -113,6 +113,38 @@ Public Class YJskyd00Test
         End Using
     End Sub
 
+    ''' <summary>The S file printed from 022's selection through the CydeVio program: a statement a recipient with its amounts.</summary>
+    <Fact>
+    Public Sub TheJ11FileRunsThroughCydeVio()
+        Using env As New TestEnv
+            TorroTecTest.Prepare(env)
+            Claim(env, 1, 2, 3)
+            Claim(env, 2, 2, 2)
+            OnScreen(Sub(f, g, drv) MasterKit.Press(f, "TButtonCSV"))
+            MasterKit.OnScreen(Of YJcsvp00.FormCSVMain)(
+                Sub(f, drv)
+                    YJKit.Click(f, "ButtonList")
+                    CType(MasterKit.Ctl(f, "FGridCSVList"), C1FlexGrid).Row = 1
+                    drv.OnForm("FormSelectPrint",
+                               Sub(p)
+                                   CType(MasterKit.Ctl(p, "RadioKagamiNashi"), RadioButton).Checked = True
+                                   MasterKit.Press(p, "TButtonAllSelect")
+                                   MasterKit.Press(p, "TButtonPreview")
+                                   ClaimsKit.EndReport(CType(p.GetType().GetField("hPrintProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(p), Process))
+                                   p.Close()
+                               End Sub)
+                    YJKit.Click(f, "ButtonPrint")
+                End Sub)
+            Dim docName As String = Nothing
+            Dim pages = CydeVioKit.PreviewPages(docName)
+            Assert.Equal(2, pages.Count)
+            Assert.Equal("山田　太郎", CydeVioKit.Of(pages(0), "fldJkyMei").Single())
+            Assert.Equal("16080", CydeVioKit.Boxes(pages(0), "fldHyoTtlSum_", 6))
+            Assert.Equal("佐藤　花子", CydeVioKit.Of(pages(1), "fldJkyMei").Single())
+            Assert.Equal("10720", CydeVioKit.Boxes(pages(1), "fldHyoTtlSum_", 6))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub MonthWithoutClaimsWritesNothingAndSaysSo()
         Using env As New TestEnv
