@@ -181,7 +181,7 @@ Public Class FormSelect
 
         '受給者（対象月に有効な最新の支給情報・基本情報）と市町村
         Dim ClsSQL As New IxtaTix.ClassComSQL
-        Dim strWhere As String = " WHERE FromDay <= " & strMonth & "31 AND ToDay >= " & strMonth & "01"
+        Dim strWhere As String = " WHERE FromDay <= ? AND ToDay >= ?"
         Dim SqlText As String
         SqlText = "SELECT T041.*"
         SqlText &= ", T024.ShicyousonCD, T024.JkyNo, T024.ShiharaiHouhou"
@@ -206,7 +206,8 @@ Public Class FormSelect
         If Not ComDB.OpenConnection() Then
             Exit Sub
         End If
-        Dim Ret As Boolean = ReadRows(SqlText, New Object() {LabelJigyoCD.Text, CInt(strMonth)}, Rows)
+        ' Values in the order of the ?s: the two periods (T024, T022), the office and the month.
+        Dim Ret As Boolean = ReadRows(SqlText, New Object() {CInt(strMonth & "31"), CInt(strMonth & "01"), CInt(strMonth & "31"), CInt(strMonth & "01"), LabelJigyoCD.Text, CInt(strMonth)}, Rows)
         If Ret Then
             Dim ComProc As New DordaVo.ClassComProc
             Dim i As Integer
