@@ -12,6 +12,8 @@ Public Class FormEdit
 
     '続柄マスタ
     Private dsZokugara As New DataSet
+    ''' <summary>ゆう・ケアＤＢ（YJMain）</summary>
+    Private ComDB As New IxtaTix.ClassComDB
     'サービス内容の区分（帳票の「ア」～「エ」）とサービス種類コード
     Private SvcKbnCheck(3) As CheckBox
     Private ReadOnly SvcKbnMei() As String = {"ア", "イ", "ウ", "エ"}
@@ -65,14 +67,11 @@ Public Class FormEdit
         SvcKbnCheck(3) = CheckSvcE
 
         '続柄マスタを読み込む（本人（DispNo 61）を先頭に）
-        Dim ComDB As New IxtaTix.ClassComDB
         ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
         If Not ComDB.DataFill(dsZokugara, "SELECT * FROM T901_Zokugara ORDER BY IIf(DispNo=61,1,DispNo+1)", "T901", False) Then
-            ComDB = Nothing
             Me.Close()
             Exit Sub
         End If
-        ComDB = Nothing
         ComboZokugara.Items.Clear()
         Dim i As Integer
         For i = 0 To dsZokugara.Tables(0).Rows.Count - 1
@@ -315,65 +314,43 @@ Public Class FormEdit
         Dim RyoFtnSum As Integer = CInt(GcNumberRyoFtnSum.Value.Value)
 
         Dim SaveID As Integer = intBaseID
-        Try
-            Using Con As New OleDb.OleDbConnection(ConnectString())
-                Con.Open()
-                Using Trn As OleDb.OleDbTransaction = Con.BeginTransaction()
-                    Try
-                        If SaveID = 0 Then
-                            '新規：基本ＩＤの採番
-                            Using Cmd As OleDb.OleDbCommand = ParamCommand(Con, "SELECT MAX(IryBasID) FROM T301_IryBas", New Object() {})
-                                Cmd.Transaction = Trn
-                                Dim MaxID As Object = Cmd.ExecuteScalar()
-                                SaveID = CInt(Val(If(MaxID Is Nothing OrElse IsDBNull(MaxID), "0", MaxID.ToString))) + 1
-                            End Using
-                            Using Cmd As OleDb.OleDbCommand = ParamCommand(Con, _
-                                    "INSERT INTO T301_IryBas (IryBasID,JgyNo,ShicyousonCD,JkyID,FtnMei,FtnZokugaraID,FtnAddress,IryMei,IryAddress,IryDrMei,FromDay,ToDay,RyoFtnSum,MadeTime)" & _
-                                    " VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?)", _
-                                    New Object() {SaveID, strJigyoCD, CityCD, intJkyID, GcTextFtnMei.Text, ZokugaraID, GcTextFtnAddress.Text, _
-                                                  GcTextIryMei.Text, GcTextIryAddress.Text, GcTextIryDrMei.Text, FromDay, ToDay, RyoFtnSum, Now})
-                                Cmd.Transaction = Trn
-                                Cmd.ExecuteNonQuery()
-                            End Using
-                        Else
-                            '変更
-                            Using Cmd As OleDb.OleDbCommand = ParamCommand(Con, _
-                                    "UPDATE T301_IryBas SET ShicyousonCD = ?,FtnMei = ?,FtnZokugaraID = ?,FtnAddress = ?,IryMei = ?,IryAddress = ?,IryDrMei = ?" & _
-                                    ",FromDay = ?,ToDay = ?,RyoFtnSum = ?,MadeTime = ? WHERE IryBasID = ?", _
-                                    New Object() {CityCD, GcTextFtnMei.Text, ZokugaraID, GcTextFtnAddress.Text, _
-                                                  GcTextIryMei.Text, GcTextIryAddress.Text, GcTextIryDrMei.Text, FromDay, ToDay, RyoFtnSum, Now, SaveID})
-                                Cmd.Transaction = Trn
-                                Cmd.ExecuteNonQuery()
-                            End Using
-                            Using Cmd As OleDb.OleDbCommand = ParamCommand(Con, "DELETE FROM T302_IryDtl WHERE IryBasID = ?", New Object() {SaveID})
-                                Cmd.Transaction = Trn
-                                Cmd.ExecuteNonQuery()
-                            End Using
-                        End If
-                        'サービス内容（T302_IryDtl）
-                        Dim k As Integer
-                        For k = 0 To SvcKbnCheck.Length - 1
-                            If SvcKbnCheck(k).Checked Then
-                                Using Cmd As OleDb.OleDbCommand = ParamCommand(Con, "INSERT INTO T302_IryDtl (IryBasID,SvcKbn) VALUES (?,?)", New Object() {SaveID, SvcKbnMei(k)})
-                                    Cmd.Transaction = Trn
-                                    Cmd.ExecuteNonQuery()
-                                End Using
-                            End If
-                        Next
-                        Trn.Commit()
-                    Catch ex As Exception
-                        Trn.Rollback()
-                        Throw
-                    End Try
-                End Using
-            End Using
-        Catch ex As Exception
-            Dim ComProc As New DordaVo.ClassComProc
-            ComProc.SystemErrMsgShow("データ更新エラー", ex.Message)
-            ComProc = Nothing
-            My.Application.Log.WriteException(ex)
-            Exit Sub
-        End Try
+        If ComDB.OpenConnection() = False Then Exit Sub
+        ComDB.BeginTransaction()
+        Dim Ret As Boolean = True
+        If SaveID = 0 Then
+            '新規：基本ＩＤの採番
+            Dim MaxID As Object = Nothing
+            Ret = ComDB.GetScalar("SELECT MAX(IryBasID) FROM T301_IryBas", MaxID, New Object() {})
+            SaveID = CInt(Val(If(MaxID Is Nothing OrElse IsDBNull(MaxID), "0", MaxID.ToString))) + 1
+            Ret = Ret AndAlso ComDB.ExecuteSQL( _
+                    "INSERT INTO T301_IryBas (IryBasID,JgyNo,ShicyousonCD,JkyID,FtnMei,FtnZokugaraID,FtnAddress,IryMei,IryAddress,IryDrMei,FromDay,ToDay,RyoFtnSum,MadeTime)" & _
+                    " VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?)", _
+                    New Object() {SaveID, strJigyoCD, CityCD, intJkyID, GcTextFtnMei.Text, ZokugaraID, GcTextFtnAddress.Text, _
+                                  GcTextIryMei.Text, GcTextIryAddress.Text, GcTextIryDrMei.Text, FromDay, ToDay, RyoFtnSum, Now})
+        Else
+            '変更
+            Ret = ComDB.ExecuteSQL( _
+                    "UPDATE T301_IryBas SET ShicyousonCD = ?,FtnMei = ?,FtnZokugaraID = ?,FtnAddress = ?,IryMei = ?,IryAddress = ?,IryDrMei = ?" & _
+                    ",FromDay = ?,ToDay = ?,RyoFtnSum = ?,MadeTime = ? WHERE IryBasID = ?", _
+                    New Object() {CityCD, GcTextFtnMei.Text, ZokugaraID, GcTextFtnAddress.Text, _
+                                  GcTextIryMei.Text, GcTextIryAddress.Text, GcTextIryDrMei.Text, FromDay, ToDay, RyoFtnSum, Now, SaveID}) _
+                  AndAlso ComDB.ExecuteSQL("DELETE FROM T302_IryDtl WHERE IryBasID = ?", New Object() {SaveID})
+        End If
+        'サービス内容（T302_IryDtl）
+        Dim k As Integer
+        For k = 0 To SvcKbnCheck.Length - 1
+            If Ret AndAlso SvcKbnCheck(k).Checked Then
+                Ret = ComDB.ExecuteSQL("INSERT INTO T302_IryDtl (IryBasID,SvcKbn) VALUES (?,?)", New Object() {SaveID, SvcKbnMei(k)})
+            End If
+        Next
+        If Ret Then
+            ComDB.Commit()
+        Else
+            ComDB.RollBack()
+        End If
+        ComDB.EndTransaction()
+        ComDB.CloseConnection()
+        If Ret = False Then Exit Sub
 
         intBaseID = SaveID
         Me.DialogResult = DialogResult.OK
@@ -389,48 +366,9 @@ Public Class FormEdit
     '処理概要　：　パラメータ付きSQLで表を読む（エラー時は Nothing）
     '***************************************************************
     Private Function ParamTable(ByVal SQLStr As String, ByVal ParamArray Values() As Object) As DataTable
-        Try
-            Dim dt As New DataTable
-            Using Con As New OleDb.OleDbConnection(ConnectString())
-                Con.Open()
-                Using Cmd As OleDb.OleDbCommand = ParamCommand(Con, SQLStr, Values)
-                    Using DRead As OleDb.OleDbDataReader = Cmd.ExecuteReader()
-                        dt.Load(DRead)
-                    End Using
-                End Using
-            End Using
-            Return dt
-        Catch ex As Exception
-            Dim ComProc As New DordaVo.ClassComProc
-            ComProc.SystemErrMsgShow("データ取得エラー", ex.Message)
-            ComProc = Nothing
-            My.Application.Log.WriteException(ex)
-            Return Nothing
-        End Try
-    End Function
-
-    '***************************************************************
-    '処理概要　：　SQL文に値を「?」の順でパラメータとして付ける
-    '***************************************************************
-    Friend Shared Function ParamCommand(ByVal Con As OleDb.OleDbConnection, ByVal SQLStr As String, ByVal Values() As Object) As OleDb.OleDbCommand
-        Dim Cmd As New OleDb.OleDbCommand(SQLStr, Con)
-        For i As Integer = 0 To Values.Length - 1
-            Cmd.Parameters.AddWithValue("@p" & i.ToString, Values(i))
-        Next
-        Return Cmd
-    End Function
-
-    '***************************************************************
-    '処理概要　：　YJMain.ysd への接続文字列（データフォルダはレジストリ）
-    '***************************************************************
-    Friend Shared Function ConnectString() As String
-        Dim ObjReg As New DordaVo.ClassComReg
-        Dim DBPath As String = ObjReg.ReadRegValue("COMMON", "DataPath")
-        ObjReg = Nothing
-        If Microsoft.VisualBasic.Right(DBPath, 1) <> "\" Then
-            DBPath = DBPath & "\"
-        End If
-        Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DBPath & "YJMain.ysd;"
+        Dim ds As New DataSet
+        If ComDB.DataFill(ds, SQLStr, "T", Values) = False Then Return Nothing
+        Return ds.Tables(0)
     End Function
 
 End Class

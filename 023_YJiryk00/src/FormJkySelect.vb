@@ -127,37 +127,32 @@ Public Class FormJkySelect
 
         Dim i As Integer = 0
         Dim SexStyle As String
-        Try
-            Using Con As New OleDb.OleDbConnection(FormEdit.ConnectString())
-                Con.Open()
-                Using Cmd As OleDb.OleDbCommand = FormEdit.ParamCommand(Con, SqlText, Values.ToArray())
-                    Using DRead As OleDb.OleDbDataReader = Cmd.ExecuteReader()
-                        While DRead.Read
-                            Me.FGridList.Rows.Add()
-                            i += 1
-                            Me.FGridList.Item(i, 0) = DRead("ShicyousonCD").ToString
-                            Me.FGridList.Item(i, 1) = DRead("JkyNo").ToString
-                            Me.FGridList.Item(i, 2) = DRead("JkySei") & "　" & DRead("JkyNa")
-                            Me.FGridList.Item(i, 3) = DRead("JkySeiKana") & " " & DRead("JkyNaKana")
-                            SexStyle = CStr(IIf(Val(DRead("JkySex").ToString) = 0, "M", "W"))
-                            If Val(DRead("JidouFlg").ToString) = 1 Then
-                                Me.FGridList.Item(i, 4) = DRead("JidouSei") & "　" & DRead("JidouNa")
-                                SexStyle = CStr(IIf(Val(DRead("JidouSex").ToString) = 0, "M", "W"))
-                            End If
-                            '隠し部分
-                            Me.FGridList.Item(i, 5) = DRead("JkyID")
-                            Me.FGridList.Rows(i).Style = Me.FGridList.Styles(SexStyle)
-                        End While
-                    End Using
-                End Using
-            End Using
-        Catch ex As Exception
-            Dim ComProc As New DordaVo.ClassComProc
-            ComProc.SystemErrMsgShow("データ取得エラー", ex.Message)
-            ComProc = Nothing
-            My.Application.Log.WriteException(ex)
+        Dim ComDB As New IxtaTix.ClassComDB
+        ComDB.DBInitSet(IxtaTix.ClassComDB.YJDBName.dbMain, "", "", "")
+        If ComDB.OpenConnection() = False Then Exit Sub
+        Dim DRead As OleDb.OleDbDataReader = Nothing
+        If ComDB.OpenReader(DRead, SqlText, Values.ToArray()) = False Then
+            ComDB.CloseConnection()
             Exit Sub
-        End Try
+        End If
+        While DRead.Read
+            Me.FGridList.Rows.Add()
+            i += 1
+            Me.FGridList.Item(i, 0) = DRead("ShicyousonCD").ToString
+            Me.FGridList.Item(i, 1) = DRead("JkyNo").ToString
+            Me.FGridList.Item(i, 2) = DRead("JkySei") & "　" & DRead("JkyNa")
+            Me.FGridList.Item(i, 3) = DRead("JkySeiKana") & " " & DRead("JkyNaKana")
+            SexStyle = CStr(IIf(Val(DRead("JkySex").ToString) = 0, "M", "W"))
+            If Val(DRead("JidouFlg").ToString) = 1 Then
+                Me.FGridList.Item(i, 4) = DRead("JidouSei") & "　" & DRead("JidouNa")
+                SexStyle = CStr(IIf(Val(DRead("JidouSex").ToString) = 0, "M", "W"))
+            End If
+            '隠し部分
+            Me.FGridList.Item(i, 5) = DRead("JkyID")
+            Me.FGridList.Rows(i).Style = Me.FGridList.Styles(SexStyle)
+        End While
+        DRead.Close()
+        ComDB.CloseConnection()
 
         If i = 0 Then
             MsgBox("対象となる受給者がいません。", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ゆう！ケア")

@@ -425,21 +425,9 @@ Public Class FormMain
     '***************************************************************
     Private Function GetParamScalar(ByVal SQLStr As String, ByRef Result As Object, ByVal ParamArray Values() As Object) As Boolean
 
-        GetParamScalar = False
-        Try
-            Using Con As New OleDb.OleDbConnection(ConnectString())
-                Con.Open()
-                Using Cmd As OleDb.OleDbCommand = ParamCommand(Con, SQLStr, Values)
-                    Result = Cmd.ExecuteScalar()
-                End Using
-            End Using
-            GetParamScalar = True
-        Catch ex As Exception
-            Dim ComProc As New DordaVo.ClassComProc
-            ComProc.SystemErrMsgShow("データ取得エラー", ex.Message)
-            ComProc = Nothing
-            My.Application.Log.WriteException(ex)
-        End Try
+        If ComDB.OpenConnection() = False Then Return False
+        GetParamScalar = ComDB.GetScalar(SQLStr, Result, Values)
+        ComDB.CloseConnection()
 
     End Function
 
@@ -448,49 +436,9 @@ Public Class FormMain
     '***************************************************************
     Private Function ExecuteParamSQL(ByVal SQLStr As String, ByVal ParamArray Values() As Object) As Boolean
 
-        ExecuteParamSQL = False
-        Try
-            Using Con As New OleDb.OleDbConnection(ConnectString())
-                Con.Open()
-                Using Cmd As OleDb.OleDbCommand = ParamCommand(Con, SQLStr, Values)
-                    Cmd.ExecuteNonQuery()
-                End Using
-            End Using
-            ExecuteParamSQL = True
-        Catch ex As Exception
-            Dim ComProc As New DordaVo.ClassComProc
-            ComProc.SystemErrMsgShow("データ更新エラー", ex.Message)
-            ComProc = Nothing
-            My.Application.Log.WriteException(ex)
-        End Try
-
-    End Function
-
-    '***************************************************************
-    '処理概要　：　SQL文に値を「?」の順でパラメータとして付ける
-    '***************************************************************
-    Private Function ParamCommand(ByVal Con As OleDb.OleDbConnection, ByVal SQLStr As String, ByVal Values() As Object) As OleDb.OleDbCommand
-
-        Dim Cmd As New OleDb.OleDbCommand(SQLStr, Con)
-        For i As Integer = 0 To Values.Length - 1
-            Cmd.Parameters.AddWithValue("@p" & i.ToString, Values(i))
-        Next
-        Return Cmd
-
-    End Function
-
-    '***************************************************************
-    '処理概要　：　YJMain.ysd への接続文字列（データフォルダはレジストリ）
-    '***************************************************************
-    Private Function ConnectString() As String
-
-        Dim ObjReg As New DordaVo.ClassComReg
-        Dim DBPath As String = ObjReg.ReadRegValue("COMMON", "DataPath")
-        ObjReg = Nothing
-        If Microsoft.VisualBasic.Right(DBPath, 1) <> "\" Then
-            DBPath = DBPath & "\"
-        End If
-        Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DBPath & "YJMain.ysd;"
+        If ComDB.OpenConnection() = False Then Return False
+        ExecuteParamSQL = ComDB.ExecuteSQL(SQLStr, Values)
+        ComDB.CloseConnection()
 
     End Function
 
