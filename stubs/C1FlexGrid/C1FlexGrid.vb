@@ -336,7 +336,7 @@ Namespace C1.Win.C1FlexGrid
             Return s
         End Function
 
-        Public Sub SetCellStyle(ByVal row As Integer, ByVal col As Integer, ByVal style As CellStyle)
+        Friend Sub SetCellStyle(ByVal row As Integer, ByVal col As Integer, ByVal style As CellStyle)
             If style Is Nothing Then
                 _rows(row)._cellStyles.Remove(_cols(col))
             Else
