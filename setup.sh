@@ -68,8 +68,10 @@ if [ $REGISTRY = 1 ]; then
     }
 
     # Folder values end with a backslash: the code appends file names with "\".
+    # ExePath alone ends with "/": ProcessStart starts ExePath & "<Name>.exe", and Mono takes the
+    # folder before the last "/" as the program's folder, where it looks for the libraries in bin/.
     NAMES=(DataPath TempPath CsvPath CSVPath ExePath Version)
-    VALS=("$DATA_DIR\\" "$TEMP_DIR\\" "$CSV_DIR\\" "$CSV_DIR\\" "$ROOT/bin\\" "$VERSION")
+    VALS=("$DATA_DIR\\" "$TEMP_DIR\\" "$CSV_DIR\\" "$CSV_DIR\\" "$ROOT/bin/" "$VERSION")
 
     {
         echo "<values>"

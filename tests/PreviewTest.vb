@@ -169,23 +169,20 @@ Public Class PreviewTest
             MakeMainDb(env)
             WriteInputs(env, False)
             ' The program keeps its report and wait window in module fields and drops them at the
-            ' end, so it runs as its own process here, as the menu starts it.
+            ' end, so it runs as its own process here, started by ProcessStart from the ExePath that
+            ' setup.sh writes, as the menu starts it.
+            YJKit.Reg("ExePath", SetupTest.SetupExePath(env.Root))
             ' Mono keeps registry writes in memory for a while; the child reads the file.
             Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SoftWare\ELVEMEX\YShien2\COMMON", True)
                 key.Flush()
             End Using
-            Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ZenleRex.exe")
-            Dim psi As New ProcessStartInfo("mono", """" & exe & """ YJmenu00") With {
-                .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
-            Dim output As String
-            Using p As Process = Process.Start(psi)
-                output = p.StandardOutput.ReadToEnd() & p.StandardError.ReadToEnd()
+            Using p As Process = New DordaVo.ClassComProc().ProcessStart("ZenleRex", "YJmenu00")
                 Assert.True(p.WaitForExit(120000), "ZenleRex did not end")
-                Assert.True(p.ExitCode = 0, output)
+                Assert.True(p.ExitCode = 0, "ZenleRex ended with " & p.ExitCode)
             End Using
             ' No printer here: the one page lands in TempPath as a PNG named after the document.
             Dim pngs() As String = Directory.GetFiles(Path.Combine(env.Root, "Temp"), "利用者負担額一覧表_*.png")
-            Assert.True(pngs.Length = 1, String.Join(", ", Directory.GetFiles(Path.Combine(env.Root, "Temp"))) & " " & output)
+            Assert.True(pngs.Length = 1, String.Join(", ", Directory.GetFiles(Path.Combine(env.Root, "Temp"))))
             Using img As Image = Image.FromFile(pngs(0))
                 ' A4 portrait at 150 dpi.
                 Assert.True(img.Height > img.Width)
