@@ -75,6 +75,20 @@ Public Class TorroTecTest
         Return CType(MasterKit.Ctl(f, name), C1FlexGrid)
     End Function
 
+    ''' <summary>Types a date into a cell of the day grid as its user does: F2 opens the cell's editor, Enter leaves it.</summary>
+    Private Shared Sub TypeDate(ByVal ed As Form, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
+        Dim g As C1FlexGrid = Grid(ed, "FGridNissu")
+        g.Select(row, col)
+        Press(g, Keys.F2)
+        g.Editor.Text = text
+        Press(g.Editor, Keys.Enter)
+    End Sub
+
+    ''' <summary>A key pressed while the control has the focus (its KeyDown).</summary>
+    Private Shared Sub Press(ByVal c As Control, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
     <Fact>
     Public Sub ImportTotalAndSaveAClaim()
         Using env As New TestEnv
@@ -89,6 +103,8 @@ Public Class TorroTecTest
                     Next
                     ImportAll(drv)
                     drv.OnForm("FormEdit", Sub(ed)
+                                               TypeDate(ed, 0, 4, "2024/04/10")
+                                               listed.Add(Grid(ed, "FGridNissu")(0, 4) & "|" & MasterKit.Ctl(ed, "GcDateEdit").Visible.ToString)
                                                YJKit.Click(ed, "ButtonTotal")
                                                Dim gk As C1FlexGrid = Grid(ed, "FGridGoukei")
                                                For r As Integer = 4 To 16
@@ -100,7 +116,8 @@ Public Class TorroTecTest
                     OpenClaim(f, g, "0000000001")
                     listed.Add("after:" & g(g.Row, 8) & "|" & CStr(g(g.Row, 10)))
                 End Sub)
-            Assert.Equal({"0000000002|佐藤　花子|", "0000000001|山田　太郎|", "after:" & Now.ToString("yyyy/MM/dd") & "|"}, listed)
+            ' The start date typed into the day grid is taken by GcDateEdit, which was hidden till then.
+            Assert.Equal({"0000000002|佐藤　花子|", "0000000001|山田　太郎|", "令和6年4月10日|False", "after:" & Now.ToString("yyyy/MM/dd") & "|"}, listed)
             ' 3 days × 500 units = 1500 units at 10.72 = 16080 yen; 10 % = 1608, under the cap of 9300.
             Assert.Equal("1500", grand(0))
             Assert.Equal("16080", grand(3))
@@ -109,7 +126,7 @@ Public Class TorroTecTest
             Assert.Equal("2|2|202404|1|1500|16080|1608|14472",
                          Rows(env, "SELECT RMType||'|'||InpType||'|'||[Month]||'|'||PageCnt||'|'||Sm_Tanisuu||'|'||Sm_HiyouSum||'|'||Sm_DecRyoFtn||'|'||Sm_SCSeikyuuGaku FROM T041_RM_Header WHERE ShikyuuKanriID=1;"))
             ' The open contract gives no end date (99999999).
-            Assert.Equal("1|1|22|20240401|99999999|3", Rows(env, "SELECT PageNo||'|'||GyouNo||'|'||SvcSyuruiCD||'|'||FromDay||'|'||ToDay||'|'||RiyouNissuu FROM T042_RM_SvcSyurui;"))
+            Assert.Equal("1|1|22|20240410|99999999|3", Rows(env, "SELECT PageNo||'|'||GyouNo||'|'||SvcSyuruiCD||'|'||FromDay||'|'||ToDay||'|'||RiyouNissuu FROM T042_RM_SvcSyurui;"))
             Assert.Equal("1|1|221111|500|3|1500", Rows(env, "SELECT PageNo||'|'||GyouNo||'|'||SvcCD||'|'||Tanisuu||'|'||SvcCnt||'|'||TanisuuSum FROM T043_RM_SvcMeisai;"))
             Assert.Equal("1|1|1|22|3|1500|10.72|16080|1608|1608|1608|14472",
                          Rows(env, "SELECT PageNo||'|'||ColNo||'|'||ColType||'|'||SvcSyuruiCD||'|'||Nissuu||'|'||Tanisuu||'|'||Tanka||'|'||HiyouSum||'|'||KF_SeikyuuGaku||'|'||JougenGaku||'|'||DecRyoFtn||'|'||SCSeikyuuGaku FROM T044_RM_Syukei;"))

@@ -38,6 +38,9 @@ Partial Public Class FormEdit
             Next
             '列タイトルコンボリスト設定
             .Cols(2).ComboList = SvcSyuruiList
+            '編集コントロール設定
+            .Cols(4).Editor = GcDateEdit            '開始年月日
+            .Cols(6).Editor = GcDateEdit            '終了年月日
 
             '第2列目以降、偶数列にブロック単位を区切るための色を設定する
             BgCellStyleObj = .Styles.Add("Midashi")
