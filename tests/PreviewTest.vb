@@ -163,6 +163,47 @@ Public Class PreviewTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 018 YJrsky02's 請求書 (type 5) written to Excel from its preview: the circled labels ① and ③
+    ''' share their left and top with 市町村請求額 and 利用者負担額, and their cells keep both, the
+    ''' amounts as the report printed them.
+    ''' </summary>
+    <Fact>
+    Public Sub ExcelKeepsYJrsky02sAmountsBesideTheLabelsInTheirCells()
+        Using env As New TestEnv
+            ' What 033 YJrsky00 leaves for the program: the office, the print settings and one claim.
+            Dim temp As String = env.Folder("Temp")
+            File.WriteAllLines(temp & "YJJigyoSel.txt", {"1310000001", OfficeName, "1000001", "東京都千代田区一番町１", "03-1234-5678", "代表", "管理　一郎"}, Encoding.Default)
+            File.WriteAllLines(temp & "YJPrtInfo.txt", {"202404", "20240510", "5", "True", "False", "1", "請求書"}, Encoding.Default)
+            File.WriteAllLines(temp & "YJJkySel.txt", {"11,0000123456," & RecipientName & ",131016,千代田区,120000,111000,0,0,0,9000,0,0,0,0,0,0,0,1,2,100-0002,千代田区皇居外苑2-2,03-3333-4444"}, Encoding.Default)
+            Dim xls As String = Path.Combine(env.Root, "CSV", "seikyu.xls")
+            Dim preview As Form = Nothing
+
+            RunUi(Sub()
+                      Using drv As New Driver
+                          drv.OnForm("FormPreview",
+                                     Sub(f)
+                                         preview = f
+                                         PressTool(f, 102)
+                                     End Sub)
+                          drv.OnForm(AddressOf IsSaveDialog, Sub(d) AnswerSaveDialog(preview, xls))
+                          drv.OnForm("FormPreview", Sub(f) f.Close())
+                          ' The module lets go of its report and office at the end of a run, as another test's run may have.
+                          Dim m As Type = Assembly.Load("YJrsky02").GetType("YJrsky02.ModuleYJrsky02")
+                          m.GetField("rptMain").SetValue(Nothing, New DataDynamics.ActiveReports.ActiveReport)
+                          m.GetField("ComSelJg").SetValue(Nothing, New DordaVo.ClassComSelJgInfo)
+                          m.GetMethod("Main").Invoke(Nothing, New Object() {New String() {"YJmenu00"}})
+                          drv.WaitDone(30)
+                          Assert.Empty(drv.Unexpected)
+                      End Using
+                  End Sub)
+
+            Dim cells As List(Of String) = XlsTexts(xls)
+            Assert.Contains("111,000 ①", cells)
+            Assert.Contains("9,000 ③", cells)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ZenleRexWithoutPreviewPrintsPagesIntoTempPath()
         Using env As New TestEnv

@@ -292,6 +292,8 @@ Namespace DataDynamics.ActiveReports.Export.Xls
 
             Dim style As NPOI.SS.UserModel.ICellStyle = wb.CreateCellStyle()
             style.VerticalAlignment = NPOI.SS.UserModel.VerticalAlignment.Top
+            ' セルに入れた文字 (数にしたセルも印刷したとおりの文字で): 同じセルに来た文字はこれにつなぐ
+            Dim shown As New Dictionary(Of NPOI.SS.UserModel.ICell, String)
             Dim rowBase As Integer = 0
             For Each pg As Global.DataDynamics.ActiveReports.Document.Page In document.Pages
                 Dim texts As List(Of Global.DataDynamics.ActiveReports.Document.PageItem) =
@@ -309,7 +311,8 @@ Namespace DataDynamics.ActiveReports.Export.Xls
                     Dim col As Integer = colOf(Snap(it.X))
                     Dim cell As NPOI.SS.UserModel.ICell = If(row.GetCell(col), row.CreateCell(col))
                     Dim text As String = it.Text
-                    If cell.CellType = NPOI.SS.UserModel.CellType.String AndAlso cell.StringCellValue <> "" Then text = cell.StringCellValue & " " & text
+                    If shown.ContainsKey(cell) Then text = shown(cell) & " " & text
+                    shown(cell) = text
                     Dim d As Double
                     If Double.TryParse(text, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, d) AndAlso Not text.StartsWith("0") OrElse text = "0" Then
                         cell.SetCellValue(d)
