@@ -14,6 +14,8 @@ Public Class TestEnv
     Public ReadOnly Root As String
     Private ReadOnly Saved As New Dictionary(Of String, String)
     Private Shared ReadOnly Names() As String = {"DataPath", "TempPath", "CsvPath", "CSVPath", "ExePath", "Version"}
+    Private Shared ReadOnly MWFConfig As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")
+    Private ReadOnly SavedLastFolder As Object
 
     Public Sub New()
         Root = Path.Combine(Path.GetTempPath(), "yjtest_" & Guid.NewGuid().ToString("N"))
@@ -33,6 +35,11 @@ Public Class TestEnv
         reg.WriteRegValue("COMMON", "CSVPath", Path.Combine(Root, "CSV") & "\")
         reg.WriteRegValue("COMMON", "Version", "1.0.0")
         reg.WriteRegValue("COMMON", "ExePath", AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/")
+        ' Mono's file dialogs open on the last folder kept in ~/.mono/mwf_config, which may be a
+        ' folder deleted since (another checkout's bin/); there Mono refuses even a typed full path
+        ' with a message box. This test's dialogs open on its own folder; the old one is put back.
+        SavedLastFolder = MWFConfig.GetMethod("GetValue").Invoke(Nothing, New Object() {"FileDialog", "LastFolder"})
+        MWFConfig.GetMethod("SetValue").Invoke(Nothing, New Object() {"FileDialog", "LastFolder", Root})
     End Sub
 
     Public Function Folder(ByVal name As String) As String
@@ -44,6 +51,7 @@ Public Class TestEnv
         For Each kv In Saved
             reg.WriteRegValue("COMMON", kv.Key, kv.Value)
         Next
+        If SavedLastFolder IsNot Nothing Then MWFConfig.GetMethod("SetValue").Invoke(Nothing, New Object() {"FileDialog", "LastFolder", SavedLastFolder})
         Try
             Directory.Delete(Root, True)
         Catch ex As IOException
