@@ -9,7 +9,8 @@
 #   --start       fills an empty T_PostCode from npm, then runs:
 #                 LANG=ja_JP.UTF-8 MONO_IOMAP=all mono bin/YJmenu00.exe
 #
-# Each missing .ysd file is made from db/<name>.sql with sqlite3; existing ones are kept.
+# Each missing .ysd file is made from db/<name>.sql with sqlite3 (YJSvcCD.ysd also gets the rows of the
+# stand-in stubs/ServiceCodes/YJSvcCD.sql); existing ones are kept.
 # The registry key HKEY_LOCAL_MACHINE\SoftWare\ELVEMEX\YShien2\COMMON is written the way Mono
 # keeps it: $MONO_REGISTRY_PATH/LocalMachine/software/elvemex/yshien2/common/values.xml
 # (MONO_REGISTRY_PATH defaults to /etc/mono/registry; Mono lowercases the key folders and
@@ -44,6 +45,10 @@ for DB in YJUser YJMain YJPostCD YJSvcCD; do
     if [ ! -f "$DATA_DIR/$DB.ysd" ]; then
         rm -f "$DATA_DIR/$DB.ysd.new"
         sqlite3 -batch -bail "$DATA_DIR/$DB.ysd.new" < "$ROOT/db/$DB.sql"
+        # The service codes are the maker's data: a new YJSvcCD.ysd gets the stand-in's rows.
+        if [ $DB = YJSvcCD ]; then
+            sqlite3 -batch -bail "$DATA_DIR/$DB.ysd.new" < "$ROOT/stubs/ServiceCodes/YJSvcCD.sql"
+        fi
         mv "$DATA_DIR/$DB.ysd.new" "$DATA_DIR/$DB.ysd"
         echo "created $DATA_DIR/$DB.ysd"
     fi

@@ -28,7 +28,7 @@ Public Class CydaTiaTest
             "INSERT INTO T001_JgyBase (JgyNo, FromDay, ToDay, JgyMei, JgyMeiKana) VALUES ('1310000001', 20200401, 99999999, 'あおば会', 'アオバカイ');" &
             "INSERT INTO T071_OtherJgy VALUES ('1320000001', 'みどり上限管理', 1, 1), ('1320000002', 'そら事業所', 0, 1);" &
             "DELETE FROM T901_Zokugara; INSERT INTO T901_Zokugara VALUES (1, '父', 1), (2, '母', 2);" &
-            "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅'), ('32', '施設入所支援', '施設入所');" &
+            "DELETE FROM T902_SvcSyuruiList; INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅'), ('32', '施設入所支援', '施設入所');" &
             "INSERT INTO T003_JgySvc (JgySvcKanriID, FromDay, ToDay, JgyNo, SvcJgyMei, SvcSyuruiCD, SvcSyuruiMei, Hkf_SyhFlg, Hkf_Syh_Brf, Hkf_Syh_Lnc, Hkf_Syh_Spr, Hkf_Syh_Day, Hkf_KnsFlg, Hkf_Kns_Day, Hkf_Kns_Month, Hkf_Rent) VALUES " &
             "(1, 20200401, 99999999, '1310000001', 'あおばヘルパー', '11', '居宅介護', 0, 0, 0, 0, 0, 0, 0, 0, 0)," &
             "(2, 20200401, 99999999, '1310000001', 'あおば寮', '32', '施設入所支援', 2, 0, 0, 0, 1500, 2, 0, 10000, 0);" &

@@ -278,7 +278,7 @@ Friend NotInheritable Class CydeVioKit
             "INSERT INTO T022_JkyBase (JkyID, FromDay, ToDay, ShicyousonCD, JkySei, JkyNa, JidouFlg) VALUES (1, 20000101, 99999999, '" & City & "', '山田', '太郎', 0), (2, 20000101, 99999999, '" & City & "', '佐藤', '花子', 0);" &
             "INSERT INTO T024_Shikyuu (ShikyuuKanriID, FromDay, ToDay, JkyID, ShicyousonCD, JkyNo, KanriHyouFlg, JK_JgyNo) VALUES (1, 20000101, 99999999, 1, '" & City & "', '" & JkyNos(0) & "', 0, ''), (2, 20000101, 99999999, 2, '" & City & "', '" & JkyNos(1) & "', 0, '');" &
             "INSERT INTO T062_ChiikiSvcCD (ShicyousonCD, SvcSyuruiCD, SvcNxCD, FromDay, ToDay, SvcMei) VALUES ('" & City & "', '51', '*', 20000101, 99999999, '地域移行支援'), ('" & City & "', '51', '1111', 20000101, 99999999, '地域移行支援サービス費');" &
-            "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅'), ('22', '生活介護', '生活'), ('24', '短期入所', '短期');")
+            "DELETE FROM T902_SvcSyuruiList; INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅'), ('22', '生活介護', '生活'), ('24', '短期入所', '短期');")
         YJKit.Sql(env, "YJSvcCD",
             "INSERT INTO M901_SvcCD (SvcCD, SvcMei, FromDay, ToDay) VALUES ('221111', '生活介護１', 20000101, 99999999);")
     End Sub

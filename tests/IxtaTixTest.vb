@@ -378,7 +378,7 @@ Public Class IxtaTixTest
                 " ('1310000001', 20090401, 99999999, '新事業所', '1000002', '新住所', ' - - ', '新管理者', '理事長');" &
                 "INSERT INTO T022_JkyBase (JkyID, FromDay, ToDay, JkySei, JkyNa, JidouFlg, JidouSei, JidouNa) VALUES (3, 20060401, 99999999, '山田', '太郎', 1, '山田', '花子');" &
                 "INSERT INTO T024_Shikyuu (ShikyuuKanriID, FromDay, ToDay, JkyID, ShicyousonCD, JkyNo) VALUES (8, 20060401, 99999999, 3, '131016', '0000000001');" &
-                "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅');" &
+                "DELETE FROM T902_SvcSyuruiList; INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅');" &
                 "INSERT INTO T071_OtherJgy VALUES ('1320000009', '他社', 1, 0);")
             Dim rep As New ClassComReport
             Try

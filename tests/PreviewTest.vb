@@ -21,7 +21,7 @@ Public Class PreviewTest
             "INSERT INTO T001_JgyBase (JgyNo, FromDay, ToDay, JgyMei, PostCD, Address, Telephone) VALUES ('1310000001', 20240101, 20241231, '" & OfficeName & "', '1000001', '東京都千代田区一番町１', '03-1234-5678');" &
             "INSERT INTO T022_JkyBase (JkyID, FromDay, ToDay, ShicyousonCD, JkySei, JkyNa, JidouFlg) VALUES (1, 20240101, 20241231, '131016', '山田', '太郎', 0);" &
             "INSERT INTO T024_Shikyuu (ShikyuuKanriID, FromDay, ToDay, JkyID, ShicyousonCD, JkyNo) VALUES (1, 20240101, 20241231, 1, '131016', '0000123456');" &
-            "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅');")
+            "DELETE FROM T902_SvcSyuruiList; INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅');")
     End Sub
 
     ''' <summary>The files 011 YJrftd00 leaves for ZenleRex: the CSV, YJPrtInfo.txt and YJJkySel.txt (line 1 chosen).</summary>

@@ -27,7 +27,8 @@ Public Class QuaroViaTest
     ''' An office with a 居住系 (32) and a 日中活動系 (22) service, two recipients (山田 ID 11 with
     ''' both contracts, 佐藤 ID 12 with the 居住系 contract), their caps and meal/utility subsidies,
     ''' the service and addition codes of April 2024, and a daily and a monthly cost.
-    ''' syogu is the office's 処遇改善 setting (0 = none, 2 = addition rate 1).
+    ''' syogu is the office's 処遇改善 setting (0 = none, 2 = addition rate 1). The service kinds
+    ''' (T902) are the ones db/YJMain.sql ships.
     ''' </summary>
     Friend Shared Sub Seed(ByVal env As TestEnv, Optional ByVal syogu As Integer = 0)
         Sql(env,
@@ -35,7 +36,6 @@ Public Class QuaroViaTest
             "INSERT INTO T003_JgySvc (JgySvcKanriID, FromDay, ToDay, JgyNo, PublicOrg, ShiteiKbn, SvcJgyMei, SvcSyuruiCD, SvcSyuruiMei, TeiCyou, JinKetsu, Eiyou, ShiCyoukakuShien, Gekihen80, Gekihen90, SisetuKbn, JininHaitiKbn, TeiinKbn, KiboFrom, KiboTo, TokuteiJigyo, FukusiSenmon, YakanSienRiyo, SvcRiyoTeiin, TankiKbn, IkouAntei, SyoguKaizen) VALUES " &
             "(1, 20070401, 99999999, '" & Jgy & "', 0, 0, 'みどり寮', '32', '施設入所支援', 0, 0, 1, 0, 0, 0, '1', 1, 1, 1, 40, 0, 0, 0, 0, 0, 0, " & syogu & ")," &
             "(2, 20070401, 99999999, '" & Jgy & "', 0, 0, 'みどり作業所', '22', '生活介護', 0, 0, 1, 0, 0, 0, '1', 1, 1, 1, 40, 0, 0, 0, 0, 0, 0, " & syogu & ");" &
-            "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou, SvcType) VALUES ('32', '施設入所支援', '施設入所', '3'), ('22', '生活介護', '生活介護', '2');" &
             "INSERT INTO T011_Shicyouson (ShicyousonCD, FukushiCD, SMeiKanji) VALUES ('131016', '0', '千代田区');" &
             "INSERT INTO T022_JkyBase (JkyID, FromDay, ToDay, JkySei, JkyNa, JkySeiKana, JkyNaKana, JkySex, JkyBirthday, JidouFlg) VALUES " &
             "(1, 20070401, 99999999, '山田', '太郎', 'ﾔﾏﾀﾞ', 'ﾀﾛｳ', 0, 19800101, 0)," &

@@ -52,7 +52,6 @@ Public Class SetupTest
             Assert.Equal("1.0.0", Scalar(ClassComDB.YJDBName.dbMain, "SELECT Version FROM T000_Version").ToString)
             Assert.Equal(0, CInt(Scalar(ClassComDB.YJDBName.dbUser, "SELECT COUNT(*) FROM T_User")))
             Assert.Equal(0, CInt(Scalar(ClassComDB.YJDBName.dbPostCD, "SELECT COUNT(*) FROM T_PostCode")))
-            Assert.Equal(0, CInt(Scalar(ClassComDB.YJDBName.dbSvcCD, "SELECT COUNT(*) FROM M901_SvcCD")))
             Assert.True(Directory.Exists(Path.Combine(env.Root, "Temp")))
             Assert.True(Directory.Exists(Path.Combine(env.Root, "CSV")))
         End Using

@@ -23,7 +23,7 @@ Public Class SytaRixTest
         ClaimsKit.Recipient(env, 2, "0000000012", "佐藤", "花子", "ｻﾄｳ", "ﾊﾅｺ", 1, "")
         ClaimsKit.Sql(env,
             "INSERT INTO T011_Shicyouson (ShicyousonCD, FukushiCD, SMeiKanji) VALUES ('131016', '0', '千代田区');" &
-            "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅'), ('12', '重度訪問介護', '重訪'), ('22', '生活介護', '生活');" &
+            "DELETE FROM T902_SvcSyuruiList; INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou) VALUES ('11', '居宅介護', '居宅'), ('12', '重度訪問介護', '重訪'), ('22', '生活介護', '生活');" &
             "INSERT INTO T003_JgySvc (JgySvcKanriID, FromDay, ToDay, JgyNo, SvcSyuruiCD) VALUES (1, 20000101, 99999999, '" & JgyNo & "', '11'), (2, 20000101, 99999999, '" & JgyNo & "', '22'), (3, 20000101, 99999999, '" & JgyNo & "', '12');" &
             "INSERT INTO T006_Helper (HelperID, HelperNo, SeiKanji, NaKanji) VALUES (1, 'H001', '鈴木', '一郎');" &
             "INSERT INTO T031_OyaSvc (OyaSvcID, ShikyuuKanriID, JgySvcKanriID, [Month], JgyNo, SvcSyuruiCD, SvcDay, SvcNx1ACD, HlpType, Ninzuu, FutariFlg, JoukouKaijo, IdouKaigo, JisshiJikan, Idou, KhTanisuu_Nd) VALUES " &

@@ -29,6 +29,9 @@ Public Class TestEnv
                 .WorkingDirectory = repo, .UseShellExecute = False})
             p.WaitForExit()
         End Using
+        ' The service masters start empty: each test seeds the codes it reads, not the stand-in's.
+        YJKit.SqlAt(Path.Combine(Root, "Data", "YJSvcCD.ysd"), "DELETE FROM M901_SvcCD; DELETE FROM M902_ShikyuCDList; " &
+                    "DELETE FROM M903_AddCD; DELETE FROM M904_SvcJyoukyo; DELETE FROM M905_TaniTanka;")
         reg.WriteRegValue("COMMON", "DataPath", Path.Combine(Root, "Data") & "\")
         reg.WriteRegValue("COMMON", "TempPath", Path.Combine(Root, "Temp") & "\")
         reg.WriteRegValue("COMMON", "CsvPath", Path.Combine(Root, "CSV") & "\")

@@ -17,7 +17,7 @@ Public Class TorroTecTest
         Dim s As New Text.StringBuilder
         s.Append("INSERT INTO T011_Shicyouson (ShicyousonCD,FukushiCD,SMeiKanji,RoundType,JosAddRcpFlg) VALUES ('131016','0','千代田区',0,0);")
         s.Append("INSERT INTO T001_JgyBase (JgyNo,FromDay,ToDay,KyuuchiKbn,AtpGen,JgyMei,PostCD,Address,Telephone,KanriMei,KanriPost) VALUES ('" & JgyNo & "',20000101,99999999,'TK',0,'生活介護ゆう','1000001','千代田区1-1','03-0000-0000','山本','代表');")
-        s.Append("INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,SvcSyuruiMei,SvcSyuruiRyakusyou,Priority,TK) VALUES ('22','生活介護','生活介護',1,1000);")
+        s.Append("DELETE FROM T902_SvcSyuruiList; INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,SvcSyuruiMei,SvcSyuruiRyakusyou,Priority,TK) VALUES ('22','生活介護','生活介護',1,1000);")
         Dim people = {Tuple.Create(1, "山田", "太郎", "ﾔﾏﾀﾞ", "0000000001"), Tuple.Create(2, "佐藤", "花子", "ｻﾄｳ", "0000000002")}
         For Each p In people
             s.AppendFormat("INSERT INTO T022_JkyBase (JkyID,FromDay,ToDay,ShicyousonCD,JkySei,JkyNa,JkySeiKana,JkyNaKana,JkySex,JidouFlg) VALUES ({0},20000101,99999999,'131016','{1}','{2}','{3}','ﾃｽﾄ',{0}-1,0);", p.Item1, p.Item2, p.Item3, p.Item4)

@@ -15,7 +15,7 @@ Public Class YJpskd00Test
         Dim s As New Text.StringBuilder
         s.Append("INSERT INTO T011_Shicyouson (ShicyousonCD,FukushiCD,SMeiKanji,JosAddRcpFlg) VALUES ('131016','0','千代田区',0);")
         s.Append("INSERT INTO T001_JgyBase (JgyNo,FromDay,ToDay,KyuuchiKbn,JgyMei) VALUES ('" & JgyNo & "',20000101,99999999,'TK','相談支援ゆう');")
-        s.Append("INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,TK) VALUES ('51',1060);")
+        s.Append("DELETE FROM T902_SvcSyuruiList; INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,TK) VALUES ('51',1060);")
         Dim people = {Tuple.Create(1, "山田", "太郎", "ﾔﾏﾀﾞ", "0000000001"), Tuple.Create(2, "佐藤", "花子", "ｻﾄｳ", "0000000002"),
                       Tuple.Create(3, "鈴木", "一郎", "ｽｽﾞｷ", "0000000003")}
         For Each p In people

@@ -17,7 +17,7 @@ Public Class YJrftd00Test
         ClaimsKit.Sql(env,
             "INSERT INTO T071_OtherJgy VALUES ('" & ClaimsKit.ToJgyNo & "', '" & ClaimsKit.ToJgyMei & "', 1, 0);" &
             "INSERT INTO T071_OtherJgy VALUES ('1310000077', 'サービスのみ事業所', 0, 1);" &
-            "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou, Priority) VALUES ('11', '居宅介護', '居宅', 10), ('22', '生活介護', '生活', 20), ('32', '施設入所', '施設', 600);")
+            "DELETE FROM T902_SvcSyuruiList; INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD, SvcSyuruiMei, SvcSyuruiRyakusyou, Priority) VALUES ('11', '居宅介護', '居宅', 10), ('22', '生活介護', '生活', 20), ('32', '施設入所', '施設', 600);")
         ClaimsKit.Recipient(env, 1, "0000000001", "青木", "一郎", "ｱｵｷ", "ｲﾁﾛｳ", 0, ClaimsKit.ToJgyNo)
         ClaimsKit.Recipient(env, 2, "0000000002", "井上", "花子", "ｲﾉｳｴ", "ﾊﾅｺ", 1, ClaimsKit.ToJgyNo)
         ClaimsKit.Recipient(env, 3, "0000000003", "上田", "三郎", "ｳｴﾀﾞ", "ｻﾌﾞﾛｳ", 0, ClaimsKit.ToJgyNo)

@@ -41,7 +41,7 @@ Public Class YJrsky00Test
             "(1,11,202404,'" & JgyNo & "',3,'2024/04/03 09:00:00','2024/04/03 10:30:00')," &
             "(2,11,202404,'" & JgyNo & "',10,'2024/04/10 09:00:00','2024/04/10 10:30:00')," &
             "(3,12,202404,'" & JgyNo & "',5,'2024/04/05 13:00:00','2024/04/05 15:00:00');" &
-            "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,SvcSyuruiMei,SvcSyuruiRyakusyou,SvcType) VALUES ('12','重度訪問介護','重度訪問','1');")
+            "DELETE FROM T902_SvcSyuruiList; INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,SvcSyuruiMei,SvcSyuruiRyakusyou,SvcType) VALUES ('12','重度訪問介護','重度訪問','1');")
         ' The programs are not where ExePath points: the screen's start is refused.
         Dim exe As String = env.Folder("Exe")
         Directory.CreateDirectory(exe)
