@@ -75,12 +75,12 @@ Public Class TorroTecTest
         Return CType(MasterKit.Ctl(f, name), C1FlexGrid)
     End Function
 
-    ''' <summary>Types a date into a cell of the day grid as its user does: F2 opens the cell's editor, Enter leaves it.</summary>
+    ''' <summary>Types a date into a cell of the day grid as its user does: F2 opens the cell's editor, the keys put the text in, Enter leaves it.</summary>
     Private Shared Sub TypeDate(ByVal ed As Form, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
         Dim g As C1FlexGrid = Grid(ed, "FGridNissu")
         g.Select(row, col)
         Press(g, Keys.F2)
-        g.Editor.Text = text
+        CType(g.Editor, TextBox).SelectedText = text
         Press(g.Editor, Keys.Enter)
     End Sub
 
@@ -103,7 +103,7 @@ Public Class TorroTecTest
                     Next
                     ImportAll(drv)
                     drv.OnForm("FormEdit", Sub(ed)
-                                               TypeDate(ed, 0, 4, "2024/04/10")
+                                               TypeDate(ed, 0, 4, "20240410")
                                                listed.Add(Grid(ed, "FGridNissu")(0, 4) & "|" & MasterKit.Ctl(ed, "GcDateEdit").Visible.ToString)
                                                YJKit.Click(ed, "ButtonTotal")
                                                Dim gk As C1FlexGrid = Grid(ed, "FGridGoukei")

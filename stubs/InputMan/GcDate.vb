@@ -367,11 +367,11 @@ Namespace Global.GrapeCity.Win.Editors
         End Sub
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            ' Enter takes the typed date before the KeyDown handlers read Text (a grid ends its edit there).
+            If e.KeyCode = Keys.Enter AndAlso Not Me.ReadOnly Then CommitInput()
             MyBase.OnKeyDown(e)
             If e.Handled OrElse Me.ReadOnly Then Return
             Select Case e.KeyCode
-                Case Keys.Enter
-                    CommitInput()
                 Case Keys.Up, Keys.Down
                     If Not e.Alt Then
                         OnSpin(If(e.KeyCode = Keys.Up, 1, -1))
