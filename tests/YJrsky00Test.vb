@@ -244,8 +244,8 @@ Public Class YJrsky00Test
             Assert.Equal({"請求書", "請求金額", "50,000"}, pages(0).Take(3))
 
             ' The stamp is chosen on FormStamp (a picture outside the data folder) and saved. It lies
-            ' beside the folder the dialog opens on: a picture there has Mono's dialog make thumbnails
-            ' on a thread that its Open button can wait on for ever.
+            ' in a folder of its own, not in the one the dialog opens on: a picture there has Mono's
+            ' dialog make thumbnails on a thread that its Open button can wait on for ever.
             Dim pic As String = Path.Combine(Directory.CreateDirectory(Path.Combine(env.Root, "pictures")).FullName, "hanko.bmp")
             Using bmp As New Drawing.Bitmap(40, 40)
                 bmp.Save(pic, Drawing.Imaging.ImageFormat.Bmp)
