@@ -714,7 +714,7 @@ Partial Class FormMain
         Me.RectangleShape1.CornerRadius = 10
         Me.RectangleShape1.Enabled = False
         Me.RectangleShape1.Location = New System.Drawing.Point(2, 2)
-        Me.RectangleShape1.Name = "RectangleShape2"
+        Me.RectangleShape1.Name = "RectangleShape1"
         Me.RectangleShape1.Size = New System.Drawing.Size(933, 215)
         '
         'FormMain
