@@ -375,7 +375,7 @@ Public Class FormMain
       SQLStr &= " AND SvcNxCD = '" & SvcSyousaiCD & "'"
       SQLStr &= " AND FromDay = " & FromDay
     End If
-    RetValB = ComDB.ExecuteSQL(SQLStr, False)
+    If RetValB Then RetValB = ComDB.ExecuteSQL(SQLStr, False)
     '-----------------------------------------------------------------------------
     If RetValB Then
       ComDB.Commit()
@@ -540,7 +540,7 @@ Public Class FormMain
       RetValB = ComDB.ExecuteSQL(SQLStr, False)
       '-----------------------------------------------------------------------------
       '定率の場合
-      If RadioTeiritu.Checked Then
+      If RetValB AndAlso RadioTeiritu.Checked Then
         SQLStr = "UPDATE T062_ChiikiSvcCD SET"
         SQLStr = SQLStr & " FutanGaku = 0"                                                                       '利用者負担額
         SQLStr = SQLStr & " WHERE ShicyousonCD = '000000'"                                                       '市町村コード（固定値）
