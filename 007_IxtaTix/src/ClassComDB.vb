@@ -8,6 +8,7 @@ Public Class ClassComDB
 
     Private strConn As String = ""
     Private strDataPath As String = ""
+    Private strPassword As String = ""
 
     Private con As New OleDbConnection
     Private trn As OleDbTransaction = Nothing
@@ -62,6 +63,7 @@ Public Class ClassComDB
         If Password = "" Then
             Password = "YOUR_DB_PASSWORD"
         End If
+        strPassword = Password
 
         '接続文字列の設定
         strConn = "Provider=Microsoft.Jet.OLEDB.4.0;"
@@ -385,8 +387,10 @@ Public Class ClassComDB
             ' Tableの追加
             cat.Tables.Append(tbl)
             tbl = Nothing
+            cat.ActiveConnection.Close()
             cat = Nothing
         Catch ex As Exception
+            If Not IsNothing(cat) AndAlso Not IsNothing(cat.ActiveConnection) Then cat.ActiveConnection.Close()
             ObjProc = New DordaVo.ClassComProc
             ObjProc.SystemErrMsgShow("ＤＢリンクエラー", ex.Message)
             ObjProc = Nothing
@@ -418,6 +422,7 @@ Public Class ClassComDB
 
         End Try
 
+        cat.ActiveConnection.Close()
         cat = Nothing
 
     End Sub
@@ -439,9 +444,9 @@ Public Class ClassComDB
             WorkPath = WorkPath & "\"
         End If
 
-        ' With dbOther the file name comes from WorkFileName, and an empty password gets the one
-        ' DBInitSet picks for an empty argument. The compacted file is written with that password.
-        Call DBInitSet(YJDBName.dbOther, WorkPath, "", WorkFileName)
+        ' With dbOther the file name comes from WorkFileName, and the password is the one this
+        ' instance was set up with. The compacted file is written with that password.
+        Call DBInitSet(YJDBName.dbOther, WorkPath, strPassword, WorkFileName)
         strSrcFile = strConn
 
         '////////////////////////////////////////////////////

@@ -157,7 +157,7 @@ End Namespace
 
 Namespace Global.ADOX
 
-    ''' <summary>ADOX のカタログ。ActiveConnection は接続文字列（または開いた OleDbConnection）。</summary>
+    ''' <summary>ADOX のカタログ。ActiveConnection は接続文字列（または開いた OleDbConnection）を受け、読むと接続を返す。</summary>
     Public Class Catalog
 
         Private _connStr As String = ""
@@ -165,7 +165,8 @@ Namespace Global.ADOX
 
         Public Property ActiveConnection As Object
             Get
-                Return _connStr
+                ' 本物の ADOX と同じく、読むと接続（Close を持つ）を返す。操作ごとに開いて閉じるので Close は何もしない。
+                Return If(_connStr = "", Nothing, New Global.OleDb.OleDbConnection(_connStr))
             End Get
             Set(value As Object)
                 If TypeOf value Is Global.OleDb.OleDbConnection Then
