@@ -416,9 +416,8 @@ Public Class ClassComData
 
     '数値として埋め込む値は数字のみ許可する
     Private Function SqlNumber(ByVal value As String) As String
-        ' The value becomes NULL if it holds any non-digit character. An empty string has no such
-        ' character and is returned unchanged.
-        If value Like "*[!0-9]*" Then
+        ' The value becomes NULL if it is empty or holds any non-digit character.
+        If value = "" OrElse value Like "*[!0-9]*" Then
             Return "NULL"
         End If
         Return value
