@@ -11,6 +11,7 @@ Public Class FormMainMenu
         rRes = MsgBox("データの最適化を行います。よろしいですか？", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "ゆう！ケア")
         If rRes = MsgBoxResult.Cancel Then
             e.Cancel = True
+            Exit Sub
         End If
 
         With New DordaVo.ClassComReg
