@@ -432,6 +432,9 @@ Public Class FormSelect
 
         'サービス提供年月：処理年月で拾う
         Dim ServiceYM As String = Now.ToString("yyyyMM")
+        If Me.GcDateRecept.Value.ToString <> "" Then
+            ServiceYM = Format(Me.GcDateRecept.Value, "yyyyMM")
+        End If
 
         'プレビュー用データ一時ファイル（CSV）出力
         '上限管理結果票作成（引数：処理年月、プレビュー用CSVパス）
