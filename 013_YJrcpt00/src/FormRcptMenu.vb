@@ -143,6 +143,7 @@ Public Class FormRcptMenu
         ' ShowDialog returns.
         Dim frmJissekiMain As New SytaRix.FormJisseki()            ' 実績記録票作成画面クラス
         frmJissekiMain.ShowDialog()                                 ' 実績記録票作成画面を開く
+        frmJissekiMain.Dispose()
         frmJissekiMain = Nothing                                    ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示
     End Sub
@@ -165,6 +166,7 @@ Public Class FormRcptMenu
         Me.Hide()                                                   ' メニュー画面を隠す
         Dim frmKeikakuMain As New YJpskd00.FormPlanSeikyu()            ' 計画作成費請求書作成画面クラス
         frmKeikakuMain.ShowDialog()                                 ' 計画作成費請求書作成画面を開く
+        frmKeikakuMain.Dispose()
         frmKeikakuMain = Nothing                                    ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示
     End Sub
@@ -187,6 +189,7 @@ Public Class FormRcptMenu
         Me.Hide()                                                   ' メニュー画面を隠す
         Dim frmKeiyakuMain As New ContractReport.FormKeiyaku()            ' 契約報告書作成画面クラス
         frmKeiyakuMain.ShowDialog()                                 ' 契約報告書作成画面を開く
+        frmKeiyakuMain.Dispose()
         frmKeiyakuMain = Nothing                                    ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示
     End Sub
@@ -211,6 +214,7 @@ Public Class FormRcptMenu
         ' open the same screen. Which button was pressed is not passed on.
         Dim frmSeikyuInputMain As New TorroTec.FormSelect()            ' 介護給付費請求情報入力画面クラス
         frmSeikyuInputMain.ShowDialog()                             ' 介護給付費請求情報入力画面を開く
+        frmSeikyuInputMain.Dispose()
         frmSeikyuInputMain = Nothing                                ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示
 
@@ -234,6 +238,7 @@ Public Class FormRcptMenu
         Me.Hide()                                                   ' メニュー画面を隠す
         Dim frmFutanListMain As New YJrftd00.FormSelect()           ' 利用者負担額一覧表作成画面クラス
         frmFutanListMain.ShowDialog()                                 ' 利用者負担額一覧表作成画面を開く
+        frmFutanListMain.Dispose()
         frmFutanListMain = Nothing                                    ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示
     End Sub
@@ -256,6 +261,7 @@ Public Class FormRcptMenu
         Me.Hide()                                                   ' メニュー画面を隠す
         Dim frmTasyaFutanMain As New YJtrfn00.FormSelect()          ' 他社分利用者負担額入力画面クラス
         frmTasyaFutanMain.ShowDialog()                              ' 他社分利用者負担額入力画面を開く
+        frmTasyaFutanMain.Dispose()
         frmTasyaFutanMain = Nothing                                 ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示
     End Sub
@@ -278,6 +284,7 @@ Public Class FormRcptMenu
         Me.Hide()                                                   ' メニュー画面を隠す
         Dim frmKanriMain As New YJgkrn00.FormSelect()               ' 上限額管理画面クラス
         frmKanriMain.ShowDialog()                                   ' 上限額管理画面を開く
+        frmKanriMain.Dispose()
         frmKanriMain = Nothing                                      ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示
     End Sub
@@ -300,6 +307,7 @@ Public Class FormRcptMenu
         Me.Hide()                                                   ' メニュー画面を隠す
         Dim frmKekkaMain As New YJgkrd00.FormSelect()               ' 上限額管理結果票作成画面クラス
         frmKekkaMain.ShowDialog()                                   ' 上限額管理結果票作成画面を開く
+        frmKekkaMain.Dispose()
         frmKekkaMain = Nothing                                      ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示
     End Sub
@@ -322,6 +330,7 @@ Public Class FormRcptMenu
         Me.Hide()                                                   ' メニュー画面を隠す
         Dim frmSeikyu As New YJskyd00.FormSeikyu()         ' 給付請求書作成画面クラス
         frmSeikyu.ShowDialog()                                      ' 給付請求書作成画面を開く
+        frmSeikyu.Dispose()
         frmSeikyu = Nothing                                         ' インスタンスの解放
         Me.Show()                                                   ' メニュー画面の表示
     End Sub
