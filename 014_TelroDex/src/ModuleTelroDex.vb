@@ -105,7 +105,7 @@ Module ModuleTelroDex
         '----------------------------------------------------------------------------------------------
         '繰り返し処理 --- Start
         '----------------------------------------------------------------------------------------------
-        Do While trCSV.Peek <> -1
+        Do While CSVItem IsNot Nothing
 
             ' Stops once every selected recipient has printed, leaving any remaining lines unread.
             If recCNT = SelectNo.Length Then
@@ -139,7 +139,9 @@ Module ModuleTelroDex
                 dlg.BarValue = recCNT
 
             Else
-                Call CSVReadLine()          '一行読み飛ばし
+                If CSVReadLine() = False Then          '一行読み飛ばし
+                    Exit Do
+                End If
             End If
 
         Loop
