@@ -414,6 +414,7 @@ Public Class FormSelect
                             End If
                         End If
                 End Select
+                .Dispose()
             End With
 
             Me.Show()
