@@ -278,7 +278,11 @@ LOADERR:
             cbObject = ComboTimeTo
         End If
 
-        cbObject.Text = strH & ":" & strM
+        If strH = "" Then
+            cbObject.Text = ""
+        Else
+            cbObject.Text = strH & ":" & strM
+        End If
 
         EventOff = False
 
