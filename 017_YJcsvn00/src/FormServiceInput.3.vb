@@ -387,8 +387,9 @@ Partial Public Class FormServiceInput
             .Left = ButtonBikou.Left - 100
         End With
         ' Cancel leaves both the database and the grid unchanged.
-        If Frm.ShowDialog = DialogResult.Cancel Then Frm = Nothing : Exit Sub
+        If Frm.ShowDialog = DialogResult.Cancel Then Frm.Dispose() : Frm = Nothing : Exit Sub
         strBikou = Frm.GcTextBiko.Text
+        Frm.Dispose()
         Frm = Nothing
 
         '更新
@@ -670,7 +671,9 @@ Partial Public Class FormServiceInput
 
         ComDB.CloseConnection()
 
-        ResultEdit = EditResultType.AllDelete
+        If blnUpdate Then
+            ResultEdit = EditResultType.AllDelete
+        End If
 
         Me.Enabled = True
 
