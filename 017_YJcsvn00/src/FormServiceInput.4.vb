@@ -411,7 +411,7 @@ Partial Public Class FormServiceInput
 				.SetUserData(intRow, 0, intLongDay)
 
 				CellRangeObj = .GetCellRange(intRow, 0)
-				Select Case Weekday(CDate(strYMD))
+				Select Case Weekday(DateSerial(intLongDay \ 10000, (intLongDay \ 100) Mod 100, intDay))
 					Case vbSaturday
 						CellRangeObj.Style = .Styles("Sat")
 					Case vbSunday
