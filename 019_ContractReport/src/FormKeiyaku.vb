@@ -560,7 +560,7 @@ Public Class FormKeiyaku
                     strSQL = strSQL & ", " & CStr(SyuryoBi)
                     strSQL = strSQL & ", " & CStr(Status)
                     strSQL = strSQL & ", " & Me.FGridList(RowCnt, 12).ToString
-                    strSQL = strSQL & ", " & Me.FGridList(RowCnt, 13).ToString
+                    strSQL = strSQL & ", " & IIf(Me.FGridList(RowCnt, 13) Is Nothing, "NULL", Convert.ToString(Me.FGridList(RowCnt, 13)))
                     strSQL = strSQL & ", " & CStr(illTa)
                     strSQL = strSQL & ")"
                     ' On failure the loop jumps to EndProc and returns False. Rows already
