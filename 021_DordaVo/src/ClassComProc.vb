@@ -570,7 +570,7 @@ Public Class ClassComProc
 
         For i = 0 To CSVItem.Length - 1
             If CSVItem(i) <> "" Then
-                ItemStr(i) = """" & CSVItem(i) & """"
+                ItemStr(i) = """" & Replace(CSVItem(i), """", """""") & """"
             Else
                 ItemStr(i) = ""
             End If
