@@ -54,6 +54,7 @@ Public Class ClassComReg
             My.Computer.Registry.SetValue(RegBasePath & KeyName, ValueName, ValueStr)
         Catch ex As Exception
             My.Application.Log.WriteException(ex)
+            Throw
         End Try
 
     End Sub
