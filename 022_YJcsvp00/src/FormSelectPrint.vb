@@ -255,7 +255,7 @@ TButtonPrint_End:
         Dim hCom As DordaVo.ClassComProc
         Dim hComTalralia As IxtaTix.ClassComReport
         Dim SelArry() As String
-        Dim frmMain As FormCSVMain
+        Dim frmMain As FormCSVMain = Nothing
         Dim SakuseiDate As String
         Dim JyukyusyaMei As String
         Dim JyukyusyaKana As String
@@ -385,6 +385,7 @@ TButtonPrint_End:
             SeqNO = ""
             indexj = 0
 
+            Try
             Do
                 ' For type "F" the line already read is used as the first data row. Every later
                 ' line must carry ProgramID in field 0, or reading stops and the function returns
@@ -423,8 +424,8 @@ TButtonPrint_End:
                     indexj = indexj + 1
 
                     syoriTsuki = IIf(ProgramID = "J511", SelArry(1), SelArry(4))
-                    ' CLng raises an error on a non-numeric month field, and nothing in this
-                    ' function catches it.
+                    ' CLng raises an error on a non-numeric month field; the Catch after the
+                    ' loop ends reading and the function returns False.
                     syoriTsuki = hCom.LongDateToString(CInt(CLng(syoriTsuki)), DordaVo.ClassComProc.DateFormat.Slash, True, False)
                     '受給者番号
                     Select Case ProgramID
@@ -514,6 +515,10 @@ TButtonPrint_End:
                     End With
                 End If
             Loop
+            Catch ex As Exception
+                My.Application.Log.WriteException(ex)
+                GoTo Exit_YJTrsRrk
+            End Try
 
             SelFileFlg = True
 ' This label is reached on a read error or a record mismatch. SelFileFlg stays False, so Load
@@ -525,6 +530,7 @@ Exit_YJTrsRrk:
         End If
 
 Exit_Button1:
+        If frmMain IsNot Nothing Then frmMain.Dispose()
         sr.Close()
         sr.Dispose()
         sr = Nothing
