@@ -82,8 +82,8 @@ Partial Public Class FormService
                                 Exit Sub
                             End If
                         End While
+                        myReader.Close()
                     End If
-                    myReader.Close()
                 End If
             End If
             '処遇改善助成の請求都道府県採用 2012.11  End
@@ -105,6 +105,7 @@ Partial Public Class FormService
 
 			' -1 from GetNewID returns before the transaction starts, so nothing has been written.
 			If myID = -1 Then
+				ComDB.CloseConnection()
 				Exit Sub
 			End If
 		End If
@@ -267,7 +268,7 @@ Partial Public Class FormService
 		SQLstr = SQLstr & " JgySvcKanriID = " & "'" & EditJgySvcID & "'"
 		SQLstr = SQLstr & " WHERE JgySvcKanriID = 0"
 
-		trxFlag = ComDB.ExecuteSQL(SQLstr, False)
+		If trxFlag Then trxFlag = ComDB.ExecuteSQL(SQLstr, False)
 
 		[myClass] = Nothing
 
