@@ -35,21 +35,25 @@ Public Class ClassCydaTia
                 Case ScreenType.TYPE_KIHON
                     frm = New FormKihon
                     frm.ShowDialog()
+                    frm.Dispose()
                     frm = Nothing
 
                 Case ScreenType.TYPE_SIKYUINFO
                     frm = New FormSikyuJouhou
                     frm.ShowDialog()
+                    frm.Dispose()
                     frm = Nothing
 
                 Case ScreenType.TYPE_SIKYUCONT
                     frm = New FormSikyuNaiyou
                     frm.ShowDialog()
+                    frm.Dispose()
                     frm = Nothing
 
                 Case ScreenType.TYPE_KEIYAKU
                     frm = New FormKeiyaku
                     frm.ShowDialog()
+                    frm.Dispose()
                     frm = Nothing
 
                 Case ScreenType.TYPE_END
