@@ -222,16 +222,35 @@ Public Class FormKasan
 
 		FGridRireki(FGridRireki.Row, 0) = IIf(GcDateFrom.Value.HasValue = False, "未設定", GcDateFrom.Text)
 
-		' Rebuilding the list clears the ticks on screen, while the table row keeps its flags
-		' until FormToDataSet runs.
+		' Rebuilding the list keeps the ticks shown on screen for add-ons that are still listed,
+		' and the table row keeps its flags until FormToDataSet runs.
 		If GcDateFrom.Value.HasValue = False Then
 			Exit Sub
 		End If
+
+		Dim checks As New System.Collections.Generic.Dictionary(Of String, Boolean)
+		Dim a007Idx As Integer = -1
+		Dim i As Integer
+		For i = 1 To FGridKasan.Rows.Count - 1
+			checks(FGridKasan(i, 2)) = (FGridKasan(i, 0) = True)
+			If FGridKasan(i, 2) = "A007" Then
+				a007Idx = Array.IndexOf(JikatuKunren.Split("|"), FGridKasan(i, 1))
+			End If
+		Next
 
 		' 対象事業所のサービスが行っている加算の一覧表示
 		If KasanItiranShow(Format(GcDateFrom.Value, "yyyyMM")) = False Then
 			Exit Sub
 		End If
+
+		For i = 1 To FGridKasan.Rows.Count - 1
+			If checks.ContainsKey(FGridKasan(i, 2)) Then
+				FGridKasan(i, 0) = checks(FGridKasan(i, 2))
+				If FGridKasan(i, 2) = "A007" And a007Idx >= 0 Then
+					FGridKasan(i, 1) = JikatuKunren.Split("|")(a007Idx)
+				End If
+			End If
+		Next
 	End Sub
 
 	''' <summary>
@@ -575,12 +594,14 @@ Public Class FormKasan
 			ds = Nothing
 		Next i
 
-		' This statement gives the rows written with SKanriID 0 their real ID. Its result replaces
-		' ans, so this statement's success decides between Commit and RollBack.
+		' This statement gives the rows written with SKanriID 0 their real ID. It runs only when
+		' the loop succeeded, so both results decide between Commit and RollBack.
 		Sql = "UPDATE T038_JkyAdd SET"
 		Sql = Sql & " SKanriID = " & SelectSikyuID
 		Sql = Sql & " WHERE SKanriID = 0"
-		ans = ComDB.ExecuteSQL(Sql, False)
+		If ans = True Then
+			ans = ComDB.ExecuteSQL(Sql, False)
+		End If
 
 		If ans = True Then
 			ComDB.Commit()
