@@ -245,7 +245,6 @@ Partial Public Class FormKeiyaku
             .EndEdit()
 
         End With
-        dsKeiyaku.AcceptChanges()
 
         ' The count of T038_JkyAdd rows under the old keys is read before the transaction. It
         ' decides at the end whether those rows are deleted.
@@ -255,12 +254,14 @@ Partial Public Class FormKeiyaku
             sql = sql & " AND SvcSyuruiCD = '" & p_svsyu & "'"
             sql = sql & " AND JgySvcKanriID = " & p_jigyo
             If ComDB.GetScalar(sql, kono, True) = False Then
+                rec.RejectChanges()
                 Return False
             End If
         End If
 
         'データベースオープン
         If ComDB.OpenConnection() = False Then
+            rec.RejectChanges()
             Return False
         End If
 
@@ -492,11 +493,13 @@ Partial Public Class FormKeiyaku
 
         ComDB.CloseConnection()
 
-        ' On failure the dataset row already holds the new values, but the grid and buttons are
-        ' left as they were.
+        ' On failure the dataset row is restored to its previous values, and the grid and buttons
+        ' are left as they were.
         If flg = False Then
+            rec.RejectChanges()
             Return False
         End If
+        dsKeiyaku.AcceptChanges()
 
         If EditMode = EditType.TYPE_FROM Then
 
