@@ -95,6 +95,7 @@ Partial Public Class FormKihon
                             blnRtn = ComDB.ExecuteSQL(SQLcmd, False)
                             If blnRtn = False Then Exit For
                         Next
+                        If blnRtn = False Then Exit For
                     Next
                 End If
                 dsShikyuu.Dispose()
