@@ -122,12 +122,11 @@ Partial Public Class FormKihon
             .EndEdit()
         End With
 
-        dsJukyu.AcceptChanges()
-
         Dim strSQL As String
         Dim ret As Boolean
 
         If Not ComDB.OpenConnection() Then
+            dsJukyu.RejectChanges()
             Return False
         End If
 
@@ -214,9 +213,11 @@ Partial Public Class FormKihon
         If ret = True Then
             'SQL文の実行に成功した場合
             ComDB.Commit()
+            dsJukyu.AcceptChanges()
         Else
             'SQL文の実行に失敗した場合
             ComDB.RollBack()
+            dsJukyu.RejectChanges()
         End If
 
         ' データベースを閉じる
