@@ -161,7 +161,7 @@ Partial Public Class FormSikyuNaiyou
       ' stops it.
       If sikyuuFlg = True Then
          ans = MsgBox("支給量が入力されていません。" & vbCrLf & _
-                "このまま保存してもよろしいですか？", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "ゆう！ケア")
+                "このまま保存してもよろしいですか？", MsgBoxStyle.Question Or MsgBoxStyle.OkCancel, "ゆう！ケア")
 
          If ans = vbCancel Then
             Return False
