@@ -14,7 +14,7 @@ Partial Public Class FormJisseki
             Return
         End If
 
-        Me.Enabled = True
+        Me.Enabled = False
 
         '出力先ファイル名が重複しないように作成日時をファイル名にしています
         Dim SetPath As String = Me.TempPath & Now.ToString("yyyyMMddHHmmss") & ".tmp"
