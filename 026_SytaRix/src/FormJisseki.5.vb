@@ -64,11 +64,10 @@ Partial Public Class FormJisseki
         StartTime(1) = EndTime(0)
         EndTime(1) = SaveEndTime
 
-        ' When both days fall in the current month, the second day's sum replaces the first rather
-        ' than adding to it.
+        ' When both days fall in the current month, the second day's sum is added to the first.
         If (dr.Read()) Then
             If Mid(dr("SvcDay"), 1, 6) = strCurMonth Then
-                SumJikan = dr("JisshiJikanSum")
+                SumJikan = SumJikan + dr("JisshiJikanSum")
             End If
         End If
 
