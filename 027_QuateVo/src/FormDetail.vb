@@ -132,6 +132,8 @@ Public Class FormDetail
                         LabelSvcGakuTd.Text = Format(wkSvcGaku, "#,##0")
                         LabelSeikyuTd.Text = Format(wkSeikyuGaku, "#,##0")
                         LabelRiyoFutanTd.Text = Format(wkRiyoFutanGaku, "#,##0")
+                    Else
+                        GroupToday.Visible = False
                     End If
 
                     If drRead("KhTanisuu_Nd") > 0 Then
