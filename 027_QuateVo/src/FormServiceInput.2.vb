@@ -55,7 +55,7 @@ Partial Public Class FormServiceInput
         If OverFlag = True Then
             If MsgBox("契約支給量を超えています。" & ControlChars.CrLf & _
                       "このまま終了してもよろしいですか？", _
-                      MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, _
+                      MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, _
                       "ゆう！ケア") = MsgBoxResult.Cancel Then
                 ' Cancelling keeps the form open so the entries can be corrected.
                 e.Cancel = True
