@@ -590,9 +590,10 @@ Partial Public Class FormServiceInput
             .Top = ButtonBikou.Top - 60
             .Left = ButtonBikou.Left - 100
             ' On cancel nothing is written to the database.
-            If .ShowDialog = Windows.Forms.DialogResult.Cancel Then frmB = Nothing : Exit Sub
+            If .ShowDialog = Windows.Forms.DialogResult.Cancel Then .Dispose() : frmB = Nothing : Exit Sub
             strBikou = .GcTextBiko.Text
         End With
+        frmB.Dispose()
         frmB = Nothing
 
         Dim objComPro As New DordaVo.ClassComProc
