@@ -230,6 +230,8 @@ Partial Public Class FormServiceInput
                         SvcBeforeIdou(0) = DateDiff(DateInterval.Minute, SvcAfterTime(0).TimeFrom, SvcAfterTime(0).TimeTo) / 60
                         SvcBeforeIdou(1) = DateDiff(DateInterval.Minute, SvcAfterTime(1).TimeFrom, SvcAfterTime(1).TimeTo) / 60
                     End If
+                ElseIf SvcBeforeIdou(0) > 0 Then
+                    SvcAfterTime(0) = SvcBeforeHojoIdou(0)
                 ElseIf SvcBeforeIdou(1) > 0 Then      '一人目に寄せる
                     '一方が移動時間がある場合
                     SvcBeforeIdou(0) = SvcBeforeIdou(1)
