@@ -145,8 +145,10 @@ Partial Public Class FormServiceInput
 
         ComDB.CloseConnection()
 
-        ' This is set whether or not the deletion succeeded.
-        ResultEdit = EditResultType.AllDelete
+        ' This is set only when the deletion succeeded.
+        If blnResultOK = True Then
+            ResultEdit = EditResultType.AllDelete
+        End If
 
         Me.Enabled = True
     End Sub
