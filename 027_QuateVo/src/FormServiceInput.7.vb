@@ -59,6 +59,7 @@ Partial Public Class FormServiceInput
             MsgBox("オーバーフローが発生しました。" & vbCrLf & vbCrLf _
                     & "サービス単位数を確認してください。", _
                     MsgBoxStyle.Exclamation, "ゆう！ケア")
+            Exit Sub
         End Try
 
         wkJougen = CInt(LabelJougenGaku.Text)
@@ -429,6 +430,7 @@ Partial Public Class FormServiceInput
 
         ' Modal, so this form waits until the detail dialog closes.
         dlgDetail.ShowDialog()
+        dlgDetail.Dispose()
 
     End Sub
 
