@@ -116,7 +116,7 @@ Module ModuleQuateVo
                     "事業者情報を確認してください。", MsgBoxStyle.Exclamation, "ゆう！ケア")
             End If
         End If
-        Dr.Close()
+        If Dr IsNot Nothing Then Dr.Close()
         Dr = Nothing
         Cm = Nothing
 
