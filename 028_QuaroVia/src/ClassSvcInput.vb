@@ -22,6 +22,7 @@ Public Class ClassSvcInput
 		frmSelect = New FormSelect
 		'２००６．１２．１７
 		frmSelect.ShowDialog()
+		frmSelect.Dispose()
 		frmSelect = Nothing
 
 	End Sub
