@@ -32,12 +32,13 @@ Public Class FormBiko
         xxClass = New ClassComProc
         strBiko = xxClass.RemoveSQLErrString(strBiko)
         xxClass = Nothing
-        ' Rewriting Text moves the caret, so it is returned to the end, even after an edit in the
-        ' middle.
-        GcTextBiko.Text = strBiko
-
-        ''ƒJ[ƒ\ƒ‹ˆÊ’u‚ğ–öƒf[ƒ^‚ÌÅŒã‚Ö
-        GcTextBiko.SelectionStart = Len(GcTextBiko.Text)
+        ' Rewriting Text moves the caret, so it is put back where the edit left it, less the
+        ' characters removed before it.
+        Dim intPos As Integer = GcTextBiko.SelectionStart - (Len(GcTextBiko.Text) - Len(strBiko))
+        If strBiko <> GcTextBiko.Text Then
+            GcTextBiko.Text = strBiko
+            GcTextBiko.SelectionStart = Math.Max(0, intPos)
+        End If
 
     End Sub
 
