@@ -322,6 +322,7 @@ Public Class FormSelect
             'Shift-JISで書き込む
             My.Computer.FileSystem.WriteAllText(strPrtInfoPath, strPrtInfo, False, System.Text.Encoding.Default)
         Catch ex As Exception
+            ComProc.SystemErrMsgShow("ファイル書き込みエラー", ex.Message)
             '出力情報ファイルにエラーログを追加で書き込む
             My.Application.Log.WriteException(ex)
             Return
@@ -662,6 +663,7 @@ Public Class FormSelect
                 End If
         End Select
 
+        FormInput.Dispose()
         FormInput = Nothing
 
         Me.Show()
@@ -689,9 +691,11 @@ Public Class FormSelect
         FormTenkai.LabelMonth.Text = StrConv(Format(GcDateSvcMonth.Value, "%M"), VbStrConv.Wide) & "月分"
 
         If FormTenkai.ShowDialog = DialogResult.Cancel Then
+            FormTenkai.Dispose()
             Return
         End If
 
+        FormTenkai.Dispose()
         FormTenkai = Nothing
 
         '入力された事業者を保存(全体)
@@ -792,6 +796,10 @@ Public Class FormSelect
 
             Next
 
+        Else
+            For j As Integer = 0 To SelectCount - 1
+                MsgErrorList = MsgErrorList & SelName(j) & vbCrLf
+            Next
         End If
 
         'テーブルクローズ
