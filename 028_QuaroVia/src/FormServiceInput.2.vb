@@ -301,7 +301,11 @@ FormLoad_Exit:
             objComBox = ComboTimeTo
         End If
 
-        objComBox.Text = strHour & ":" & strMin
+        If strHour = "" Then
+            objComBox.Text = ""
+        Else
+            objComBox.Text = strHour & ":" & strMin
+        End If
 
         EventOff = False
 
