@@ -98,12 +98,14 @@ Partial Public Class FormServiceInput
             .Left = ButtonBikou.Left - 100
         End With
         If frm.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
+            frm.Dispose()
             frm = Nothing
             Exit Sub
         End If
 
         '変更された
         strWork = frm.GcTextBiko.Text
+        frm.Dispose()
         frm = Nothing
 
         '親テーブルを更新
@@ -413,7 +415,9 @@ Partial Public Class FormServiceInput
         ComDB.CloseConnection()
 
         '処理結果を変更
-        Me.ResultEdit = EditResultType.AllDelete
+        If blnRet = True Then
+            Me.ResultEdit = EditResultType.AllDelete
+        End If
 
         Me.Enabled = True
 
