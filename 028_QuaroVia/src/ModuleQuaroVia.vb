@@ -168,7 +168,7 @@ Module ModuleQuaroVia
                 MsgBox("該当年月のサービス情報がありません。" & vbCrLf & "事業者情報を確認してください。", MsgBoxStyle.Exclamation, "ゆう！ケア")
             End If
         End If
-        dr.Close()
+        If dr IsNot Nothing Then dr.Close()
         dr = Nothing
 
         ComDlg = Nothing
