@@ -226,6 +226,7 @@ Module ModuleSvcTenkai
                 ' day of the month has been written, the remaining contracts are skipped.
                 If intToDate = intToRen Then Exit For
                 intFromDate = objCom.MaxValue(intToDate + 1, strKeiyaku(0, ii))
+                If intFromDate > objCom.MinValue(intToRen, strKeiyaku(1, ii)) Then Continue For
                 intToDate = objCom.MinValue(intToRen, strKeiyaku(1, ii))
 
 
@@ -503,6 +504,7 @@ Module ModuleSvcTenkai
                 upData = SaveHiyoMeisaiData(OyaID, i, HiyoInfo(j))
                 If upData = False Then Exit For
             Next
+            If upData = False Then Exit For
         Next
         Return upData
     End Function
