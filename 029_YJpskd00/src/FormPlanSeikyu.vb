@@ -464,9 +464,10 @@ Public Class FormPlanSeikyu
 
         Dim strNoKyu As String = ""
         Dim intRCnt As Integer = 0                          '出力行数（数えるのが面倒なら変えて良い）
-        If ComDB.OpenConnection() = False Then Return False
+        If ComDB.OpenConnection() = False Then FGridList.EndUpdate() : Return False
         If ComSvcDB.OpenConnection() = False Then
             ComDB.CloseConnection()
+            FGridList.EndUpdate()
             Return False
         End If
         Dim ComProc As New DordaVo.ClassComProc
@@ -474,7 +475,7 @@ Public Class FormPlanSeikyu
         Dim DrReadDB As OleDb.OleDbDataReader = Nothing
         Dim DrReadSvcDB As OleDb.OleDbDataReader = Nothing
         Dim svFromDay As Date = Me.GcDateSvcTo.Value        '年月は最終月で検索
-        Do While svFromDay >= Me.GcDateSvcFrom.Value    'サービス提供年月以降のデータは無視
+        Do While svFromDay.ToString("yyyyMM") >= Format(Me.GcDateSvcFrom.Value, "yyyyMM")    'サービス提供年月以降のデータは無視
             'サービス提供年月の比較用文字列
             Dim strSvcYm As String = svFromDay.ToString("yyyyMM")
 
