@@ -70,7 +70,7 @@ Module ModuleSeikyuReport
 
         PageMax = 1 : PageNo = 0 : KaigoIdx = 0 : KunrenIdx = 0 : KogakuIdx = 0 : SyoguIdx = 0 : TiikiSodanIdx = 0
         KaigoRowMax = KaigoMax : KunrenRowMax = KunrenMax : KogakuRowMax = KogakuMax
-        SyoguRowMax = SyoguMax : TiikiSodanRowMax = TiikiSodanMax
+        SyoguRowMax = SyoguMax : TiikiSodanRowMax = TiikiSodanMax : SyoguKenMei = ""
 
         ' Each array starts with one empty element. The format routines can then test Length and
         ' element 0 without a Nothing check, and a report with no records of a kind still has one
@@ -114,11 +114,11 @@ Module ModuleSeikyuReport
             ' PageMax grows by at most one per record read. The check compares each running count
             ' with its row limit times the pages so far. Example: with KaigoRowMax = 10, the 11th
             ' care record gives 11 > 10 * 1, so PageMax becomes 2, and the 21st gives 21 > 10 * 2,
-            ' so it becomes 3. A kind whose row limit is 0 adds a page for each record of that
-            ' kind that is stored.
+            ' so it becomes 3. A care or training kind whose row limit is 0 adds a page for each
+            ' record of that kind that is stored; an optional kind with a limit of 0 adds none.
             If KaigoCnt > KaigoRowMax * PageMax Or KunrenCnt > KunrenRowMax * PageMax _
-            Or KogakuCnt > KogakuRowMax * PageMax Or SyoguKaizenCnt > SyoguRowMax * PageMax _
-            Or TiikiSodanCnt > TiikiSodanRowMax * PageMax Then
+            Or KogakuCnt > KogakuRowMax * PageMax Or (SyoguRowMax > 0 And SyoguKaizenCnt > SyoguRowMax * PageMax) _
+            Or (TiikiSodanRowMax > 0 And TiikiSodanCnt > TiikiSodanRowMax * PageMax) Then
                 PageMax += 1
             End If
         Loop
@@ -156,7 +156,7 @@ Module ModuleSeikyuReport
             ' Element 0 is non-empty only when at least one type "3" record was read. In that case
             ' the prefecture governor name is printed instead of the municipality head.
             If SyoguRecord(0) <> "" Then
-                ' SyoguKenMei is module-level and SeikyuKagamiDataRead does not clear it, so the
+                ' SyoguKenMei is module-level and SeikyuKagamiDataRead clears it, so the
                 ' database lookup runs only while it is empty. The code returned by the call is
                 ' ignored; only the name passed back by reference is used.
                 If SyoguKenMei = "" Then SyoguSeikyuKenCD(KihonRecord(6), KihonRecord(4), SyoguKenMei)
@@ -486,7 +486,7 @@ Module ModuleSeikyuReport
             ' This uses the same growth rule as SeikyuKagamiDataRead. Example: with MeisaiRowMax =
             ' 13, the 14th detail record moves PageMax from 1 to 2.
             If NissuCnt > NissuRowMax * PageMax Or MeisaiCnt > MeisaiRowMax * PageMax _
-            Or SyukeiCnt > SyukeiRowMax * PageMax Or SyoguKaizenCnt > SyoguKaizenRowMax * PageMax Then
+            Or SyukeiCnt > SyukeiRowMax * PageMax Or (SyoguKaizenRowMax > 0 And SyoguKaizenCnt > SyoguKaizenRowMax * PageMax) Then
                 PageMax += 1
             End If
         Loop
