@@ -103,8 +103,8 @@ Module ModuleZalroFen
 
             Dim Count As Integer = 0
             '実績記録票・計画書票
-            CSVReadLine()
-            Do While trCSV.Peek <> -1
+            Dim HasRecord As Boolean = CSVReadLine()
+            Do While HasRecord
                 ' Stop as soon as every selected recipient has been printed. Any remaining CSV
                 ' lines are left unread.
                 If Count = SelectNo.Length Then
@@ -130,7 +130,7 @@ Module ModuleZalroFen
                     Count = Count + 1
                     .BarValue = Count
                 Else
-                    CSVReadLine()
+                    HasRecord = CSVReadLine()
                 End If
             Loop
 
