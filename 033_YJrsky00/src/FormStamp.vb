@@ -31,8 +31,8 @@ Public Class FormStamp
             End If
             openFileName = ofd.FileName
         End Using
-        ' The OK step deletes stamp copies in the data folder before copying, so a source file
-        ' there could be deleted before it is copied.
+        ' The OK step overwrites and deletes stamp copies in the data folder, so a source file
+        ' there could be overwritten or deleted.
         If InStr(openFileName, DataPath) > 0 Then
             MsgBox("指定したフォルダ配下のファイルは選択できません。", MsgBoxStyle.Exclamation, "ゆう！ケア")
             Exit Sub
@@ -62,14 +62,6 @@ Public Class FormStamp
         ComProc = New DordaVo.ClassComProc()
         stampFile = DataPath & STAMP_FILE
 
-        'コピー先の同名の全パターンファイルを削除する
-        For i As Integer = 0 To 2
-            ' Any failed delete aborts before copying, leaving the settings unchanged.
-            If ComProc.DeleteFile(stampFile & extArray(i)) = False Then
-                Exit Sub
-            End If
-        Next
-
         ' OK is enabled only after Select or Clear, so Tag always holds a path or "" here.
         fullName = PictureStamp.Tag
         ' Takes the last four characters, e.g. "C:\img\a.jpg" gives ".jpg".
@@ -86,6 +78,17 @@ Public Class FormStamp
         ' A cleared stamp saves an empty value, which loading treats as no stamp.
         ComIni.WriteIniValue("YJmnrsk00", "StampFile", fileName)
         ComIni = Nothing
+
+        'コピー先の同名の全パターンファイルを削除する
+        For i As Integer = 0 To 2
+            ' Runs after the settings name the new file; the copy just made is kept.
+            If fileName <> "" AndAlso String.Equals(extArray(i), ext, StringComparison.OrdinalIgnoreCase) Then
+                Continue For
+            End If
+            If ComProc.DeleteFile(stampFile & extArray(i)) = False Then
+                Exit Sub
+            End If
+        Next
         ComProc = Nothing
         Me.Close()
     End Sub
