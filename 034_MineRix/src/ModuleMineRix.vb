@@ -413,7 +413,7 @@ Module ModuleMineRix
         strWhere += " OR SvcSyuruiCD LIKE '9_')"
         ' Rows coded '33' with SvcNx1ACD '8' go to the first branch. NULL is tested explicitly
         ' because SvcNx1ACD <> '8' is not true when it is NULL.
-        strWhere += " AND (SvcSyuruiCD = '33' AND (SvcNx1ACD <> '8' OR SvcNx1ACD IS NULL))"
+        strWhere += " AND (SvcSyuruiCD <> '33' OR SvcNx1ACD <> '8' OR SvcNx1ACD IS NULL)"
         strWhere += " AND JogenKanri = FALSE"
         strWhere += " AND SvcDay <= 31"
 
