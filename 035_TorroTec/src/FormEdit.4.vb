@@ -339,6 +339,8 @@ Partial Public Class FormEdit
         If Reader.Read = False Then
             MsgBox("該当年月に有効な事業者情報がありません。" & vbCrLf & _
                    "事業者登録の有効期間を確認してください。", MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, "ゆう！ケア")
+            Reader.Close()
+            Reader = Nothing
             Return False
         End If
         LabelChiikiKubun.Text = ChiikiMei(CStr(Reader.Item("KyuuchiKbn")))
