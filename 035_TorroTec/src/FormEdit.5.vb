@@ -75,6 +75,8 @@ Partial Public Class FormEdit
 
                 MsgBox("当月に有効な支給情報がありません。" & vbCrLf & _
                        "受給者登録の支給情報を確認してください。", MsgBoxStyle.Exclamation, "ゆう！ケア")
+                OleDr.Close()
+                OleDr = Nothing
                 Exit Function
 
             End If
