@@ -152,7 +152,11 @@ Partial Public Class FormEdit
 
             Drv.Item("SvcSyuruiCD") = SvcSyuruiCD
 
-            If Not Me.GetSvcFromToDay(SvcSyuruiCD, EntryFromDay, EntryToDay) Then Return False
+            If Not Me.GetSvcFromToDay(SvcSyuruiCD, EntryFromDay, EntryToDay) Then
+                Drv.CancelEdit()
+                RdService.Close()
+                Return False
+            End If
 
             Drv.Item("FromDay") = EntryFromDay
             Drv.Item("ToDay") = EntryToDay
@@ -164,7 +168,11 @@ Partial Public Class FormEdit
                 ' through 34.
                 Case "31" To "34", "81", "83", "85", "91", "93", "95" '２０１５年改正用　対応　２０１６１０　Ver04.00
 
-                    If GetNyusyoRiyoNissu(SvcSyuruiCD, NyuuinCnt, GaihakuCnt, NyuinGaihaku) = False Then Return False
+                    If GetNyusyoRiyoNissu(SvcSyuruiCD, NyuuinCnt, GaihakuCnt, NyuinGaihaku) = False Then
+                        Drv.CancelEdit()
+                        RdService.Close()
+                        Return False
+                    End If
                     Drv.Item("RiyouNissuu") = NyuuinCnt
                     Drv.Item("NyuuinCnt") = GaihakuCnt
                     Drv.Item("GaihakuCnt") = NyuinGaihaku
@@ -581,14 +589,16 @@ Partial Public Class FormEdit
                 FromDay = RdService.Item("SvcDay")
                 ToDay = RdService.Item("SvcDay")
             End If
+            Dim Chk As Integer = 0
             Do While RdService.Read
                 If RdService.Item("SvcDay") > ToDay + 1 Then
+                    Chk = RdService.Item("SvcDay")
                     Exit Do
                 End If
                 ToDay = RdService.Item("SvcDay")
             Loop
             Dim LastDate As Date
-            Dim Chk As Integer = ToDay
+            If Chk = 0 Then Chk = ToDay
             While RdService.Read
                 Chk = RdService.Item("SvcDay")
             End While
