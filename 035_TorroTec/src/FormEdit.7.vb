@@ -70,6 +70,7 @@ Partial Public Class FormEdit
         ServiceInfo.Tanisu = 0
         ServiceInfo.TankaKubun = ""
         ServiceInfo.Geikihen = ""
+        ServiceInfo.RiyoFutan = 0
 
         Dim cProc As ClassComProc = Nothing
 
