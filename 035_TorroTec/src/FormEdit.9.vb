@@ -31,6 +31,7 @@ Partial Public Class FormEdit
 
         bRet = False
         ComDB.BeginTransaction()
+        Try
 
         bRet = DeleteData(True)
 
@@ -142,7 +143,7 @@ Partial Public Class FormEdit
                     strSQL = strSQL & ", " & strCurShikyuID
                     strSQL = strSQL & ", " & dvNissu(i)("PageNo").ToString
                     strSQL = strSQL & ", " & dvNissu(i)("GyouNo").ToString
-                    strSQL = strSQL & ", " & iTmpSvcCD
+                    strSQL = strSQL & ", '" & Replace(iTmpSvcCD, "'", "''") & "'"
                     strSQL = strSQL & ", " & dvNissu(i)("FromDay").ToString
                     strSQL = strSQL & ", " & dvNissu(i)("ToDay").ToString
                     strSQL = strSQL & ", " & dvNissu(i)("RiyouNissuu").ToString
@@ -276,6 +277,12 @@ Partial Public Class FormEdit
             bRet = ComDB.ExecuteSQL(strSQL, False)
 
         End If
+
+        Catch
+            ComDB.RollBack()
+            ComDB.EndTransaction()
+            Throw
+        End Try
 
         If bRet Then
             ComDB.Commit()
