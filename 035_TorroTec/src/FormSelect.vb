@@ -376,6 +376,7 @@ Public Class FormSelect
                 Me.FGridList(intRow, 10) = Nothing
         End Select
 
+        frmEdit.Dispose()
         frmEdit = Nothing
         Me.Show()
 
