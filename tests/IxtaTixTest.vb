@@ -339,6 +339,11 @@ Public Class IxtaTixTest
             ' A month with other than digits is stored as NULL.
             Assert.True(data.CSVInfoSet("1310000001", "131016", "請求", ClassComData.CSVType.KyufuSeikyu, "2024/4", "202405", ""))
             Assert.Equal("S||202405", Sql(env, "YJMain", "SELECT FileType, [Month], MonthTo FROM T201_CSVInfo WHERE JgyNo = '1310000001'"))
+            ' So is an empty month (no end month given): the row is still written.
+            Dim saved As Boolean = False
+            Assert.Empty(WithMessages(Sub() saved = data.CSVInfoSet("1310000001", "131016", "請求", ClassComData.CSVType.JogenKanri, "202404", "", "")))
+            Assert.True(saved)
+            Assert.Equal("R|202404|", Sql(env, "YJMain", "SELECT FileType, [Month], MonthTo FROM T201_CSVInfo WHERE JgyNo = '1310000001'"))
         End Using
     End Sub
 
