@@ -168,12 +168,15 @@ Public Class MenuTest
                         menu.Show()
                         Assert.Equal("Version 2.3.4", YJKit.Ctl(menu, "LabelVersion").Text)
 
+                        File.WriteAllText(Path.Combine(env.Root, "Temp", "YJJkySel.txt"), "z")
                         drv.Answer("Cancel")
                         menu.Close()
                         drv.WaitDone()
                         Assert.False(menu.IsDisposed)
                         Assert.True(menu.Visible)
                         Assert.False(Directory.Exists(Path.Combine(env.Root, "Temp", "YJBackUp")))
+                        ' Cancel leaves the temp files alone.
+                        Assert.True(File.Exists(Path.Combine(env.Root, "Temp", "YJJkySel.txt")))
 
                         File.WriteAllText(Path.Combine(env.Root, "Temp", "YJJigyoSel.txt"), "x")
                         File.WriteAllText(Path.Combine(env.Root, "Temp", "YJPrtInfo.txt"), "y")
