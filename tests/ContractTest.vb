@@ -145,6 +145,31 @@ Public Class ContractTest
     End Sub
 
     <Fact>
+    Public Sub PreviewOfAContractWithoutItsServiceMasterStoresNoUnit()
+        Using env As New TestEnv
+            MakeContracts(env)
+            ' 青木's 居宅介護/家事援助 has no master row: the list shows no names and no unit.
+            YJKit.Sql(env, "YJSvcCD", "DELETE FROM M902_ShikyuCDList WHERE SvcSyuruiCD = '11';")
+            ClaimsKit.Flush()
+            Dim proc As Process = Nothing
+            Dim msgs = ClaimsKit.OnScreen("ButtonKeiyaku", "FormKeiyaku",
+                Sub(f, drv)
+                    ShowList(f)
+                    Assert.Equal("0000000001|青木　一郎|||2026/11/01|1|||StartM", ListRows(f)(0))
+                    ClaimsKit.Press(f, "TButtonAllSelect")
+                    ClaimsKit.Press(f, "TButtonPreview")
+                    proc = CType(f.GetType().GetField("hPrintProc", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Process)
+                    ClaimsKit.EndReport(proc)
+                End Sub)
+            Assert.Empty(msgs)
+            Assert.NotNull(proc)
+            Assert.Equal("1|1|" & vbLf & "2|1|2" & vbLf & "2|4|2",
+                         ClaimsKit.Sql(env, "SELECT ShikyuuKanriID || '|' || Riyuu || '|' || IFNULL(ShikyuTani, '') FROM WK401_KYM ORDER BY ShikyuuKanriID, KeiyakuBi;"))
+            Assert.Equal("1", ClaimsKit.Sql(env, "SELECT KaishiCSVTime IS NOT NULL FROM T026_Keiyaku WHERE KeiyakuID = 1;"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AllContractsOfTwoYearsShowTheReportedOnes()
         Using env As New TestEnv
             MakeContracts(env)
