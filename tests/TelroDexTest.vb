@@ -57,6 +57,8 @@ Public Class TelroDexTest
             PressOnResultList("TButtonPreview")
             Dim info() As String = File.ReadAllLines(env.Folder("Temp") & "YJPrtInfo.txt", Encoding.Default)
             Assert.Equal({"True", "False,1,True"}, info.Skip(1).ToArray())
+            ' The header of the file it reads carries the chosen processing month, as the CSV output does.
+            Assert.Equal("202405", File.ReadLines(info(0), Encoding.Default).First().Replace("""", "").Split(","c)(9))
 
             Dim doc As DataDynamics.ActiveReports.Document.Document = ClaimsKit.RunReport("TelroDex", "TelroDex.ModuleTelroDex")
             Assert.Equal("上限管理結果票", doc.Name)
