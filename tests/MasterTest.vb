@@ -206,6 +206,46 @@ Public Class MasterTest
     End Sub
 
     <Fact>
+    Public Sub ServiceTypeDeleteKeepsTheTypeWhenItsDetailsCannotGo()
+        Using env As New TestEnv
+            AddChiiki(env, "01", "*", 20240401, 99999999, 1, 90, 0)
+            AddChiiki(env, "01", "1001", 20240401, 99999999, 0, 0, 0)
+            ' The detail rows can't be deleted at the first try (held a moment elsewhere): nothing is.
+            MasterKit.Sql(env, "CREATE TABLE Held (n INTEGER); INSERT INTO Held VALUES (1);" &
+                          "CREATE TRIGGER KeepDetails BEFORE DELETE ON T062_ChiikiSvcCD WHEN old.SvcNxCD <> '*' AND (SELECT n FROM Held) > 0 BEGIN UPDATE Held SET n = n - 1; SELECT RAISE(FAIL, 'locked'); END;")
+            Dim rows As Integer
+            MasterKit.OnScreen(Of YJctkm00.FormMain)(
+                Sub(f, drv)
+                    MasterKit.Grid(f).Row = 1
+                    drv.Answer("OK")
+                    MasterKit.Press(f, "TButtonDelete")
+                    rows = MasterKit.Grid(f).Rows.Count
+                End Sub)
+            Assert.Equal(2, rows)
+            Assert.Equal("01|*|20240401|99999999|名称01*|0|1|90|0" & vbLf &
+                         "01|1001|20240401|99999999|名称011001|10|0|0|0", ChiikiSvc(env))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ServiceTypeChangeStoresNothingWhenTheTypeCannotBeUpdated()
+        Using env As New TestEnv
+            AddChiiki(env, "01", "*", 20240401, 99999999, 2, 0, 0)
+            AddChiiki(env, "01", "1001", 20240501, 99999999, 0, 0, 500)
+            MasterKit.Sql(env, "CREATE TRIGGER KeepType BEFORE UPDATE ON T062_ChiikiSvcCD WHEN old.SvcNxCD = '*' BEGIN SELECT RAISE(ABORT, 'locked'); END;")
+            MasterKit.OnScreen(Of YJctkm00.FormMain)(
+                Sub(f, drv)
+                    MasterKit.Press(f, "TButtonCorrect")
+                    CType(MasterKit.Ctl(f, "RadioTeiritu"), RadioButton).Checked = True
+                    MasterKit.SetNumber(f, "GcNumberKyufuRitu", 90)
+                    MasterKit.Press(f, "TButtonSave")
+                End Sub)
+            Assert.Equal("01|*|20240401|99999999|名称01*|0|2|0|0" & vbLf &
+                         "01|1001|20240501|99999999|名称011001|10|0|0|500", ChiikiSvc(env))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ServiceOverlappingPeriodIsRefused()
         Using env As New TestEnv
             AddChiiki(env, "01", "*", 20240401, 99999999, 1, 90, 0)
