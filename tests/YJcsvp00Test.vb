@@ -154,6 +154,22 @@ Public Class YJcsvp00Test
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ARecordWithoutItsMonthIsAnInvalidFile()
+        Using env As New TestEnv
+            Prepare(env)
+            ' A claim file whose one data record lacks its month (field 4).
+            File.WriteAllText(Path.Combine(env.Root, "CSV", JgyNo, "S_kyufu.csv"),
+                              "1,1,0,1,J11,0," & JgyNo & ",0,0,202404,0" & vbCrLf &
+                              "2,1,J121,01,,0000000001,131016,ﾃｽﾄ" & vbCrLf)
+            Dim msgs = OnList(Sub(f, g, drv)
+                                  g.Row = 1
+                                  YJKit.Click(f, "ButtonPrint")
+                              End Sub)
+            Assert.Equal({"不正なファイルです。表示できません。"}, msgs)
+        End Using
+    End Sub
+
     Private Shared Sub PressButton(ByVal f As Control, ByVal text As String)
         For Each c As Control In f.Controls
             If TypeOf c Is Button AndAlso c.Text = text Then
