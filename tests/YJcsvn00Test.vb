@@ -288,6 +288,26 @@ Public Class YJcsvn00Test
     End Sub
 
     <Fact>
+    Public Sub WholeMonthDeleteThatFailsKeepsTheMonth()
+        Using env As New TestEnv
+            Seed(env)
+            SeedService(env, 1, 20240405, "1001")
+            ' The costs cannot be deleted: the delete is rolled back.
+            Sql(env, "CREATE TRIGGER KeepCosts BEFORE DELETE ON T133_CksKoHiyou BEGIN SELECT RAISE(ABORT, 'locked'); END;")
+            Dim inputTime As Object = Nothing
+            OnInput(
+                Sub(f, drv)
+                    YJKit.Click(f, "ButtonAllDelete")
+                End Sub,
+                afterList:=Sub(f) inputTime = ListGrid(f)(RowYamada, 11))
+            Assert.Equal("1|20240405|09:00|11:00|2|91|1001|1000|1|90|0|", Services(env))
+            Assert.Equal("0|1|20240405|01|550", Costs(env))
+            ' Nothing was deleted: the list keeps the row's input time.
+            Assert.NotNull(inputTime)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RemarkThroughFormBiko()
         Using env As New TestEnv
             Seed(env)
@@ -367,7 +387,7 @@ Public Class YJcsvn00Test
     Public Sub ChecksBeforeSaving()
         Using env As New TestEnv
             Seed(env)
-            Dim hours As String = ""
+            Dim hours As String = "", cleared As String = "x"
             Dim msgs = OnInput(
                 Sub(f, drv)
                     ' No day chosen.
@@ -376,6 +396,7 @@ Public Class YJcsvn00Test
                     ' No time.
                     Calendar(f).PerformClickDate(#4/2/2024#)
                     Combo(f, "ComboTimeTo").SelectedIndex = -1
+                    cleared = Txt(f, "ComboTimeTo") & "|" & Txt(f, "LabelJikanSu")
                     CType(YJKit.Ctl(f, "GcDateTimeTo"), GrapeCity.Win.Editors.GcDate).Value = Nothing
                     YJKit.Click(f, "ButtonSave")
                     ' Times the wrong way round are a service past midnight.
@@ -398,6 +419,8 @@ Public Class YJcsvn00Test
                 End Sub)
             Assert.Equal({"日付を選択してください。", "開始時間・終了時間を指定してください。", "登録する費用を選択してください。",
                           "選択された日は登録済みです。修正で変更してください。"}, msgs)
+            ' A cleared time stays blank.
+            Assert.Equal("|", cleared)
             Assert.Equal("08:00", hours)
             Assert.Equal("1|20240402|22:00|06:00|8|91|1001|1000|1|90|0|", Services(env))
             Assert.Equal("0|-1|20240402|01|550" & vbLf & "0|1|20240402|01|550", Costs(env))
