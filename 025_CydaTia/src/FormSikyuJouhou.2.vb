@@ -91,7 +91,6 @@ Partial Public Class FormSikyuJouhou
             .Item("SMeiKanji") = ComboCityName.Text
             .EndEdit()
         End With
-        dsSikyu.AcceptChanges()
 
         Ret = False
         ' If the connection does not open, Ret stays False and the function returns False without
@@ -261,7 +260,11 @@ Partial Public Class FormSikyuJouhou
             ComDB.CloseConnection() 'DBクローズ
         End If
 
-        If Ret = False Then Return False
+        If Ret = False Then
+            dsSikyu.RejectChanges()
+            Return False
+        End If
+        dsSikyu.AcceptChanges()
 
         '画面反映
         If EditMode = EditType.TYPE_NEW Or EditMode = EditType.TYPE_ADD Then
