@@ -59,6 +59,17 @@ Public Class CydaTiaTest
             "(2, 1, 1, 20240401, 99999999, '1', '32', '01', '00', 31, NULL, '320100');")
     End Sub
 
+    ''' <summary>A contract (KeiyakuID 1) of decision 1 for 施設入所支援 at あおば寮, from 2024/04/01, 31 days.</summary>
+    Private Shared Sub SeedContract(ByVal env As TestEnv)
+        Sql(env, "INSERT INTO T026_Keiyaku (KeiyakuID, ShikyuuKanriID, JgySvcKanriID, SvcSyuruiCD, SvcNx1CD, SvcNx2CD, JkyID, JgyNo, JgyKinyuuranNo, YobiranFlg, KeiyakuRyou, FromDay, ToDay, KeiyakuRiyuu, SyuuryouRiyuu, Nyusyobi, Taisyobi, ShikyuCD) VALUES " &
+            "(1, 1, 2, '32', '01', '00', 1, '1310000001', 1, 0, 31, 20240401, 99999999, 1, 0, 99999999, 99999999, '320100');")
+    End Sub
+
+    ''' <summary>The addition 夜勤職員配置体制 (A001) of 施設入所支援 in the service master.</summary>
+    Private Shared Sub SeedAddition(ByVal env As TestEnv)
+        SqlSvc(env, "INSERT INTO M903_AddCD (AddNo, AddFldName, AddType, Col, AddShtName, AddDspName, SvcSyurui32, FromDay, ToDay) VALUES ('A001', 'A001', 'A', 1, '夜勤', '夜勤職員配置体制', 1, 20060401, 99999999);")
+    End Sub
+
     ''' <summary>
     ''' Runs JukyuMain as the menu does, on a UI thread; the steps (queued on the driver by setup)
     ''' work the screens as they open. Gives the texts of the message boxes shown.
@@ -342,6 +353,35 @@ Public Class CydaTiaTest
                          Sql(env, "SELECT ShikyuuKanriID || '|' || JgySvcKanriID || '|' || FromDay || '|' || ToDay || '|' || Hkf_SyhFlg || '|' || Hkf_Syh_Day || '|' || Hkf_KnsFlg || '|' || Hkf_Kns_Month || '|' || Hkf_Rent FROM T030_HosokuKyufu;"))
             Assert.Equal("1|32|2|1", Sql(env, "SELECT SKanriID || '|' || SvcSyuruiCD || '|' || JgySvcKanriID || '|' || A001 FROM T038_JkyAdd;"))
             Assert.Equal(3, msgs.Where(Function(m) m = "契約情報を保存しました。").Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ContractAdditionKeepsItsTickWhenThePeriodStartMoves()
+        Using env As New TestEnv
+            SeedMasters(env)
+            SeedRecipient(env)
+            SeedDecision(env)
+            SeedContract(env)
+            SeedAddition(env)
+            Dim ticked As Boolean = False
+            Dim msgs = RunJukyu(
+                Sub(drv)
+                    OnScreen(drv, "FormKihon", Sub(f) Press(f, "TButtonKeiyaku"))
+                    OnScreen(drv, "FormKeiyaku", Sub(f) Press(f, "TButtonAdd"))
+                    OnScreen(drv, "FormKasan",
+                        Sub(k)
+                            Grid(k, "FGridKasan")(1, 0) = True
+                            ' The period starts with the contract: the additions of that month are listed again.
+                            SetDate(k, "GcDateFrom", #4/1/2024#)
+                            ticked = CBool(Grid(k, "FGridKasan")(1, 0))
+                            YJKit.Click(k, "ButtonSave")
+                        End Sub)
+                    OnScreen(drv, "FormKeiyaku", Sub(f) Press(f, "TButtonEnd"))
+                End Sub)
+            Assert.True(ticked)
+            Assert.Equal("1|32|2|20240401|99999999|1", Sql(env, "SELECT SKanriID || '|' || SvcSyuruiCD || '|' || JgySvcKanriID || '|' || FromDay || '|' || ToDay || '|' || A001 FROM T038_JkyAdd;"))
+            Assert.Contains("加算情報を保存しました。", msgs)
         End Using
     End Sub
 
