@@ -70,6 +70,15 @@ Public Class CydaTiaTest
         SqlSvc(env, "INSERT INTO M903_AddCD (AddNo, AddFldName, AddType, Col, AddShtName, AddDspName, SvcSyurui32, FromDay, ToDay) VALUES ('A001', 'A001', 'A', 1, '夜勤', '夜勤職員配置体制', 1, 20060401, 99999999);")
     End Sub
 
+    ''' <summary>The database refuses what the statement (UPDATE or DELETE) does on the table, until Allow.</summary>
+    Private Shared Sub Refuse(ByVal env As TestEnv, ByVal table As String, ByVal statement As String)
+        Sql(env, "CREATE TRIGGER Refuse" & table & " BEFORE " & statement & " ON " & table & " BEGIN SELECT RAISE(ABORT, 'refused'); END;")
+    End Sub
+
+    Private Shared Sub Allow(ByVal env As TestEnv, ByVal table As String)
+        Sql(env, "DROP TRIGGER Refuse" & table & ";")
+    End Sub
+
     ''' <summary>
     ''' Runs JukyuMain as the menu does, on a UI thread; the steps (queued on the driver by setup)
     ''' work the screens as they open. Gives the texts of the message boxes shown.
@@ -382,6 +391,39 @@ Public Class CydaTiaTest
             Assert.True(ticked)
             Assert.Equal("1|32|2|20240401|99999999|1", Sql(env, "SELECT SKanriID || '|' || SvcSyuruiCD || '|' || JgySvcKanriID || '|' || FromDay || '|' || ToDay || '|' || A001 FROM T038_JkyAdd;"))
             Assert.Contains("加算情報を保存しました。", msgs)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ContractAdditionSaveTheDatabaseRefusesKeepsEveryPeriod()
+        Using env As New TestEnv
+            SeedMasters(env)
+            SeedRecipient(env)
+            SeedDecision(env)
+            SeedContract(env)
+            SeedAddition(env)
+            Sql(env, "INSERT INTO T038_JkyAdd (SKanriID, SvcSyuruiCD, JgySvcKanriID, FromDay, ToDay, A001) VALUES (1, '32', 2, 20240401, 20240930, 1), (1, '32', 2, 20241001, 99999999, 1);")
+            Refuse(env, "T038_JkyAdd", "UPDATE OF A001")
+            Dim stillOpen As Boolean = False
+            Dim msgs = RunJukyu(
+                Sub(drv)
+                    OnScreen(drv, "FormKihon", Sub(f) Press(f, "TButtonKeiyaku"))
+                    OnScreen(drv, "FormKeiyaku", Sub(f) Press(f, "TButtonAdd"))
+                    OnScreen(drv, "FormKasan",
+                        Sub(k)
+                            ' The newer period goes, the older one loses its tick; the tick is refused.
+                            YJKit.Click(k, "ButtonDel")
+                            Grid(k, "FGridKasan")(1, 0) = False
+                            YJKit.Click(k, "ButtonSave")
+                            stillOpen = k.Visible
+                            If stillOpen Then YJKit.CloseScreen(k)
+                        End Sub)
+                    OnScreen(drv, "FormKeiyaku", Sub(f) Press(f, "TButtonEnd"))
+                End Sub)
+            Assert.True(stillOpen)
+            Assert.Contains(msgs, Function(m) m.Contains("データ更新エラー"))
+            Assert.DoesNotContain("加算情報を保存しました。", msgs)
+            Assert.Equal("20240401|20240930|1" & vbLf & "20241001|99999999|1", Sql(env, "SELECT FromDay || '|' || ToDay || '|' || A001 FROM T038_JkyAdd ORDER BY FromDay;"))
         End Using
     End Sub
 
