@@ -644,6 +644,34 @@ Public Class CydaTiaTest
     End Sub
 
     <Fact>
+    Public Sub BasicDataDeleteTheDatabaseRefusesInPartDeletesNothing()
+        Using env As New TestEnv
+            SeedMasters(env)
+            SeedRecipient(env)
+            SeedDecision(env)
+            ' A second decision; only the first one's contract has additions, and they may not go.
+            Sql(env, "UPDATE T024_Shikyuu SET ToDay = 20250331 WHERE ShikyuuKanriID = 1;" &
+                "INSERT INTO T023_ShikyuuKanriID VALUES (2, '2025-04-01 00:00:00');" &
+                "INSERT INTO T024_Shikyuu VALUES (2, 20250401, 99999999, 1, '131016', '0', '1234567891', 20250401, 0, 0, 0, '3', 1, 0, 0, 0, '', 0, 0, 0, 0);" &
+                "INSERT INTO T038_JkyAdd (SKanriID, SvcSyuruiCD, JgySvcKanriID, FromDay, ToDay, A001) VALUES (1, '32', 2, 20240401, 99999999, 1);")
+            Refuse(env, "T038_JkyAdd", "DELETE")
+            Dim rowsAfter As Integer = -1
+            Dim msgs = RunJukyu(
+                Sub(drv)
+                    OnScreen(drv, "FormKihon",
+                        Sub(f)
+                            Press(f, "TButtonDelete")
+                            rowsAfter = Grid(f, "FGridJukyu").Rows.Count - 1
+                            Press(f, "TButtonEnd")
+                        End Sub)
+                End Sub)
+            Assert.Equal(1, rowsAfter)
+            Assert.Contains(msgs, Function(m) m.Contains("データ更新エラー"))
+            Assert.Equal("1|2|2|1", Sql(env, "SELECT (SELECT COUNT(*) FROM T022_JkyBase) || '|' || (SELECT COUNT(*) FROM T024_Shikyuu) || '|' || (SELECT COUNT(*) FROM T025_JkySkyNx) || '|' || (SELECT COUNT(*) FROM T038_JkyAdd);"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DecisionWithOwnCapManagementListsTheOffices()
         Using env As New TestEnv
             SeedMasters(env)
