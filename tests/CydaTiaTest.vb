@@ -672,6 +672,40 @@ Public Class CydaTiaTest
     End Sub
 
     <Fact>
+    Public Sub CorrectionsTheDatabaseRefusedAreSavedAgain()
+        Using env As New TestEnv
+            SeedMasters(env)
+            SeedRecipient(env)
+            SeedDecision(env)
+            SeedContract(env)
+            For Each table As String In {"T022_JkyBase", "T024_Shikyuu", "T026_Keiyaku"}
+                Refuse(env, table, "UPDATE")
+            Next
+            ' On each screen the start is corrected; the first save is refused, the second one goes through.
+            Dim correct As Action(Of Form, String, Date, String) =
+                Sub(f, table, start, nextScreen)
+                    Press(f, "TButtonCorrect")
+                    SetDate(f, "GcDateFrom", start)
+                    Press(f, "TButtonSave")
+                    Allow(env, table)
+                    Press(f, "TButtonSave")
+                    Press(f, nextScreen)
+                End Sub
+            Dim msgs = RunJukyu(
+                Sub(drv)
+                    OnScreen(drv, "FormKihon", Sub(f) correct(f, "T022_JkyBase", #3/1/2024#, "TButtonSikyuJou"))
+                    OnScreen(drv, "FormSikyuJouhou", Sub(f) correct(f, "T024_Shikyuu", #3/1/2024#, "TButtonKeiyaku"))
+                    OnScreen(drv, "FormKeiyaku", Sub(f) correct(f, "T026_Keiyaku", #5/1/2024#, "TButtonEnd"))
+                End Sub)
+            Assert.Equal(3, msgs.Where(Function(m) m.Contains("データ更新エラー")).Count)
+            Assert.Equal({"基本情報を保存しました。", "支給情報を保存しました。", "契約情報を保存しました。"}, msgs.Where(Function(m) m.EndsWith("を保存しました。")).ToArray())
+            Assert.Equal("1|20240301|99999999", Sql(env, "SELECT JkyID || '|' || FromDay || '|' || ToDay FROM T022_JkyBase;"))
+            Assert.Equal("1|20240301|99999999", Sql(env, "SELECT ShikyuuKanriID || '|' || FromDay || '|' || ToDay FROM T024_Shikyuu;"))
+            Assert.Equal("1|20240501|99999999|31", Sql(env, "SELECT KeiyakuID || '|' || FromDay || '|' || ToDay || '|' || KeiyakuRyou FROM T026_Keiyaku;"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DecisionWithOwnCapManagementListsTheOffices()
         Using env As New TestEnv
             SeedMasters(env)
