@@ -121,6 +121,8 @@ Public Class SytaRixTest
             Dim exe As String = env.Folder("Exe")
             Directory.CreateDirectory(exe)
             YJKit.Reg("ExePath", exe)
+            Dim prtInfo As String = env.Folder("Temp") & "YJPrtInfo.txt"
+            Dim offBeforeFiles As Boolean = False, onAfter As Boolean = False
             Dim msgs = ClaimsKit.OnScreen("ButtonJisseki", "FormJisseki",
                 Sub(f, drv)
                     SetMonths(f, #4/1/2024#, #5/1/2024#)
@@ -128,9 +130,15 @@ Public Class SytaRixTest
                     CType(ClaimsKit.Ctl(f, "RadioJisseki"), RadioButton).Checked = True
                     CType(ClaimsKit.Ctl(f, "CheckHelper"), CheckBox).Checked = True
                     ClaimsKit.Press(f, "TButtonAllSelect")
+                    ' The screen is off from the click on, before the print files are written, so a
+                    ' second click cannot start another run; it is on again afterwards.
+                    AddHandler f.EnabledChanged, Sub() offBeforeFiles = offBeforeFiles OrElse (Not f.Enabled AndAlso Not File.Exists(prtInfo))
                     ClaimsKit.Press(f, "TButtonPreview")
+                    onAfter = f.Enabled
                 End Sub)
             Assert.Contains(msgs, Function(m) m.Contains("起動エラー"))
+            Assert.True(offBeforeFiles)
+            Assert.True(onAfter)
             Dim temp As String = env.Folder("Temp")
             Dim info() As String = File.ReadAllLines(temp & "YJPrtInfo.txt", Encoding.Default)
             Assert.Equal({"True", "False,1,True", "True,True"}, info.Skip(1).ToArray())
