@@ -71,6 +71,26 @@ Public Class YJpskd00Test
     End Sub
 
     <Fact>
+    Public Sub RangeListsTheFromMonthWhenToHasAnEarlierDay()
+        Using env As New TestEnv
+            Prepare(env, "52")
+            Dim rows As New List(Of String)
+            MasterKit.OnScreen(Of YJpskd00.FormPlanSeikyu)(
+                Sub(f, drv)
+                    ' From 3/31 to 4/30: stepping back a month from 4/30 gives 3/30, still March.
+                    MasterKit.SetDate(f, "GcDateSvcFrom", #3/31/2024#)
+                    MasterKit.SetDate(f, "GcDateSvcTo", #4/30/2024#)
+                    YJKit.Click(f, "ButtonShow")
+                    Dim g As C1FlexGrid = CType(MasterKit.Ctl(f, "FGridList"), C1FlexGrid)
+                    For r As Integer = 1 To g.Rows.Count - 1
+                        rows.Add(g(r, 2) & "|" & g(r, 4))
+                    Next
+                End Sub)
+            Assert.Equal({"2024年04月|0000000002", "2024年04月|0000000001", "2024年03月|0000000002", "2024年03月|0000000001"}, rows)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CsvOfJ312SavesMonitoringAndRegistersTheFile()
         Using env As New TestEnv
             Prepare(env, "52")
