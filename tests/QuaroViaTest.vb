@@ -307,6 +307,26 @@ Public Class QuaroViaTest
     End Sub
 
     <Fact>
+    Public Sub RemarkTypedInTheMiddleStaysInPlace()
+        Dim typed As String = Nothing
+        YJKit.RunUi(
+            Sub()
+                Using b As New QuaroVia.FormBiko
+                    b.Show()
+                    Dim t As TextBox = CType(YJKit.Ctl(b, "GcTextBiko"), TextBox)
+                    t.Text = "通院付添"
+                    ' Two characters typed after 通院.
+                    t.SelectionStart = 2
+                    t.SelectedText = "に"
+                    t.SelectedText = "同"
+                    typed = t.Text & "|" & t.SelectionStart
+                    b.Close()
+                End Using
+            End Sub)
+        Assert.Equal("通院に同付添|4", typed)
+    End Sub
+
+    <Fact>
     Public Sub KyojyuDeleteADayThenTheMonth()
         Using env As New TestEnv
             Seed(env)
