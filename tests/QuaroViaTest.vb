@@ -430,6 +430,7 @@ Public Class QuaroViaTest
         Using env As New TestEnv
             Seed(env)
             Dim shown As New List(Of String)
+            Dim cleared As String = Nothing
             Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Niccyu,
                 Sub(f, drv)
                     Dim sl As C1FlexGrid = Grid(f, "FGridServiceList")
@@ -450,6 +451,7 @@ Public Class QuaroViaTest
                     shown.Add(String.Join("|", {g(3, 0), g(3, 3), g(3, 4), g(3, 5), g(3, 6), g(3, 23), g.GetUserData(3, 23), g(3, 27)}))
                     ' The row reads back into the list: both transport rows and the first medical row.
                     YJKit.Click(f, "ButtonGridClear")
+                    cleared = Txt(f, "ComboTimeFrom") & "|" & Txt(f, "ComboTimeTo") & "|" & Txt(f, "LabelJikanSu")
                     ClickRow(g, 3)
                     shown.Add(CStr(sl(1, 0)) & CStr(sl(2, 0)) & CStr(sl(3, 0)) & CStr(sl(4, 0)) & CStr(sl(5, 0)))
                     ' 上限管理: a month row of 150 units.
@@ -460,6 +462,8 @@ Public Class QuaroViaTest
             Assert.Equal("生活介護４,0,True / 送迎加算（迎え）,23,True / 送迎加算（送り）,23,True / 医療連携体制加算,27,True / 医療連携体制加算,27,True / 上限額管理加算,-1,False|True|True", shown(0))
             Assert.Equal("09:00|15:00|06:00", shown(1))
             Assert.Equal("2024/04/03|09:00|15:00|600|542|往復|226010,21,226010,21|○", shown(2))
+            ' Cleared: both times are blank, not ":00".
+            Assert.Equal("||", cleared)
             Assert.Equal("TrueTrueTrueTrueFalse", shown(3))
             ' 600 units and 542 + 150 addition units at 10.70 yen.
             Assert.Equal("6,420|7,404|4", shown(4))
