@@ -578,6 +578,46 @@ Public Class QuaroViaTest
     End Sub
 
     <Fact>
+    Public Sub ExpandAContractInsideAnEarlierOne()
+        Using env As New TestEnv
+            Seed(env)
+            ' 佐藤: 4/10-4/20, 4/12-4/15 inside it, then 4/16 on.
+            Sql(env, "UPDATE T026_Keiyaku SET ToDay = 20240420 WHERE ShikyuuKanriID = 12;" &
+                     "INSERT INTO T026_Keiyaku (ShikyuuKanriID, JgySvcKanriID, SvcSyuruiCD, SvcNx1CD, SvcNx2CD, KeiyakuRyou, FromDay, ToDay) VALUES " &
+                     "(12, 1, '32', '11', '00', 31, 20240412, 20240415), (12, 1, '32', '11', '00', 31, 20240416, 99999999);")
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu, Nothing,
+                onList:=Sub(f, drv)
+                            ListGrid(f)(RowOf(ListGrid(f), 1, 12), 0) = True
+                            drv.OnForm("FormTenkai", Sub(t) YJKit.Click(t, "ButtonOK"))
+                            YJKit.Click(f, "ButtonSvcTenkai")
+                        End Sub)
+            Assert.Equal({"展開が完了しました。"}, msgs)
+            ' Each day 4/10-4/30 once, each with an ID of its own and its one daily cost.
+            Assert.Equal("21|21|21|20240410|20240430",
+                         Sql(env, "SELECT COUNT(*) || '|' || COUNT(DISTINCT SvcDay) || '|' || COUNT(DISTINCT KyjOyaSvcID) || '|' || MIN(SvcDay) || '|' || MAX(SvcDay) FROM T101_KyjOyaSvc;"))
+            Assert.Equal("21|21", Sql(env, "SELECT COUNT(*) || '|' || COUNT(DISTINCT KyjOyaSvcID) FROM T103_KyjKoHiyou;"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExpandWithoutAdditionCodesNamesEveryRecipientAsFailed()
+        Using env As New TestEnv
+            Seed(env)
+            SqlSvc(env, "DELETE FROM M903_AddCD;")
+            Dim msgs = OnInput(QuaroVia.ClassSvcInput.ServiceType.Kyojyu, Nothing,
+                onList:=Sub(f, drv)
+                            YJKit.Click(f, "ButtonAllSelect")
+                            drv.OnForm("FormTenkai", Sub(t) YJKit.Click(t, "ButtonOK"))
+                            YJKit.Click(f, "ButtonSvcTenkai")
+                        End Sub)
+            Assert.Equal({"加算情報の取得に失敗しました。",
+                          "以下の受給者の展開に失敗しました。" & vbCrLf & "『支給内容』『契約情報』などを確認してください。" & vbCrLf & vbCrLf &
+                          "佐藤　花子" & vbCrLf & "山田　太郎" & vbCrLf}, msgs)
+            Assert.Equal("0", Sql(env, "SELECT COUNT(*) FROM T101_KyjOyaSvc;"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TeikyoPrintNeedsAChosenRecipient()
         Using env As New TestEnv
             Seed(env)
