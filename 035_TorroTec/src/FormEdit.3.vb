@@ -387,6 +387,7 @@ Partial Public Class FormEdit
             LabelNissuKanriState.Text = "入力済"
             LabelNissuKanriState.ForeColor = Color.Red
         End If
+        xfrm.Dispose()
         xfrm = Nothing
     End Sub
 
