@@ -36,12 +36,13 @@ Partial Public Class FormEdit
         Next
 
         ' Cancel returns before anything is queried or added.
-        If dsSlctService.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Return False
+        If dsSlctService.ShowDialog() = Windows.Forms.DialogResult.Cancel Then dsSlctService.Dispose() : Return False
 
         ' SelSVCCD is put straight into each IN (...) clause, so it must already be a list written
         ' as SQL.
         Dim SelSVCCD As String = dsSlctService.SelectService
 
+        dsSlctService.Dispose()
         dsSlctService = Nothing
         ComFnc = New DordaVo.ClassComProc()
 
