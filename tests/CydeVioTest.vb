@@ -101,6 +101,45 @@ Public Class CydeVioTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A record of a kind the form has no rows for (障害者自立支援: "3" on the cover sheet of 2014-04,
+    ''' "06" on the statement) adds no page: one page a recipient, with its totals.
+    ''' </summary>
+    <Theory>
+    <InlineData("J111", 7, "3")>
+    <InlineData("J121", 3, "06")>
+    Public Sub ARecordOfAKindWithoutRowsAddsNoPage(ByVal kind As String, ByVal field As Integer, ByVal value As String)
+        Using env As New TestEnv
+            CydeVioKit.Seed(env)
+            Dim sel As New List(Of String)
+            Dim lines = CydeVioKit.Csv(kind, "201405", sel)
+            ' After each recipient's "02" line, a copy of it made a record of that kind.
+            For i As Integer = lines.Count - 1 To 0 Step -1
+                Dim items() As String = lines(i).Split(","c)
+                If items(3) = """02""" Then
+                    items(field) = """" & value & """"
+                    lines.Insert(i + 1, String.Join(",", items))
+                End If
+            Next
+            Dim kagami As Boolean = kind = "J111"
+            CydeVioKit.WriteInputs(env, lines, If(kagami, New List(Of String), sel), False, kagami:=kagami)
+            Dim docName As String = Nothing
+            Dim pages = CydeVioKit.PreviewPages(docName)
+            Assert.Equal(2, pages.Count)
+            For i As Integer = 0 To 1
+                Dim amt As Integer = CydeVioKit.Amounts(i)
+                If kagami Then
+                    ' The 障害者 record has the prefecture's governor addressed.
+                    Assert.Equal("東京都知事", CydeVioKit.Of(pages(i), "fldSyucyouMei").Single())
+                    Assert.Equal(amt.ToString("#,##0"), CydeVioKit.Of(pages(i), "fldHiyouSumS").Single())
+                Else
+                    Assert.Equal("1", CydeVioKit.Boxes(pages(i), "fldPageCnt_", 2))
+                    Assert.Equal(amt.ToString, CydeVioKit.Boxes(pages(i), "fldHyoTtlSum_", 6))
+                End If
+            Next
+        End Using
+    End Sub
+
     ''' <summary>L121 地域相談支援 明細書: a page a recipient, its totals on that page.</summary>
     <Fact>
     Public Sub ChiikiMeisaiGivesOnePageARecipientWithItsTotals()
