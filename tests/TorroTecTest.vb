@@ -133,6 +133,34 @@ Public Class TorroTecTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 短期入所 (24) with a break: days 1-3, then from the 30th (the month's last day) on into May.
+    ''' The stay still running at the month's end is saved with no end date.
+    ''' </summary>
+    <Fact>
+    Public Sub AShortStayRunningIntoTheNextMonthIsSavedWithNoEndDate()
+        Using env As New TestEnv
+            Prepare(env)
+            Dim s As New Text.StringBuilder
+            s.Append("INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,SvcSyuruiMei,SvcSyuruiRyakusyou,Priority,TK) VALUES ('24','短期入所','短期入所',2,1000);")
+            s.Append("INSERT INTO T026_Keiyaku (KeiyakuID,ShikyuuKanriID,JgySvcKanriID,SvcSyuruiCD,SvcNx1CD,SvcNx2CD,JkyID,JgyNo,FromDay,ToDay) VALUES (3,1,2,'24','11','00',1,'" & JgyNo & "',20000101,99999999);")
+            For Each d As Integer In {20240401, 20240402, 20240403, 20240430, 20240501}
+                s.AppendFormat("INSERT INTO T112_NckKoSvc (NckOyaSvcID,RecordKbn,ShikyuuKanriID,JgySvcKanriID,[Month],JgyNo,SvcDay,SvcCD,SvcSyuruiCD,Tanisuu,Suuryou,TanisuuSum) VALUES ({0},0,1,2,{1},'" & JgyNo & "',{0},'241111','24',500,1,500);", d, d \ 100)
+            Next
+            MasterKit.Sql(env, s.ToString())
+            OnList(Sub(f, g, drv)
+                       ImportAll(drv)
+                       drv.OnForm("FormEdit", Sub(ed)
+                                                  YJKit.Click(ed, "ButtonTotal")
+                                                  drv.Answer("OK")
+                                                  YJKit.Click(ed, "ButtonSave")
+                                              End Sub)
+                       OpenClaim(f, g, "0000000001")
+                   End Sub)
+            Assert.Equal("24|20240401|99999999|4", Rows(env, "SELECT SvcSyuruiCD||'|'||FromDay||'|'||ToDay||'|'||RiyouNissuu FROM T042_RM_SvcSyurui;"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ReopenShowsTheSavedClaimAndDeleteRemovesIt()
         Using env As New TestEnv
