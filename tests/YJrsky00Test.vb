@@ -229,6 +229,23 @@ Public Class YJrsky00Test
         End Using
     End Sub
 
+    ''' <summary>A day-activity service (生活介護, code 22, from T101) has its line on its day too.</summary>
+    <Fact>
+    Public Sub MeisaiListsTheDayOfADayActivityService()
+        Using env As New TestEnv
+            Seed(env)
+            ' 佐藤 also attends 生活介護 on day 8 (600 units).
+            MasterKit.Sql(env,
+                "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,SvcSyuruiMei,SvcSyuruiRyakusyou,SvcType) VALUES ('22','生活介護','生活介護','2');" &
+                "INSERT INTO T101_KyjOyaSvc (KyjOyaSvcID,ShikyuuKanriID,[Month],JgyNo,SvcSyuruiCD,SvcDay,FromTime,ToTime,Jikansu,KhnSvcCD,KhTanisuu,KsTanisuu,JougenKanri,Joukyou) VALUES " &
+                "(1,12,202404,'" & JgyNo & "','22',8,'2024/04/08 10:00:00','2024/04/08 16:00:00',6,'221111',600,0,0,0);")
+            PreviewFromScreen(Sub(f, g, drv) Choose(f, "RadioMeisai"))
+            Dim docName As String = Nothing
+            Dim pages = RunReport("MineRix", "ModuleMineRix", docName)
+            Assert.Equal({"8(月)", "生活介護", "(6,000)", "1"}, Run(pages(0), "8(月)", 4))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub A5RyoshushoCarriesTheStampSetOnFormStamp()
         Using env As New TestEnv
