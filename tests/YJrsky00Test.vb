@@ -305,6 +305,44 @@ Public Class YJrsky00Test
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A picture gone by the time 確定 is pressed is not copied: the stamp saved before stays, in the
+    ''' settings and in the data folder, and FormStamp opens with it again.
+    ''' </summary>
+    <Fact>
+    Public Sub AStampThatCannotBeCopiedLeavesTheSavedOne()
+        Using env As New TestEnv
+            Seed(env)
+            Dim pic As String = Path.Combine(Directory.CreateDirectory(Path.Combine(env.Root, "pictures")).FullName, "hanko.bmp")
+            Using bmp As New Drawing.Bitmap(40, 40)
+                bmp.Save(pic, Drawing.Imaging.ImageFormat.Bmp)
+                bmp.Save(env.Folder("Data") & "YJStamp.bmp", Drawing.Imaging.ImageFormat.Bmp)
+            End Using
+            Call New DordaVo.ClassComIni().WriteIniValue("YJmnrsk00", "StampFile", "YJStamp.bmp")
+            Dim shown As Boolean = False
+            Dim msgs = MasterKit.OnScreen(Of YJrsky00.FormSelect)(
+                Sub(f, drv)
+                    drv.OnForm("FormStamp", Sub(s) YJKit.Click(s, "ButtonSelect"))
+                    drv.OnForm(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible, Sub(d) AnswerOpenDialog(d, pic))
+                    drv.OnForm("FormStamp", Sub(s)
+                                                File.Delete(pic)
+                                                YJKit.Click(s, "ButtonOK")
+                                                YJKit.Click(s, "ButtonCancel")
+                                            End Sub)
+                    MasterKit.Press(f, "TButtonStamp")
+                    drv.OnForm("FormStamp", Sub(s)
+                                                shown = CType(YJKit.Ctl(s, "PictureStamp"), PictureBox).Image IsNot Nothing
+                                                YJKit.Click(s, "ButtonCancel")
+                                            End Sub)
+                    MasterKit.Press(f, "TButtonStamp")
+                End Sub)
+            Assert.Contains("コピー元が存在しません。", msgs)
+            Assert.True(shown)
+            Assert.True(File.Exists(env.Folder("Data") & "YJStamp.bmp"))
+            Assert.Equal("YJStamp.bmp", New DordaVo.ClassComIni().ReadIniVaue("YJmnrsk00", "StampFile"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrintIsRefusedWhenNothingIsTickedOrAPrintRuns()
         Using env As New TestEnv
