@@ -498,9 +498,9 @@ ExitSub:
 
     ''' <summary>
     ''' Fills WK101_RYM, which MineRix reads, for the ticked claims: one row per service day
-    ''' (HiyoKbn 0: 居宅 T031 with times from T036, 日中 T101, 地域 T131; the price is the day's
-    ''' units times the claim's unit price) and one row per cost (T033/T103/T113/T133; HiyoKbn 1
-    ''' for 補足給付 costs, 2 for the others).
+    ''' (HiyoKbn 0: 居宅 T031 with times from T036, 居住系 T101, 日中活動系 T111, 地域 T131; the
+    ''' price is the day's units times the claim's unit price) and one row per cost
+    ''' (T033/T103/T113/T133; HiyoKbn 1 for 補足給付 costs, 2 for the others).
     ''' </summary>
     Private Function RiyoMeisaiSet() As Boolean
         Dim strMonth As String = Format(Me.GcDateSvcMonth.Value, "yyyyMM")
@@ -519,11 +519,17 @@ ExitSub:
         SqlText &= ", JisshiJikan, Ninzuu, IIf(Nz(IdouKaigo, 0) <> 0, TRUE, FALSE), IIf(Nz(JougenKanri, 0) <> 0, TRUE, FALSE), SvcNx1ACD"
         SqlText &= " FROM T031_OyaSvc AS T031" & KeyWhere
         SqlList.Add(SqlText)
-        '日中活動等（T101）
+        '居住系（T101）
         SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay, 0, SvcSyuruiCD, KhnSvcCD, KhnSvcCD, Nz(Joukyou, 0)"
         SqlText &= ", (Nz(KhTanisuu, 0) + Nz(KsTanisuu, 0)) * ?, 1, 0, 0, 0, 0"
         SqlText &= ", FromTime, ToTime, Jikansu, 1, FALSE, IIf(Nz(JougenKanri, 0) <> 0, TRUE, FALSE), NULL"
         SqlText &= " FROM T101_KyjOyaSvc" & KeyWhere
+        SqlList.Add(SqlText)
+        '日中活動系（T111）
+        SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay, 0, SvcSyuruiCD, KhnSvcCD, KhnSvcCD, 0"
+        SqlText &= ", (Nz(KhTanisuu, 0) + Nz(KsTanisuu, 0)) * ?, 1, 0, 0, 0, 0"
+        SqlText &= ", FromTime, ToTime, Jikansu, 1, FALSE, IIf(Nz(JougenKanri, 0) <> 0, TRUE, FALSE), NULL"
+        SqlText &= " FROM T111_NckOyaSvc" & KeyWhere
         SqlList.Add(SqlText)
         '地域生活支援（T131）
         SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay, 0, SvcSyuruiCD, SvcNxCD, SvcNxMei, 0"
@@ -565,7 +571,7 @@ ExitSub:
             End If
             For s As Integer = 0 To SqlList.Count - 1
                 Dim Values() As Object
-                If s < 3 Then
+                If s < 4 Then
                     Values = New Object() {RMType, UnitPrice, KanriID, CInt(strMonth), JgyNo}
                 Else
                     Values = New Object() {RMType, KanriID, CInt(strMonth), JgyNo}
