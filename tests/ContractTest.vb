@@ -166,6 +166,11 @@ Public Class ContractTest
             Assert.Equal("1|1|" & vbLf & "2|1|2" & vbLf & "2|4|2",
                          ClaimsKit.Sql(env, "SELECT ShikyuuKanriID || '|' || Riyuu || '|' || IFNULL(ShikyuTani, '') FROM WK401_KYM ORDER BY ShikyuuKanriID, KeiyakuBi;"))
             Assert.Equal("1", ClaimsKit.Sql(env, "SELECT KaishiCSVTime IS NOT NULL FROM T026_Keiyaku WHERE KeiyakuID = 1;"))
+            ' The report prints 青木's row with no service name and no amount.
+            Dim doc As DataDynamics.ActiveReports.Document.Document = ClaimsKit.RunReport("YJkykr01", "YJkykr01.ModuleYJkykr01")
+            Assert.Equal("1", ClaimsKit.Named(doc.Pages(0), "fldFNo_01"))
+            Assert.Equal(vbCrLf, ClaimsKit.Named(doc.Pages(0), "fldFSvcMei_01"))
+            Assert.Equal("", ClaimsKit.Named(doc.Pages(0), "fldFKeiyakuRyou_01"))
         End Using
     End Sub
 

@@ -156,17 +156,18 @@ Partial Public Class AReportK26
             fldTmp = Detail.Controls("fldFNo_" & Format(iX, "00"))
             ' Rows with YobiranFlg = 1 get a leading "*".
             fldTmp.Text = IIf(drStart("YobiranFlg") = 1, "*", "") & drStart("JgyKinyuuranNo").ToString
-            strSakusei = drStart("SvcSyuruiMei")
+            strSakusei = drStart("SvcSyuruiMei").ToString
             Select Case drStart("SvcSyuruiCD")
                 ' If the code is text, "41" To "46" is a text comparison, not a numeric one.
                 Case "11", "15", "34", "41" To "46"
-                    strSakusei = strSakusei & vbCrLf & drStart("SvcNx1Mei")
+                    strSakusei = strSakusei & vbCrLf & drStart("SvcNx1Mei").ToString
             End Select
             fldTmp = Detail.Controls("fldFSvcMei_" & Format(iX, "00"))
             fldTmp.Text = strSakusei
             strSakusei = drStart("KeiyakuRyou")
-            Select Case drStart("ShikyuTani")
-                ' Unit 0 blanks the amount, and any unit other than 0 to 3 prints the bare number.
+            Select Case Proc.DBNullToZero(drStart("ShikyuTani"))
+                ' Unit 0, or none (a row without its service master), blanks the amount, and any unit
+                ' other than 0 to 3 prints the bare number.
                 Case 0
                     strSakusei = ""
                 Case 1
@@ -197,7 +198,7 @@ Partial Public Class AReportK26
             fldTmp = Detail.Controls("fldTToDay_" & Format(iX, "00"))
             fldTmp.Text = Proc.LongDateToString(drEnd("KeiyakuBi"), DordaVo.ClassComProc.DateFormat.WaReki, False, False)
             strSakusei = drEnd("TeikyouRyou")
-            Select Case drEnd("ShikyuTani")
+            Select Case Proc.DBNullToZero(drEnd("ShikyuTani"))
                 Case 0
                     strSakusei = ""
                 Case 1
