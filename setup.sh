@@ -1,5 +1,5 @@
 #!/bin/bash
-# Prepares what the installer once made for the YJ suite (shared/PLAN.md section 4) and, with
+# Prepares what the installer once made for the YJ suite and, with
 # --start, starts the menu program.
 #
 # usage: bash setup.sh [--start] [--no-registry] [DATA_ROOT]
