@@ -86,7 +86,7 @@ Public Class JetSqlTest
     Public Sub AmpersandJoinsText()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO T006_Helper VALUES (1, '001', '山田', '太郎', 'ヤマダ', 'タロウ'), (2, '002', '伊藤', NULL, 'イトウ', '');")
-            ' 027 FormServiceInput.6.vb
+            ' 027 FormServiceInput.InitServiceLists.vb
             Dim strSQL As String =
                 "SELECT SeiKanji & '　' & NaKanji AS Shimei" &
                 ", HelperID" &
@@ -120,7 +120,7 @@ Public Class JetSqlTest
     Public Sub TrueAndFalseAreJetsMinusOneAndZero()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "")
-            ' 027 FormServiceInput.3.vb writes flags as True/False; 028 FormServiceInput.2.vb reads them.
+            ' 027 FormServiceInput.GridAndButtonEvents.vb writes flags as True/False; 028 FormServiceInput.2.vb reads them.
             Assert.True(db.ExecuteSQL("INSERT INTO T031_OyaSvc (OyaSvcID, ShikyuuKanriID, JougenKanri) VALUES (10, 5, True)", True))
             Assert.True(db.ExecuteSQL("INSERT INTO T031_OyaSvc (OyaSvcID, ShikyuuKanriID, JougenKanri) VALUES (11, 5, False)", True))
             Dim strSQL As String = "SELECT OyaSvcID FROM T031_OyaSvc"

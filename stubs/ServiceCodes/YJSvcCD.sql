@@ -54,7 +54,7 @@ INSERT INTO M901_SvcCD (SvcCD, SvcMei, Tanisu, SvcSyuruiCD, SvcNx1ACD, DecSvcCD,
     ('521111', '計画相談支援', 1000, '52', '1', '521000', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, 0, 20140401, 99999999);
 
 -- 処遇改善加算 (B014): AddValue is the choice on 024's service screen less one; Tanisu is per mille of the
--- month's units (028 ModuleQuaroVia, 027 FormServiceInput.11.vb). 送迎加算 (A029) for 生活介護: 028 offers the one
+-- month's units (028 ModuleQuaroVia, 027 FormServiceInput.ShowCheckSave.vb). 送迎加算 (A029) for 生活介護: 028 offers the one
 -- code twice, as （迎え） and （送り）.
 INSERT INTO M901_SvcCD (SvcCD, SvcMei, Tanisu, SvcSyuruiCD, AddNo, AddValue, SyougaiKbn, KiboFrom, KiboTo, TankiKbn, GensanRitu, FromDay, ToDay) VALUES
     ('116701', '処遇改善加算Ⅰ', 100, '11', 'B014', 1, '0123456', 0, 999, 0, 0, 20140401, 99999999),
