@@ -71,7 +71,7 @@ Public Class JetSqlTest
     Public Sub TimeLiteralIsATimeOfDay()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO T101_KyjOyaSvc (SvcSyuruiCD, SvcDay) VALUES ('31', 20240401);")
-            ' 028 FormServiceInput.6.vb
+            ' 028 FormServiceInput.SaveService.vb
             Dim SQLQuery As String = "UPDATE T101_KyjOyaSvc SET SvcDay = 20240401"
             SQLQuery &= ", FromTime = #" & Format(#9:30:00 AM#, "HH:mm:ss") & "#"
             SQLQuery &= ", ToTime = #" & Format(#5:15:00 PM#, "HH:mm:ss") & "#"
@@ -120,7 +120,7 @@ Public Class JetSqlTest
     Public Sub TrueAndFalseAreJetsMinusOneAndZero()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "")
-            ' 027 FormServiceInput.GridAndButtonEvents.vb writes flags as True/False; 028 FormServiceInput.2.vb reads them.
+            ' 027 FormServiceInput.GridAndButtonEvents.vb writes flags as True/False; 028 FormServiceInput.FormAndControlEvents.vb reads them.
             Assert.True(db.ExecuteSQL("INSERT INTO T031_OyaSvc (OyaSvcID, ShikyuuKanriID, JougenKanri) VALUES (10, 5, True)", True))
             Assert.True(db.ExecuteSQL("INSERT INTO T031_OyaSvc (OyaSvcID, ShikyuuKanriID, JougenKanri) VALUES (11, 5, False)", True))
             Dim strSQL As String = "SELECT OyaSvcID FROM T031_OyaSvc"
