@@ -419,7 +419,7 @@ Partial Public Class FormServiceInput
                         i = 11 : j = 2
                     Else
                         i = ((intDay - 1) Mod 10) + 1
-                        j = CInt((intDay - 1) \ 10)
+                        j = (intDay - 1) \ 10
                     End If
                 End If
                 With FGridEntryHiyoDay
@@ -524,7 +524,7 @@ Partial Public Class FormServiceInput
                 Dim strMax As String = Mid(LabelKeiyakuKikan.Text, 14)
                 Dim dteMax As Date = CDate(IIf(strMax = "", "9999/12/31", strMax))
                 For i = 0 To GcCalendarService.Selections.Count - 1
-                    If CDate(GcCalendarService.Selections(i)) < dteMin Or CDate(GcCalendarService.Selections(i)) > dteMax Then
+                    If GcCalendarService.Selections(i) < dteMin Or GcCalendarService.Selections(i) > dteMax Then
                         strMsg = "契約期間外の日付が選択されています。"
                         GoTo InputCheckExit
                     End If
@@ -682,7 +682,7 @@ InputCheckExit:
 
         For intDay As Integer = 0 To GcCalendarService.Selections.Count - 1
 
-            dteDay = CDate(GcCalendarService.Selections(intDay))
+            dteDay = GcCalendarService.Selections(intDay)
             strDay = Format(dteDay, "yyyyMMdd")
 
             If EditMode = EditType.modeNew Then
@@ -1047,11 +1047,11 @@ InputCheckExit:
                         For intList = 1 To .Rows.Count - 1
                             If CInt(.Item(intList, 6)) = intCol Then
                                 KasanCD(intCol).AddNo = objCom.NothingToBlank(.Rows(intList).UserData)
-                                SvcList = .Styles("ComboSvcCD" & CStr(intList)).ComboList.Split("|"c)
+                                SvcList = .Styles("ComboSvcCD" & intList).ComboList.Split("|"c)
                                 intIdx = Array.IndexOf(SvcList, strCD)
                                 If intIdx >= 0 Then
-                                    KasanCD(intCol).SvcMei = .Styles("ComboSvcMei" & CStr(intList)).ComboList.Split("|"c)(intIdx)
-                                    KasanCD(intCol).Tanisu = CInt(.Styles("ComboTanisu" & CStr(intList)).ComboList.Split("|"c)(intIdx))
+                                    KasanCD(intCol).SvcMei = .Styles("ComboSvcMei" & intList).ComboList.Split("|"c)(intIdx)
+                                    KasanCD(intCol).Tanisu = CInt(.Styles("ComboTanisu" & intList).ComboList.Split("|"c)(intIdx))
                                 End If
                                 Exit For
                             End If
