@@ -1,4 +1,0 @@
-Partial Class FormServiceInput
-    Inherits System.Windows.Forms.Form
-
-End Class
