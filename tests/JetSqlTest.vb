@@ -208,7 +208,7 @@ Public Class JetSqlTest
     Public Sub IIfChoosesByTheCondition()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO T901_Zokugara VALUES (1, '父', 1), (2, '母', 2), (9, '本人', 61);")
-            ' 025 FormKihon.2.vb
+            ' 025 FormKihon.ScreenEvents.vb
             Dim strSQL As String
             strSQL = "SELECT * FROM T901_Zokugara"
             strSQL += " ORDER BY IIf(DispNo=61,1,DispNo+1)"
