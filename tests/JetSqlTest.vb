@@ -233,7 +233,7 @@ Public Class JetSqlTest
     Public Sub MidTakesThePartFromAPosition()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO M902_ShikyuCDList VALUES ('11', '1100', 'a', 20060401, 99999999), ('11', '1900', 'b', 20060401, 99999999);")
-            ' 025 FormSikyuNaiyou.2.vb
+            ' 025 FormSikyuNaiyou.InputCheckAndSvcNaiyou.vb
             Dim strSQL As String = "SELECT SvcNx1CD,SvcNx1Mei"
             strSQL = strSQL & " FROM M902_ShikyuCDList"
             strSQL = strSQL & " WHERE SvcSyuruiCD = '11'"
