@@ -53,7 +53,7 @@ Public Class JetSqlTest
     Public Sub DateLiteralIsStoredAsADateAndCompares()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO T031_OyaSvc (ShikyuuKanriID, [Month], JgyNo, SvcSyuruiCD) VALUES (5, 202404, '1310000001', '11');")
-            ' 026 FormJisseki.5.vb
+            ' 026 FormJisseki.CSVHelpers.vb
             Dim MakeDate As String = "2024/04/30 18:05:09"
             Dim SQL As String = "UPDATE T031_OyaSvc"
             SQL = SQL & " SET JskCSVMadeTime = #" & MakeDate & "#"
@@ -152,7 +152,7 @@ Public Class JetSqlTest
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO T031_OyaSvc (OyaSvcID, ShikyuuKanriID, JgyNo, SvcSyuruiCD) VALUES (1, 5, 'A', '11');" &
                                                 "INSERT INTO T032_KoSvc (OyaSvcID, SvcDay) VALUES (1, 20240415), (1, 20240502);")
-            ' 026 FormJisseki.3.vb
+            ' 026 FormJisseki.ShowListAndCSV.vb
             Dim sqlMadeGroup As String = "SELECT T031.ShikyuuKanriID, T031.SvcSyuruiCD"
             sqlMadeGroup = sqlMadeGroup & ", (T032.SvcDay \ 100) AS [Month]"
             sqlMadeGroup = sqlMadeGroup & " FROM T032_KoSvc AS T032"
@@ -262,7 +262,7 @@ Public Class JetSqlTest
     Public Sub RightOfStrTakesTheDayOfAServiceDate()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO T101_KyjOyaSvc (SvcSyuruiCD, SvcDay) VALUES ('31', 20240499), ('31', 20240402), ('31', 20240410);")
-            ' 026 FormJisseki.5.vb: a day part of 99 is not a service day.
+            ' 026 FormJisseki.CSVHelpers.vb: a day part of 99 is not a service day.
             Dim SQL As String = "SELECT MIN(SvcDay) AS SvcDayMin FROM " & "T101_KyjOyaSvc"
             SQL = SQL & " WHERE SvcSyuruiCD = '31'"
             SQL = SQL & " AND RIGHT(STR(SvcDay), 2) <> '99'"
