@@ -102,7 +102,7 @@ Public Class JetSqlTest
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO T131_CksOyaSvc VALUES (1, '61', '1234', 100), (2, '61', '1234', 100);" &
                                                 "INSERT INTO T091_JGK_Header (SKanriID, JgyNo, [Month], JougenGaku, JgkKekka) VALUES (1, 'A', 200704, 9300, 1);")
-            ' 035 FormEdit.6.vb
+            ' 035 FormEdit.GetInputService.vb
             Dim SQLStr As String = "SELECT SvcSyuruiCD + SvcNxCD AS SvcCD"
             SQLStr = SQLStr & ", Tanisuu"
             SQLStr = SQLStr & ", COUNT(CksOyaSvcID) AS Kaisu"
@@ -173,7 +173,7 @@ Public Class JetSqlTest
     Public Sub ModIsTheRemainder()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO T032_KoSvc (OyaSvcID, SvcDay, AddNo) VALUES (1, 20240415, NULL), (1, 20240499, NULL), (1, 20240416, 'A027');")
-            ' 035 FormEdit.6.vb
+            ' 035 FormEdit.GetInputService.vb
             Dim SQLStr1 As String = "SELECT SvcDay"
             SQLStr1 = SQLStr1 & " FROM T032_KoSvc"
             SQLStr1 = SQLStr1 & " WHERE (AddNo IS NULL OR AddNo <> 'A027')"
@@ -275,7 +275,7 @@ Public Class JetSqlTest
     Public Sub LenCountsTheCharacters()
         Using env As New TestEnv
             Dim db As ClassComDB = RulesDb(env, "INSERT INTO T101_KyjOyaSvc (SvcSyuruiCD, SvcDay, KhnSvcCD, NyuinGaihaku) VALUES ('31', 20240401, '', NULL), ('31', 20240402, 'X', NULL), ('31', 20240403, NULL, '入院');")
-            ' 035 FormEdit.6.vb
+            ' 035 FormEdit.GetInputService.vb
             Dim SQLStr1 As String = "SELECT SvcSyuruiCD, SvcDay"
             SQLStr1 = SQLStr1 & " FROM T101_KyjOyaSvc"
             SQLStr1 = SQLStr1 & " WHERE SvcSyuruiCD IN ('31')"
