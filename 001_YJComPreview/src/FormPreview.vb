@@ -2,7 +2,7 @@ Public Class FormPreview
 
     Private rpt As DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "ゆう！ケア／支援費・請求　" & Me.Text
 
         ' These indexes follow the viewer's stock toolbar order. Hidden tools stay in the list, so

@@ -12,7 +12,7 @@ Public Class FormSelect
     Private ComEvent(3) As JaldeTro.ClassComEvent
     Private ComDB As New IxtaTix.ClassComDB
 
-    Private Sub FormJisseki_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FormSelect_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         If dsOtherJigyo IsNot Nothing Then
             dsOtherJigyo.Dispose()
@@ -26,7 +26,7 @@ Public Class FormSelect
 
     End Sub
 
-    Private Sub FormJisseki_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormSelect_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         '使用中のプリントプロセスが動作中なら消えない
         Dim clsProc As New DordaVo.ClassComProc
 
@@ -39,7 +39,7 @@ Public Class FormSelect
         clsProc = Nothing
     End Sub
 
-    Private Sub FormJisseki_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FormSelect_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Text = "ゆう！ケア／支援費・請求　" & Me.Text
 
         ComEvent(0) = New JaldeTro.ClassComEvent

@@ -36,7 +36,7 @@ Public Class FormSelect
     Private ComDB As New IxtaTix.ClassComDB
 
     '画面クローズ時の処理
-    Private Sub FormJisseki_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FormSelect_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If dsOtherJigyo Is Nothing = False Then
             dsOtherJigyo.Dispose()
             dsOtherJigyo = Nothing
@@ -50,7 +50,7 @@ Public Class FormSelect
     End Sub
 
     '終了時処理
-    Private Sub FormJisseki_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormSelect_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim ComProc As New DordaVo.ClassComProc
         ' Closing is refused while ReportProcCheck reports that the preview or print process is
         ' still unfinished.
@@ -62,7 +62,7 @@ Public Class FormSelect
     End Sub
 
     '画面ロード時の処理
-    Private Sub FormJisseki_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormSelect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '２重起動サポート
         Me.Text = "ゆう！ケア／支援費・請求　" & Me.Text
 

@@ -6,7 +6,7 @@ Public Class FormSelect
     ''' <summary>
     ''' This releases the dataset and the two colour handlers bound in Load, and clears ComDB.
     ''' </summary>
-    Private Sub FormCSVMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub FormSelect_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         If dsJigyo IsNot Nothing Then
             dsJigyo.Dispose()
             dsJigyo = Nothing

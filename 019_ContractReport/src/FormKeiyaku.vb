@@ -33,7 +33,7 @@ Public Class FormKeiyaku
     Private ComDB As New IxtaTix.ClassComDB
     Private ComSvcDB As New IxtaTix.ClassComDB
 
-    Private Sub FormSelect_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FormKeiyaku_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If dsCity IsNot Nothing Then
             dsCity.Dispose()
             dsCity = Nothing
@@ -64,7 +64,7 @@ Public Class FormKeiyaku
         ClassComProc = Nothing
     End Sub
     ''--- フォーム初期設定
-    Private Sub FormSelect_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormKeiyaku_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
 
         Text = "ゆう！ケア／支援費・請求" & ChrW(12288) & Me.Text

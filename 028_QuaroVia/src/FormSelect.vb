@@ -22,7 +22,7 @@ Public Class FormSelect
     '--------------------------------------------------------------------------------
     '   フォームがクローズされた
     '--------------------------------------------------------------------------------
-    Private Sub FormCSVMain_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub FormSelect_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 
         'データセットが生成されていれば破棄
         If dsJyokyo IsNot Nothing Then

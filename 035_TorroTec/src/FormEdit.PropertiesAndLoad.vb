@@ -130,7 +130,7 @@ Partial Public Class FormEdit
         End If
 
     End Sub
-    Private Sub FormJisseki_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormEdit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim strMonth As String
         Dim ComProc As DordaVo.ClassComProc
         Dim blnRet As Boolean

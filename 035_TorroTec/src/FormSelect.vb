@@ -6,7 +6,7 @@ Public Class FormSelect
     ''' ComSvcDB stays open for the whole form's lifetime. ComDB is opened and closed within each
     ''' ShowList.
     ''' </summary>
-    Private Sub FormCSVMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FormSelect_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ComSvcDB.CloseConnection()
 
         If dsSvcSyurui IsNot Nothing Then
