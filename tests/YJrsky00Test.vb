@@ -238,7 +238,7 @@ Public Class YJrsky00Test
             MasterKit.Sql(env,
                 "INSERT INTO T902_SvcSyuruiList (SvcSyuruiCD,SvcSyuruiMei,SvcSyuruiRyakusyou,SvcType) VALUES ('22','生活介護','生活介護','2');" &
                 "INSERT INTO T111_NckOyaSvc (NckOyaSvcID,ShikyuuKanriID,[Month],JgyNo,SvcSyuruiCD,SvcDay,FromTime,ToTime,Jikansu,KhnSvcCD,KhTanisuu,KsTanisuu,JougenKanri) VALUES " &
-                "(1,12,202404,'" & JgyNo & "','22',8,'2024/04/08 10:00:00','2024/04/08 16:00:00',6,'221111',600,0,0);")
+                "(1,12,202404,'" & JgyNo & "','22',20240408,'2024/04/08 10:00:00','2024/04/08 16:00:00',6,'221111',600,0,0);")
             PreviewFromScreen(Sub(f, g, drv) Choose(f, "RadioMeisai"))
             Dim docName As String = Nothing
             Dim pages = RunReport("MineRix", "ModuleMineRix", docName)

@@ -501,6 +501,7 @@ ExitSub:
     ''' (HiyoKbn 0: 居宅 T031 with times from T036, 居住系 T101, 日中活動系 T111, 地域 T131; the
     ''' price is the day's units times the claim's unit price) and one row per cost
     ''' (T033/T103/T113/T133; HiyoKbn 1 for 補足給付 costs, 2 for the others).
+    ''' The tables keep SvcDay as yyyyMMdd (yyyyMM99 for the month); WK101 takes its last two digits.
     ''' </summary>
     Private Function RiyoMeisaiSet() As Boolean
         Dim strMonth As String = Format(Me.GcDateSvcMonth.Value, "yyyyMM")
@@ -512,7 +513,7 @@ ExitSub:
         Dim SqlText As String
 
         '居宅（T031、開始・終了時刻は T036 の最初と最後）
-        SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay, 0, SvcSyuruiCD, SvcSyuruiCD & SvcNx1ACD, SvcNx1AMei, 0"
+        SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay MOD 100, 0, SvcSyuruiCD, SvcSyuruiCD & SvcNx1ACD, SvcNx1AMei, 0"
         SqlText &= ", (Nz(KhTanisuu, 0) + Nz(KsTanisuu, 0)) * ?, 1, 0, 0, 0, 0"
         SqlText &= ", (SELECT MIN(StartTime) FROM T036_OyaSvcHojo AS H WHERE H.OyaSvcID = T031.OyaSvcID)"
         SqlText &= ", (SELECT MAX(EndTime) FROM T036_OyaSvcHojo AS H WHERE H.OyaSvcID = T031.OyaSvcID)"
@@ -520,19 +521,19 @@ ExitSub:
         SqlText &= " FROM T031_OyaSvc AS T031" & KeyWhere
         SqlList.Add(SqlText)
         '居住系（T101）
-        SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay, 0, SvcSyuruiCD, KhnSvcCD, KhnSvcCD, Nz(Joukyou, 0)"
+        SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay MOD 100, 0, SvcSyuruiCD, KhnSvcCD, KhnSvcCD, Nz(Joukyou, 0)"
         SqlText &= ", (Nz(KhTanisuu, 0) + Nz(KsTanisuu, 0)) * ?, 1, 0, 0, 0, 0"
         SqlText &= ", FromTime, ToTime, Jikansu, 1, FALSE, IIf(Nz(JougenKanri, 0) <> 0, TRUE, FALSE), NULL"
         SqlText &= " FROM T101_KyjOyaSvc" & KeyWhere
         SqlList.Add(SqlText)
         '日中活動系（T111）
-        SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay, 0, SvcSyuruiCD, KhnSvcCD, KhnSvcCD, 0"
+        SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay MOD 100, 0, SvcSyuruiCD, KhnSvcCD, KhnSvcCD, 0"
         SqlText &= ", (Nz(KhTanisuu, 0) + Nz(KsTanisuu, 0)) * ?, 1, 0, 0, 0, 0"
         SqlText &= ", FromTime, ToTime, Jikansu, 1, FALSE, IIf(Nz(JougenKanri, 0) <> 0, TRUE, FALSE), NULL"
         SqlText &= " FROM T111_NckOyaSvc" & KeyWhere
         SqlList.Add(SqlText)
         '地域生活支援（T131）
-        SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay, 0, SvcSyuruiCD, SvcNxCD, SvcNxMei, 0"
+        SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay MOD 100, 0, SvcSyuruiCD, SvcNxCD, SvcNxMei, 0"
         SqlText &= ", Nz(Tanisuu, 0) * ?, 1, 0, 0, 0, 0"
         SqlText &= ", FromTime, ToTime, JisshiJikan, 1, FALSE, FALSE, NULL"
         SqlText &= " FROM T131_CksOyaSvc" & KeyWhere
@@ -542,7 +543,7 @@ ExitSub:
         For t As Integer = 0 To CostTables.Length - 1
             Dim HiyoKbn As String = IIf(t >= 2, "IIf(HskKyfFlg = 1, 1, 2)", "2")
             Dim SykHiyo As String = IIf(t >= 2, "IIf(HskKyfFlg = 1, Kingaku, 0)", "0")
-            SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay, " & HiyoKbn & ", '', SvcCD, SvcMei, 0"
+            SqlText = InsSQL & " SELECT ShikyuuKanriID, ?, SvcDay MOD 100, " & HiyoKbn & ", '', SvcCD, SvcMei, 0"
             SqlText &= ", Nz(TankaZn, 0), Nz(Suuryou, 0), " & SykHiyo & ", 0, Nz(TankaKei, 0), Nz(TaxKei, 0)"
             SqlText &= ", NULL, NULL, 0, 0, FALSE, FALSE, NULL"
             SqlText &= " FROM " & CostTables(t) & KeyWhere
