@@ -252,6 +252,35 @@ Public Class CydaTiaTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CapPeriodAddedAcrossAnEraChangeBecomesTheLatest()
+        Using env As New TestEnv
+            SeedMasters(env)
+            SeedRecipient(env)
+            Dim shown As String = ""
+            Dim msgs = RunJukyu(
+                Sub(drv)
+                    OnScreen(drv, "FormKihon", Sub(f) Press(f, "TButtonSikyuJou"))
+                    OnScreen(drv, "FormSikyuJouhou",
+                        Sub(f)
+                            Press(f, "TButtonNew")
+                            SetDate(f, "GcDateFrom", #4/1/2019#)
+                            ' 平成31年04月01日～平成31年04月30日, then the period from 令和01年05月01日.
+                            SetDate(f, "GcDateRiyoFtnFrom", #4/1/2019#)
+                            SetDate(f, "GcDateRiyoFtnTo", #4/30/2019#)
+                            YJKit.Click(f, "ButtonRiyoFtnAdd")
+                            shown = Grid(f, "FGridRiyoFtn")(1, 0).ToString & "|" & Format(Ctl(Of GrapeCity.Win.Editors.GcDate)(f, "GcDateRiyoFtnFrom").Value, "yyyyMMdd")
+                            ' The new period is the latest and has no end yet.
+                            YJKit.Click(f, "ButtonRiyoFtnAdd")
+                            Press(f, "TButtonCancel")
+                            Press(f, "TButtonEnd")
+                        End Sub)
+                End Sub)
+            Assert.Equal("令和01年05月01日|20190501", shown)
+            Assert.Equal("最新の履歴の終了日を入力してください。", msgs(0))
+        End Using
+    End Sub
+
     '==================================================================
     ' 支給内容（FormSikyuNaiyou）
     '==================================================================

@@ -613,7 +613,7 @@ Namespace C1.Win.C1FlexGrid
             If IsNumber(a) AndAlso IsNumber(b) Then Return Convert.ToDouble(a).CompareTo(Convert.ToDouble(b))
             If TypeOf a Is DateTime AndAlso TypeOf b Is DateTime Then Return CDate(a).CompareTo(CDate(b))
             If TypeOf a Is Boolean AndAlso TypeOf b Is Boolean Then Return CBool(a).CompareTo(CBool(b))
-            Return String.CompareOrdinal(a.ToString(), b.ToString())
+            Return String.Compare(a.ToString(), b.ToString(), StringComparison.CurrentCulture)
         End Function
 
         Private Shared Function IsNumber(ByVal v As Object) As Boolean
